@@ -1,0 +1,88 @@
+namespace AxisVM
+{
+    using System;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// COM coclass imported from the type library; the runtime forwards every extern member here to
+    /// the COM object through the listed DispIds, so a DispId or signature change breaks the call
+    /// binding rather than failing at compile time.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None), Guid("25FDFDB4-102C-4FFB-A884-7F215B23A30B"), ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    public class AxisVMModelClass : IAxisVMModel, AxisVMModel
+    {
+        /// <summary>
+        /// The DispId must match the type library exactly; calls are dispatched by this number, not
+        /// by the method name.
+        /// </summary>
+        [DispId(0xd3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELongBoolean SaveToFile([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In] ELongBoolean SaveResults);
+        [DispId(0xd7), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELongBoolean LoadFromFile([In, MarshalAs(UnmanagedType.BStr)] string FileName);
+        [DispId(220), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void FitInView();
+        [DispId(0xe1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void BeginUpdate();
+        [DispId(0xe2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void EndUpdate();
+        [DispId(0xe5), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int StartSelection([In, MarshalAs(UnmanagedType.BStr)] string SelectionMessage, [In] ELongBoolean DeleteCurrentSelection, [In, MarshalAs(UnmanagedType.BStr)] string ListOfSelectionTypes);
+        [DispId(230), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ExportToIFC([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In] EIFCVersion IFCVersion, [In] ELongBoolean ArchitectModel, [In] ELongBoolean SelectedOnly, [In] ELongBoolean ExportReinforcement, [In, Out] ref RIFCExportReinforcementParams ReinforcementParams);
+        [DispId(0xe7), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ExportToDXF([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In] EDXFVersion DXFVersion, [In] ELengthUnit LengthUnit, [In] double FontFactor);
+        [DispId(0xe8), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ExportToPIA([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In] ELongBoolean SelectedOnly);
+        [DispId(0xef), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetSeismicParams([In, Out] ref RSeismicParams Value);
+        [DispId(240), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int SetSeismicParams([In, Out] ref RSeismicParams Value);
+        [DispId(0xf3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int UpdateFromPianoRev();
+        [DispId(0xf5), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void Refresh();
+        [DispId(0x105), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void SaveUndo([In, MarshalAs(UnmanagedType.BStr)] string UndoText);
+        [DispId(0x106), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void Undo();
+        [DispId(0x107), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void Redo();
+        [DispId(0x113), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int SetAPIGlobalData([In, MarshalAs(UnmanagedType.BStr)] string DataName, [In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_UI1)] Array APIGlobalData);
+        [DispId(0x114), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetAPIGlobalData([In, MarshalAs(UnmanagedType.BStr)] string DataName, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_UI1)] out Array APIGlobalData);
+        [DispId(0x115), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetAPIGlobalDataSize([In, MarshalAs(UnmanagedType.BStr)] string DataName);
+        [DispId(0x116), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int DeleteAPIGlobalData([In, MarshalAs(UnmanagedType.BStr)] string DataName);
+        [DispId(0x117), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int SetAPIGlobalData_vb([In, MarshalAs(UnmanagedType.BStr)] string DataName, [In, Out, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_UI1)] ref Array APIGlobalData);
+        [DispId(280), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ImportDXF([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In, Out] ref RDXFimportParameters Parameters);
+        [DispId(0x119), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ImportPDF([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In, Out] ref RPDFimportParameters Parameters, [In, MarshalAs(UnmanagedType.BStr)] string FontName);
+        [DispId(0x11a), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetIFCExportReinfParams([In, Out] ref RIFCExportReinforcementParams Value);
+        [DispId(0x11b), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ImportIFC([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In, Out] ref RIFCimportParameters Parameters);
+        [DispId(0x125), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void SaveModelBeforeClose();
+        [DispId(0x126), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetCompanyLogoParameters([In, Out] ref RCompanyLogoParameters Parameters, [MarshalAs(UnmanagedType.BStr)] out string LogoFileName);
+        [DispId(0x127), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int SetCompanyLogoParameters([In, Out] ref RCompanyLogoParameters Parameters, [In, MarshalAs(UnmanagedType.BStr)] string LogoFileName);
+        [DispId(0x129), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int SelectAll([In] ELongBoolean Select);
+        [DispId(0x12b), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int StartModalSelection([In, MarshalAs(UnmanagedType.BStr)] string SelectionMessage, [In] ELongBoolean DeleteCurrentSelection, [In, MarshalAs(UnmanagedType.BStr)] string ListOfSelectionTypes);
+        [DispId(300), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ImportRAE([In, MarshalAs(UnmanagedType.BStr)] string raeFileName, [In, MarshalAs(UnmanagedType.BStr)] string jsonFileName);
+        [DispId(0x12f), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int ImportAXS([In, MarshalAs(UnmanagedType.BStr)] string FileName, [In, Out] ref RAXSimportParameters Parameters);
+        [DispId(0x135), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int PickCoordinate([In, MarshalAs(UnmanagedType.BStr)] string HintMessage, [In, Out] ref RPoint3d Coord);
+        [DispId(0x137), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetSC1Stiffnesses([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodalStiffness))] Array StiffData, [In] int Code);
+    }
+}

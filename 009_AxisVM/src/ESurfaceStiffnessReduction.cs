@@ -1,0 +1,15 @@
+using System;
+using System.Runtime.InteropServices;
+namespace AxisVM
+{
+	[Guid("18FAAB9D-F949-4686-87CE-22E91A92E228")]
+	public enum ESurfaceStiffnessReduction
+	{
+		// 0
+		ssr_AC,
+		// 1
+		ssr_ACS,
+		// 2
+		ssr_IC
+	}
+}
