@@ -12,6 +12,23 @@ namespace AxisVM
     public class AxisVMCustomPartsClass : IAxisVMCustomParts, AxisVMCustomParts, IAxisVMCustomPartsEvents_Event
     {
 
+        [System.Runtime.InteropServices.DispId(1)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern AxisVMModel get_Owner();
+
+        [System.Runtime.InteropServices.DispId(100)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern StringConstants get_Strings();
+
+        [System.Runtime.InteropServices.DispId(101)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern int get_PartCount();
+
         /// <summary>
         /// DispIds here are numbered on their own and overlap the folder class's numbers with
         /// different meanings, so they must not be copied between the two classes.
@@ -52,6 +69,11 @@ namespace AxisVM
         [System.Runtime.InteropServices.DispId(210)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int AddPartItemsToPart([System.Runtime.InteropServices.In()] int PartId, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType = System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType = typeof(AxisVM.RPartItem))] ref System.Array PartItems);
+
+        [System.Runtime.InteropServices.DispId(211)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern AxisVMCustomPartFolder get_CustomPartFolders();
 
         /// <summary>
         /// FullPath is resolved on the COM side, and the folder comes back as an interface pointer

@@ -13,6 +13,23 @@ namespace AxisVM
     public class AxisVMDiaphragmClass : IAxisVMDiaphragm, AxisVMDiaphragm, IAxisVMDiaphragmEvents_Event
     {
 
+        [System.Runtime.InteropServices.DispId(1)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern AxisVMModel get_Owner();
+
+        [System.Runtime.InteropServices.DispId(100)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern StringConstants get_Strings();
+
+        [System.Runtime.InteropServices.DispId(102)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern int get_Count();
+
         /// <summary>
         /// Clear is parameterless and applies to the whole collection, whereas Delete removes the
         /// single diaphragm at Index.

@@ -13,6 +13,23 @@ namespace AxisVM
     public class AxisVMDimensionsClass : IAxisVMDimensions, AxisVMDimensions, IAxisVMDimensionsEvents_Event
     {
 
+        [System.Runtime.InteropServices.DispId(1)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern AxisVMModel get_Owner();
+
+        [System.Runtime.InteropServices.DispId(100)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        public virtual extern StringConstants get_Strings();
+
+        [System.Runtime.InteropServices.DispId(101)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern int get_Count();
+
         /// <summary>
         /// The parameter record is passed by ref as in/out, so the call can write values back into
         /// the caller's struct. Text crosses as a BSTR.

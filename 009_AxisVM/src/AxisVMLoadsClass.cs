@@ -2,7 +2,8 @@ using System;
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
 
-namespace AxisVM;
+namespace AxisVM
+{
 
 /// <summary>
 /// COM coclass for the load manager. Every member is an extern InternalCall, so the runtime
@@ -508,4 +509,5 @@ public class AxisVMLoadsClass : IAxisVMLoads, AxisVMLoads, IAxisVMLoadsEvents_Ev
 	[DispId(304)]
 	[MethodImpl(MethodImplOptions.InternalCall)]
 	public virtual extern int SetLoad_V27([In] int Index, [In][MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_UI1)] Array LoadData);
+}
 }

@@ -17,7 +17,7 @@ namespace AxisVM
         /// directions, so the server may write back into it after adding the line.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(206)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int AddLine(
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string Title, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStructuralGridLineParams StructuralGridLineParams);
@@ -27,7 +27,7 @@ namespace AxisVM
         /// in/out, so fields left unset by the server keep the caller's values.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(207)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int GetLine(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] out string Title, 
@@ -38,14 +38,14 @@ namespace AxisVM
         /// values after the call.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(208)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int SetLine(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string Title, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStructuralGridLineParams StructuralGridLineParams);
 
         [System.Runtime.InteropServices.DispIdAttribute(209)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int DeleteLine(
             [System.Runtime.InteropServices.InAttribute()] int Index);
 
@@ -55,7 +55,7 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(211)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern AxisVM.EGridLineSpacingDirection get_SpacingDirection(
             [System.Runtime.InteropServices.InAttribute()] int Index);
         #endregion

@@ -17,7 +17,7 @@ namespace AxisVM
         /// is not checked here.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(203)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int Add(
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStructuralGridParams StructuralGridParams);
@@ -28,7 +28,7 @@ namespace AxisVM
         /// rejected on the managed side.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(204)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int GenerateStructuralGrid(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string PrefixX, 
@@ -44,21 +44,21 @@ namespace AxisVM
         /// filled in place.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(205)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int GetStructuralGridParams(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] out string Name, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStructuralGridParams StructuralGridParams);
 
         [System.Runtime.InteropServices.DispIdAttribute(206)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int SetStructuralGridParams(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStructuralGridParams StructuralGridParams);
 
         [System.Runtime.InteropServices.DispIdAttribute(207)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int Delete(
             [System.Runtime.InteropServices.InAttribute()] int Index);
 
@@ -68,7 +68,7 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(208)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string get_Name(
             [System.Runtime.InteropServices.InAttribute()] int Index);
@@ -78,7 +78,7 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(208)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void set_Name(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string Value);

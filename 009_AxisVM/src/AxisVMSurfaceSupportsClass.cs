@@ -18,18 +18,18 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(203)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern AxisVM.ELongBoolean get_Selected([System.Runtime.InteropServices.InAttribute()] int Index);
 
         [System.Runtime.InteropServices.DispIdAttribute(203)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void set_Selected(
             [System.Runtime.InteropServices.InAttribute()] int Index, 
             [System.Runtime.InteropServices.InAttribute()] AxisVM.ELongBoolean Value);
 
         [System.Runtime.InteropServices.DispIdAttribute(205)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int Delete([System.Runtime.InteropServices.InAttribute()] int Index);
 
         /// <summary>
@@ -37,7 +37,7 @@ namespace AxisVM
         /// what gets deleted.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(206)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int DeleteSelected();
 
         /// <summary>
@@ -45,7 +45,7 @@ namespace AxisVM
         /// the server and is not checked here.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(207)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int AddSurfaceElasticFoundation(
             [System.Runtime.InteropServices.InAttribute()] int SurfaceId, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStiffnessesXYZ StiffnessesXYZ, 
@@ -53,11 +53,11 @@ namespace AxisVM
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RResistancesXYZ ResistancesXYZ);
 
         [System.Runtime.InteropServices.DispIdAttribute(208)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int SelectAll([System.Runtime.InteropServices.InAttribute()] AxisVM.ELongBoolean Select);
 
         [System.Runtime.InteropServices.DispIdAttribute(210)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int GetSelectedItemIds([System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] out System.Array ItemIds);
 
         /// <summary>
@@ -65,7 +65,7 @@ namespace AxisVM
         /// stiffnesses and nonlinearity, and positional COM calls depend on that order.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(213)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int AddSurfacePasternakFoundation(
             [System.Runtime.InteropServices.InAttribute()] int SurfaceId, 
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RStiffnessesXYZ StiffnessesXYZ, 
@@ -78,7 +78,7 @@ namespace AxisVM
         /// array.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(214)]
-        [System.Runtime.InteropServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int BulkGetSurfaces(
             [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] System.Array SurfaceSupportIDs, 
             [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] out System.Array SurfaceIDs);

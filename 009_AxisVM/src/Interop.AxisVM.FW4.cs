@@ -488,12 +488,13 @@ namespace AxisVM {
             return 0;
         }
         /// <summary>
-        /// The ref array is handed to the handler as out, so a handler must assign it. With no
-        /// handler, the array is left as passed and 0 is returned.
+        /// The array comes back from the handler as out. With no handler, it is null and 0 is
+        /// returned.
         /// </summary>
-        public int GetPanels(ref System.Array apPanels) {
+        public int GetPanels(out System.Array apPanels) {
             if ( m_GetPanelsDelegate != null )
                 return m_GetPanelsDelegate(out apPanels);
+            apPanels = null;
             return 0;
         }
         internal IAxisVMWindSubStructure_SinkHelper()

@@ -1,0 +1,12 @@
+namespace AxisVM
+{
+    using System.Runtime.InteropServices;
+    using System.Security.Permissions;
+
+
+    /// <summary>
+    /// Delegate for the Cleared event, kept hidden from COM.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void IAxisVMDomainsEvents_ClearedEventHandler();
+}
