@@ -4,7 +4,7 @@ using System.Runtime.InteropServices;
 using System.Reflection;
 using System.Runtime.Remoting;
 using System.IO;
-using PluginFinder;
+using AddonPluginFinder;
 using AxisVM;
 
 
@@ -31,7 +31,7 @@ namespace AxisVMDotNetPluginServer_v2
         /// Loaded by relative path, so it is resolved against the new domain's base directory
         /// rather than asmPath.
         /// </summary>
-        private const string STR_PluginFinderdll = "PluginFinder.dll";
+        private const string STR_PluginFinderdll = "AddonPluginFinder.FW4.dll";
         private const string STR_AxisVMDotNetPluginInterface_v2dll = "AxisVMDotNetPluginInterface_v2.dll";
 
         // dictionary for the plugin dlls and the plugin instances
@@ -156,7 +156,7 @@ namespace AxisVMDotNetPluginServer_v2
                         // to load or has no matching type is unloaded again.
                         AppDomain dom =  AppDomain.CreateDomain(STR_DomainPluginLoader);
 
-                        PluginFinderClass pluginFinder = (PluginFinderClass)dom.CreateInstanceFromAndUnwrap(STR_PluginFinderdll, typeof(PluginFinderClass).ToString());
+                        AddonPluginFinderClass pluginFinder = (AddonPluginFinderClass)dom.CreateInstanceFromAndUnwrap(STR_PluginFinderdll, typeof(AddonPluginFinderClass).ToString());
 
                         if (bFirst)
                         {
@@ -167,7 +167,7 @@ namespace AxisVMDotNetPluginServer_v2
 
                         // Only the returned types cross back into this domain; they are
                         // instantiated here after the test domain is gone.
-                        List<Type> availableTypes = pluginFinder.TryLoadingPlugin(plugin, typeof(AxisVMDotNetPluginInterface_v2.IAxisVMDotNetPluginInterface_v2));
+                        List<Type> availableTypes = pluginFinder.TryLoadingAddonPlugin(plugin, typeof(AxisVMDotNetPluginInterface_v2.IAxisVMDotNetPluginInterface_v2));
                        
                         // Unloaded before creating instances, so the plug-ins live in the server's
                         // own domain.

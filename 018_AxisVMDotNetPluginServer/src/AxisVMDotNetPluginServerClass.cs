@@ -14,7 +14,7 @@ namespace AxisVMDotNetPluginServer
 	{
 		//Const
 		const string STR_DomainPluginLoader = "PluginLoader";
-		const string STR_PluginFinderdll = "PluginFinder.dll";
+		const string STR_PluginFinderdll = "AddonPluginFinder.FW4.dll";
 		const string STR_AxisVMDotNetPluginInterfacedll = "AxisVMDotNetPluginInterface.dll";
 
 		string asmPath = "";
@@ -138,12 +138,12 @@ namespace AxisVMDotNetPluginServer
 						// A new loader domain is created for each file and unloaded after the
 						// types are read.
 						AppDomain appDomain = AppDomain.CreateDomain(STR_DomainPluginLoader);
-						//the try loading method is defined in the PluginFinder.dll, the interface type is specified in the call.
-						PluginFinder.PluginFinderClass plugin = (PluginFinder.PluginFinderClass)appDomain.CreateInstanceFromAndUnwrap(
-							STR_PluginFinderdll, typeof(PluginFinder.PluginFinderClass).ToString());
+						//the try loading method is defined in the AddonPluginFinder.FW4.dll, the interface type is specified in the call.
+						AddonPluginFinder.AddonPluginFinderClass plugin = (AddonPluginFinder.AddonPluginFinderClass)appDomain.CreateInstanceFromAndUnwrap(
+							STR_PluginFinderdll, typeof(AddonPluginFinder.AddonPluginFinderClass).ToString());
 						// Only the returned types reach this domain; instances are created below,
 						// after the loader domain is gone.
-						List<Type> plugintypes = plugin.TryLoadingPlugin(pluginFile, typeof(AxisVMDotNetPluginInterface.IAxisVMDotNetPluginInterface));
+						List<Type> plugintypes = plugin.TryLoadingAddonPlugin(pluginFile, typeof(AxisVMDotNetPluginInterface.IAxisVMDotNetPluginInterface));
 						//Unload the appdomain to release the plugin assembly
 						AppDomain.Unload(appDomain); 
 
