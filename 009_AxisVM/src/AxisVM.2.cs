@@ -132,6 +132,18 @@ namespace AxisVM
         int GetMeshParameters_V171([In, Out] ref AxisVM.RDomainMeshParameters_V171 Value);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x10a)]
         int SetMeshParameters_V171([In, Out] ref AxisVM.RDomainMeshParameters_V171 Value);
+        [DispId(0x10b)]
+        Array ContourLines { [return: MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] get; }
+        [DispId(0x10c)]
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(269)]
+        double Weight { get; }
+        [DispId(270)]
+        double Area { get; }
+        [DispId(271)]
+        double Volume { get; }
+        [DispId(272)]
+        ELongBoolean ElasticFoundationExists { get; }
     }
 
     /// <summary>

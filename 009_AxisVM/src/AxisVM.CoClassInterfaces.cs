@@ -101,6 +101,9 @@ namespace AxisVM
     [ComImport, Guid("AEB4BE16-ED1B-44BE-867B-C69F3DF81D06"), CoClass(typeof(AxisVMEnvelopesClass))]
     public interface AxisVMEnvelopes : IAxisVMEnvelopes { }
 
+    [CoClass(typeof(AxisVMLineClass))]
+    public interface AxisVMLine : IAxisVMLine { }
+
     public interface AxisVMLine2d { }
 
     [ComImport, Guid("514757D9-3113-410A-A8A3-6161B97814B9"), CoClass(typeof(AxisVMLineSupportsClass))]
@@ -121,6 +124,9 @@ namespace AxisVM
     [ComImport, Guid("885A448F-1194-44F2-B5BC-2F030D47E3DD"), CoClass(typeof(AxisVMLoadCombinationsClass))]
     public interface AxisVMLoadCombinations : IAxisVMLoadCombinations { }
 
+    [CoClass(typeof(AxisVMLoadGroupClass))]
+    public interface AxisVMLoadGroup : IAxisVMLoadGroup { }
+
     [ComImport, Guid("78315280-72E6-4818-A195-FDC8727C89F5"), CoClass(typeof(AxisVMLoadGroupsClass))]
     public interface AxisVMLoadGroups : IAxisVMLoadGroups { }
 
@@ -133,10 +139,14 @@ namespace AxisVM
     [ComImport, Guid("FDADCDDA-951D-4795-B146-0EF132EED2ED"), CoClass(typeof(AxisVMLoadsClass))]
     public interface AxisVMLoads : IAxisVMLoads { }
 
-    public interface AxisVMMaterial { }
+    [CoClass(typeof(AxisVMMaterialClass))]
+    public interface AxisVMMaterial : IAxisVMMaterial { }
 
     [CoClass(typeof(AxisVMMaterialsClass))]
     public interface AxisVMMaterials : IAxisVMMaterials { }
+
+    [CoClass(typeof(AxisVMMemberClass))]
+    public interface AxisVMMember : IAxisVMMember { }
 
     [ComImport, Guid("FA76EDF9-242B-43A2-B4B7-E50EB3A8236B"), CoClass(typeof(AxisVMMembersClass))]
     public interface AxisVMMembers : IAxisVMMembers { }
@@ -216,6 +226,12 @@ namespace AxisVM
     [ComImport, Guid("570B35FD-D96F-4B84-B43F-9A956635A4D2"), CoClass(typeof(AxisVMRigidBodiesClass))]
     public interface AxisVMRigidBodies : IAxisVMRigidBodies { }
 
+    [CoClass(typeof(AxisVMSeismicStoreysClass))]
+    public interface AxisVMSeismicStoreys : IAxisVMSeismicStoreys { }
+
+    [CoClass(typeof(AxisVMSettingsClass))]
+    public interface AxisVMSettings : IAxisVMSettings { }
+
     [ComImport, Guid("14A243BA-CEBF-44DD-9C7B-36E619507C56"), CoClass(typeof(AxisVMShearCapacityClass))]
     public interface AxisVMShearCapacity : IAxisVMShearCapacity { }
 
@@ -235,6 +251,9 @@ namespace AxisVM
 
     [ComImport, Guid("9F3C5D00-F3D2-4F31-B238-83A455DC0F02"), CoClass(typeof(AxisVMSteelDesignMembersClass))]
     public interface AxisVMSteelDesignMembers : IAxisVMSteelDesignMembers { }
+
+    [CoClass(typeof(AxisVMStoreysClass))]
+    public interface AxisVMStoreys : IAxisVMStoreys { }
 
     [ComImport, Guid("C6399585-2484-48CA-A0F9-09C679217CFB"), CoClass(typeof(AxisVMStructuralGridClass))]
     public interface AxisVMStructuralGrid : IAxisVMStructuralGrid { }

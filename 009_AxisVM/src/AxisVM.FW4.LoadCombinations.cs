@@ -186,5 +186,10 @@ namespace AxisVM
         /// <param name="LoadCombinationGenParameters">load combination generation parameters</param>
         [DispId(215)]
         int GenerateAutoCombinations_V27([In(), MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] System.Array CombinationTypes, [In()] ELongBoolean ShowForms, [In(), Out()] ref RLoadCombinationGenParameters LoadCombinationGenParameters);
+        [DispId(216)]
+        int Count { get; }
+        [DispId(217)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        string get_Name([In] int Index);
     }
 }

@@ -83,5 +83,9 @@ namespace AxisVM
         /// <param name="Index">index of the load groups</param>
         [DispId(204)]
         int Delete([In()] int Index);
+        [DispId(205)]
+        int Count { get; }
+        [DispId(0)]
+        AxisVMLoadGroup this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -139,5 +139,9 @@ namespace AxisVM
         public virtual extern int AddConcrete_EuroCode_vb_V27([In, MarshalAs(UnmanagedType.BStr)] string NationalDesignName, [In, MarshalAs(UnmanagedType.BStr)] string MaterialDesignName, [In, MarshalAs(UnmanagedType.BStr)] string Name, [In] int FillColour, [In] int ContourColour, [In] double ex, [In] double ey, [In] double ez, [In] double Nux, [In] double nuy, [In] double nuz, [In] double Alfax, [In] double Alfay, [In] double Alfaz, [In] double Rho, [In] double Fck, [In] double GammaC, [In] double Alfacc, [In] double Fit, [In] double GammaV);
         [DispId(250), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int AddConcrete_Italian_vb_V27([In, MarshalAs(UnmanagedType.BStr)] string NationalDesignName, [In, MarshalAs(UnmanagedType.BStr)] string MaterialDesignName, [In, MarshalAs(UnmanagedType.BStr)] string Name, [In] int FillColour, [In] int ContourColour, [In] double ex, [In] double ey, [In] double ez, [In] double Nux, [In] double nuy, [In] double nuz, [In] double Alfax, [In] double Alfay, [In] double Alfaz, [In] double Rho, [In] double Fck, [In] double GammaC, [In] double Alfacc, [In] double Fit, [In] double GammaV);
+        [DispId(251)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(0)]
+        public virtual extern AxisVMMaterial this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

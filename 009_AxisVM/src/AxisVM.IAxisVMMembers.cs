@@ -323,5 +323,7 @@ public class AxisVMMembersClass : IAxisVMMembers, AxisVMMembers, IAxisVMMembersE
   [DispId(260)]
   [MethodImpl(MethodImplOptions.InternalCall)]
   public virtual extern int MemberIDsWithColumnReinforcementParameters([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)]out System.Array MemberIndices);
+        [DispId(0)]
+        public virtual extern AxisVMMember this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 }
 }

@@ -71,6 +71,10 @@ namespace AxisVM
         int AddConcrete_EuroCode_vb_V27([In, MarshalAs(UnmanagedType.BStr)] string NationalDesignName, [In, MarshalAs(UnmanagedType.BStr)] string MaterialDesignName, [In, MarshalAs(UnmanagedType.BStr)] string Name, [In] int FillColour, [In] int ContourColour, [In] double ex, [In] double ey, [In] double ez, [In] double Nux, [In] double nuy, [In] double nuz, [In] double Alfax, [In] double Alfay, [In] double Alfaz, [In] double Rho, [In] double Fck, [In] double GammaC, [In] double Alfacc, [In] double Fit, [In] double GammaV);
         [DispId(250), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         int AddConcrete_Italian_vb_V27([In, MarshalAs(UnmanagedType.BStr)] string NationalDesignName, [In, MarshalAs(UnmanagedType.BStr)] string MaterialDesignName, [In, MarshalAs(UnmanagedType.BStr)] string Name, [In] int FillColour, [In] int ContourColour, [In] double ex, [In] double ey, [In] double ez, [In] double Nux, [In] double nuy, [In] double nuz, [In] double Alfax, [In] double Alfay, [In] double Alfaz, [In] double Rho, [In] double Fck, [In] double GammaC, [In] double Alfacc, [In] double Fit, [In] double GammaV);
+        [DispId(251)]
+        int Count { get; }
+        [DispId(0)]
+        AxisVMMaterial this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     public interface IAxisVMModel
@@ -143,12 +147,150 @@ namespace AxisVM
         int PickCoordinate([In, MarshalAs(UnmanagedType.BStr)] string HintMessage, [In, Out] ref RPoint3d Coord);
         [DispId(0x137), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         int GetSC1Stiffnesses([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodalStiffness))] Array StiffData, [In] int Code);
+        [DispId(312)]
+        string FileName { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(313)]
+        AxisVMSettings Settings { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(314)]
+        AxisVMNodes Nodes { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(315)]
+        AxisVMLines Lines { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(316)]
+        AxisVMDomains Domains { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(317)]
+        AxisVMLoadCases LoadCases { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(318)]
+        AxisVMMaterials Materials { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(319)]
+        AxisVMCrossSections CrossSections { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(320)]
+        ELongBoolean SelectionProcessing { get; }
+        [DispId(321)]
+        ELongBoolean NeedsSaving { get; }
+        [DispId(322)]
+        AxisVMStoreys Storeys { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(323)]
+        AxisVMLoadGroups LoadGroups { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(324)]
+        AxisVMLoadCombinations LoadCombinations { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(325)]
+        AxisVMLoads Loads { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(326)]
+        AxisVMMembers Members { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(327)]
+        AxisVMSurfaces Surfaces { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(328)]
+        AxisVMCalculation Calculation { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(329)]
+        AxisVMResults Results { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(330)]
+        AxisVMSeismicStoreys SeismicStoreys { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(331)]
+        AxisVMEdgeConnections EdgeConnections { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(332)]
+        AxisVMRebarSteelGrades RebarSteelGrades { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     public interface IAxisVMModels
     {
         [DispId(0xcb), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         int New();
+        [DispId(204)]
+        int Count { get; }
+        [DispId(0)]
+        AxisVMModel this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
+    }
+
+    public interface IAxisVMSettings
+    {
+        [DispId(201)]
+        ELanguage ProgramLanguage { get; set; }
+        [DispId(202)]
+        ENationalDesignCode NationalDesignCode { get; }
+    }
+
+    public interface IAxisVMLine
+    {
+        [DispId(201)]
+        int StartNode { get; }
+        [DispId(202)]
+        int EndNode { get; }
+        [DispId(203)]
+        double Length { get; }
+        [DispId(204)]
+        double Weight { get; }
+    }
+
+    public interface IAxisVMStoreys
+    {
+        [DispId(201)]
+        int Count { get; }
+        [DispId(202)]
+        double get_LevelZ([In] int Index);
+        [DispId(203)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        string get_Name([In] int Index);
+        [DispId(204)]
+        int IndexOfZ([In] double Z);
+        [DispId(205)]
+        int Add([In] double Z, [In, MarshalAs(UnmanagedType.BStr)] string Name);
+    }
+
+    public interface IAxisVMSeismicStoreys
+    {
+        [DispId(201)]
+        int Count { get; }
+        [DispId(202)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        string get_Name([In] int Index);
+        [DispId(203)]
+        int GetSeismicSensitivityResults_V171([In] int Index, [In, Out] ref RSeismicSensitivityResults_V171 Results);
+    }
+
+    public interface IAxisVMMember
+    {
+        [DispId(201)]
+        double Weight { get; }
+        [DispId(202)]
+        double Length { get; }
+        [DispId(203)]
+        int GetLines([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array LineIds);
+        [DispId(204)]
+        int GetBeamData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+    }
+
+    public interface IAxisVMLoadGroup
+    {
+        [DispId(201)]
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(202)]
+        ELoadGroupType LoadGroupType { get; }
+    }
+
+    public interface IAxisVMMaterial
+    {
+        [DispId(201)]
+        EMaterialType MaterialType { get; }
+        [DispId(202)]
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(203)]
+        double ex { get; }
+        [DispId(204)]
+        double ey { get; }
+        [DispId(205)]
+        double Fck { get; }
+        [DispId(206)]
+        double GammaC { get; }
+        [DispId(207)]
+        double Fy { get; }
+        [DispId(208)]
+        double Fu { get; }
+        [DispId(209)]
+        double Gmean { get; }
+        [DispId(210)]
+        double fmk { get; }
+        [DispId(211)]
+        double GammaM { get; }
     }
 
     public interface StringConstants { }

@@ -1619,5 +1619,9 @@ namespace AxisVM
         [DispId(311)]
         public virtual extern int AddFromCatalogTable([In] [MarshalAs(UnmanagedType.I4)] int TableID,
             [In] [MarshalAs(UnmanagedType.BStr)] string Name);
+        [DispId(312)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(0)]
+        public virtual extern AxisVMCrossSection this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

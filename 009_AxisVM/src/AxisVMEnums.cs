@@ -66,6 +66,10 @@ namespace AxisVM
         
         [DispId(215)]
         public virtual extern int SetData_V27([In] int Index, [In] [MarshalAs(UnmanagedType.BStr)] ref string Name, [In] [Out] ref RRebarSteelGrade_V27 RebarSteelGrade);
+        [DispId(216)]
+        public virtual extern int Count { get; }
+        [DispId(217)]
+        public virtual extern ENationalDesignCode get_NationalDesignCode([In] int Index);
     }
 
     [ComImport]

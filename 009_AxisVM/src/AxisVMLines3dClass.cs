@@ -38,5 +38,7 @@ namespace AxisVM {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(0xd0)]
         public virtual extern int StraightLines([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] Array Coords);
+        [DispId(209)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
 	}
 }

@@ -387,6 +387,10 @@ namespace AxisVM
         [global::System.Runtime.CompilerServices.SpecialName]
         [global::System.Runtime.InteropServices.DispId(263)]
         public virtual extern void set_ShearFieldIndex([global::System.Runtime.InteropServices.In] int Index, [global::System.Runtime.InteropServices.In] int Value);
+        [System.Runtime.InteropServices.DispId(264)]
+        public virtual extern int Count { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+        [System.Runtime.InteropServices.DispId(0)]
+        public virtual extern AxisVMLine this[[System.Runtime.InteropServices.In] int Index] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
     }
 }
 #pragma warning restore 1591

@@ -509,5 +509,10 @@ public class AxisVMLoadsClass : IAxisVMLoads, AxisVMLoads, IAxisVMLoadsEvents_Ev
 	[DispId(304)]
 	[MethodImpl(MethodImplOptions.InternalCall)]
 	public virtual extern int SetLoad_V27([In] int Index, [In][MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_UI1)] Array LoadData);
+        [DispId(305)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(306)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELoadType get_LoadType([In] int Index);
 }
 }

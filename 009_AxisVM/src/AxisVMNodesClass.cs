@@ -125,5 +125,13 @@ namespace AxisVM
         public virtual extern string get_Name([In] int Index);
         [DispId(0xe1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int get_UID([In] int Index);
+        [DispId(240)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(241)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELongBoolean get_Selected([In] int Index);
+        [DispId(242)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern void set_Selected([In] int Index, [In] ELongBoolean Value);
     }
 }

@@ -204,5 +204,7 @@ namespace AxisVM {
         
         [DispId(260)]
         public virtual extern int GetNonLinearAnalysisParameters_V27([In()] int ResultCase, [In()] [Out()] ref RNonLinearAnalysis_V27 NonLinearAnalysisParameters);
+        [DispId(261)]
+        public virtual extern int get_ResultCaseCount([In] EAnalysisType AnalysisType);
     }
 }

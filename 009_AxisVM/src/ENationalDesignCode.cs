@@ -39,6 +39,7 @@ namespace AxisVM
 		ndcEuroCode_NO,
 		ndcEuroCode_GR,
 		ndcEuroCode_NP,
-		ndcEuroCode_UNE
+		ndcEuroCode_UNE,
+		ISTANDARD = -84542731
 	}
 }

@@ -85,5 +85,7 @@ namespace AxisVM {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(267)]
         int SetUserParamsAsByteArray_vb([In] [Out] [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_UI1)] ref Array Value);
+        [DispId(268)]
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
     }
 }

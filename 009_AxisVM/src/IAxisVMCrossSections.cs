@@ -415,5 +415,9 @@ namespace AxisVM
 		
 		[DispId(311)]
 		int AddFromCatalogTable(int TableID, string Name);
+		[DispId(312)]
+		int Count { get; }
+		[DispId(0)]
+		AxisVMCrossSection this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
 	}
 }

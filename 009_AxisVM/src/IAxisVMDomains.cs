@@ -154,5 +154,11 @@ namespace AxisVM
         int BulkGetUIDs([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] Array DomainIds, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array UIDs);
         [DispId(0x10d), MethodImpl(MethodImplOptions.InternalCall)]
         int GetRibbedDomainActual([In] int Index, out ELongBoolean Actual);
+        [DispId(270)]
+        int Count { get; }
+        [DispId(0)]
+        AxisVMDomain this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(271)]
+        int SelCount { get; }
     }
 }

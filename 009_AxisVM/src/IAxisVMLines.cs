@@ -238,5 +238,9 @@ namespace AxisVM
         /// </summary>
         [DispId(263)]
         void set_ShearFieldIndex([In] int Index, [In] int Value);
+        [DispId(264)]
+        int Count { get; }
+        [DispId(0)]
+        AxisVMLine this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -35,5 +35,7 @@ namespace AxisVM
         /// </summary>
         [DispId(208)]
         int StraightLines([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_RECORD, SafeArrayUserDefinedSubType = typeof(RPoint3d))] Array Coords);
+        [DispId(209)]
+        int Count { get; }
     }
 }

@@ -488,5 +488,9 @@ namespace AxisVM
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(304)]
 		int SetLoad_V27([In] int Index, [In] [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_UI1)] Array LoadData);
+        [DispId(305)]
+        int Count { get; }
+        [DispId(306)]
+        ELoadType get_LoadType([In] int Index);
 	}
 }

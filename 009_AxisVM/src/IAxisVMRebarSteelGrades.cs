@@ -58,5 +58,9 @@ namespace AxisVM
 		int GetData_V27(int Index, [MarshalAs(UnmanagedType.BStr)] out string Name, ref RRebarSteelGrade_V27 RebarSteelGrade);
 		[DispId(215)]
 		int SetData_V27(int Index, [MarshalAs(UnmanagedType.BStr)] [In()] ref string Name, ref RRebarSteelGrade_V27 RebarSteelGrade);
+        [DispId(216)]
+        int Count { get; }
+        [DispId(217)]
+        ENationalDesignCode get_NationalDesignCode([In] int Index);
 	}
 }

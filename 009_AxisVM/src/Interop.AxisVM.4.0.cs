@@ -863,5 +863,6 @@ namespace AxisVM {
         ltMemberConcentrated = 49,
         ltMemberDistributed = 50,
         ltLoadPanelConcentrated = 51,
+        ltMemberSelfWeight = 52,
     }
 }

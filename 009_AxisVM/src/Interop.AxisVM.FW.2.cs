@@ -159,6 +159,34 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispId(244)]
         AxisVM.ELongBoolean IsGrasshopperEnabled(out int RemainingDays);
+        [System.Runtime.InteropServices.DispId(245)]
+        AxisVMModels Models { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
+        [System.Runtime.InteropServices.DispId(246)]
+        AxisVMCatalog Catalog { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
+        [System.Runtime.InteropServices.DispId(247)]
+        AxisVMObjectCreator ObjectCreator { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
+        [System.Runtime.InteropServices.DispId(248)]
+        string Version { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [System.Runtime.InteropServices.DispId(249)]
+        string FullExePath { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [System.Runtime.InteropServices.DispId(250)]
+        ELongBoolean Loaded { get; }
+        [System.Runtime.InteropServices.DispId(251)]
+        ELongBoolean Visible { get; set; }
+        [System.Runtime.InteropServices.DispId(252)]
+        int LibraryMajorVersion { get; }
+        [System.Runtime.InteropServices.DispId(253)]
+        int LibraryMinorVersion { get; }
+        [System.Runtime.InteropServices.DispId(254)]
+        ELongBoolean AskCloseOnLastReleased { get; set; }
+        [System.Runtime.InteropServices.DispId(255)]
+        ELongBoolean AskSaveOnLastReleased { get; set; }
+        [System.Runtime.InteropServices.DispId(256)]
+        ELongBoolean CloseOnLastReleased { get; set; }
+        [System.Runtime.InteropServices.DispId(257)]
+        EApplicationClose ApplicationClose { get; set; }
+        [System.Runtime.InteropServices.DispId(258)]
+        EMainFormTab MainFormTab { get; set; }
     }
 
     [System.Runtime.InteropServices.ComImport, 

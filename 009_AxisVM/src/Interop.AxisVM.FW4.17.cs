@@ -375,6 +375,11 @@ namespace AxisVM
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(241)]
         int DeleteSnowLoadCases();
+        [System.Runtime.InteropServices.DispIdAttribute(242)]
+        int Count { get; }
+        [DispId(243)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        string get_Name([In] int Index);
     }
 
     /// <summary>

@@ -448,6 +448,8 @@ namespace AxisVM {
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.I4)]
         [System.Runtime.InteropServices.DispIdAttribute(260)]
         int MemberIDsWithColumnReinforcementParameters([System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] out System.Array MemberIndices);
+        [global::System.Runtime.InteropServices.DispIdAttribute(0)]
+        AxisVMMember this[[global::System.Runtime.InteropServices.In()] int Index] { [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
     }
     
     /// <summary>

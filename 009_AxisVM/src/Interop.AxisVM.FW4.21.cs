@@ -268,6 +268,12 @@ namespace AxisVM {
         [DispId(0xef)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         int CheckWithReplacedLineUIDs([In] double Eps, [In] ELongBoolean Repaint, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4), Out] out Array UIDsBefore, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4), Out] out Array UIDsAfter);
+        [DispId(240)]
+        int Count { get; }
+        [DispId(241)]
+        ELongBoolean get_Selected([In] int Index);
+        [DispId(242)]
+        void set_Selected([In] int Index, [In] ELongBoolean Value);
     }
 
     /// <summary>

@@ -230,6 +230,8 @@ namespace AxisVM
 		int GetNonLinearAnalysisParameters_V27([In, MarshalAs(UnmanagedType.I4)] int ResultCase, [In, Out] ref AxisVM.RNonLinearAnalysis_V27 NonLinearAnalysisParameters);
 
 		#endregion
+        [DispId(261)]
+        int get_ResultCaseCount([In] EAnalysisType AnalysisType);
 	}
 
 	/// <summary>

@@ -129,5 +129,11 @@ namespace AxisVM
         public virtual extern int SetSnowLoadParams_V171([In, Out] ref RSnowLoadParams_V171 SnowLoadParams);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0xf1)]
         public virtual extern int DeleteSnowLoadCases();
+        [DispId(242)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(243)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        public virtual extern string get_Name([In] int Index);
     }
 }

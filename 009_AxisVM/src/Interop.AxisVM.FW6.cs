@@ -66,5 +66,11 @@ namespace AxisVM
         public virtual extern int GetValidCombinationTypes([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array CombinationTypes);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0xd7)]
         public virtual extern int GenerateAutoCombinations_V27([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4), In] Array CombinationTypes, [In] ELongBoolean ShowForms, [In, Out] ref RLoadCombinationGenParameters LoadCombinationGenParameters);
+        [DispId(216)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(217)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        public virtual extern string get_Name([In] int Index);
     }
 }

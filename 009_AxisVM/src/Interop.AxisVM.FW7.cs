@@ -17,5 +17,9 @@ namespace AxisVM
         public virtual extern int Add([In, MarshalAs(UnmanagedType.BStr)] string Name, [In] ELoadGroupType LoadGroupType, [In] ELongBoolean SimultExc, [In] EGroupCombinationType CombinationType);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0xcc)]
         public virtual extern int Delete([In] int Index);
+        [DispId(205)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(0)]
+        public virtual extern AxisVMLoadGroup this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -430,5 +430,11 @@ namespace AxisVM
         [global::System.Runtime.InteropServices.DispIdAttribute(269)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int GetRibbedDomainActual([global::System.Runtime.InteropServices.In()] int Index, out AxisVM.ELongBoolean Actual);
+        [global::System.Runtime.InteropServices.DispIdAttribute(270)]
+        public virtual extern int Count { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0)]
+        public virtual extern AxisVMDomain this[[global::System.Runtime.InteropServices.In()] int Index] { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(271)]
+        public virtual extern int SelCount { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
     }
 }

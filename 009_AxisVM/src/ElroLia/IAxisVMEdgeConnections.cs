@@ -42,5 +42,7 @@ namespace AxisVM
         int GetRec_V172([In] int Index, [In, Out] ref REdgeConnectionRec_V172 EdgeConnectionRec);
         [DispId(214)]
         int SetRec_V172([In] int Index, [In, Out] ref REdgeConnectionRec_V172 EdgeConnectionRec);
+        [DispId(215)]
+        int Count { get; }
     }
 }

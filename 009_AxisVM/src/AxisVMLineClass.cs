@@ -1,0 +1,19 @@
+namespace AxisVM
+{
+    using System;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+
+    [ClassInterface(ClassInterfaceType.None), Guid("9E957B17-CBB3-4A75-AE6C-042B57E4FC9A"), ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    public class AxisVMLineClass : IAxisVMLine, AxisVMLine
+    {
+        [DispId(201)]
+        public virtual extern int StartNode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(202)]
+        public virtual extern int EndNode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(203)]
+        public virtual extern double Length { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(204)]
+        public virtual extern double Weight { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+    }
+}

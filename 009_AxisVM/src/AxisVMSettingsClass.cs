@@ -1,0 +1,15 @@
+namespace AxisVM
+{
+    using System;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+
+    [ClassInterface(ClassInterfaceType.None), Guid("C42A0B7A-4341-42AE-AF9E-2C2CC356FDB2"), ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    public class AxisVMSettingsClass : IAxisVMSettings, AxisVMSettings
+    {
+        [DispId(201)]
+        public virtual extern ELanguage ProgramLanguage { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
+        [DispId(202)]
+        public virtual extern ENationalDesignCode NationalDesignCode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+    }
+}
