@@ -29,27 +29,27 @@ Partial Public Class ErsatzKraftMaske
         End If
 
 5:
-        If AxisResults.ResultCaseCount(EAnalysisType.atLinearVibration) > 0 Then
+        If AxisResults.get_ResultCaseCount(EAnalysisType.atLinearVibration) > 0 Then
 6:
             i = 1
 7:
             ' The count is read again on every pass, and i is a class field, so anything else that
             ' changes i during the loop changes which entries are read.
-            Do While i <= AxisResults.ResultCaseCount(EAnalysisType.atLinearVibration)
+            Do While i <= AxisResults.get_ResultCaseCount(EAnalysisType.atLinearVibration)
 8:
-                lastcasecount = AxisResults.LoadCaseId(EAnalysisType.atLinearVibration, i, combiIndex)
+                lastcasecount = AxisResults.get_LoadCaseId(EAnalysisType.atLinearVibration, i, combiIndex)
                 ' On -100003 the entry is looked up through LoadCombinationId and named from the
                 ' combination list instead of the load case list.
                 If lastcasecount = -100003 Then
-                    lastcasecount = AxisResults.LoadCombinationId(EAnalysisType.atLinearVibration, i)
+                    lastcasecount = AxisResults.get_LoadCombinationId(EAnalysisType.atLinearVibration, i)
                     combiIndex = 1
                     ' A non-positive combination id is skipped silently, unlike a non-positive
                     ' load case id below.
-                    If lastcasecount > 0 Then cbFall.Items.Add(AxisLoadCombinations.Name(lastcasecount))
+                    If lastcasecount > 0 Then cbFall.Items.Add(AxisLoadCombinations.get_Name(lastcasecount))
                 Else
                     If lastcasecount > 0 Then
 10:
-                        cbFall.Items.Add(AxisLoadCases.Name(lastcasecount))
+                        cbFall.Items.Add(AxisLoadCases.get_Name(lastcasecount))
                     Else
                         ' Names already added by earlier passes stay in cbFall when this branch
                         ' exits.

@@ -319,18 +319,17 @@ Err_Handler: MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Desc
 16:
                     End If
                 Else
-                    ' This branch uses Agd without the 1/10 factor and without Gammasel. The same
-                    ' inputs give the plateau 1.0 × 1.2 × 2.5 / 1.5 = 2.0. At a range boundary the
-                    ' earlier branch wins, and both neighbouring formulas give the same value
-                    ' there.
+                    ' Here Agd already holds agd times Gammasel (see tbagd_TextChanged). At a range
+                    ' boundary the earlier branch wins, and both neighbouring formulas give the
+                    ' same value there.
                     If StepDouble >= 0 And StepDouble <= Tbsel Then
-                        SAEGDUPunktY = Agd * Ssel * (2 / 3 + ((StepDouble / Tbsel) * (2.5 / (q) - 2 / 3)))
+                        SAEGDUPunktY = (Agd / 10) * Ssel * (2 / 3 + ((StepDouble / Tbsel) * (2.5 / (q) - 2 / 3)))
                     ElseIf StepDouble >= Tbsel And StepDouble <= Tcsel Then
-                        SAEGDUPunktY = Agd * Ssel * 2.5 / q
+                        SAEGDUPunktY = (Agd / 10) * Ssel * 2.5 / q
                     ElseIf StepDouble >= Tcsel And StepDouble <= Tdsel Then
-                        SAEGDUPunktY = Agd * Ssel * (2.5 / (q)) * (Tcsel / StepDouble)
+                        SAEGDUPunktY = (Agd / 10) * Ssel * (2.5 / (q)) * (Tcsel / StepDouble)
                     ElseIf StepDouble >= Tdsel Then
-                        SAEGDUPunktY = Agd * Ssel * (2.5 / q) * (Tcsel * Tdsel / (StepDouble ^ 2))
+                        SAEGDUPunktY = (Agd / 10) * Ssel * (2.5 / q) * (Tcsel * Tdsel / (StepDouble ^ 2))
                     End If
 
                 End If

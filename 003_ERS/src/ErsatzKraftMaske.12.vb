@@ -88,7 +88,7 @@ ErrorHandler:
 4:
 5:      Dim catalog As AxisVM.AxisVMCatalog = fAxApp.Catalog
 6:      Dim materialNames As Array
-        Dim actualMaterialIndex As Long = catalog.GetMaterialNames(AxisVM.ENationalDesignCode.ISTANDARD, materialNames)
+        Dim actualMaterialIndex As Long = catalog.GetMaterialNames(CType(-84542731, AxisVM.ENationalDesignCode), materialNames)
 
         ' A value of 3 or 4 here ends the check as a full version, skipping the version and
         ' licence checks.
@@ -253,8 +253,8 @@ L0:
                 ' shifts the indices above it, so the entries still to visit keep their positions.
                 Do While LC <> 0
 
-                    If AxisLoadCases.Name(LC) = "ERSX" Or _
-                        AxisLoadCases.Name(LC) = "ERSY" Then
+                    If AxisLoadCases.get_Name(LC) = "ERSX" Or _
+                        AxisLoadCases.get_Name(LC) = "ERSY" Then
 
                         AxisLoadCases.Delete(LC)
                     End If
@@ -269,10 +269,10 @@ L0:
                 ' must not shift entries still to be checked.
                 Do While LC <> 0
 
-                    If AxisLoadCombinations.Name(LC) = "ERSX+" Or _
-                        AxisLoadCombinations.Name(LC) = "ERSX-" Or _
-                        AxisLoadCombinations.Name(LC) = "ERSY+" Or _
-                        AxisLoadCombinations.Name(LC) = "ERSY-" Then
+                    If AxisLoadCombinations.get_Name(LC) = "ERSX+" Or _
+                        AxisLoadCombinations.get_Name(LC) = "ERSX-" Or _
+                        AxisLoadCombinations.get_Name(LC) = "ERSY+" Or _
+                        AxisLoadCombinations.get_Name(LC) = "ERSY-" Then
 
                         AxisLoadCombinations.Delete(LC)
 

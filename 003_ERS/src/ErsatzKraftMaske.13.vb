@@ -28,17 +28,17 @@ Partial Public Class ErsatzKraftMaske
             ' other case vorlage stays Nothing, all filling is skipped, and an empty Word instance
             ' is still made visible at the end.
             If rbBericht.Checked = True Then
-                If AppSprache = ELanguage.AX_German Then
+                If AppSprache = ELanguage.lngGerman Then
                     vorlage = My.Resources.Erdbebensicherheit_von_Bauwerken
-                ElseIf AppSprache = ELanguage.AX_French Then
+                ElseIf AppSprache = ELanguage.lngFrench Then
                     vorlage = My.Resources.Sécurité_parasismique_de_Bâtiments
                 Else
                     vorlage = Nothing
                 End If
             ElseIf rbBerichtnachWallis.Checked = True Then
-                If AppSprache = ELanguage.AX_German Then
+                If AppSprache = ELanguage.lngGerman Then
                     vorlage = My.Resources.Erdbebensicherheit_von_Bauwerken_Wallis_DVBU
-                ElseIf AppSprache = ELanguage.AX_French Then
+                ElseIf AppSprache = ELanguage.lngFrench Then
                     vorlage = My.Resources.Erdbebensicherheit_von_Bauwerken_Wallis_FR
                 Else
                     vorlage = Nothing
@@ -121,7 +121,7 @@ Partial Public Class ErsatzKraftMaske
 1034:               i = 0
 1035:               For Each ctrl In cc
 1036:                   Do Until i = AnzahlGeschosse
-1037:                       If Convert.ToDouble(tbEinspannH.Value) = AxisGeschosse.LevelZ(AnzahlGeschosse - i) Then
+1037:                       If Convert.ToDouble(tbEinspannH.Value) = AxisGeschosse.get_LevelZ(AnzahlGeschosse - i) Then
 1038:                           AnzahlUnterGeschosseGesamt = 1
                                 ' Without a matching level, this control keeps its template text.
                                 ctrl.Range.Text = AnzahlUnterGeschosseGesamt
@@ -208,13 +208,13 @@ Partial Public Class ErsatzKraftMaske
                 'Selektion von Wand
                 Dim UserSelectionvwId As Integer() = {10000}
                 Dim SurfaceAttrVer As RSurfaceAttr
-                Dim DickeFiltered() As Double
+                Dim DickeFiltered() As Double = {}
                 Dim AxisMaterial As AxisVM.AxisVMMaterials
                 ' The call that selects all walls returns their count, and this section runs only
                 ' for more than one wall. The selection is cleared and the view refreshed right
                 ' away, so the model is not left with everything selected.
-                If AxisDomains.SelectAllWalls(ELongBoolean.AX_TRUE) > 1 Then
-                    AxisDomains.SelectAllWalls(ELongBoolean.AX_FALSE)
+                If AxisDomains.SelectAllWalls(ELongBoolean.lbTrue) > 1 Then
+                    AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
                     Dim stvwId As Array
                     stvwId = Array.CreateInstance(GetType(Int32), UserSelectionvwId, lowerBounds)
@@ -252,11 +252,11 @@ Partial Public Class ErsatzKraftMaske
                     ' holds a 0. Any zero entry in stvwId is therefore skipped like an excluded
                     ' wall.
                     Dim cWallEdgecCantDefined() As Integer = cWallEdgeecId.Distinct().ToArray()
-10633:              Dim UserSelectionSl As Long = AxisDomains.SelectAllWalls(ELongBoolean.AX_TRUE)
+10633:              Dim UserSelectionSl As Long = AxisDomains.SelectAllWalls(ELongBoolean.lbTrue)
 10634:              AxisDomains.GetSelectedWallIds(stvwId)
                     ' The ids have already been copied into stvwId, so the selection in the model
                     ' can be cleared here.
-                    AxisDomains.SelectAllWalls(ELongBoolean.AX_FALSE)
+                    AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
 10635:              i = 1
 10636:              Dim e As Integer = 0
@@ -362,8 +362,8 @@ Partial Public Class ErsatzKraftMaske
                 Dim AxisCrosssection As AxisVM.AxisVMCrossSections = AxisModel.CrossSections
                 ' Like the wall section, this runs only for more than one column, and the
                 ' selection is cleared again right after the ids are read.
-                If AxisMembers.SelectAllColumns(ELongBoolean.AX_TRUE) > 1 Then
-                    AxisMembers.SelectAllColumns(ELongBoolean.AX_FALSE)
+                If AxisMembers.SelectAllColumns(ELongBoolean.lbTrue) > 1 Then
+                    AxisMembers.SelectAllColumns(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
                     Dim selmembID As Long
 12322:              selmembID = 0
@@ -376,14 +376,14 @@ Partial Public Class ErsatzKraftMaske
                     Dim LfDimXColumn(10000) As Double
                     Dim LfDimYColumn(10000) As Double
                     Dim Beam_xo, Beam_yo As RPoint3d
-12323:              selmembIdSt = AxisMembers.SelectAllColumns(ELongBoolean.AX_TRUE)
+12323:              selmembIdSt = AxisMembers.SelectAllColumns(ELongBoolean.lbTrue)
 12324:              AxisMembers.GetSelectedColumnIds(stmembId)
-                    AxisMembers.SelectAllColumns(ELongBoolean.AX_FALSE)
+                    AxisMembers.SelectAllColumns(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
 12325:              i = 1
 12326:              Dim z As Integer = 0
 12327:              Do Until i > UBound(stmembId, 1)
-12328:                  AxisMembers.Item(i).GetBeamData(MaterialTypeColumn(i - 1), LfDimXColumn(i - 1), LfDimXColumn(i - 1), Beam_xo, Beam_yo)
+12328:                  AxisMembers.Item(stmembId(i)).GetBeamData(MaterialTypeColumn(i - 1), LfDimXColumn(i - 1), LfDimXColumn(i - 1), Beam_xo, Beam_yo)
 12329:                  i = i + 1
                         SurfaceAttrmemb = Nothing
                     Loop
@@ -448,8 +448,8 @@ Partial Public Class ErsatzKraftMaske
                 End If
                 ' Both _art_decken and _art_fundam are written only inside this block. With one
                 ' slab or none, those controls keep their template text.
-                If AxisDomains.SelectAllSlabs(ELongBoolean.AX_TRUE) > 1 Then
-                    AxisDomains.SelectAllSlabs(ELongBoolean.AX_FALSE)
+                If AxisDomains.SelectAllSlabs(ELongBoolean.lbTrue) > 1 Then
+                    AxisDomains.SelectAllSlabs(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
                     Dim selslId As Long
                     selslId = 0
@@ -462,9 +462,9 @@ Partial Public Class ErsatzKraftMaske
                     Dim MaterialTypeSlabU(10000) As AxisVM.EMaterialType
                     Dim ThickSlabU(10000) As Double
                     AxisMaterial = AxisModel.Materials
-12358:              selslId = AxisDomains.SelectAllSlabs(ELongBoolean.AX_TRUE)
+12358:              selslId = AxisDomains.SelectAllSlabs(ELongBoolean.lbTrue)
 12359:              AxisDomains.GetSelectedSlabIds(stslId)
-                    AxisDomains.SelectAllSlabs(ELongBoolean.AX_FALSE)
+                    AxisDomains.SelectAllSlabs(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
                     i = 1
                     Dim z As Integer = 0
@@ -475,7 +475,7 @@ Partial Public Class ErsatzKraftMaske
                         ' Subtracting z keeps the F arrays dense. For example, if slabs 1 to 5
                         ' have foundations on 2 and 4, then F gets slabs 1, 3 and 5 at 0, 1 and 2,
                         ' and U gets slabs 2 and 4 at 0 and 1.
-                        If AxisDomains(stslId(i)).ElasticFoundationExists = ELongBoolean.AX_FALSE Then
+                        If AxisDomains(stslId(i)).ElasticFoundationExists = ELongBoolean.lbFalse Then
 12362:                      MaterialTypeSlabF(i - 1 - z) = AxisMaterial.Item(SurfaceAttrSlab.MaterialId).MaterialType
                             ThickSlabF(i - 1 - z) = SurfaceAttrSlab.Thickness
                             i = i + 1
@@ -665,7 +665,7 @@ Partial Public Class ErsatzKraftMaske
                 tablezeile = 1
 1064:           i = 1
 1065:           Do Until i > AxisMaterial.Count
-1066:               If AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.AX_CONCRETE Then
+1066:               If AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.mtConcrete Then
                         tablematerials.Cell(tablezeile, 1).Range.Text = My.Resources.ResourceManager.GetString("brBe" & ResourceEnding) & " " & AxisMaterial.Item(i).Name
                         ' Strengths are divided by 1000 and labelled N/mm2, so the model values
                         ' are taken as kN/m2. For example, Fck 30000 with GammaC 1.5 gives "fcd =
@@ -689,7 +689,7 @@ Partial Public Class ErsatzKraftMaske
                         tablematerials.Rows.Add()
                         tablematerials.Rows.Add()
                         tablezeile = tablezeile + 2
-                    ElseIf AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.AX_STEEL Then
+                    ElseIf AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.mtSteel Then
                         tablematerials.Cell(tablezeile, 1).Range.Text = My.Resources.ResourceManager.GetString("brSt" & ResourceEnding) & " " & AxisMaterial.Item(i).Name
                         tablematerials.Cell(tablezeile, 2).Range.Text = "Ex = " & (FormatNumber(AxisMaterial.Item(i).ex / 1000, 1)) & "N/mm2"
                         tablematerials.Rows.Add()
@@ -701,7 +701,7 @@ Partial Public Class ErsatzKraftMaske
                         tablematerials.Rows.Add()
                         tablematerials.Rows.Add()
                         tablezeile = tablezeile + 2
-                    ElseIf AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.AX_TIMBER Then
+                    ElseIf AxisMaterial.Item(i).MaterialType = AxisVM.EMaterialType.mtTimber Then
                         tablematerials.Cell(tablezeile, 1).Range.Text = My.Resources.ResourceManager.GetString("brHo" & ResourceEnding) & " " & AxisMaterial.Item(i).Name
                         tablematerials.Cell(tablezeile, 2).Range.Text = "E0mean = " & (FormatNumber(AxisMaterial.Item(i).ex / 1000, 1)) & "N/mm2"
                         tablematerials.Rows.Add()
@@ -728,7 +728,7 @@ Partial Public Class ErsatzKraftMaske
                 Do Until i > ss.Count
                     ' Only rebar grades whose NationalDesignCode is 7 are listed, and their values
                     ' are read from the SIA record.
-                    If ss.NationalDesignCode(i) = 7 Then
+                    If ss.get_NationalDesignCode(i) = 7 Then
                         ss.GetData(i, s1eel, MyRRebarSteelGrade)
                         tablematerials.Cell(tablezeile, 1).Range.Text = s1eel
                         ' The last character of the grade name is shown after the localized label.
@@ -779,11 +779,8 @@ Partial Public Class ErsatzKraftMaske
                     Dim iLg As Integer
                     ' A single load case always gets the factor "1.00". Group id 0 means no group,
                     ' and then columns 1 and 3 stay empty.
-                    iLc = AxisLoadCases.IndexOfUID(SelNodeLF)
-                    iLg = AxisLoadCases.GroupId(iLc)
-                    ' The group-type codes map to different resource keys here than in the
-                    ' combination branch below, so an edit to one mapping does not carry over to
-                    ' the other.
+                    iLc = AxisLoadCases.get_IndexOfUID(SelNodeLF)
+                    iLg = AxisLoadCases.get_GroupId(iLc)
                     If iLg <> 0 Then
 5556:                   TableLastfaelle.Cell(ie, 1).Range.Text = AxisLoadGroups.Item(iLg).Name
                         If AxisLoadGroups.Item(iLg).LoadGroupType = 2 Then
@@ -800,7 +797,7 @@ Partial Public Class ErsatzKraftMaske
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brEr" & ResourceEnding)
                         End If
                     End If
-5557:               TableLastfaelle.Cell(ie, 2).Range.Text = AxisLoadCases.Name(iLc)
+5557:               TableLastfaelle.Cell(ie, 2).Range.Text = AxisLoadCases.get_Name(iLc)
 5558:               TableLastfaelle.Cell(ie, 4).Range.Text = "1.00"
                     TableLastfaelle.Rows.Add()
 5559:               ie = ie + 1
@@ -808,9 +805,9 @@ Partial Public Class ErsatzKraftMaske
                 ElseIf rbLastkombi.Checked = True Then
                     Dim iLc As Integer
                     Dim iLg As Integer
-                    iLc = AxisLoadCases.IndexOfUID(SelNodeLK)
+                    iLc = AxisLoadCombinations.get_IndexOfUID(SelNodeLK)
 5560:               LoadsFromComb = AxisLoadCombinations.GetCombination(iLc, FactorsFromComb, LoadsFromCase)
-5561:               TableLastfaelle.Cell(ie, 1).Range.Text = AxisLoadCombinations.Name(iLc)
+5561:               TableLastfaelle.Cell(ie, 1).Range.Text = AxisLoadCombinations.get_Name(iLc)
                     ' The combination name takes its own row, and its load cases follow one per
                     ' row.
                     TableLastfaelle.Rows.Add()
@@ -819,36 +816,35 @@ Partial Public Class ErsatzKraftMaske
 5562:               Do Until i > UBound(LoadsFromCase, 1)
                         ' A group id of 0 prints the localized "brUn" text instead of a group
                         ' name.
-                        iLg = AxisLoadCases.GroupId(LoadsFromCase(i))
+                        iLg = AxisLoadCases.get_GroupId(LoadsFromCase(i))
                         If iLg > 0 Then
                             TableLastfaelle.Cell(ie, 1).Range.Text = AxisLoadGroups.Item(iLg).Name
                         Else
                             TableLastfaelle.Cell(ie, 1).Range.Text = My.Resources.ResourceManager.GetString("brUn" & ResourceEnding)
                         End If
-5563:                   TableLastfaelle.Cell(ie, 2).Range.Text = AxisLoadCases.Name(LoadsFromCase(i))
-                        ' A static load case gets the static label whatever its group, and every
-                        ' other case is labelled by its group's type.
-                        If AxisLoadCases.LoadCaseType(LoadsFromCase(i)) = ELoadCaseType.AX_LC_STATIC Then
+5563:                   TableLastfaelle.Cell(ie, 2).Range.Text = AxisLoadCases.get_Name(LoadsFromCase(i))
+                        ' Every load case is labelled by its load case type.
+                        If AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = ELoadCaseType.lctStandard Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brStat" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 1 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 1 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brEinf" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 5 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 5 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brBeweg" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 0 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 0 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brStaen" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 4 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 4 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brVorsp" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 2 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 2 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brErd" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 6 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 6 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brZeAb" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 8 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 8 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brImp" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 7 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 7 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brPuOv" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 11 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 11 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brWin" & ResourceEnding)
-                        ElseIf AxisLoadGroups.Item(iLg).LoadGroupType = 9 Then
+                        ElseIf AxisLoadCases.get_LoadCaseType(LoadsFromCase(i)) = 9 Then
                             TableLastfaelle.Cell(ie, 3).Range.Text = My.Resources.ResourceManager.GetString("brSchn" & ResourceEnding)
                         End If
 5564:                   TableLastfaelle.Cell(ie, 4).Range.Text = FactorsFromComb(i)
@@ -866,7 +862,7 @@ Partial Public Class ErsatzKraftMaske
                     For Each ctrl In cc
                         ' The storey shown is the one whose level equals the clamping height in
                         ' tbEinspannH.
-                        ctrl.Range.Text = My.Resources.ResourceManager.GetString("brBoPla" & ResourceEnding) & " " & AxisStoreys.Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
+                        ctrl.Range.Text = My.Resources.ResourceManager.GetString("brBoPla" & ResourceEnding) & " " & AxisStoreys.get_Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
                     Next
                 Else
                     MsgBox("No content controls found with that tag value. _horizont")
@@ -877,7 +873,7 @@ Partial Public Class ErsatzKraftMaske
                 Else
                     TableSchnittlast = docWordDoc.Tables(6)
                 End If
-5573:           TableSchnittlast.Cell(2, 1).Range.Text = AxisStoreys.Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
+5573:           TableSchnittlast.Cell(2, 1).Range.Text = AxisStoreys.get_Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
                 TableSchnittlast.Cell(2, 3).Range.Text = "-"
                 ' Row 2 holds the storey at the clamping height with "-" as its load, and the
                 ' other storeys follow from row 3.
@@ -1136,7 +1132,7 @@ Partial Public Class ErsatzKraftMaske
 112234:             TableMassgeblList = docWordDoc.Tables(8)
                 End If
 1123:           TableMassgeblList.Cell(2, 1).Range.Text = 0
-11231:          TableMassgeblList.Cell(2, 2).Range.Text = AxisStoreys.Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
+11231:          TableMassgeblList.Cell(2, 2).Range.Text = AxisStoreys.get_Name(AxisStoreys.IndexOfZ(Convert.ToDouble(tbEinspannH.Value)))
                 ' Row 2 is the base line at the clamping storey, with zeros in the numeric
                 ' columns.
                 TableMassgeblList.Cell(2, 3).Range.Text = 0
@@ -1203,7 +1199,7 @@ Partial Public Class ErsatzKraftMaske
                                     TableHorizontalForces.Rows.Add()
                                     TableHorizontalForces.Rows.Add()
                                 End If
-                                TableHorizontalForces.Cell(ir, 1).Range.Text = AxisSeismicStoreys.Name(myStoreysLoop)
+                                TableHorizontalForces.Cell(ir, 1).Range.Text = AxisSeismicStoreys.get_Name(myStoreysLoop)
                                 TableHorizontalForces.Cell(ir, 2).Range.Text = "X"
                                 TableHorizontalForces.Cell(ir, 3).Range.Text = FormatNumber(SeismicSensitivityResults.Gm_x, 2)
                                 TableHorizontalForces.Cell(ir, 4).Range.Text = FormatNumber(SeismicSensitivityResults.S_x, 2)

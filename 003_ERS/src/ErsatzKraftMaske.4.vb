@@ -306,7 +306,7 @@ ErrHandler:
         On Error GoTo ErrHandler
         If Not (cbMx.SelectedIndex = -1) Then
             ' AxisVM numbers cases and modes from 1, hence SelectedIndex + 1 for both.
-            FreqX = AxisVMVariables.AxisResults.Frequency(AxisVM.EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, cbMx.SelectedIndex + 1)
+            FreqX = AxisVMVariables.AxisResults.get_Frequency(AxisVM.EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, cbMx.SelectedIndex + 1)
             ' The period is the inverse frequency; 2.5 Hz gives 0.400 s.
             lbTx4.Text = FormatNumber(1 / FreqX, 3)
         End If
@@ -322,7 +322,7 @@ ErrHandler:
     Private Sub cbMy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbMy.SelectedIndexChanged
         On Error GoTo ErrHandler
         If Not (cbMy.SelectedIndex = -1) Then
-            FreqY = AxisVMVariables.AxisResults.Frequency(AxisVM.EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, cbMy.SelectedIndex + 1)
+            FreqY = AxisVMVariables.AxisResults.get_Frequency(AxisVM.EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, cbMy.SelectedIndex + 1)
             lbTy4.Text = FormatNumber(1 / FreqY, 3)
         End If
         Return
@@ -366,17 +366,17 @@ ErrHandler:
                 i = 1
                 ' Load cases are numbered from 1; with no load cases the loop body never runs.
                 While Not i = AxisVMVariables.AxisLoadCases.Count + 1
-                    SchwingungsMaske.twLoad.Nodes(0).Nodes.Add(AxisVMVariables.AxisLoadCases.Name(i))
+                    SchwingungsMaske.twLoad.Nodes(0).Nodes.Add(AxisVMVariables.AxisLoadCases.get_Name(i))
                     i = i + 1
                 End While
                 SchwingungsMaske.twLoad.Nodes.Add(My.Resources.ResourceManager.GetString("Lastfallkombinationen" & ResourceEnding))
                 i = 1
                 While Not i = AxisVMVariables.AxisLoadCombinations.Count + 1
-                    SchwingungsMaske.twLoad.Nodes(1).Nodes.Add(AxisVMVariables.AxisLoadCombinations.Name(i))
+                    SchwingungsMaske.twLoad.Nodes(1).Nodes.Add(AxisVMVariables.AxisLoadCombinations.get_Name(i))
                     i = i + 1
                 End While
                 For i = 1 To AxisVMVariables.AxisGeschosse.Count
-                    SchwingungsMaske.cbGeschoss.Items.Add(AxisVMVariables.AxisGeschosse.Name(i))
+                    SchwingungsMaske.cbGeschoss.Items.Add(AxisVMVariables.AxisGeschosse.get_Name(i))
                 Next i
                 SchwingungsMaske.ShowDialog(Me)
                 MyBase.Show()

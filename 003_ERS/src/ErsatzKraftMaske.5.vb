@@ -79,7 +79,7 @@ Err_Handler:
         LC = AxisLoadCases.Count
         ' Collection indices run from 1 to Count, so the loop counts down and stops at 0.
         Do Until LC = 0
-            If AxisLoadCases.Name(LC) = "ERSX" Or AxisLoadCases.Name(LC) = "ERSY" Then
+            If AxisLoadCases.get_Name(LC) = "ERSX" Or AxisLoadCases.get_Name(LC) = "ERSY" Then
                 ERSX = True
             End If
             LC = LC - 1
@@ -95,7 +95,7 @@ Err_Handler:
 
         LC = AxisLoadCombinations.Count
         Do Until LC = 0
-            If AxisLoadCombinations.Name(LC) = "ERSX+" Or AxisLoadCombinations.Name(LC) = "ERSX-" Or AxisLoadCombinations.Name(LC) = "ERSY+" Or AxisLoadCombinations.Name(LC) = "ERSY-" Then
+            If AxisLoadCombinations.get_Name(LC) = "ERSX+" Or AxisLoadCombinations.get_Name(LC) = "ERSX-" Or AxisLoadCombinations.get_Name(LC) = "ERSY+" Or AxisLoadCombinations.get_Name(LC) = "ERSY-" Then
                 ERSX_KOMB = True
             End If
             LC = LC - 1
@@ -113,7 +113,7 @@ Err_Handler:
             ' Deleting while counting down keeps the indices of the items not yet visited
             ' unchanged.
             Do Until LC = 0
-                If AxisLoadCases.Name(LC) = "ERSX" Or AxisLoadCases.Name(LC) = "ERSY" Then
+                If AxisLoadCases.get_Name(LC) = "ERSX" Or AxisLoadCases.get_Name(LC) = "ERSY" Then
                     AxisLoadCases.Delete(LC)
                 End If
 
@@ -123,7 +123,7 @@ Err_Handler:
         If ERSX_KOMB = True Then
             LC = AxisLoadCombinations.Count
             Do Until LC = 0
-                If AxisLoadCombinations.Name(LC) = "ERSX+" Or AxisLoadCombinations.Name(LC) = "ERSX-" Or AxisLoadCombinations.Name(LC) = "ERSY+" Or AxisLoadCombinations.Name(LC) = "ERSY-" Then
+                If AxisLoadCombinations.get_Name(LC) = "ERSX+" Or AxisLoadCombinations.get_Name(LC) = "ERSX-" Or AxisLoadCombinations.get_Name(LC) = "ERSY+" Or AxisLoadCombinations.get_Name(LC) = "ERSY-" Then
                     AxisLoadCombinations.Delete(LC)
                 End If
 
@@ -135,13 +135,13 @@ Err_Handler:
         i = 1
         Do Until i = AxisLoadCases.Count + 1
 
-            tvSLastfaelle.Nodes.Add(AxisLoadCases.Name(i))
+            tvSLastfaelle.Nodes.Add(AxisLoadCases.get_Name(i))
             i = i + 1
         Loop
         i = 1
         Do Until i = AxisLoadCombinations.Count + 1
 
-            tvSLastkombi.Nodes.Add(AxisLoadCombinations.Name(i))
+            tvSLastkombi.Nodes.Add(AxisLoadCombinations.get_Name(i))
             i = i + 1
         Loop
         ' With no combinations available, the load-case tree becomes the only source.
@@ -279,7 +279,7 @@ Err_Handler:
         On Error GoTo Err_Handler
 
         If cbFall.SelectedIndex >= 0 Then
-            AxisResults.GetAllFrequencies(EAnalysisType.eaSeismic, cbFall.SelectedIndex + 1, Fs)
+            AxisResults.GetAllFrequencies(EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, Fs)
             cbMy.SelectedIndex = -1
             cbMx.SelectedIndex = -1
             cbMy.Items.Clear()
@@ -288,7 +288,7 @@ Err_Handler:
             ReDim SeismicEquivalentsX(UBound(Fs))
             ReDim SeismicEquivalentsY(UBound(Fs))
             Do While i <= UBound(Fs)
-                SeismicCheck = AxisResults.GetSeismicEqCoeff(EAnalysisType.eaSeismic, cbFall.SelectedIndex + 1, i, SeismicEq)
+                SeismicCheck = AxisResults.GetSeismicEqCoeff(EAnalysisType.atLinearVibration, cbFall.SelectedIndex + 1, i, SeismicEq)
                 cbMx.Items.Add("M" & i & " (" & FormatNumber(SeismicEq.seEpsX, 3) & ")")
                 cbMy.Items.Add("M" & i & " (" & FormatNumber(SeismicEq.seEpsY, 3) & ")")
                 ' Stores the value rounded to three decimals, e.g. 0.12345 becomes 0.123. The
@@ -325,28 +325,28 @@ Err_Handler:
     Private Sub cbSprache_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cbSprache.SelectedIndexChanged
         If cbSprache.SelectedIndex = 0 Then
             ResourceEnding = "_DE"
-            AppSprache = ELanguage.cSVGerman_SWISS
+            AppSprache = ELanguage.lngGerman
             ' Both report variants are enabled only for German and French.
             rbBerichtnachWallis.Enabled = True
             rbBericht.Enabled = True
         ElseIf cbSprache.SelectedIndex = 1 Then
             ResourceEnding = "_FR"
-            AppSprache = ELanguage.cSVFrench_SWISS
+            AppSprache = ELanguage.lngFrench
             rbBerichtnachWallis.Enabled = True
             rbBericht.Enabled = True
         ElseIf cbSprache.SelectedIndex = 2 Then
             ResourceEnding = "_IT"
-            AppSprache = ELanguage.cSVItalian_SWISS
+            AppSprache = ELanguage.lngItalian
             rbBerichtnachWallis.Enabled = False
             rbBericht.Enabled = False
         ElseIf cbSprache.SelectedIndex = 3 Then
             ResourceEnding = "_CZ"
-            AppSprache = ELanguage.cSVCzech
+            AppSprache = ELanguage.lngCzech
             rbBerichtnachWallis.Enabled = False
             rbBericht.Enabled = False
         Else
             ResourceEnding = "_EN"
-            AppSprache = ELanguage.cSVEnglish
+            AppSprache = ELanguage.lngEnglish
             rbBerichtnachWallis.Enabled = False
             rbBericht.Enabled = False
 

@@ -39,7 +39,7 @@ Partial Public Class ErsatzKraftMaske
 504:
                 ' Tree node i stands for load case id i + 1, so the nodes must stay in load case
                 ' id order.
-                If tvSLastfaelle.Nodes(i).Checked = True And AxisLoads.LoadCaseId(LoadID) = i + 1 Then
+                If tvSLastfaelle.Nodes(i).Checked = True And AxisLoads.get_LoadCaseId(LoadID) = i + 1 Then
 505:
                     CheckIfLoadisSelected = True
 506:
@@ -67,7 +67,7 @@ Partial Public Class ErsatzKraftMaske
                     ' the first 0 entry.
                     While CombinationIndexandLoads(i + 1, y) <> Nothing
 517:
-                        If CombinationIndexandLoads(i + 1, y) = AxisLoads.LoadCaseId(LoadID) Then
+                        If CombinationIndexandLoads(i + 1, y) = AxisLoads.get_LoadCaseId(LoadID) Then
 518:
                             CheckIfLoadisSelected = True
 519:
@@ -280,6 +280,7 @@ Errorhandler:
         Ssel = CDbl(tbS.Text)
         q = lbQ.Value
         Agd = CDbl(tbagd.Text)
+        If Norm <> "SIA" Then Agd = Agd * Gammasel
 
         ' Values here and names in ParameterFürKontroll are appended in the same order and must
         ' stay paired. Both strings grow on every call because they are never reset here.

@@ -61,14 +61,14 @@ Partial Public Class ErsatzKraftMaske
             For i = 1 To AxisVMVariables.AxisLoadCases.Count
                 ' The two seismic cases are the only entries whose sign flips between the + and -
                 ' combinations. Each one has a zero factor in the other direction's pair.
-                If AxisVMVariables.AxisLoadCases.Name(i) = "ERSX" Then '=======================Initialisierung (ERS1=ERSx+,ERS2=ERSx-)================================
+                If AxisVMVariables.AxisLoadCases.get_Name(i) = "ERSX" Then '=======================Initialisierung (ERS1=ERSx+,ERS2=ERSx-)================================
                     i1(i) = i
                     LoadinX(i) = 1
                     LoadinXinv(i) = -1
                     i2(i) = i
                     LoadinY(i) = 0
                     LoadinYinv(i) = 0
-                ElseIf AxisVMVariables.AxisLoadCases.Name(i) = "ERSY" Then
+                ElseIf AxisVMVariables.AxisLoadCases.get_Name(i) = "ERSY" Then
                     i1(i) = i
                     LoadinX(i) = 0
                     LoadinXinv(i) = 0
@@ -78,7 +78,7 @@ Partial Public Class ErsatzKraftMaske
                 Else
                     '=======================Checken ob Lastfälle ausgewählt wurden und liste erstellen===============
                     For n = 0 To tvSLastfaelle.Nodes.Count - 1 Step 1
-                        If AxisVMVariables.AxisLoadCases.Name(i) = tvSLastfaelle.Nodes(n).Text And tvSLastfaelle.Nodes(n).Checked = True Then
+                        If AxisVMVariables.AxisLoadCases.get_Name(i) = tvSLastfaelle.Nodes(n).Text And tvSLastfaelle.Nodes(n).Checked = True Then
                             i1(i) = i
                             LoadinX(i) = 1
                             LoadinXinv(i) = 1
@@ -178,7 +178,7 @@ Partial Public Class ErsatzKraftMaske
             ' If a storey has no slabs, a message is shown and that storey's forces are not
             ' applied at all.
             If Not AxisVMVariables.AxisDomains.SelCount > 0 Then
-                Dim Meldung = My.Resources.ResourceManager.GetString("KeinBereich" & ResourceEnding) + AxisVMVariables.AxisStoreys.Name(StoreyIndex) + My.Resources.ResourceManager.GetString("KeinBereich2" & ResourceEnding)
+                Dim Meldung = My.Resources.ResourceManager.GetString("KeinBereich" & ResourceEnding) + AxisVMVariables.AxisStoreys.get_Name(StoreyIndex) + My.Resources.ResourceManager.GetString("KeinBereich2" & ResourceEnding)
                 MsgBox(Meldung)
                 Continue For
             End If
@@ -258,7 +258,7 @@ Partial Public Class ErsatzKraftMaske
                 If Cancel_Clicked Then CANCELHANDLER()
 
                 ' Deselecting each slab after loading keeps it out of the next storey's selection.
-                AxisVMVariables.AxisDomains.Selected(LenIdArry(n)) = 0
+                AxisVMVariables.AxisDomains.set_Selected(LenIdArry(n), 0)
             Next
             Application.DoEvents()
             If Cancel_Clicked Then CANCELHANDLER()

@@ -448,7 +448,7 @@ Fehler1:
             ' The regex strips the underscore, so "_DE" is passed as "DE".
             Dim resultUpdater = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo) From {info}, CInt(AxisVMVersion), Lizenznehmer, Dongle, $"{Pfad}\Plugins\", True, Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
             ' After an update the form closes before any model data is read.
-            If resultUpdater = EUpdaterResult.ComponemtsUpdated Then
+            If resultUpdater = EUpdaterResult.urUpdate Then
                 Me.Close()
                 Exit Sub
             End If
@@ -509,7 +509,7 @@ Fehler1:
         If AnzahlGeschosse > 0 Then
             ' The level at index AnzahlGeschosse becomes the base height. Every level listed in
             ' lbZ and every height tested in the storey checks is measured from it.
-            Me.tbEinspannH.Value = AxisGeschosse.LevelZ(AnzahlGeschosse)
+            Me.tbEinspannH.Value = AxisGeschosse.get_LevelZ(AnzahlGeschosse)
         End If
         ESH = tbEinspannH.Value
         If AnzahlGeschosse > 0 Then
@@ -519,7 +519,7 @@ Fehler1:
             ' becomes 4.
             Do Until i = AnzahlGeschosse
                 Me.lbGeschosse.Items.Add(My.Resources.ResourceManager.GetString("Geschoss" & ResourceEnding) & " " & i.ToString("00"))
-                Me.lbZ.Items.Add(AxisGeschosse.LevelZ(i) - tbEinspannH.Value)
+                Me.lbZ.Items.Add(AxisGeschosse.get_LevelZ(i) - tbEinspannH.Value)
                 i = i + 1
             Loop
             Call SortItems(lbZ)

@@ -121,7 +121,7 @@ Partial Public Class ErsatzKraftMaske
             i = 0
             Do While i <> tvSLastfaelle.Nodes.Count
                 If tvSLastfaelle.Nodes(i).Checked = True Then
-                    SelNodeLF = AxisLoadCases.UID(i + 1)
+                    SelNodeLF = AxisLoadCases.get_UID(i + 1)
                 End If
                 i = i + 1
             Loop
@@ -130,7 +130,7 @@ Partial Public Class ErsatzKraftMaske
             i = 0
             Do While i <> tvSLastkombi.Nodes.Count
                 If tvSLastkombi.Nodes(i).Checked = True Then
-                    SelNodeLK = AxisLoadCases.UID(i + 1)
+                    SelNodeLK = AxisLoadCombinations.get_UID(i + 1)
                 End If
                 i = i + 1
             Loop
@@ -163,10 +163,10 @@ Partial Public Class ErsatzKraftMaske
             '---------Cancel Button-----------
 520:        System.Windows.Forms.Application.DoEvents()
             If Cancel_Clicked = True Then CANCELHANDLER()
-530:        If CheckIfLoadisSelected(j) = True And AxisLoads.LoadType(j) <> ELoadType.elBeamTemperature Then
-540:            LoadType = AxisLoads.LoadType(j) ' Defines the LoadType of Each LoadID
-550:            If LoadType = ELoadType.elBeamLinear Then
-560:                LineElementId = AxisLoads.ElementId(j) 'Attached Line belong to Each Line Id of Element
+530:        If CheckIfLoadisSelected(j) = True And AxisLoads.get_LoadType(j) <> ELoadType.ltBeamThermal Then
+540:            LoadType = AxisLoads.get_LoadType(j) ' Defines the LoadType of Each LoadID
+550:            If LoadType = ELoadType.ltBeamSelfWeight Then
+560:                LineElementId = AxisLoads.get_ElementId(j) 'Attached Line belong to Each Line Id of Element
 570:                AxisLine = AxisLines.Item(LineElementId)
 580:                I1 = CheckElementStoreyFromLine(AxisLine)
 590:
@@ -181,7 +181,7 @@ Partial Public Class ErsatzKraftMaske
                             ' The counter i is shared with the storey scans, so it carries no
                             ' meaning after this loop.
                             For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                     ' Weights enter with a plus sign and divided by 100. The
                                     ' values read from raw load records further down are
                                     ' subtracted unscaled. Both end up in the same storey sum.
@@ -192,8 +192,8 @@ Partial Public Class ErsatzKraftMaske
                         End If
                     End If
 630:
-                ElseIf LoadType = ELoadType.elArea Then
-640:                LineElementId = AxisLoads.ElementId(j)
+                ElseIf LoadType = ELoadType.ltDomainSelfWeight Then
+640:                LineElementId = AxisLoads.get_ElementId(j)
 650:                AxisDomain = AxisDomains.Item(LineElementId)
 660:                AxisLinesInvolved = AxisDomain.ContourLines
 670:                I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
@@ -204,7 +204,7 @@ Partial Public Class ErsatzKraftMaske
 690:                        Fall(I1) += AxisDomain.Weight / 100
                         Else
                             For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                     Komb(I1) += (LoadFactors(i) * AxisDomain.Weight) / 100
                                 End If
                             Next
@@ -213,8 +213,8 @@ Partial Public Class ErsatzKraftMaske
                         '(Schuettmasse)
                     End If
 710:
-                ElseIf LoadType = ELoadType.elAreaWeight Then
-720:                LineElementId = AxisLoads.ElementId(j)
+                ElseIf LoadType = ELoadType.ltRibSelfWeight Then
+720:                LineElementId = AxisLoads.get_ElementId(j)
 730:                AxisLine = AxisLines.Item(LineElementId)
 740:                I1 = CheckElementStoreyFromLine(AxisLine)
 750:                If I1 < AnzahlGeschosseErdbeben Then
@@ -223,7 +223,7 @@ Partial Public Class ErsatzKraftMaske
 760:                        Fall(I1) += AxisLine.Weight / 100
                         Else
                             For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                     Komb(I1) += (LoadFactors(i) * AxisLine.Weight) / 100
                                 End If
                             Next
@@ -231,8 +231,8 @@ Partial Public Class ErsatzKraftMaske
 770:
                     End If
 780:
-                ElseIf LoadType = ELoadType.elMemberWeight Then
-790:                LineElementId = AxisLoads.ElementId(j)
+                ElseIf LoadType = ELoadType.ltMemberSelfWeight Then
+790:                LineElementId = AxisLoads.get_ElementId(j)
 800:                AxisMember = AxisMembers.Item(LineElementId)
 810:                P = AxisMember.GetLines(AxisLinesInvolved)
 820:                I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
@@ -243,7 +243,7 @@ Partial Public Class ErsatzKraftMaske
 840:                        Fall(I1) += AxisMember.Weight / 100
                         Else
                             For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                     Komb(I1) += (LoadFactors(i) * AxisMember.Weight) / 100
                                 End If
                             Next
@@ -254,7 +254,7 @@ Partial Public Class ErsatzKraftMaske
                 Else
 870:                LoadResult = AxisLoads.GetLoad(j, Idloads)
 
-880:                If LoadType = ELoadType.elBeamPoint Then
+880:                If LoadType = ELoadType.ltBeamConcentrated Then
                         'Struktur von Beam Load Concentrated
 890:
                         ' The raw integer record is read as a different structure in each branch,
@@ -272,7 +272,7 @@ Partial Public Class ErsatzKraftMaske
 970:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         ' As in the load case branch, the vertical component is
                                         ' subtracted. Fgz = -10 with factor 1.35 raises Komb by
                                         ' 13.5.
@@ -285,7 +285,7 @@ Partial Public Class ErsatzKraftMaske
 1000:
                         End If
 1010:
-                    ElseIf LoadType = ELoadType.elBeamContinuous Then
+                    ElseIf LoadType = ELoadType.ltBeamDistributed Then
 1020:
                         ' Resultant of a linearly varying load over Position1 - Position2. The
                         ' equal and one-zero branches give the same value as the trapezoid rule in
@@ -305,7 +305,7 @@ Partial Public Class ErsatzKraftMaske
 1110:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2))
                                         End If
                                     Next
@@ -318,7 +318,7 @@ Partial Public Class ErsatzKraftMaske
 1170:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -331,7 +331,7 @@ Partial Public Class ErsatzKraftMaske
 1230:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -344,7 +344,7 @@ Partial Public Class ErsatzKraftMaske
 1290:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -355,7 +355,7 @@ Partial Public Class ErsatzKraftMaske
                         End If
 1340:
                         '-------------------------------
-                    ElseIf LoadType = ELoadType.elBeamMemberPoint Then
+                    ElseIf LoadType = ELoadType.ltBeamMemberConcentrated Then
 1350:
                         ' The load sits on a member made of lines, and the storey is taken from
                         ' those lines.
@@ -379,7 +379,7 @@ Partial Public Class ErsatzKraftMaske
 1430:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadBeamMemberConcentrated.Fgz
                                     End If
                                 Next
@@ -388,7 +388,7 @@ Partial Public Class ErsatzKraftMaske
 1460:
                         End If
 1470:
-                    ElseIf LoadType = ELoadType.elBeamMemberContinuous Then
+                    ElseIf LoadType = ELoadType.ltBeamMemberDistributed Then
 1480:
                         ' Same resultant rules as the distributed beam line load, here measured
                         ' along the member.
@@ -410,7 +410,7 @@ Partial Public Class ErsatzKraftMaske
 1570:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2))
                                         End If
                                     Next
@@ -422,7 +422,7 @@ Partial Public Class ErsatzKraftMaske
 1630:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz2 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -434,7 +434,7 @@ Partial Public Class ErsatzKraftMaske
 1690:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -446,7 +446,7 @@ Partial Public Class ErsatzKraftMaske
 1750:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadBeamMemberDistributed.qz1 + LoadBeamMemberDistributed.qz2) * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -456,7 +456,7 @@ Partial Public Class ErsatzKraftMaske
 1790:
                         End If
 1800:
-                    ElseIf LoadType = ELoadType.elDomainPoint Then
+                    ElseIf LoadType = ELoadType.ltDomainConcentrated Then
 1810:
                         ' Point load on a domain: the storey comes from the domain's contour
                         ' lines, not from where the load sits.
@@ -472,7 +472,7 @@ Partial Public Class ErsatzKraftMaske
 1890:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadDomainConcentrated.Fz
                                     End If
                                 Next
@@ -480,7 +480,7 @@ Partial Public Class ErsatzKraftMaske
 1920:
                         End If
 1930:
-                    ElseIf LoadType = ELoadType.elDomainUniform Then
+                    ElseIf LoadType = ELoadType.ltDomainConstant Then
 1940:
                         ' Uniform domain load: qz times the full domain area. qz = -5 on an area
                         ' of 20 adds 100.
@@ -495,7 +495,7 @@ Partial Public Class ErsatzKraftMaske
 2020:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadDomainConstant.qz * (AxisDomains.Item(LineElementId).Area)
                                     End If
                                 Next
@@ -503,7 +503,7 @@ Partial Public Class ErsatzKraftMaske
 2050:
                         End If
 2060:
-                    ElseIf LoadType = ELoadType.elDomainPolyArea Then
+                    ElseIf LoadType = ELoadType.ltDomainPolyArea Then
 2070:
                         ' The polygon is built from the start points P1 of the lines returned by
                         ' GetPoly. The arrays are used from index 1, and slot 0 stays unused.
@@ -599,7 +599,7 @@ Partial Public Class ErsatzKraftMaske
 2550:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadDomainPolyArea.P3 * Areaelement
                                     End If
                                 Next
@@ -607,7 +607,7 @@ Partial Public Class ErsatzKraftMaske
 2580:
                         End If
 2590:
-                    ElseIf LoadType = ELoadType.elDomainLinear Then
+                    ElseIf LoadType = ELoadType.ltDomainLinear Then
 2600:
                         ' Linear domain load: P3 times the whole domain area, the same rule as for
                         ' a uniform load.
@@ -622,7 +622,7 @@ Partial Public Class ErsatzKraftMaske
 2680:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * (LoadDomainLinear.P3 * (AxisDomains.Item(LineElementId).Area))
                                     End If
                                 Next
@@ -630,7 +630,7 @@ Partial Public Class ErsatzKraftMaske
 2710:
                         End If
 2720:
-                    ElseIf LoadType = ELoadType.elDomainPolyLine Then
+                    ElseIf LoadType = ELoadType.ltLoadDomainPolyLine Then
 2730:
                         ' The storey is found by the same point scan as for polygon area loads,
                         ' using both end points of every segment.
@@ -705,7 +705,7 @@ Partial Public Class ErsatzKraftMaske
 3150:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadDomainPolyLine.pz1 * LengthPoly3D)
                                         End If
                                     Next
@@ -717,7 +717,7 @@ Partial Public Class ErsatzKraftMaske
 3210:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadDomainPolyLine.pz2 * LengthPoly3D / 2)
                                         End If
                                     Next
@@ -729,7 +729,7 @@ Partial Public Class ErsatzKraftMaske
 3270:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadDomainPolyLine.pz1 * LengthPoly3D / 2)
                                         End If
                                     Next
@@ -742,7 +742,7 @@ Partial Public Class ErsatzKraftMaske
 3330:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadDomainPolyLine.pz1 + LoadDomainPolyLine.pz2) * LengthPoly3D / 2)
                                         End If
                                     Next
@@ -752,7 +752,7 @@ Partial Public Class ErsatzKraftMaske
 3370:
                         End If
 3380:
-                    ElseIf LoadType = ELoadType.elLineStrain Then
+                    ElseIf LoadType = ELoadType.ltDomainPolyAssoc Then
 3390:
                         ' The storey comes from the lines GetLines returns for this load. With a
                         ' single line, only that line is used.
@@ -771,7 +771,7 @@ Partial Public Class ErsatzKraftMaske
 3480:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadPolyAssoc.pz1 * AxisMembers.Item(LineElementId).Length)
                                         End If
                                     Next
@@ -783,7 +783,7 @@ Partial Public Class ErsatzKraftMaske
 3540:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadPolyAssoc.pz2 * AxisMembers.Item(LineElementId).Length / 2)
                                         End If
                                     Next
@@ -795,7 +795,7 @@ Partial Public Class ErsatzKraftMaske
 3600:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadPolyAssoc.pz1 * AxisMembers.Item(LineElementId).Length / 2)
                                         End If
                                     Next
@@ -807,7 +807,7 @@ Partial Public Class ErsatzKraftMaske
 3660:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadPolyAssoc.pz1 + LoadPolyAssoc.pz2) * AxisMembers.Item(LineElementId).Length / 2)
                                         End If
                                     Next
@@ -817,15 +817,14 @@ Partial Public Class ErsatzKraftMaske
 3700:
                         End If
 3710:
-                    ElseIf LoadType = ELoadType.elNodal Then
+                    ElseIf LoadType = ELoadType.ltNodalForce Then
 3720:
-                        ' I1 first takes the return value of GetNodeCoord. The scan below
-                        ' overwrites it only when the node lies above the base; otherwise that
-                        ' return value is what the storey test compares. The node's own z decides
-                        ' the storey, not any line.
+                        ' I1 starts as "no storey"; the scan below sets it only when the node lies
+                        ' above the base. The node's own z decides the storey, not any line.
                         Dim LoadNodalForce As RLoadNodalForce = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadNodalForce))
 3730:                   LineElementId = LoadNodalForce.NodeId
-3740:                   I1 = AxisNodes.GetNodeCoord(LineElementId, RPoint3D)
+3740:                   AxisNodes.GetNodeCoord(LineElementId, RPoint3D)
+                        I1 = AnzahlGeschosseErdbeben
 
 3760:                   i = AnzahlGeschosseErdbeben - 1
 3770:                   Do While i >= 0
@@ -863,7 +862,7 @@ Partial Public Class ErsatzKraftMaske
 3960:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadNodalForce.Fz
                                     End If
                                 Next
@@ -871,7 +870,7 @@ Partial Public Class ErsatzKraftMaske
 3990:
                         End If
 4000:
-                    ElseIf LoadType = ELoadType.elRibPoint Then
+                    ElseIf LoadType = ELoadType.ltRibConcentrated Then
 4010:
                         ' Point load on a rib line: the storey comes from that line alone.
                         Dim LoadRibConcentrated As RLoadRibConcentrated = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadRibConcentrated))
@@ -885,7 +884,7 @@ Partial Public Class ErsatzKraftMaske
 4090:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadRibConcentrated.Fgz
                                     End If
                                 Next
@@ -893,7 +892,7 @@ Partial Public Class ErsatzKraftMaske
 4120:
                         End If
 4130:
-                    ElseIf LoadType = ELoadType.elRibContinuous Then
+                    ElseIf LoadType = ELoadType.ltRibDistributed Then
 4140:
                         ' Same resultant rules as the distributed beam line load.
                         Dim LoadRibDistributed As RLoadRibDistributed = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadRibDistributed))
@@ -908,7 +907,7 @@ Partial Public Class ErsatzKraftMaske
 4230:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2))
                                         End If
                                     Next
@@ -920,7 +919,7 @@ Partial Public Class ErsatzKraftMaske
 4290:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -932,7 +931,7 @@ Partial Public Class ErsatzKraftMaske
 4350:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -944,7 +943,7 @@ Partial Public Class ErsatzKraftMaske
 4410:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -954,7 +953,7 @@ Partial Public Class ErsatzKraftMaske
 4450:
                         End If
 4460:
-                    ElseIf LoadType = ELoadType.elRibMemberPoint Then
+                    ElseIf LoadType = ELoadType.ltRibMemberConcentrated Then
                         '20.08.2020
 4470:
                         ' Same storey rule as member point loads: all member lines when there is
@@ -975,7 +974,7 @@ Partial Public Class ErsatzKraftMaske
 4550:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadRibMemberConcentrated.Fgz
                                     End If
                                 Next
@@ -983,7 +982,7 @@ Partial Public Class ErsatzKraftMaske
 4580:
                         End If
 4590:
-                    ElseIf LoadType = ELoadType.elRibMemberContinuous Then
+                    ElseIf LoadType = ELoadType.ltRibMemberDistributed Then
 4600:
                         ' Same resultant rules as the distributed member load.
                         Dim LoadRibMemberDistributed As RLoadRibMemberDistributed = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadRibMemberDistributed))
@@ -1003,7 +1002,7 @@ Partial Public Class ErsatzKraftMaske
 4690:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2))
                                         End If
                                     Next
@@ -1015,7 +1014,7 @@ Partial Public Class ErsatzKraftMaske
 4750:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz2 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -1027,7 +1026,7 @@ Partial Public Class ErsatzKraftMaske
 4810:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -1039,7 +1038,7 @@ Partial Public Class ErsatzKraftMaske
 4870:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                        If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                        If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                             Komb(I1) -= LoadFactors(i) * ((LoadRibMemberDistributed.qz1 + LoadRibMemberDistributed.qz2) * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
                                         End If
                                     Next
@@ -1049,7 +1048,7 @@ Partial Public Class ErsatzKraftMaske
 4910:
                         End If
 4920:
-                    ElseIf LoadType = ELoadType.elSurfaceToBeamPoly Then
+                    ElseIf LoadType = ELoadType.ltSurfaceToBeam Then
 4930:
                         ' Surface-to-beam load: Pz times the area of the load polygon.
                         Dim LoadSurfaceToBeamArea As RLoadSurfaceToBeam = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadSurfaceToBeam))
@@ -1127,7 +1126,7 @@ Partial Public Class ErsatzKraftMaske
 5420:
                             Else
                                 For i = 1 To UBound(CheckedLoadsfromCombinations)
-                                    If CheckedLoadsfromCombinations(i) = AxisLoads.LoadCaseId(j) Then
+                                    If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
                                         Komb(I1) -= LoadFactors(i) * LoadSurfaceToBeamArea.Pz * Areaelement
                                     End If
                                 Next
@@ -1139,7 +1138,7 @@ Partial Public Class ErsatzKraftMaske
 5470:
                 End If
 
-5480:           LoadsSTR &= vbNewLine & "Loadid = " & j & " |  ElementID = " & AxisLoads.ElementId(j) & " |  " & AxisLoads.LoadType(j) & " | LoadStorey =" & I1 & " | Load Fall = " & Fall(I1) & " | Load Komb = " & Komb(I1)
+5480:           LoadsSTR &= vbNewLine & "Loadid = " & j & " |  ElementID = " & AxisLoads.get_ElementId(j) & " |  " & AxisLoads.get_LoadType(j) & " | LoadStorey =" & I1 & " | Load Fall = " & Fall(I1) & " | Load Komb = " & Komb(I1)
 5490:
             End If
 

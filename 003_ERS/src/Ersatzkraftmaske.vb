@@ -75,7 +75,8 @@ Partial Public Class ErsatzKraftMaske 'Lokale Globale Variablen werden deklarier
 
     ''' <summary>
     ''' This array is declared without a size, so it is Nothing until assigned, and indexing it
-    ''' before then throws NullReferenceException. The same holds for every array field below.
+    ''' before then throws NullReferenceException. The same holds for the array fields below, but
+    ''' MaterialUniqueValues starts empty.
     ''' </summary>
     Public FdiX As Double()
     Public FdiY As Double()
@@ -93,7 +94,7 @@ Partial Public Class ErsatzKraftMaske 'Lokale Globale Variablen werden deklarier
     Private SeismicSensitivityResults As AxisVM.RSeismicSensitivityResults_V171
     Private SelNodeLF As Integer
     Private SelNodeLK As Integer
-    Private MaterialUniqueValues As AxisVM.EMaterialType()
+    Private MaterialUniqueValues As AxisVM.EMaterialType() = {}
     Private LC As Integer
     Private Cancel_Clicked As Boolean
     ''' <summary>

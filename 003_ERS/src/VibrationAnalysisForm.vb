@@ -130,14 +130,14 @@ Public Class VibrationAnalysisForm
         If rbLM.Checked Then
             ' Only the flag that belongs to the chosen mass mode is set. cbKM applies to
             ' load-to-mass mode and cbEM to masses-only mode.
-            objvib.MassControl = EMassControl.MC_LOADS_TO_MASSES
+            objvib.MassControl = EMassControl.mcConvertLoadToMasses
             If cbKM.Checked Then
                 objvib.ConcentratedMasses = ELongBoolean.lbTrue
             Else
                 objvib.ConcentratedMasses = ELongBoolean.lbFalse
             End If
         ElseIf rbM.Checked Then
-            objvib.MassControl = EMassControl.MC_MASSES
+            objvib.MassControl = EMassControl.mcMassesOnly
             If cbEM.Checked Then
                 objvib.ElementMasses = ELongBoolean.lbTrue
             Else
@@ -174,19 +174,19 @@ Public Class VibrationAnalysisForm
 
         'Art der Massenmatrix
         If rbDiag.Checked = True Then
-            objvib.MassMatrixType = EMassMatrixType.MM_DIAGONAL
+            objvib.MassMatrixType = EMassMatrixType.mtDiagonal
         ElseIf rbKons.Checked = True Then
-            objvib.MassMatrixType = EMassMatrixType.MM_CONSISTENT
+            objvib.MassMatrixType = EMassMatrixType.mtConsistent
         End If
 
         'Berücksichtigte Massen
         If rbAlleMassen.Checked = True Then
-            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.Z_MASSES_ALL
+            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.mtiaAll
         ElseIf rbUberZ.Checked = True Then
-            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.Z_MASSES_HEIGHT
+            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.mtiaAboveHeightZ
             objvib.HeightZ = tbZ.Text
         Else
-            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.Z_MASSES_STOREY
+            objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.mtiaAboveSelectedStory
             ' The story ID is 1-based, so combo index 0 maps to story 1.
             objvib.StoryID = cbGeschoss.SelectedIndex + 1
         End If
@@ -199,9 +199,9 @@ Public Class VibrationAnalysisForm
         ' The first-order analysis runs only when cb1Ord is checked. In every other case the
         ' nonlinear analysis runs, whatever cb2Ord shows.
         If cb1Ord.Checked = True Then
-            success = AxisVMVariables.AxisCalculation.Vibration(objvib, ECalculationUserInteraction.cuiNoUserInteraction)
+            success = AxisVMVariables.AxisCalculation.Vibration(objvib, ECalculationUserInteraction.cuiNoUserInteractionWithAutoCorrect)
         Else
-            success = AxisVMVariables.AxisCalculation.NonLinearVibration(objvib, ECalculationUserInteraction.cuiNoUserInteraction)
+            success = AxisVMVariables.AxisCalculation.NonLinearVibration(objvib, ECalculationUserInteraction.cuiNoUserInteractionWithAutoCorrect)
         End If
 
         Me.Show()

@@ -116,13 +116,13 @@ Public Class AxisVMPluginFunctions
                     f.UserResult = eUserResult.eurAfterSelectDomains
                 Case eUserResult.eurSelectNodes
                     Debug.Print("in select nodes")
-                    ' The prompt's resource key is the base name plus ResourceEnding, so the
+                    ' The prompt's resource key is the base name, "_" and ResourceEnding, so the
                     ' text follows the form's language.
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("SelectMoreNodes" & f.ResourceEnding), 1, ChrW(1))
+                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("SelectMoreNodes_" & f.ResourceEnding), 1, ChrW(1))
                     f.UserResult = eUserResult.eurAfterSelectNodes
                 Case eUserResult.eurSelectPlane
                     Debug.Print("in select plane")
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("Select3Nodes" & f.ResourceEnding), 1, ChrW(1))
+                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("Select3Nodes_" & f.ResourceEnding), 1, ChrW(1))
                     f.UserResult = eUserResult.eurAfterSelectPlane
             End Select
         End While

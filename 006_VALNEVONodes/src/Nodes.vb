@@ -468,7 +468,7 @@ Vector3.Z * Vector1.Y * Vector2.X
             End If
         Next i
 
-        MsgBox(My.Resources.ResourceManager.GetString("AllInPlane_" & ResourceEnding))
+        If Not out Then MsgBox(My.Resources.ResourceManager.GetString("AllInPlane_" & ResourceEnding))
         UserResult = eUserResult.eurOK
 
     End Sub

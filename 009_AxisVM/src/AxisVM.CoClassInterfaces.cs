@@ -104,7 +104,8 @@ namespace AxisVM
     [CoClass(typeof(AxisVMLineClass))]
     public interface AxisVMLine : IAxisVMLine { }
 
-    public interface AxisVMLine2d { }
+    [CoClass(typeof(AxisVMLine2dClass))]
+    public interface AxisVMLine2d : IAxisVMLine2d { }
 
     [ComImport, Guid("514757D9-3113-410A-A8A3-6161B97814B9"), CoClass(typeof(AxisVMLineSupportsClass))]
     public interface AxisVMLineSupports : IAxisVMLineSupports { }
@@ -241,7 +242,8 @@ namespace AxisVM
     [ComImport, Guid("93DCEF68-2FE6-48AC-9A7A-2D4994D76F7B"), CoClass(typeof(AxisVMSpectrumClass))]
     public interface AxisVMSpectrum : IAxisVMSpectrum { }
 
-    public interface AxisVMSpringParam { }
+    [CoClass(typeof(AxisVMSpringParamClass))]
+    public interface AxisVMSpringParam : IAxisVMSpringParam { }
 
     [ComImport, Guid("4E653100-BC17-402F-8A5B-C9E439B8ECC7"), CoClass(typeof(AxisVMSpringParamsClass))]
     public interface AxisVMSpringParams : IAxisVMSpringParams { }

@@ -323,6 +323,8 @@ public class AxisVMMembersClass : IAxisVMMembers, AxisVMMembers, IAxisVMMembersE
   [DispId(260)]
   [MethodImpl(MethodImplOptions.InternalCall)]
   public virtual extern int MemberIDsWithColumnReinforcementParameters([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)]out System.Array MemberIndices);
+        [DispId(261)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(0)]
         public virtual extern AxisVMMember this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 }

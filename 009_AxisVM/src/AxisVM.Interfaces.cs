@@ -189,6 +189,18 @@ namespace AxisVM
         AxisVMEdgeConnections EdgeConnections { [return: MarshalAs(UnmanagedType.Interface)] get; }
         [DispId(332)]
         AxisVMRebarSteelGrades RebarSteelGrades { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(333)]
+        AxisVMSpringParams SpringParams { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(334)]
+        AxisVMWindows Windows { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(335)]
+        AxisVMLinkElements LinkElements { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(350)]
+        string ProjectName { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(351)]
+        string AnalysisBy { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(352)]
+        string Comment { [return: MarshalAs(UnmanagedType.BStr)] get; }
     }
 
     public interface IAxisVMModels
@@ -207,6 +219,8 @@ namespace AxisVM
         ELanguage ProgramLanguage { get; set; }
         [DispId(202)]
         ENationalDesignCode NationalDesignCode { get; }
+        [DispId(203)]
+        int GetGravity(out RPoint3d Direction, out double Gravity);
     }
 
     public interface IAxisVMLine
@@ -219,6 +233,10 @@ namespace AxisVM
         double Length { get; }
         [DispId(204)]
         double Weight { get; }
+        [DispId(205)]
+        int SplitByNode([In] int NodeIndex, out int LineIndex1, out int LineIndex2);
+        [DispId(206)]
+        int DefineAsRib([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
     }
 
     public interface IAxisVMStoreys
@@ -234,6 +252,8 @@ namespace AxisVM
         int IndexOfZ([In] double Z);
         [DispId(205)]
         int Add([In] double Z, [In, MarshalAs(UnmanagedType.BStr)] string Name);
+        [DispId(250)]
+        int GetItem([In] int Index, [MarshalAs(UnmanagedType.BStr)] out string Name, out int Id, out double Z, out double Height);
     }
 
     public interface IAxisVMSeismicStoreys
@@ -257,6 +277,24 @@ namespace AxisVM
         int GetLines([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array LineIds);
         [DispId(204)]
         int GetBeamData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(250)]
+        ELineType MemberType { get; }
+        [DispId(251)]
+        int StoreyId { get; }
+        [DispId(252)]
+        ELongBoolean IsBeam { get; }
+        [DispId(253)]
+        ELongBoolean IsColumn { get; }
+        [DispId(254)]
+        ELongBoolean IsOtherType { get; }
+        [DispId(255)]
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(256)]
+        int UID { get; }
+        [DispId(257)]
+        int GetRibData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(258)]
+        int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
     }
 
     public interface IAxisVMLoadGroup
@@ -265,6 +303,12 @@ namespace AxisVM
         string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(202)]
         ELoadGroupType LoadGroupType { get; }
+    }
+
+    public interface IAxisVMSpringParam
+    {
+        [DispId(201)]
+        RSpringParam_V161 FullRec_V161 { set; }
     }
 
     public interface IAxisVMMaterial
@@ -291,6 +335,12 @@ namespace AxisVM
         double fmk { get; }
         [DispId(211)]
         double GammaM { get; }
+        [DispId(250)]
+        string MaterialDesignName { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(251)]
+        string NationalDesignName { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(252)]
+        ENationalDesignCode NationalDesignCode { get; }
     }
 
     public interface StringConstants { }

@@ -206,5 +206,7 @@ namespace AxisVM {
         public virtual extern int GetNonLinearAnalysisParameters_V27([In()] int ResultCase, [In()] [Out()] ref RNonLinearAnalysis_V27 NonLinearAnalysisParameters);
         [DispId(261)]
         public virtual extern int get_ResultCaseCount([In] EAnalysisType AnalysisType);
+        [DispId(262)]
+        public virtual extern AxisVMForces Forces { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -22,5 +22,8 @@ namespace AxisVM
         [DispId(205)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int Add([In] double Z, [In, MarshalAs(UnmanagedType.BStr)] string Name);
+        [DispId(250)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetItem([In] int Index, [MarshalAs(UnmanagedType.BStr)] out string Name, out int Id, out double Z, out double Height);
     }
 }

@@ -262,5 +262,7 @@ namespace AxisVM
         /// </summary>
         [DispId(0xe1), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern int GetPixelPosition([In, Out] ref RPoint3d P, out int Left, out int Top);
+        [DispId(278)]
+        public virtual extern int Height { [MethodImpl(MethodImplOptions.InternalCall)] get; }
     }
 }

@@ -20,5 +20,6 @@ namespace AxisVM
         dmSectionFilled = 8,
         dmIsosurfacesAvgVals = 9,
         dmSolidModel = 10,
+        dmConcreteDesign = 11,
     }
 }

@@ -39,7 +39,6 @@ namespace AxisVM
 		ndcEuroCode_NO,
 		ndcEuroCode_GR,
 		ndcEuroCode_NP,
-		ndcEuroCode_UNE,
-		ISTANDARD = -84542731
+		ndcEuroCode_UNE
 	}
 }

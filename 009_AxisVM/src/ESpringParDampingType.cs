@@ -9,6 +9,7 @@ namespace AxisVM
 		/// spdtKelvin is 0 and spdtMaxwell is 1.
 		/// </summary>
 		spdtKelvin,
-		spdtMaxwell
+		spdtMaxwell,
+		spdtNoDamping
 	}
 }

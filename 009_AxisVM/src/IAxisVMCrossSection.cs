@@ -87,5 +87,25 @@ namespace AxisVM {
         int SetUserParamsAsByteArray_vb([In] [Out] [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_UI1)] ref Array Value);
         [DispId(268)]
         string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(269)]
+        double Alpha { get; }
+        [DispId(270)]
+        ECrossSectionShape CrossSectionShape { get; }
+        [DispId(271)]
+        AxisVMPolygon2dList ShapePolygonList { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(272)]
+        double Hy { get; }
+        [DispId(273)]
+        double Hz { get; }
+        [DispId(274)]
+        double Tf { get; }
+        [DispId(275)]
+        double Tw { get; }
+        [DispId(276)]
+        double B { get; }
+        [DispId(277)]
+        double H { get; }
+        [DispId(278)]
+        double aX { get; }
     }
 }

@@ -689,5 +689,7 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(277)]
         int SetTimberDesignDisplayParameters_2_V181([In(), Out()] ref RExtendedDisplayParameters_V181 ExtendedDisplayParameters, [In()] int LoadCaseOrCombinationOrEnvelopeUID, [In()] int LoadLevel, [In(), Out(), MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] ref System.Array SectionIds);
+        [DispId(278)]
+        int Height { get; }
     }
 }

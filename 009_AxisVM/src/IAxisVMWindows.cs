@@ -461,5 +461,13 @@ namespace AxisVM
 		[DispId(285)]
 		[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
 		int SetTimberDesignDisplayParameters_2_V181([In] int Index, [In] [Out] ref RExtendedDisplayParameters_V181 ExtendedDisplayParameters, [In] int LoadCaseOrCombinationOrEnvelopeUID, [In] int LoadLevel, [In] [Out] [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_I4)] ref Array SectionIds);
+		[DispId(201)]
+		int Count { get; }
+		[DispId(0)]
+		AxisVMWindow this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
+		[DispId(202)]
+		int ActiveWindowIndex { get; set; }
+		[DispId(203)]
+		object ActiveWindow { [return: MarshalAs(UnmanagedType.IDispatch)] get; }
 	}
 }

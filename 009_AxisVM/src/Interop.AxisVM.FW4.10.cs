@@ -38,6 +38,12 @@ namespace AxisVM {
 		[DispId(208)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public extern virtual int BulkGetLineData([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_RECORD, SafeArrayUserDefinedSubType = typeof(RLine2D))] out Array LineData);
+		[DispId(209)]
+		public extern virtual int LineCount { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(210)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Interface)]
+		public extern virtual AxisVMLine2d get_Line([In] int Index);
 	}
 }
 
@@ -63,6 +69,10 @@ namespace AxisVM {
 		[DispId(205)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public extern virtual void Clear();
+		[DispId(206)]
+		public extern virtual int Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(0)]
+		public extern virtual AxisVMPolygon2d this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 	}
 }
 

@@ -450,6 +450,8 @@ namespace AxisVM {
         int MemberIDsWithColumnReinforcementParameters([System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] out System.Array MemberIndices);
         [global::System.Runtime.InteropServices.DispIdAttribute(0)]
         AxisVMMember this[[global::System.Runtime.InteropServices.In()] int Index] { [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
+        [System.Runtime.InteropServices.DispIdAttribute(261)]
+        int Count { get; }
     }
     
     /// <summary>

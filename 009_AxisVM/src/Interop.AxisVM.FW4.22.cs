@@ -426,6 +426,10 @@ namespace AxisVM
         [System.Runtime.InteropServices.DispId(205)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void Clear();
+        [System.Runtime.InteropServices.DispId(206)]
+        int Count { get; }
+        [System.Runtime.InteropServices.DispId(0)]
+        AxisVMPolygon2d this[[System.Runtime.InteropServices.In] int Index] { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
     }
 
     /// <summary>
@@ -467,5 +471,10 @@ namespace AxisVM
         [System.Runtime.InteropServices.DispId(208)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         int BulkGetLineData([System.Runtime.InteropServices.OutAttribute(), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RLine2D))] out System.Array LineData);
+        [System.Runtime.InteropServices.DispId(209)]
+        int LineCount { get; }
+        [System.Runtime.InteropServices.DispId(210)]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        AxisVMLine2d get_Line([System.Runtime.InteropServices.In] int Index);
     }
 }

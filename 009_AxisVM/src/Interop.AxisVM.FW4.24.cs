@@ -232,6 +232,8 @@ namespace AxisVM
 		#endregion
         [DispId(261)]
         int get_ResultCaseCount([In] EAnalysisType AnalysisType);
+        [DispId(262)]
+        AxisVMForces Forces { [return: MarshalAs(UnmanagedType.Interface)] get; }
 	}
 
 	/// <summary>

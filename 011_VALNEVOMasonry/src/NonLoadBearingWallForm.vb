@@ -21,9 +21,9 @@ Public Class NonLoadBearingWallForm
         AxisModel = fAxApp.Models(1)
         ConnectAxisVMVariables()
 
-        If AppSprache = ELanguage.LanguageGerman Then
+        If AppSprache = ELanguage.lngGerman Then
             ResourceEnding = "DE"
-        ElseIf AppSprache = ELanguage.LanguageFrench Then
+        ElseIf AppSprache = ELanguage.lngFrench Then
             ResourceEnding = "FR"
         Else
             ResourceEnding = "EN"
@@ -90,7 +90,7 @@ error_handler:  'Error
         ' the others; the delete loop looks each index up again by UID.
         Dim UIDListOfInput As New List(Of Integer)
         For i = LBound(SelectedInput) To UBound(SelectedInput)
-            UIDListOfInput.Add(AxisDomains.UID(SelectedInput(i)))
+            UIDListOfInput.Add(AxisDomains.get_UID(SelectedInput(i)))
         Next
 
         'Recht machen
@@ -105,7 +105,7 @@ error_handler:  'Error
 
         Dim Dindex As Integer
         ' Saved before any load or wall is changed, so goBack's single Undo reverts the whole run.
-        AxisModel.SaveUndo(My.Resources.ResourceManager.GetString("Title" & ResourceEnding))
+        AxisModel.SaveUndo(My.Resources.ResourceManager.GetString("strTitle_" & ResourceEnding))
         For iDomain = 1 To UBound(SelectedInput)
             Dindex = SelectedInput(iDomain)
 
@@ -113,10 +113,10 @@ error_handler:  'Error
                 Dim i As Integer = 1
                 ' Deleting shifts later loads down one slot, so i is stepped back to recheck the
                 ' load that moved into slot i.
-                Do While i < AxisLoads.Count
-                    Select Case AxisLoads.LoadType(i)
-                        Case ELoadType.LT_SELFWEIGHT_DOMAIN, ELoadType.LT_SELFWEIGHT_PLATE
-                            If AxisLoads.ElementId(i) = Dindex Then
+                Do While i <= AxisLoads.Count
+                    Select Case AxisLoads.get_LoadType(i)
+                        Case ELoadType.ltDomainSelfWeight, ELoadType.ltSurfaceSelfWeight
+                            If AxisLoads.get_ElementId(i) = Dindex Then
                                 AxisLoads.Delete(i)
                                 i -= 1
                             End If
@@ -190,7 +190,7 @@ error_handler:  'Error
                 AxisLineLoad.pz2 = wAreaDist * -1
                 AxisLineLoad.pm1 = 0
                 AxisLineLoad.pm2 = 0
-                AxisLineLoad.DistributionType = eDistributionType.DT_GLOBAL
+                AxisLineLoad.DistributionType = eDistributionType.dtGlobal
                 AxisLineLoad.Nx = 0
                 AxisLineLoad.Ny = 0
                 AxisLineLoad.Nz = 1
@@ -212,7 +212,7 @@ error_handler:  'Error
                 pBottomLoadPoint.z = nBottomLoadPoint.z
 
                 Dim loadLine As RLine3d
-                loadLine.LineType = ELine3dType.LTGenericLine
+                loadLine.LineType = ELine3dType.ltStraightLine3d
                 loadLine.P1 = pTopLoadPoint
                 loadLine.P2 = pBottomLoadPoint
 
@@ -228,7 +228,7 @@ error_handler:  'Error
         If rbWandLoeschen.Checked Then
             'Gewählte Wand löschen
             For i = 0 To UIDListOfInput.Count - 1 Step 1
-                Dim DeleteindexOfDomain As Integer = AxisDomains.IndexOfUID(UIDListOfInput(i))
+                Dim DeleteindexOfDomain As Integer = AxisDomains.get_IndexOfUID(UIDListOfInput(i))
 
                 AxisDomain = AxisDomains.Item(DeleteindexOfDomain)
                 AxisDomain.DeleteMesh()
@@ -303,7 +303,7 @@ error_handler:  'Error
     Public Sub LoadComponent()
         Dim w As Integer = AxisLoadCases.Count
         For i = 1 To w
-            cbComponent.Items.Add(AxisLoadCases.Name(i))
+            cbComponent.Items.Add(AxisLoadCases.get_Name(i))
         Next
         If cbComponent.Items.Count > 0 Then cbComponent.SelectedIndex = 0
     End Sub

@@ -21,13 +21,13 @@ Public Class MainMsgBox
         UIHelper.ApplyTheme(Me)
         ' Setting SelectedItem fires cbSprache_SelectedIndexChanged, which translates the dialog
         ' before it is shown.
-        If AxModel.Settings.ProgramLanguage = ELanguage.LANGUAGE_GERMAN Then
+        If AxModel.Settings.ProgramLanguage = ELanguage.lngGerman Then
             cbSprache.SelectedItem = "DE"
-        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.LANGUAGE_FRENCH Then
+        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.LANGUAGE_ITALIAN Then
+        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngItalian Then
             cbSprache.SelectedItem = "IT"
-        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.LANGUAGE_HUNGARIAN Then
+        ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngHungarian Then
             cbSprache.SelectedItem = "HU"
         Else
             cbSprache.SelectedItem = "EN"
@@ -63,22 +63,22 @@ Public Class MainMsgBox
         ' arrangement button is checked yet, so ChangeWindow exits early and the windows are not
         ' touched. If the active component matches none of the twelve, no result button is
         ' checked.
-        If ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_DES_REINF_Sx_T _
-           Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_DES_REINF_Sx_B _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_DES_REINF_Sy_T _
-           Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_DES_REINF_Sy_B Then
+        If ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_arAsxt _
+           Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_arAsxb _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_arAsyt _
+           Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_arAsyb Then
 
             rbActualReinf.Checked = True
-        ElseIf ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_Sx_T _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_Sx_B _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_Sy_T _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_Sy_B Then
+        ElseIf ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rAstx _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rAsbx _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rAsty _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rAsby Then
 
             rbReqReinf.Checked = True
-        ElseIf ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_DEV_Sx_T _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_DEV_Sx_B _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_DEV_Sy_T _
-               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.RC_REQD_REINF_DEV_Sy_B Then
+        ElseIf ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rdAsxt _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rdAsxb _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rdAsyt _
+               Or ExtDispParams.BasicDispParams.ResultComponent = EResultComponent.rc_rdAsyb Then
 
             rbReinfDiff.Checked = True
         End If
@@ -163,20 +163,20 @@ err_:
         Dim section_L_comp As AxisVM.EResultComponent
         'ResultType is choosen
         If rbActualReinf.Checked Then
-            section_T_comp = EResultComponent.RC_DES_REINF_Sx_T
-            section_B_comp = EResultComponent.RC_DES_REINF_Sx_B
-            section_R_comp = EResultComponent.RC_DES_REINF_Sy_T
-            section_L_comp = EResultComponent.RC_DES_REINF_Sy_B
+            section_T_comp = EResultComponent.rc_arAsxt
+            section_B_comp = EResultComponent.rc_arAsxb
+            section_R_comp = EResultComponent.rc_arAsyt
+            section_L_comp = EResultComponent.rc_arAsyb
         ElseIf rbReqReinf.Checked Then
-            section_T_comp = EResultComponent.RC_REQD_REINF_Sx_T
-            section_B_comp = EResultComponent.RC_REQD_REINF_Sx_B
-            section_R_comp = EResultComponent.RC_REQD_REINF_Sy_T
-            section_L_comp = EResultComponent.RC_REQD_REINF_Sy_B
+            section_T_comp = EResultComponent.rc_rAstx
+            section_B_comp = EResultComponent.rc_rAsbx
+            section_R_comp = EResultComponent.rc_rAsty
+            section_L_comp = EResultComponent.rc_rAsby
         ElseIf rbReinfDiff.Checked Then
-            section_T_comp = EResultComponent.RC_REQD_REINF_DEV_Sx_T
-            section_B_comp = EResultComponent.RC_REQD_REINF_DEV_Sx_B
-            section_R_comp = EResultComponent.RC_REQD_REINF_DEV_Sy_T
-            section_L_comp = EResultComponent.RC_REQD_REINF_DEV_Sy_B
+            section_T_comp = EResultComponent.rc_rdAsxt
+            section_B_comp = EResultComponent.rc_rdAsxb
+            section_R_comp = EResultComponent.rc_rdAsyt
+            section_L_comp = EResultComponent.rc_rdAsyb
         End If
         ' Arrangements 1-4 use two side-by-side windows. Surplus windows are removed from the end,
         ' one-based. A new split is made when there are fewer than two windows, or when the two
@@ -195,12 +195,16 @@ err_:
             End If
 
             If Create_LR Then
+                ' Two windows of unequal height are no pair: only window 1 is kept and split.
+                While Not axWindows.Count = 1
+                    axWindows.Remove(axWindows.Count)
+                End While
                 L_Win = axWindows.Item(1)
                 Dim LR_Win_create_returns As Integer
                 ' Splits window 1 vertically at half width. A return of 0 means no window was
                 ' made, and r_win is then not assigned.
                 LR_Win_create_returns = axWindows.Duplicate(1,
-                              EWindowSplit.SPLIT_VERTICAL,
+                              EWindowSplit.wsVertical,
                               0.5)
                 'If the window can not be created then LR_Win_create_returns is 0
                 If LR_Win_create_returns > 0 Then
@@ -213,7 +217,7 @@ err_:
             ' Root window's extended display parameters are set
             L_Win.GetRCDesignDisplayParameters_V153(ExtDispParams,
                                             LoadCase, Sections)
-            ExtDispParams.BasicDispParams.DisplayMode = EDisplayMode.MODE_CONCRETE_DESIGN
+            ExtDispParams.BasicDispParams.DisplayMode = EDisplayMode.dmConcreteDesign
             ' X: left Sx bottom, right Sx top. Y: left Sy bottom, right Sy top. Top: left Sx top,
             ' right Sy top. Bottom: left Sx bottom, right Sy bottom. section_R holds the Sy top
             ' component and section_L the Sy bottom one.
@@ -274,7 +278,7 @@ err_:
                 L_Win = axWindows.Item(1)
                 Dim LR_Win_create_returns As Integer
                 LR_Win_create_returns = axWindows.Duplicate(1,
-                              EWindowSplit.SPLIT_VERTICAL,
+                              EWindowSplit.wsVertical,
                               0.5)
                 'If the window can not be created then LR_Win_create_returns is 0
                 If LR_Win_create_returns > 0 Then
@@ -285,7 +289,7 @@ err_:
                 ' Window 1 is split again, horizontally, giving window 3 under the left half.
                 ' Window 2 is then split to give window 4 under the right half.
                 LRB_Win_create_returns = axWindows.Duplicate(1,
-                                  EWindowSplit.SPLIT_HORIZONTAL,
+                                  EWindowSplit.wsHorizontal,
                                   0.5)
                 'If the window can not be created then LR_Win_create_returns is 0
                 If LRB_Win_create_returns > 0 Then
@@ -294,7 +298,7 @@ err_:
                 'The bottom horizontal window is created
                 Dim bot_win_create_returns As Integer
                 bot_win_create_returns = axWindows.Duplicate(2,
-                                  EWindowSplit.SPLIT_HORIZONTAL,
+                                  EWindowSplit.wsHorizontal,
                                   0.5)
                 'If the window can not be created then LR_Win_create_returns is 0
                 If bot_win_create_returns > 0 Then
@@ -309,7 +313,7 @@ err_:
             ' every window; only the result component differs.
             L_Win.GetRCDesignDisplayParameters_V153(ExtDispParams,
                                             LoadCase, Sections)
-            ExtDispParams.BasicDispParams.DisplayMode = EDisplayMode.MODE_CONCRETE_DESIGN
+            ExtDispParams.BasicDispParams.DisplayMode = EDisplayMode.dmConcreteDesign
             'Argument values are set
             ExtDispParams.BasicDispParams.ResultComponent = section_T_comp
             L_Win.SetRCDesignDisplayParameters_V153(ExtDispParams,
@@ -346,7 +350,7 @@ err_:
 
         AxModel.Refresh()
         ' Makes AxisVM visible after the windows are set up.
-        AxApp.Visible = ELongBoolean.BOOL_TRUE
+        AxApp.Visible = ELongBoolean.lbTrue
     End Sub
 
     ''' <summary>
@@ -397,9 +401,9 @@ err_:
 
         ' These flags are set before the last reference is dropped, so AxisVM neither closes nor
         ' asks to close or save on release.
-        AxApp.CloseOnLastReleased = ELongBoolean.BOOL_FALSE
-        AxApp.AskCloseOnLastReleased = ELongBoolean.BOOL_FALSE
-        AxApp.AskSaveOnLastReleased = ELongBoolean.BOOL_FALSE
+        AxApp.CloseOnLastReleased = ELongBoolean.lbFalse
+        AxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
+        AxApp.AskSaveOnLastReleased = ELongBoolean.lbFalse
 
         AxApp = Nothing
     End Sub

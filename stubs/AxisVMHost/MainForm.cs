@@ -127,7 +127,7 @@ namespace AxisVMHost
             int tab = Tabs.SelectedIndex;
             Text = "AxisVM stand-in host - " + (App.Model.FileName == "" ? "(new model)" : Path.GetFileName(App.Model.FileName));
             Tabs.TabPages.Clear();
-            foreach (var (name, items) in data.Lists())
+            foreach (var (name, items) in data.Lists().Concat(data.Views()))
             {
                 var list = new ListBox { Dock = DockStyle.Fill, IntegralHeight = false };
                 list.Items.AddRange(items.Select((x, i) => (object)$"{i + 1}: {x}").ToArray());

@@ -404,5 +404,13 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(285)]
         public virtual extern int SetTimberDesignDisplayParameters_2_V181([In] int Index, [In, Out] ref RExtendedDisplayParameters_V181 ExtendedDisplayParameters, [In] int LoadCaseOrCombinationOrEnvelopeUID, [In] int LoadLevel, [In, Out, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_I4)] ref Array SectionIds);
+        [DispId(201)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        [DispId(0)]
+        public virtual extern AxisVMWindow this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(202)]
+        public virtual extern int ActiveWindowIndex { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(203)]
+        public virtual extern object ActiveWindow { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.IDispatch)] get; }
     }
 }

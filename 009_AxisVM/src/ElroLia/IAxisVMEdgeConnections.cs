@@ -24,6 +24,8 @@ namespace AxisVM
         int Delete([In] int Index);
         [DispId(206)]
         int Clear();
+        [DispId(207)]
+        void set_Selected([In] int Index, [In] ELongBoolean Value);
         [DispId(209)]
         int DeleteSelected();
         [DispId(210)]

@@ -1,0 +1,5 @@
+Public Enum eUserResult
+    eurSelect
+    eurAfterSelection
+    eurOK
+End Enum

@@ -1,0 +1,160 @@
+Imports System.IO
+Imports System.Reflection
+Imports AxisVMHost
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>The host with a test model, its menu entries, and what the user does in the part's dialogs.</summary>
+Friend Module Helpers
+    Public ReadOnly Bin As String = Path.GetDirectoryName(New Uri(GetType(Helpers).Assembly.CodeBase).LocalPath)
+
+    ''' <summary>The stand-in host with Data/building.json (changed by edit first, saved as its own file) opened.</summary>
+    Public Function OpenHost(Optional edit As Action(Of ModelData) = Nothing) As MainForm
+        Dim data = ModelData.Load(Path.Combine(Bin, "Data", "building.json"))
+        If edit IsNot Nothing Then edit(data)
+        Dim file = Path.Combine(Path.GetTempPath(), "ers-" & Guid.NewGuid().ToString("N") & ".json")
+        data.Save(file, True)
+        Dim host As New MainForm(Program.Start())
+        host.Open(file)
+        Return host
+    End Function
+
+    ''' <summary>The part's entry in the host's Plug-ins menu (loader 013, v2_3 plug-in).</summary>
+    Public Function MenuEntry(host As MainForm) As ToolStripItem
+        Return host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Ersatzkraftverfahren")
+    End Function
+
+    Public Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Public Sub Check(tree As TreeView, text As String)
+        tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = text).Checked = True
+    End Sub
+
+    Public Sub Click(tree As TreeView, node As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+    End Sub
+
+    ''' <summary>Rows of a ListView as "col1|col2|...".</summary>
+    Public Function Rows(list As ListView) As List(Of String)
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(list.Columns.Count).Select(Function(s) s.Text))).ToList()
+    End Function
+
+    ''' <summary>The loads of the named load case: type, element and values.</summary>
+    Public Function LoadsOf(host As MainForm, caseName As String) As List(Of String)
+        Dim d = host.App.Model.Data
+        Dim index = d.LoadCases.FindIndex(Function(c) c.Name = caseName) + 1
+        Return d.Loads.Where(Function(l) l.LoadCase = index).Select(Function(l) l.Type & " " & l.Id & ": " & String.Join(" ", l.Values.Select(Function(v) v.ToString("0.####", Globalization.CultureInfo.InvariantCulture)))).ToList()
+    End Function
+
+    ''' <summary>Runs the part from the menu with the worked example's inputs (load case G, user period t) and what
+    ''' prepare sets; returns the table of storey forces the part shows, which is closed after atTable.</summary>
+    Public Function Compute(host As MainForm, user As User, Optional t As String = "0.3", Optional prepare As Action(Of Form) = Nothing, Optional atTable As Action(Of Form) = Nothing) As List(Of String)
+        Dim table As New List(Of String)
+        user.On("ErsatzKraftMaske", Sub(f)
+                                        Check(Ctl(Of TreeView)(f, "tvSLastfaelle"), "G")
+                                        If prepare IsNot Nothing Then prepare(f)
+                                        Ctl(Of TextBox)(f, "tbTx_Benutzer").Text = t
+                                        Ctl(Of TextBox)(f, "tbTy_Benutzer").Text = t
+                                        Ctl(Of Button)(f, "btnOK").PerformClick()
+                                    End Sub)
+        user.On("LastenMaske", Sub(f)
+                                   table.AddRange(Rows(Ctl(Of ListView)(f, "LastList")))
+                                   If atTable IsNot Nothing Then atTable(f)
+                                   If f.Visible Then Ctl(Of Button)(f, "btnSchliessen").PerformClick()
+                               End Sub)
+        Assert.Equal(0, host.Run(MenuEntry(host)))
+        user.Done()
+        Return table
+    End Function
+
+    ''' <summary>"cmd" as the Support button starts it: a script on PATH that records its arguments.</summary>
+    Public Function ShellLog() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "ers-tests-bin")
+        Dim script = Path.Combine(dir, "cmd")
+        If Not File.Exists(script) Then
+            Directory.CreateDirectory(dir)
+            File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""cmd $*"" >> """ & Path.Combine(dir, "shell.log") & """" & vbLf)
+            Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        End If
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(dir) Then Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return Path.Combine(dir, "shell.log")
+    End Function
+End Module
+
+''' <summary>Plays the user: a timer on the test thread (it ticks inside every modal loop) hands each form that
+''' becomes visible (and usable, with no modal dialog above it) to the handler for its class name; message boxes are recorded and answered with the button
+''' that Answer gives for their text (Nothing: OK or Yes). Forms still open after the time limit are closed and listed.</summary>
+Friend NotInheritable Class User
+    Implements IDisposable
+    Private ReadOnly tm As New Timer With {.Interval = 50}
+    Private ReadOnly handlers As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Errors As New List(Of Exception)
+    Public Answer As Func(Of String, String) = Function(t) Nothing
+    ''' <summary>The forms closed at the time limit, with the messages and errors seen until then.</summary>
+    Public ReadOnly Stuck As New List(Of String)
+
+    Public Sub New()
+        AddHandler tm.Tick, AddressOf Tick
+        AddHandler Application.ThreadException, AddressOf OnError
+        tm.Start()
+    End Sub
+
+    ''' <summary>Fails with what was left open if the time limit was reached.</summary>
+    Public Sub Done()
+        If Stuck.Count > 0 Then Throw New Xunit.Sdk.XunitException("Left open: " & String.Join(vbLf, Stuck))
+    End Sub
+
+    Public Function [On](formClass As String, handler As Action(Of Form)) As User
+        handlers(formClass) = handler
+        Return Me
+    End Function
+
+    Private Sub OnError(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Errors.Add(e.Exception)
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
+        seen.RemoveWhere(Function(x) Not open.Contains(x) OrElse Not x.Visible)
+        For Each f In open.Where(Function(x) x.Visible AndAlso x.Enabled)
+            If clock.Elapsed.TotalSeconds > 60 Then
+                Stuck.Add(f.GetType().Name & " '" & f.Text & "' " & String.Join(" / ", Messages) & " " & String.Join(" / ", Errors.Select(Function(x) x.Message)))
+                f.Close()
+                Continue For
+            End If
+            If Not seen.Add(f) Then Continue For
+            Dim name = f.GetType().Name
+            If name = "MessageBoxForm" Then
+                Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                Messages.Add(text)
+                Dim wanted = If(Answer(text), "")
+                Dim button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = wanted)
+                If button Is Nothing Then button = f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" OrElse b.Text = "Yes")
+                f.BeginInvoke(New Action(AddressOf button.PerformClick))
+            ElseIf handlers.ContainsKey(name) Then
+                Dim handler = handlers(name)
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 handler(f)
+                                             Catch ex As Exception
+                                                 Errors.Add(ex)
+                                             End Try
+                                         End Sub))
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tm.Dispose()
+        RemoveHandler Application.ThreadException, AddressOf OnError
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text = "Word").ToList()
+            f.Close()
+        Next
+    End Sub
+End Class

@@ -1,0 +1,38 @@
+Imports AxisVMHost
+Imports Xunit
+
+''' <summary>The rules the computation rests on: the branches of the design spectrum and which storey a load
+''' counts for.</summary>
+Public Class RuleTests
+
+    ''' <summary>Forces per storey (W = 300 kN over two storeys at 6 and 3 m: each gets Fd / 2) for periods in each
+    ''' branch. SIA: γ 1, ag 0.1; EC type 1: ag = γ agR = 0.8 · 0.1, β 0.2; ground class A, q 2.</summary>
+    <Theory>
+    <InlineData(0, "0.1", "15.85 kN")>
+    <InlineData(0, "3", "1.67 kN")>
+    <InlineData(0, "5", "1.50 kN")>
+    <InlineData(1, "0.1", "12.67 kN")>
+    <InlineData(1, "0.3", "15.00 kN")>
+    <InlineData(1, "5", "2.40 kN")>
+    Public Sub Spectrum_BranchesOfSiaAndEurocode(code As Integer, period As String, perStorey As String)
+        Using host = OpenHost(), user As New User()
+            Dim table = Compute(host, user, period, Sub(f) Ctl(Of ComboBox)(f, "cbNorm").SelectedIndex = code)
+            Assert.Equal({"Fd(2)|" & perStorey & "|" & perStorey, "Fd(1)|" & perStorey & "|" & perStorey}, table)
+        End Using
+    End Sub
+
+    ''' <summary>A node load above the lower storey counts for the top one, a load at the base and loads of an
+    ''' unchecked load case for none: W = 130 + 200 kN, Fd = 41.25 kN shared as 6·130 : 3·200.</summary>
+    <Fact>
+    Public Sub Storeys_LoadsCountForTheStoreyTheyStandOn()
+        Using host = OpenHost(Sub(d)
+                                  d.LoadCases.Add(New LoadCaseData With {.Name = "Q"})
+                                  d.Loads.Add(New LoadData With {.LoadCase = 1, .Type = "NodalForce", .Element = "Node", .Id = 9, .Values = {0, 0, -30}})
+                                  d.Loads.Add(New LoadData With {.LoadCase = 1, .Type = "NodalForce", .Element = "Node", .Id = 10, .Values = {0, 0, -1000}})
+                                  d.Loads.Add(New LoadData With {.LoadCase = 2, .Type = "DomainConstant", .Element = "Domain", .Id = 1, .Values = {0, 0, -100}})
+                              End Sub), user As New User()
+            Assert.Equal({"Fd(2)|23.32 kN|23.32 kN", "Fd(1)|17.93 kN|17.93 kN"}, Compute(host, user))
+        End Using
+    End Sub
+
+End Class
