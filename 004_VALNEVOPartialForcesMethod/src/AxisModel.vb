@@ -22,11 +22,11 @@ Public Class AxisModel
 
         ' German, French and Italian map to their codes; every other program language falls back
         ' to EN.
-        If _AxisModel.Settings.ProgramLanguage = ELanguage.ELangGerman Then
+        If _AxisModel.Settings.ProgramLanguage = ELanguage.lngGerman Then
             Me._language = "DE"
-        ElseIf _AxisModel.Settings.ProgramLanguage = ELanguage.ELangFrench Then
+        ElseIf _AxisModel.Settings.ProgramLanguage = ELanguage.lngFrench Then
             Me._language = "FR"
-        ElseIf _AxisModel.Settings.ProgramLanguage = ELanguage.ELangItalian Then
+        ElseIf _AxisModel.Settings.ProgramLanguage = ELanguage.lngItalian Then
             Me._language = "IT"
         Else
             Me._language = "EN"
@@ -48,7 +48,7 @@ Public Class AxisModel
         ' this snapshot.
         lstMembersSelected = New List(Of Long)
         For x As Long = 1 To Me._AxisMembers.Count
-            If Me._AxisMembers.Selected(CInt(x)) = ELongBoolean.lbTrue Then lstMembersSelected.Add(x)
+            If Me._AxisMembers.get_Selected(CInt(x)) = ELongBoolean.lbTrue Then lstMembersSelected.Add(x)
         Next
 
     End Sub
@@ -167,7 +167,7 @@ Public Class AxisModel
     ''' Changes the host's selection only; lstMembersSelected keeps its old content.
     ''' </summary>
     Public Sub SelectMember(index As Long)
-        Me._AxisModel.Members.Selected(CInt(index)) = ELongBoolean.lbTrue
+        Me._AxisModel.Members.set_Selected(CInt(index), ELongBoolean.lbTrue)
     End Sub
     ''' <summary>
     ''' Waits until at least index members are loaded. It polls every 2 ms and throws after 5000

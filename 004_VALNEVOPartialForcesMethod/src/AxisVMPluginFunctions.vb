@@ -59,13 +59,13 @@ Public Class AxisVMPluginFunctions 'Do not change the class name!
     Public Function GetTranslatedMenuItemText(ByVal PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
 
         Select Case PrgLang
-            Case AxisVM.ELanguage.ELangGerman
+            Case AxisVM.ELanguage.lngGerman
                 Return "Teilschnittgrössenverfahren"
-            Case AxisVM.ELanguage.ELangEnglish
+            Case AxisVM.ELanguage.lngEnglish
                 Return "Partial Internal Forces Method"
-            Case AxisVM.ELanguage.ELangItalian
+            Case AxisVM.ELanguage.lngItalian
                 Return "Efficienza plastica"
-            Case AxisVM.ELanguage.ELangFrench
+            Case AxisVM.ELanguage.lngFrench
                 Return "Efficacité plastique"
             Case Else
                 Return "Partial Internal Forces Method"

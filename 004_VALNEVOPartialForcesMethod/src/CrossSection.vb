@@ -37,11 +37,11 @@ Public Class CrossSection
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
         _AxisModel = model
-        ' The key is the base name followed by _AxisModel.language. GetString returns Nothing for
+        ' The key is the base name, "_" and _AxisModel.language. GetString returns Nothing for
         ' a missing key, which leaves the text empty.
-        btnCancel.Text = My.Resources.ResourceManager.GetString("Cancel" & _AxisModel.language)
-        btnOKDialog.Text = My.Resources.ResourceManager.GetString("OK" & _AxisModel.language)
-        Me.Text = My.Resources.ResourceManager.GetString("Crosssection" & _AxisModel.language)
+        btnCancel.Text = My.Resources.ResourceManager.GetString("Cancel_" & _AxisModel.language)
+        btnOKDialog.Text = My.Resources.ResourceManager.GetString("OK_" & _AxisModel.language)
+        Me.Text = My.Resources.ResourceManager.GetString("Crosssection_" & _AxisModel.language)
     End Sub
     Public ReadOnly Property GetCrossSection() As AxisVMCrossSection
         Get
@@ -76,7 +76,7 @@ Public Class CrossSection
         intCounter = 0
 
         For i = 1 To avmCustomPolygonShape.LineCount
-            avm2dLine = avmCustomPolygonShape.Line(i)
+            avm2dLine = avmCustomPolygonShape.get_Line(i)
             avm2dLine.GetLinePoints(avmPointA, avmPointB)
             apaPolygonPoints(intCounter, 0) = avmPointA.Coord1
             apaPolygonPoints(intCounter, 1) = -avmPointA.Coord2
@@ -514,15 +514,15 @@ PROC_ERR:
         dblAlpha = ThisCrossSection.Alpha
         avmPolygonList = avmCrossSection.ShapePolygonList
         ' Circles always take the separate branch below, whatever their polygon list holds.
-        If avmPolygonList.Count > 0 And avmCrossSection.CrossSectionShape <> ECrossSectionShape.eCSS_CircleSolid And avmCrossSection.CrossSectionShape <> ECrossSectionShape.eCSS_CircleHollow Then
+        If avmPolygonList.Count > 0 And avmCrossSection.CrossSectionShape <> ECrossSectionShape.cssCircle And avmCrossSection.CrossSectionShape <> ECrossSectionShape.cssCircleHollow Then
             For i As Integer = 1 To avmPolygonList.Count
                 apaPolygon = CreateGraphicsPolygonListF(avmPolygonList(i), avmCrossSection.Hy, avmCrossSection.Hz)
                 lstcrosssectionreal.Add(apaPolygon)
             Next
 
-            If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_CustomShape Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_TubeRectangleHollow Then
+            If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCustom Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssRectangleHollow Then
                 Dim PolygonType As Integer = CheckIfHVHShape(lstcrosssectionreal, ptsCenterPoints)
-                If PolygonType <> 1 Then
+                If PolygonType = 1 Then
                     LoadCrossSection = True
                 Else
                     LoadCrossSection = False
@@ -530,13 +530,13 @@ PROC_ERR:
                     GoTo SkipNotHVH
                 End If
             End If
-            If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_CustomShape Then
+            If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCustom Then
                 NotHVH = False
                 GetGeometryFromPolygon(lstcrosssectionreal, ptsCenterPoints, TopFlangeWidth, TopFlangeThickness, TopCentroidOffset, BottomFlangeWidth, BottomFlangeThickness, BottomCentroidOffset, WebThickness, WebHeight)
             Else
 
-                If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_TubeRectangleHollow Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_ParallelChannels Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_ClosedSteelProfiles_1 _
-                        Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_OpenSteelProfiels_3 Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_OpenSteelProfiels_1 Or avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_ClosedSteelProfiles_2 Then
+                If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssRectangleHollow Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssU Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssI _
+                        Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssL Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssT Or avmCrossSection.CrossSectionShape = ECrossSectionShape.cssZ Then
                     NotHVH = False
                     If lstcrosssectionreal.Count > 1 Then
                         GetGeometryFromPolygon(lstcrosssectionreal, ptsCenterPoints, TopFlangeWidth, TopFlangeThickness, TopCentroidOffset, BottomFlangeWidth, BottomFlangeThickness, BottomCentroidOffset, WebThickness, WebHeight)
@@ -594,7 +594,7 @@ PROC_ERR:
 
                         ' For these profiles the projection results are replaced by the section's
                         ' own parameters.
-                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_ParallelChannels Then
+                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssU Then
                             TopFlangeThickness = avmCrossSection.Tf
                             BottomFlangeThickness = avmCrossSection.Tf
                             WebThickness = avmCrossSection.Tw
@@ -606,7 +606,7 @@ PROC_ERR:
                             BottomCentroidOffset = TopCentroidOffset
                         End If
 
-                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_OpenSteelProfiels_3 Then
+                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssL Then
                             TopFlangeThickness = 0
                             TopFlangeWidth = 0
                             TopCentroidOffset = 0
@@ -618,7 +618,7 @@ PROC_ERR:
                             BottomCentroidOffset = avmCrossSection.B / 2
                         End If
 
-                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_OpenSteelProfiels_1 Then
+                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssT Then
                             TopFlangeThickness = avmCrossSection.Tf
                             BottomFlangeThickness = 0
                             WebThickness = avmCrossSection.Tw
@@ -633,7 +633,7 @@ PROC_ERR:
                         ' Each flange is half the width plus half the web thickness, shifted to
                         ' opposite sides: B 0.2 and Tw 0.01 give width 0.105 and offsets +0.0525
                         ' and -0.0525.
-                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_ClosedSteelProfiles_2 Then
+                        If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssZ Then
                             TopFlangeThickness = avmCrossSection.Tf
                             BottomFlangeThickness = avmCrossSection.Tf
                             WebThickness = avmCrossSection.Tw
@@ -658,11 +658,11 @@ PROC_ERR:
             DesignYieldStrength = material.Fy
             CrossSectionRound = False
 
-        ElseIf avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_CircleSolid Then
+        ElseIf avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCircle Then
             NotHVH = False
             dblDgRound = 2 * avmCrossSection.Hz
             CrossSectionRound = True
-            If avmCrossSection.CrossSectionShape = ECrossSectionShape.eCSS_CircleSolid Then
+            If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCircle Then
                 ' This local has the same name as the field and hides it, hence Me. on the next
                 ' assignment.
                 Dim dblTgRound As Double = 0
@@ -917,7 +917,7 @@ SkipNotHVH:
             avmPolygonCurrent = avmPolygonList(CInt(PolygonCounter))
 
             For lineCounter As Long = 1 To avmPolygonCurrent.LineCount
-                avmLineCurrent = avmPolygonCurrent.Line(CInt(lineCounter))
+                avmLineCurrent = avmPolygonCurrent.get_Line(CInt(lineCounter))
                 avmLineCurrent.GetLinePoints(avmPointA, avmPointB)
 
                 If dblMinY > avmPointA.Coord2 Then

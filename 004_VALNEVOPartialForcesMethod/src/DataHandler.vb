@@ -8,7 +8,7 @@ Imports System.Drawing.Drawing2D
 ''' cross-sections live in three lists with matching indices.
 ''' </summary>
 Public Class DataHandler
-    Private _AxisModel As AxisVM.AxisModel
+    Private _AxisModel As AxisModel
     Private _filter As Filter
     Private _TSV As TSV
     Private currentAction As String
@@ -25,7 +25,7 @@ Public Class DataHandler
     Private _analysisType As Long
     Private _loadID As Long
     Private _loadType As Long
-    Public Sub New(avmModel As AxisVM.AxisModel, form As TSV)
+    Public Sub New(avmModel As AxisModel, form As TSV)
         _AxisModel = avmModel
         _TSV = form
         _tsElements = New List(Of String)
@@ -84,13 +84,13 @@ Public Class DataHandler
         ' Cross-sections are built on first use and cached per list index. LoadBeamsProcess adds
         ' Nothing as the placeholder.
         If lstCrossSection(index) Is Nothing Then
-            avmMember = avmMembers(avmMembers.IndexOfUID(_tsElementsMemberUIDs.Item(index)))
+            avmMember = avmMembers(avmMembers.get_IndexOfUID(_tsElementsMemberUIDs.Item(index)))
 
-            If avmMember.MemberType = ELineType.enmBeam_type Then
+            If avmMember.MemberType = ELineType.ltBeam Then
                 avmMember.GetBeamData(lngStartPointId, lngEndPointId, lngCrossSectionId, Nothing, Nothing)
-            ElseIf avmMember.MemberType = ELineType.enmRib_type Then
+            ElseIf avmMember.MemberType = ELineType.ltRib Then
                 avmMember.GetRibData(lngStartPointId, lngEndPointId, lngCrossSectionId, Nothing, Nothing)
-            ElseIf avmMember.MemberType = ELineType.enmTruss_type Then
+            ElseIf avmMember.MemberType = ELineType.ltTruss Then
                 Dim nonlinearity As AxisVM.ELineNonLinearity
                 Dim EACR As Double
                 avmMember.GetTrussData(lngStartPointId, lngEndPointId, nonlinearity, EACR)
@@ -137,7 +137,7 @@ Public Class DataHandler
             arrForces(6).Name = "Vz"
             ' lngMemberID receives the number of sampled positions. It is local and starts at 0,
             ' which the counting in LoadForces depends on.
-            LoadForces(_AxisModel.members.IndexOfUID(_tsElementsMemberUIDs.Item(index)), lngMemberID, arrForces, True)
+            LoadForces(_AxisModel.members.get_IndexOfUID(_tsElementsMemberUIDs.Item(index)), lngMemberID, arrForces, True)
             If drawForces Then
                 If _TSV.chrForces.Series.Count > 0 Then
                     ' When called off the UI thread, chart changes go through Invoke, because
@@ -166,11 +166,12 @@ Public Class DataHandler
                 _TSV.chrExploit.DrawToBitmap(bmp, bmpRectangle)
                 ' Display the Bitmap in the image control.
                 Using ghandler As Graphics = Graphics.FromImage(bmp)
-                    ghandler.DrawString(My.Resources.ResourceManager.GetString("ErrShape" & _AxisModel.language),
+                    ghandler.DrawString(My.Resources.ResourceManager.GetString("ErrShape_" & _AxisModel.language),
                            New Font(_TSV.trvLoad.Font, FontStyle.Bold), Brushes.Black,
                            New PointF((_TSV.chrExploit.Width / 4), (_TSV.chrExploit.Height / 2)))
                     ' Any error here is ignored so the message is still shown.
                     Try : _TSV.picCrossSection.Image.Dispose() : Catch : End Try
+                    _TSV.picCrossSection.Image = Nothing
 
                 End Using
 
@@ -343,12 +344,12 @@ Public Class DataHandler
         End If
         With tsvO
             .Clear()
-            .Add(New TSVOutput(My.Resources.ResourceManager.GetString("DataResults" & _AxisModel.language), "", "", "", "", ""))
-            .Add(New TSVOutput(My.Resources.ResourceManager.GetString("Forces" & _AxisModel.language), "", "", "", My.Resources.ResourceManager.GetString("Results" & _AxisModel.language), ""))
-            .Add(New TSVOutput("My", Math.Round(dblMyOut, 4).ToString(), "Nx", Math.Round(dblNOut, 4).ToString(), My.Resources.ResourceManager.GetString("Exploit" & _AxisModel.language), Math.Round(dblExploitOut, 4).ToString()))
-            .Add(New TSVOutput("MyD", Math.Round(dblMwOut, 4).ToString(), "Vy", Math.Round(dblVyOut, 4).ToString(), My.Resources.ResourceManager.GetString("MaximumExploit" & _AxisModel.language), Math.Round(dblMaximumExploit, 4).ToString()))
-            .Add(New TSVOutput("Mz", Math.Round(dblMzOut, 4).ToString(), "Vz", Math.Round(dblVzOut, 4).ToString(), My.Resources.ResourceManager.GetString("MaxExploit" & _AxisModel.language), ""))
-            .Add(New TSVOutput("Tx", Math.Round(dblTxOut, 4).ToString(), "", "", My.Resources.ResourceManager.GetString("PosOnBeam" & _AxisModel.language), CType(Math.Round(dblPosx, 4), String)))
+            .Add(New TSVOutput(My.Resources.ResourceManager.GetString("DataResults_" & _AxisModel.language), "", "", "", "", ""))
+            .Add(New TSVOutput(My.Resources.ResourceManager.GetString("Forces_" & _AxisModel.language), "", "", "", My.Resources.ResourceManager.GetString("Results_" & _AxisModel.language), ""))
+            .Add(New TSVOutput("My", Math.Round(dblMyOut, 4).ToString(), "Nx", Math.Round(dblNOut, 4).ToString(), My.Resources.ResourceManager.GetString("Exploit_" & _AxisModel.language), Math.Round(dblExploitOut, 4).ToString()))
+            .Add(New TSVOutput("MyD", Math.Round(dblMwOut, 4).ToString(), "Vy", Math.Round(dblVyOut, 4).ToString(), My.Resources.ResourceManager.GetString("MaximumExploit_" & _AxisModel.language), Math.Round(dblMaximumExploit, 4).ToString()))
+            .Add(New TSVOutput("Mz", Math.Round(dblMzOut, 4).ToString(), "Vz", Math.Round(dblVzOut, 4).ToString(), My.Resources.ResourceManager.GetString("MaxExploit_" & _AxisModel.language), ""))
+            .Add(New TSVOutput("Tx", Math.Round(dblTxOut, 4).ToString(), "", "", My.Resources.ResourceManager.GetString("PosOnBeam_" & _AxisModel.language), CType(Math.Round(dblPosx, 4), String)))
             With _TSV.dgvTSV
                 ' Cleared first so the grid drops the previous rows before binding the new list.
                 .DataSource = Nothing
@@ -475,7 +476,7 @@ Public Class DataHandler
         Dim lineID1 As Integer
 
         If _loadID = 0 Then
-            _TSV.trvLoad.Nodes.Add(My.Resources.ResourceManager.GetString("ErrorLoadCaseNotFound" & _AxisModel.language))
+            _TSV.trvLoad.Nodes.Add(My.Resources.ResourceManager.GetString("ErrorLoadCaseNotFound_" & _AxisModel.language))
         Else
             tblLineForces = New AxisVM.RLineForceValues
             memberLength = 0
@@ -485,7 +486,7 @@ Public Class DataHandler
 
 
             For Each lineNum As Integer In arrLines
-                dblLength = _AxisModel.lines.Item(lineNum).SectionCount(_analysisType)
+                dblLength = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
                 For lineID1 = 1 To dblLength
                     lngPositionsInMember = lngPositionsInMember + 1
                 Next
@@ -503,7 +504,7 @@ Public Class DataHandler
             lngPositionsInMember = 0
 
             For Each lineNum As Integer In arrLines
-                dblLength = _AxisModel.lines.Item(lineNum).SectionCount(_analysisType)
+                dblLength = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
                 For lineID1 = 1 To dblLength
                     If _loadType = 0 Then
                         ' The analysis type and load are set before each query so the result comes
@@ -566,7 +567,7 @@ Public Class DataHandler
             bw.RunWorkerAsync(f)
         End If
 
-        _loading = New loading(_AxisModel.language)
+        _loading = New loading("_" & _AxisModel.language)
         Dim dr = _loading.ShowDialog()
         ' Cancel or Abort only requests cancellation. LoadBeamsProcess checks for it once per
         ' member.
@@ -648,28 +649,28 @@ Public Class DataHandler
             eElementType = avmMember.MemberType
             ' The detailed filters apply only when selectAll is off and onlySelection does not
             ' exclude an unselected member. Otherwise the else branch checks only the material.
-            If Not (_filter.sFilter.onlySelection And Not (_AxisModel.members.Selected(lngI) = ELongBoolean.enmTrue)) And Not _filter.sFilter.selectAll Then
+            If Not (_filter.sFilter.onlySelection And Not (_AxisModel.members.get_Selected(lngI) = ELongBoolean.lbTrue)) And Not _filter.sFilter.selectAll Then
                 ok = True
-                If eElementType = ELineType.enmBeam_type And Not _filter.sFilter.Beams Then
+                If eElementType = ELineType.ltBeam And Not _filter.sFilter.Beams Then
                     ok = False
-                ElseIf eElementType = ELineType.enmRib_type And Not _filter.sFilter.Ribs Then
+                ElseIf eElementType = ELineType.ltRib And Not _filter.sFilter.Ribs Then
                     ok = False
-                ElseIf eElementType = ELineType.enmTruss_type And Not _filter.sFilter.Truss Then
+                ElseIf eElementType = ELineType.ltTruss And Not _filter.sFilter.Truss Then
                     ok = False
                 End If
                 If ok Then
-                    If eElementType = ELineType.enmBeam_type Then
+                    If eElementType = ELineType.ltBeam Then
                         avmMember.GetBeamData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
-                    ElseIf eElementType = ELineType.enmRib_type Then
+                    ElseIf eElementType = ELineType.ltRib Then
                         avmMember.GetRibData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
-                    ElseIf eElementType = ELineType.enmTruss_type Then
+                    ElseIf eElementType = ELineType.ltTruss Then
                         avmMember.GetTrussData(lngStartpointID, lngEndPointID, eNonLinearity, dblTrussEACR)
                         lngCrossSectionID = lngEndPointID
                     Else
                         ok = False
                     End If
                     If lngStartpointID > 0 Then
-                        If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.enmMt_Steel Then
+                        If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.mtSteel Then
                             ok = False
                             ' boolReported marks a non-steel member, and such a member is never
                             ' listed, even with selectAll.
@@ -720,13 +721,13 @@ Public Class DataHandler
                             ' Otherwise a member passes if it matches any ticked orientation.
                             If Not (_filter.sFilter.horizontal And _filter.sFilter.vertical And _filter.sFilter.inclined) Then
                                 ok = False
-                                If avmMember.IsBeam = ELongBoolean.enmTrue And _filter.sFilter.horizontal Then
+                                If avmMember.IsBeam = ELongBoolean.lbTrue And _filter.sFilter.horizontal Then
                                     ok = True
                                 End If
-                                If avmMember.IsColumn = ELongBoolean.enmTrue And _filter.sFilter.vertical Then
+                                If avmMember.IsColumn = ELongBoolean.lbTrue And _filter.sFilter.vertical Then
                                     ok = True
                                 End If
-                                If avmMember.IsOtherType = ELongBoolean.enmTrue And _filter.sFilter.inclined Then
+                                If avmMember.IsOtherType = ELongBoolean.lbTrue And _filter.sFilter.inclined Then
                                     ok = True
                                 End If
                             End If
@@ -734,17 +735,17 @@ Public Class DataHandler
                     End If
                 End If
             Else
-                If eElementType = ELineType.enmBeam_type Then
+                If eElementType = ELineType.ltBeam Then
                     avmMember.GetBeamData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
-                ElseIf eElementType = ELineType.enmRib_type Then
+                ElseIf eElementType = ELineType.ltRib Then
                     avmMember.GetRibData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
-                ElseIf eElementType = ELineType.enmTruss_type Then
+                ElseIf eElementType = ELineType.ltTruss Then
                     avmMember.GetTrussData(lngStartpointID, lngEndPointID, eNonLinearity, dblTrussEACR)
                     lngCrossSectionID = lngEndPointID
                 Else
                     ok = False
                 End If
-                If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.enmMt_Steel Then
+                If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.mtSteel Then
                     ok = False
                     boolReported = True
                 End If
@@ -763,12 +764,12 @@ Public Class DataHandler
             End If
 
             If ok And Not boolReported Then
-                If eElementType = ELineType.enmBeam_type Then
-                    strInfo = My.Resources.ResourceManager.GetString("Beams" & _AxisModel.language)
-                ElseIf eElementType = ELineType.enmRib_type Then
-                    strInfo = My.Resources.ResourceManager.GetString("Ribs" & _AxisModel.language)
-                ElseIf eElementType = ELineType.enmTruss_type Then
-                    strInfo = My.Resources.ResourceManager.GetString("Truss" & _AxisModel.language)
+                If eElementType = ELineType.ltBeam Then
+                    strInfo = My.Resources.ResourceManager.GetString("Beams_" & _AxisModel.language)
+                ElseIf eElementType = ELineType.ltRib Then
+                    strInfo = My.Resources.ResourceManager.GetString("Ribs_" & _AxisModel.language)
+                ElseIf eElementType = ELineType.ltTruss Then
+                    strInfo = My.Resources.ResourceManager.GetString("Truss_" & _AxisModel.language)
                 End If
                 _tsElements.Add(avmMember.Name.ToString & " - " & strInfo & "  (UID: " & avmMember.UID.ToString & ")")
                 _tsElementsMemberUIDs.Add(avmMember.UID)

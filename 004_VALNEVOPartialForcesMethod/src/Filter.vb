@@ -61,7 +61,7 @@ Public Class Filter
             AxisMaterial = AxisMaterials.Item(i)
             ' Only steel materials are listed. The node's ToolTipText holds the material's 1-based
             ' position in AxisMaterials, not its position in the tree.
-            If AxisMaterial.MaterialType = AxisVM.EMaterialType.MATERIAL_TYPE_STEEL Then
+            If AxisMaterial.MaterialType = AxisVM.EMaterialType.mtSteel Then
                 trvMaterial.Nodes.Add(AxisMaterial.Name.ToString & "(" & AxisMaterial.MaterialDesignName & ")")
                 trvMaterial.Nodes(trvMaterial.Nodes.Count - 1).ToolTipText = i
 
@@ -328,9 +328,9 @@ Public Class Filter
 
             ' Circular shapes are drawn as an ellipse filling the box minus the margin, not from
             ' the polygon list.
-            If AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.CS_SHAPE_CIRCLE Or AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.CS_SHAPE_4_1 Then
+            If AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.cssCircle Or AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.cssCircleHollow Then
                 g.DrawEllipse(Pens.Black, intPictureMargin, intPictureMargin, pcbCrossSection.Width - 2 * intPictureMargin, pcbCrossSection.Height - 2 * intPictureMargin)
-                If AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.CS_SHAPE_4_1 Then
+                If AxisCrossSection.CrossSectionShape = AxisVM.ECrossSectionShape.cssCircleHollow Then
                     Dim tArch As Double = 0
                     ' This is the wall thickness from the area. With R = Hz/2, aX = pi(R² - r²)
                     ' gives r = sqrt(R² - aX/pi) and t = R - r. For example, Hz = 100 and aX =
@@ -384,7 +384,7 @@ Public Class Filter
         For i As Long = 1 To avmPolygonList.Count
             avmPolygon = avmPolygonList.Item(i)
             For j As Long = 1 To avmPolygon.LineCount
-                avmLine = avmPolygon.Line(j)
+                avmLine = avmPolygon.get_Line(j)
                 avmLine.GetLinePoints(lPointFrom, lPointTo)
                 '2. koo
                 If dblGlobalSlo > lPointFrom.Coord2 Then
@@ -495,7 +495,7 @@ Public Class Filter
         ' taken as the polygon's vertices.
         For j As Long = 1 To avmPolygonList.Count
             For k As Long = 1 To avmPolygonList.Item(j).LineCount
-                avmPolygonList.Item(j).Line(k).GetPoint(AxisVM.ELine2dPointIndex.LINE2D_POINT_1, lPointFrom)
+                avmPolygonList.Item(j).get_Line(k).GetPoint(AxisVM.ELine2dPointIndex.piStart, lPointFrom)
                 If sup > lPointFrom.Coord2 Then
                     sup = lPointFrom.Coord2
                 End If
@@ -511,7 +511,7 @@ Public Class Filter
             avmPolygon = avmPolygonList.Item(j)
             ReDim pnts(avmPolygon.LineCount - 1)
             For k As Long = 1 To avmPolygon.LineCount
-                avmPolygon.Line(k).GetPoint(AxisVM.ELine2dPointIndex.LINE2D_POINT_1, lPointFrom)
+                avmPolygon.get_Line(k).GetPoint(AxisVM.ELine2dPointIndex.piStart, lPointFrom)
                 ' Both axes share the scale Math.Max(width, height), which keeps the aspect ratio.
                 ' For a 200 x 400 section in the 192 px box with a 5 px margin, an offset of 200
                 ' maps to 200/400*182 + 5 = 96.

@@ -57,11 +57,11 @@ Public Class TSV
         On Error GoTo hError
         If fAxApp Is Nothing = False Then
             If value Then
-                fAxApp.AskCloseOnLastReleased = ELongBoolean.i_false
-                fAxApp.CloseOnLastReleased = ELongBoolean.i_false
+                fAxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
+                fAxApp.CloseOnLastReleased = ELongBoolean.lbFalse
             Else
-                fAxApp.AskCloseOnLastReleased = ELongBoolean.i_true
-                fAxApp.CloseOnLastReleased = ELongBoolean.i_true
+                fAxApp.AskCloseOnLastReleased = ELongBoolean.lbTrue
+                fAxApp.CloseOnLastReleased = ELongBoolean.lbTrue
             End If
 
         End If
@@ -238,20 +238,20 @@ hError:
         Dim intActiveCases() As Integer = Nothing                                                                       'an array of the activated analysis types
         Dim intActiveCaseCount As Integer = 0                                                                           'a counter how many analysis types are activated
 
-        If _AxisModel.results.ResultCaseCount(EAnalysisType.i_linear) > 0 Then                                          'Check the number of linear
+        If _AxisModel.results.get_ResultCaseCount(EAnalysisType.atLinearStatic) > 0 Then                                          'Check the number of linear
             'result cases
             node = New TreeNode(My.Resources.ResourceManager.GetString("linear" & ResourceEnding))             'add node to trvLoad
             trvLoad.Nodes.Add(node)                                                 'with the name linear (Analysis A)
             ReDim intActiveCases(0)                                                            'linear = 0
-            intActiveCases(0) = EAnalysisType.i_linear                                                  'write linear = 0 into intActive
+            intActiveCases(0) = EAnalysisType.atLinearStatic                                                  'write linear = 0 into intActive
 
         End If
 
-        If _AxisModel.results.ResultCaseCount(EAnalysisType.i_nonLinear) > 0 Then                                               'Check if there are nonlinear results
+        If _AxisModel.results.get_ResultCaseCount(EAnalysisType.atNonLinearStatic) > 0 Then                                               'Check if there are nonlinear results
             node = New TreeNode(My.Resources.ResourceManager.GetString("nonlinear" & ResourceEnding))            'add node to trvLoad
             trvLoad.Nodes.Add(node)                                                 'with the name nonlinear (Analysis B)
             ReDim Preserve intActiveCases(1)                                                        'nonlinear = 1
-            intActiveCases(1) = EAnalysisType.i_nonLinear                                                          'write nonlinear = 1 into intActive
+            intActiveCases(1) = EAnalysisType.atNonLinearStatic                                                          'write nonlinear = 1 into intActive
         End If
 
         '=========Adds loadcases (A) and Loadcombinations (B) to trvLoad treeview=============================================================================
@@ -263,17 +263,17 @@ hError:
                 ' combination group added on first need.
                 trvLoad.Nodes(intActiveCaseCount).Nodes.Add(New TreeNode(My.Resources.ResourceManager.GetString("loadcase" & ResourceEnding)))         'add new node to the nodecollection of "linear" /"nonlinear"
                 trvLoad.Nodes(intActiveCaseCount).Nodes(0).ToolTipText = "menu"                                     'add tooltip "menu"
-                Dim i As Integer = _AxisModel.results.ResultCaseCount(iCase)                                        'Get number of Loadcases
+                Dim i As Integer = _AxisModel.results.get_ResultCaseCount(iCase)                                        'Get number of Loadcases
                 For i2 As Integer = 1 To i                                                                    'loop through all Loadcases
-                    lngLoadCaseId = _AxisModel.results.LoadCaseId(iCase, i2, lngBoolean)                                               'get LoadCaseNumber LCNr = i2
+                    lngLoadCaseId = _AxisModel.results.get_LoadCaseId(iCase, i2, lngBoolean)                                               'get LoadCaseNumber LCNr = i2
                     If lngLoadCaseId > 0 Then                                                                                          'check if loadcase is active
-                        trvLoad.Nodes(intActiveCaseCount).Nodes(0).Nodes.Add(New TreeNode(_AxisModel.loadCases.Name(lngLoadCaseId)))       'enter iLC into trvLoad
+                        trvLoad.Nodes(intActiveCaseCount).Nodes(0).Nodes.Add(New TreeNode(_AxisModel.loadCases.get_Name(lngLoadCaseId)))       'enter iLC into trvLoad
                         ' The tooltip holds "analysisType,kind,id", where kind 0 means load case
                         ' and 1 means load combination, for example "0,0,5". Readers split it and
                         ' pass field 0, field 2, field 1 to SetLoadCase, in that order.
                         trvLoad.Nodes(intActiveCaseCount).Nodes(0).Nodes(trvLoad.Nodes(intActiveCaseCount).Nodes(0).Nodes.Count - 1).ToolTipText = iCase.ToString & "," & 0 & "," & lngLoadCaseId 'enter iCase = Analysis Type, LC / LCom = load- / loadcombinationtype (0= LC / 1 = LCom), maxID = LC / LCom
                     End If
-                    lngLoadCombId = _AxisModel.results.LoadCombinationId(iCase, i2)                                                'get LoadCombinationid LComID = i2 for iCase
+                    lngLoadCombId = _AxisModel.results.get_LoadCombinationId(iCase, i2)                                                'get LoadCombinationid LComID = i2 for iCase
                     If lngLoadCombId > 0 Then                                                                                          'check if LoadCombination is active
                         ' A count of 1 means only the load-case group exists, so the combination
                         ' group is created here once.
@@ -281,7 +281,7 @@ hError:
                             trvLoad.Nodes(intActiveCaseCount).Nodes.Add(New TreeNode(My.Resources.ResourceManager.GetString("loadcombination" & ResourceEnding)))         'add new node to the nodecollection of "linear" /"nonlinear"
                             trvLoad.Nodes(intActiveCaseCount).Nodes(1).ToolTipText = "menu"                                     'add tooltip "menu"
                         End If
-                        trvLoad.Nodes(intActiveCaseCount).Nodes(1).Nodes.Add(New TreeNode(_AxisModel.loadCombinations.Name(lngLoadCombId)))   'enter iLCom into trvLoad
+                        trvLoad.Nodes(intActiveCaseCount).Nodes(1).Nodes.Add(New TreeNode(_AxisModel.loadCombinations.get_Name(lngLoadCombId)))   'enter iLCom into trvLoad
                         trvLoad.Nodes(intActiveCaseCount).Nodes(1).Nodes(trvLoad.Nodes(intActiveCaseCount).Nodes(1).Nodes.Count - 1).ToolTipText = iCase.ToString & "," & 1 & "," & lngLoadCombId
                     End If
                 Next
@@ -1011,7 +1011,7 @@ hError:
         On Error GoTo hError
         Dim sel2 As Array = Array.CreateInstance(GetType(String), 0)
         Dim caty As AxisVMCatalog = fAxApp.Catalog
-        Dim ret As Long = caty.GetMaterialNames(ENationalDesignCode.i_ndcEN1993_2004nonDefined, sel2)
+        Dim ret As Long = caty.GetMaterialNames(CType(-84542731, ENationalDesignCode), sel2)
         If sel2(3) = 3 Or sel2(3) = 4 Then
             DemoVersion = False
             Exit Sub

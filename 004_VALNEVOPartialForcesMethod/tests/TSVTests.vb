@@ -1,0 +1,244 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms.DataVisualization.Charting
+Imports AxisVMHost
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Each job of part 004 from the stand-in host's plug-in menu, through loader 013, on tests/tsv.json (units kN, m):
+' steel beam B1 (I 320x200 over lines of 3 m and 4 m), steel column C1, concrete beam B2, steel beam B3 (welded I
+' of three plates, 3 m), B4 (two plates, no web); load case "Dead" (My up to 200 kNm, Vz 100 kN at the ends, N -200 kN in C1) and "Shear"
+' (My 150 kNm with Vz 360 kN at x = 1.5 m). The user (a timer ticking in the modal loops) drives the forms.
+Public Class TSVTests
+    Implements IDisposable
+
+    ReadOnly host As New MainForm(Program.Start())
+    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
+    ReadOnly shown As New List(Of String)
+    WithEvents user As New Timer With {.Interval = 50}
+    Dim ticks As Integer
+
+    Public Sub New()
+        host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tsv.json"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        user.Stop()
+        host.Dispose()
+    End Sub
+
+    Function Click() As Integer
+        user.Start()
+        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = " Teilschnittgrössenverfahren"))
+        user.Stop()
+        Assert.Empty(steps)
+        Return r
+    End Function
+
+    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
+        ticks += 1
+        If ticks > 1200 Then Environment.FailFast("004 test: the user's steps hung at step " & steps.Count)
+        If steps.Count = 0 Then Exit Sub
+        Dim f As Form = steps.Peek().Item1.Invoke()
+        If f Is Nothing Then Exit Sub
+        steps.Dequeue().Item2.Invoke(f)
+    End Sub
+
+    Shared Function Open(which As Func(Of Form, Boolean)) As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso which(f))
+    End Function
+
+    Shared Function C(Of T As Control)(f As Form, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Shared Function Tool(f As Form, name As String) As ToolStripItem
+        Return C(Of ToolStrip)(f, "tsTSV").Items(name)
+    End Function
+
+    Shared Function Elements(f As Form) As String()
+        Return CType(Tool(f, "tsElements"), ToolStripComboBox).Items.Cast(Of String)().ToArray()
+    End Function
+
+    ' The TSV form when the user can act on it: no dialog over it and no click of the user still waiting.
+    Sub OnTSV(act As Action(Of Form))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(
+            Function() If(pending = 0 AndAlso Application.OpenForms.Cast(Of Form)().All(Function(o) Not o.Visible OrElse o Is host OrElse o.Name = "TSV" OrElse o.GetType().Name = "DataTable"),
+                          Open(Function(f) f.Name = "TSV"), Nothing), act))
+    End Sub
+
+    Sub OnForm(name As String, act As Action(Of Form))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = name OrElse f.GetType().Name = name), act))
+    End Sub
+
+    ' A click whose dialogs run their own loop: posted, so that the timer goes on ticking in them.
+    Dim pending As Integer
+    Sub Post(f As Form, item As String)
+        pending += 1
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Tool(f, item).PerformClick()
+                                            pending -= 1
+                                        End Sub))
+    End Sub
+
+    ' A message box (Mono's MessageBoxForm): its text is kept, the answer closes it.
+    Sub Answer(result As DialogResult)
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.GetType().Name = "MessageBoxForm"),
+            Sub(f)
+                shown.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = result
+            End Sub))
+    End Sub
+
+    Shared Function Cells(f As Form, column As String) As String()
+        Return f.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column).Value)).ToArray()
+    End Function
+
+    Shared Function Grid(f As Form) As String()
+        Return C(Of DataGridView)(f, "dgvTSV").Rows.Cast(Of DataGridViewRow)().Select(
+            Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ListsTheSteelMembersThatPassTheFilterOrAll()
+        Dim filtered As String() = Nothing, all As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsFilter"))
+        OnForm("Filter", Sub(f) C(Of Button)(f, "btnOK").PerformClick())
+        OnTSV(Sub(f)
+                  filtered = Elements(f)
+                  Post(f, "tsAll")
+              End Sub)
+        OnTSV(Sub(f)
+                  all = Elements(f)
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"B1 - Beams  (UID: 1)", "B3 - Beams  (UID: 4)", "B4 - Beams  (UID: 5)"}, filtered)
+        Assert.Equal({"B1 - Beams  (UID: 1)", "C1 - Beams  (UID: 2)", "B3 - Beams  (UID: 4)", "B4 - Beams  (UID: 5)"}, all)
+    End Sub
+
+    <Fact>
+    Public Sub ShowsTheForcesAndUtilisationOfTheChosenElement()
+        Dim forces As Chart = Nothing, exploit As Chart = Nothing, table As String() = Nothing, red As Integer
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f)
+                  forces = C(Of Chart)(f, "chrForces")
+                  exploit = C(Of Chart)(f, "chrExploit")
+                  table = Grid(f)
+                  Using bmp As New Bitmap(exploit.Width, exploit.Height)
+                      exploit.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+                      For x As Integer = 0 To bmp.Width - 1
+                          For y As Integer = 0 To bmp.Height - 1
+                              If bmp.GetPixel(x, y).ToArgb() = Color.Red.ToArgb() Then red += 1
+                          Next
+                      Next
+                  End Using
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"My", "MyD", "Mz", "Nx", "Tx", "Vy", "Vz"}, forces.Series.Select(Function(s) s.Name))
+        Assert.All(forces.Series, Sub(s) Assert.Equal(6, s.Points.Count))
+        Assert.Equal({"Exploit", "Limit"}, exploit.Series.Select(Function(s) s.Name))
+        Assert.Equal(6, exploit.Series("Exploit").Points.Count)
+        Assert.Equal(Color.Red, exploit.Series("Exploit").Color)
+        Assert.True(red > 100, "the red utilisation line is drawn: " & red)
+        Assert.Equal({"Values at the position|||||", "Internal forces||||Results|", "My|200|Nx|0|Utilisation|1.112",
+                      "MyD|0|Vy|0|Maximum utilisation|1.112", "Mz|0|Vz|0|(of the member)|", "Tx|0|||Position x|3"}, table)
+    End Sub
+
+    <Fact>
+    Public Sub TablesEverySampleOfTheElement()
+        Dim x As String() = Nothing, my As String() = Nothing, exploit As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f) Post(f, "tsTable"))
+        OnForm("DataTable", Sub(f)
+                                x = Cells(f, "XPosition")
+                                my = Cells(f, "TractionY")
+                                exploit = Cells(f, "Exploit")
+                                f.Close()
+                            End Sub)
+        OnTSV(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"0", "1.5", "3", "3", "5", "7"}, x)
+        Assert.Equal({"0", "150", "200", "200", "150", "0"}, my)
+        Assert.Equal({"0.2457", "0.834", "1.112", "1.112", "0.834", "0.2457"}, exploit)
+    End Sub
+
+    Function TabledExploit(choose As Action(Of Form)) As String()
+        Dim exploit As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f)
+                  choose(f)
+                  Post(f, "tsTable")
+              End Sub)
+        OnForm("DataTable", Sub(f)
+                                exploit = Cells(f, "Exploit")
+                                f.Close()
+                            End Sub)
+        OnTSV(Sub(f) f.Close())
+        Assert.Equal(0, Click())
+        Return exploit
+    End Function
+
+    <Fact>
+    Public Sub ShearInTheWebLowersItsBendingCapacity()
+        ' Web: tau = 360 / 0.003, tau/tauR = 0.884; its moment 150 * Iw/Iy = 28.45 against 0.25 * 0.01 * 0.3^2 * fy * sqrt(1 - 0.884^2).
+        Assert.Equal({"0", "1.153", "0", "0", "0", "0"}, TabledExploit(Sub(f) C(Of TreeView)(f, "trvLoad").SelectedNode = C(Of TreeView)(f, "trvLoad").Nodes(0).Nodes(0).Nodes(1)))
+    End Sub
+
+    <Fact>
+    Public Sub SplitsACustomSectionOfThreePlatesIntoFlangesAndWeb()
+        Assert.Equal({"0.2457", "0.834", "1.112"}, TabledExploit(Sub(f) CType(Tool(f, "tsElements"), ToolStripComboBox).SelectedIndex = 2))
+    End Sub
+
+    <Fact>
+    Public Sub ShowsAMessageForASectionWithoutWeb()
+        Dim series As Integer = -1, section As Image = Nothing, message As Image = Nothing
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f) CType(Tool(f, "tsElements"), ToolStripComboBox).SelectedIndex = 3)
+        OnTSV(Sub(f)
+                  series = C(Of Chart)(f, "chrExploit").Series.Count
+                  section = C(Of PictureBox)(f, "picCrossSection").Image
+                  message = C(Of PictureBox)(f, "picHandler").Image
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal(0, series)
+        Assert.Null(section)
+        Assert.NotNull(message)
+    End Sub
+
+    <Fact>
+    Public Sub KeepsOnlyTheCriticalElements()
+        Dim critical As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f) Post(f, "tsCritical"))
+        Answer(DialogResult.Yes)
+        OnTSV(Sub(f)
+                  critical = Elements(f)
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"Keep only the elements whose maximum utilisation reaches the limit?"}, shown)
+        Assert.Equal({"B1 - Beams  (UID: 1)", "B3 - Beams  (UID: 4)"}, critical)
+    End Sub
+
+    <Fact>
+    Public Sub SwitchesTheLanguage()
+        Dim texts As String() = Nothing
+        OnTSV(Sub(f)
+                  C(Of ComboBox)(f, "cbSprache").SelectedItem = "DE"
+                  texts = {f.Text, Tool(f, "tsPrint").Text, C(Of GroupBox)(f, "gbLoads").Text}
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"Teilschnittgrößenverfahren", "Drucken", "Lasten"}, texts)
+    End Sub
+End Class
