@@ -45,7 +45,7 @@ Public Class AppUseLogger
 
 		logModel.Source = HashDongle(logModel.Source)
 
-		Dim url As String = "https://api.example/database/AppUseLogs"
+		Dim url As String = My.Settings.AppUseLogsUrl
 		Dim httpClient As New HttpClient()
 		httpClient.BaseAddress = New Uri(url)
 

@@ -9,7 +9,7 @@ Public Class UpdaterMainForm
     ''' closes a modal dialog with that result.
     ''' </summary>
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
-        System.Diagnostics.Process.Start("https://www.vendor.example/de/produkte/axisvm/download/")
+        System.Diagnostics.Process.Start(My.Settings.DownloadUrl)
     End Sub
 
     Private Sub UpdaterMainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load

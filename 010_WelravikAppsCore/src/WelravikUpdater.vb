@@ -126,7 +126,7 @@ Public Class WelravikUpdater
         ' A newer main version takes priority over add-in updates, and the grid is hidden.
         If hasNewerVersion Then
             'Newer version
-            mainForm.Label1.Text = My.Resources.ResourceManager.GetString("NeueVersion" + "_" + UpdaterLanguage)
+            mainForm.Label1.Text = My.Resources.ResourceManager.GetString("neueVersion" + "_" + UpdaterLanguage)
             mainForm.dgvAppsToUpdate.DataSource = Nothing
             mainForm.dgvAppsToUpdate.Visible = False
         ElseIf Not appsWithUpdate Is Nothing And appsWithUpdate.Count > 0 Then
@@ -209,7 +209,7 @@ Public Class WelravikUpdater
     End Function
 
     Public Shared Function GetCurrentApps() As AxisVMAppsSetupXML
-        Dim url As String = "https://updates.example/media/update/SetupInfo.xml"
+        Dim url As String = My.Settings.SetupInfoUrl
         Dim wClient As New WebClient()
         Try
             'Needed for older .NET versions (4.0?)
@@ -222,6 +222,7 @@ Public Class WelravikUpdater
             Dim serializer As New XmlSerializer(GetType(AxisVMAppsSetupXML))
 
             Dim result = serializer.Deserialize(fr)
+            fr.Close()
 
             Return result
 

@@ -1,6 +1,6 @@
 Public Class fakemsgbox
 
-    Public ResEnd As String = "EN"
+    Public ResEnd As String = "_EN"
 
     Private Sub fakemsgbox_Load(sender As Object, e As EventArgs) Handles Me.Load
         RichTextBox1.Text = My.Resources.ResourceManager.GetString("DEMOVERSION" & ResEnd)

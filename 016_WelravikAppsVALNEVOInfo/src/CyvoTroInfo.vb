@@ -43,8 +43,8 @@ Public Class CyvoTroInfo
                                                 dongle,
                                                 pf_Path & "\Plugins\",
                                                 True,
-                                                Text.RegularExpressions.Regex.Replace(AxLanguage, "[^a-zA-Z ]", ""))
-            If res = EUpdaterResult.UpdateReadyToCommit Then
+                                                System.Text.RegularExpressions.Regex.Replace(AxLanguage, "[^a-zA-Z ]", ""))
+            If res = EUpdaterResult.urUpdate Then
                 'Update vorhanden!
                 Return True
             End If
