@@ -73,9 +73,9 @@ ErrorHandler:
 
         Dim AxisVMSet As AxisVMSettings = fAxApp.Models(iModel).Settings
         ' Any host language other than German or French falls back to English.
-        If AxisVMSet.ProgramLanguage = ELanguage.lgGerman Then
+        If AxisVMSet.ProgramLanguage = ELanguage.lngGerman Then
             AppLanguage = "DE"
-        ElseIf AxisVMSet.ProgramLanguage = ELanguage.lgFrench Then
+        ElseIf AxisVMSet.ProgramLanguage = ELanguage.lngFrench Then
             AppLanguage = "FR"
         Else
             AppLanguage = "EN"

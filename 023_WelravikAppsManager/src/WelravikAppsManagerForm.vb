@@ -19,10 +19,10 @@ Public Class WelravikAppsManagerForm
         ' German maps to DE, French to FR, and every other language to EN. The suffix picks
         ' resource keys such as "btnVerk_DE", and two other methods repeat the same mapping.
         Select Case axapp.Models(1).Settings.ProgramLanguage
-            Case ELanguage.E_GERMAN
+            Case ELanguage.lngGerman
                 AppLanguage = "DE"
 
-            Case ELanguage.E_FRENCH
+            Case ELanguage.lngFrench
                 AppLanguage = "FR"
 
             Case Else
@@ -74,9 +74,9 @@ Public Class WelravikAppsManagerForm
         Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
         Dim AxisLang As String
         Select Case axapp.Models(1).Settings.ProgramLanguage
-            Case ELanguage.E_FRENCH
+            Case ELanguage.lngFrench
                 AxisLang = "FR"
-            Case ELanguage.E_GERMAN
+            Case ELanguage.lngGerman
                 AxisLang = "DE"
             Case Else
                 AxisLang = "EN"
@@ -124,9 +124,9 @@ Public Class WelravikAppsManagerForm
         Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
         Dim AxisLang As String
         Select Case axapp.Models(1).Settings.ProgramLanguage
-            Case ELanguage.E_FRENCH
+            Case ELanguage.lngFrench
                 AxisLang = "FR"
-            Case ELanguage.E_GERMAN
+            Case ELanguage.lngGerman
                 AxisLang = "DE"
             Case Else
                 AxisLang = "EN"
@@ -139,7 +139,7 @@ Public Class WelravikAppsManagerForm
         Dim verk = New VerknüpfungenForm() With {
                .fAxApp = axapp
                 }
-        verk.ShowDialog()
+        verk.ShowDialog(True, axapp)
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnAppsOverview.Click
