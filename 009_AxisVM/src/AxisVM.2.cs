@@ -144,6 +144,10 @@ namespace AxisVM
         double Volume { get; }
         [DispId(272)]
         ELongBoolean ElasticFoundationExists { get; }
+        [DispId(273)]
+        int StoreyId { get; }
+        [DispId(274)]
+        ELongBoolean IsWall { get; }
     }
 
     /// <summary>

@@ -254,6 +254,9 @@ namespace AxisVM
     [ComImport, Guid("9F3C5D00-F3D2-4F31-B238-83A455DC0F02"), CoClass(typeof(AxisVMSteelDesignMembersClass))]
     public interface AxisVMSteelDesignMembers : IAxisVMSteelDesignMembers { }
 
+    [CoClass(typeof(AxisVMSectionsClass))]
+    public interface AxisVMSections : IAxisVMSections { }
+
     [CoClass(typeof(AxisVMStoreysClass))]
     public interface AxisVMStoreys : IAxisVMStoreys { }
 

@@ -195,6 +195,14 @@ namespace AxisVM
         AxisVMWindows Windows { [return: MarshalAs(UnmanagedType.Interface)] get; }
         [DispId(335)]
         AxisVMLinkElements LinkElements { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(336)]
+        AxisVMSections Sections { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(337)]
+        AxisVMSpectrum SpectrumH { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(338)]
+        EDisplay Display { get; set; }
+        [DispId(339)]
+        EView View { get; set; }
         [DispId(350)]
         string ProjectName { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(351)]
@@ -237,6 +245,18 @@ namespace AxisVM
         int SplitByNode([In] int NodeIndex, out int LineIndex1, out int LineIndex2);
         [DispId(206)]
         int DefineAsRib([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
+        [DispId(207)]
+        ELineType LineType { get; }
+        [DispId(208)]
+        int GetBeamData(out int MaterialIndex, out int StartCrossSectionIndex, out int EndCrossSectionIndex, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(209)]
+        int GetRibData(out int MaterialIndex, out int StartCrossSectionIndex, out int EndCrossSectionIndex, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(210)]
+        int GetTrussData(out int MaterialIndex, out int CrossSectionIndex, out ELineNonLinearity NonLinearity, out double Resistance);
+        [DispId(211)]
+        int DeleteLineElement();
+        [DispId(212)]
+        int DefineAsBeam([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
     }
 
     public interface IAxisVMStoreys
@@ -254,6 +274,26 @@ namespace AxisVM
         int Add([In] double Z, [In, MarshalAs(UnmanagedType.BStr)] string Name);
         [DispId(250)]
         int GetItem([In] int Index, [MarshalAs(UnmanagedType.BStr)] out string Name, out int Id, out double Z, out double Height);
+        [DispId(251)]
+        int AutoSearch();
+    }
+
+    public interface IAxisVMSections
+    {
+        [DispId(201)]
+        int Count { get; }
+        [DispId(202)]
+        int Add([In, Out] ref RSection Section);
+        [DispId(203)]
+        int GetItem([In] int Index, [In, Out] ref RSection Section);
+        [DispId(204)]
+        int SetItem([In] int Index, [In, Out] ref RSection Section);
+        [DispId(205)]
+        int GetSegmentChainIntegratedResultantByLoadCaseId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCaseId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [In, Out] ref RSectionSegmentIntegratedResultant Resultant);
+        [DispId(206)]
+        int GetSegmentChainIntegratedResultantByLoadCombinationId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCombinationId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [In, Out] ref RSectionSegmentIntegratedResultant Resultant);
+        [DispId(207)]
+        int GetCriticalSegmentChainIntegratedResultant([In] int SectionId, [In] int SegmentChainId, [In] ECombinationType CombinationType, [In] EMinMaxType MinMaxType, [In] EAnalysisType AnalysisType, [In] ESectionSegmentChainIntegratedResultant Component, [In, Out] ref RSectionSegmentIntegratedResultant Resultant, out ECombinationType CriticalCombinationType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] out Array Extrema, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] out Array Failures);
     }
 
     public interface IAxisVMSeismicStoreys
@@ -265,6 +305,8 @@ namespace AxisVM
         string get_Name([In] int Index);
         [DispId(203)]
         int GetSeismicSensitivityResults_V171([In] int Index, [In, Out] ref RSeismicSensitivityResults_V171 Results);
+        [DispId(204)]
+        double get_LevelZ([In] int Index);
     }
 
     public interface IAxisVMMember

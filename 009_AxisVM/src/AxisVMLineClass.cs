@@ -19,5 +19,17 @@ namespace AxisVM
         public virtual extern int SplitByNode([In] int NodeIndex, out int LineIndex1, out int LineIndex2);
         [DispId(206), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int DefineAsRib([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
+        [DispId(207)]
+        public virtual extern ELineType LineType { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(208), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetBeamData(out int MaterialIndex, out int StartCrossSectionIndex, out int EndCrossSectionIndex, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(209), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetRibData(out int MaterialIndex, out int StartCrossSectionIndex, out int EndCrossSectionIndex, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        [DispId(210), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetTrussData(out int MaterialIndex, out int CrossSectionIndex, out ELineNonLinearity NonLinearity, out double Resistance);
+        [DispId(211), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int DeleteLineElement();
+        [DispId(212), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int DefineAsBeam([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
     }
 }

@@ -16,5 +16,8 @@ namespace AxisVM
         [DispId(203)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int GetSeismicSensitivityResults_V171([In] int Index, [In, Out] ref RSeismicSensitivityResults_V171 Results);
+        [DispId(204)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern double get_LevelZ([In] int Index);
     }
 }

@@ -10,6 +10,10 @@ namespace AxisVM
 		// 1
 		ssr_ACS,
 		// 2
-		ssr_IC
+		ssr_IC,
+		// 3..5: the membrane components Nx, Ny, Nxy
+		ssr_Nx,
+		ssr_Ny,
+		ssr_Nxy
 	}
 }

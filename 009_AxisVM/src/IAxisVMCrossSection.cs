@@ -107,5 +107,15 @@ namespace AxisVM {
         double H { get; }
         [DispId(278)]
         double aX { get; }
+        [DispId(279)]
+        double r1 { get; }
+        [DispId(280)]
+        ECrossSectionProcess Process { get; set; }
+        [DispId(281)]
+        double aY { get; set; }
+        [DispId(282)]
+        double aZ { get; set; }
+        [DispId(283)]
+        int StressPointCount { get; }
     }
 }

@@ -187,6 +187,8 @@ namespace AxisVM
         EApplicationClose ApplicationClose { get; set; }
         [System.Runtime.InteropServices.DispId(258)]
         EMainFormTab MainFormTab { get; set; }
+        [System.Runtime.InteropServices.DispId(259)]
+        EWindowState MainFormWindowState { get; set; }
     }
 
     [System.Runtime.InteropServices.ComImport, 

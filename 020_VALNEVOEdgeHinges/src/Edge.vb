@@ -35,15 +35,15 @@ Public Class Edge
 
         ''Checking version
         ''-----------------------------------------------------------------------------------------
-        If AxisModel.Settings.ProgramLanguage = ELanguage.elDeutch Then
+        If AxisModel.Settings.ProgramLanguage = ELanguage.lngGerman Then
             ' Setting SelectedItem raises SelectedIndexChanged, which relabels the form in that
             ' language.
             cbSprache.SelectedItem = "DE"
-        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.elFrench Then
+        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.elItalian Then
+        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.lngItalian Then
             cbSprache.SelectedItem = "IT"
-        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.elHungarian Then
+        ElseIf AxisModel.Settings.ProgramLanguage = ELanguage.lngHungarian Then
             cbSprache.SelectedItem = "HU"
         Else
             cbSprache.SelectedItem = "EN"
@@ -54,7 +54,7 @@ Public Class Edge
         Dim intBuild As Integer
         Dim strBuildInfo As String
         Dim strMainVersion As String
-        lRC = AxisCatalog.GetMaterialNames(ENationalDesignCode.enDIN_EN1992_1_1_2004__DE__NA, iaMaterials)
+        lRC = AxisCatalog.GetMaterialNames(CType(-84542731, ENationalDesignCode), iaMaterials)
 
         ' Element 1 is read as a build number and element 2 as build info only when element 1 is
         ' numeric. Otherwise the update check is skipped.
@@ -151,14 +151,14 @@ Public Class Edge
 
     ''' <summary>
     ''' Every runtime error jumps to L1, shows the error and closes the form. The AxisVM window
-    ''' stays hidden while the routine runs and is shown again on success and on the validation
-    ''' exits.
+    ''' stays hidden while the routine runs and is shown again on success, on the validation
+    ''' exits and on the cancel path.
     ''' </summary>
     Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click
         On Error GoTo L1
 
         btnSet.Enabled = False
-        fAxApp.Visible = ELongBoolean.B_FALSE
+        fAxApp.Visible = ELongBoolean.lbFalse
         Application.DoEvents()
 
         If bolCancelActivated Then
@@ -171,7 +171,7 @@ Public Class Edge
         If (Not IsNumeric(tbxKx.Text)) Or (Not IsNumeric(tbxKy.Text)) Or (Not IsNumeric(tbxKz.Text)) Or (Not IsNumeric(tbxKxx.Text)) Or (Not IsNumeric(tbxKyy.Text)) Or (Not IsNumeric(tbxKzz.Text)) Or (Not IsNumeric(tbxTolBottom.Text)) Or (Not IsNumeric(tbxTolTop.Text)) Then
             MsgBox("Error in K..")
             btnSet.Enabled = True
-            fAxApp.Visible = ELongBoolean.B_TRUE
+            fAxApp.Visible = ELongBoolean.lbTrue
             Exit Sub
         Else
             ' The text boxes are assigned to Doubles by implicit conversion, which Option Strict
@@ -192,9 +192,9 @@ Public Class Edge
             ' One record is reused for all six parameters. Each later parameter keeps every field
             ' set earlier unless that field is reassigned.
             Dim RecSpringyParam As RSpringParam_V161
-            RecSpringyParam.SpringType = ESpringParType.sptSpringImpedance
-            RecSpringyParam.DOFType = ESpringParDOFType.sdTranslationX
-            RecSpringyParam.NNType = ESpringParNNType.snnNewtonSpringRigidEndOffset
+            RecSpringyParam.SpringType = ESpringParType.sptLine
+            RecSpringyParam.DOFType = ESpringParDOFType.spdoftTranslation
+            RecSpringyParam.NNType = ESpringParNNType.spnntLinear
 
             ' The parameter name carries the entered text, for example "VALNEVO_Kx1E+8". The same text
             ' reuses and overwrites the stored parameter. Different text for the same value, such
@@ -214,7 +214,7 @@ Public Class Edge
             If idxX <= 0 Then
                 idxX = SpringParams.Add_V161(tmpX, RecSpringyParam)
             Else
-                SpringParams.Item(idxX).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxX).FullRec_V161 = RecSpringyParam
             End If
 
             RecSpringyParam.K = tbxKy.Text
@@ -223,7 +223,7 @@ Public Class Edge
             If idxY <= 0 Then
                 idxY = SpringParams.Add_V161(tmpY, RecSpringyParam)
             Else
-                SpringParams.Item(idxY).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxY).FullRec_V161 = RecSpringyParam
             End If
 
             RecSpringyParam.K = tbxKz.Text
@@ -232,13 +232,13 @@ Public Class Edge
             If idxZ <= 0 Then
                 idxZ = SpringParams.Add_V161(tmpZ, RecSpringyParam)
             Else
-                SpringParams.Item(idxZ).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxZ).FullRec_V161 = RecSpringyParam
             End If
 
             ' Damping type and C are assigned only from here on. The three translational
             ' parameters above are written with the structure's default values for these fields.
-            RecSpringyParam.DOFType = ESpringParDOFType.sdRotationX
-            RecSpringyParam.DampingType = ESpringParDampingType._sdtNoDamping
+            RecSpringyParam.DOFType = ESpringParDOFType.spdoftRotation
+            RecSpringyParam.DampingType = ESpringParDampingType.spdtNoDamping
             RecSpringyParam.C = 0.0
 
             RecSpringyParam.K = tbxKxx.Text
@@ -247,7 +247,7 @@ Public Class Edge
             If idxXX <= 0 Then
                 idxXX = SpringParams.Add_V161(tmpXX, RecSpringyParam)
             Else
-                SpringParams.Item(idxXX).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxXX).FullRec_V161 = RecSpringyParam
             End If
 
             RecSpringyParam.K = tbxKyy.Text
@@ -256,7 +256,7 @@ Public Class Edge
             If idxYY <= 0 Then
                 idxYY = SpringParams.Add_V161(tmpYY, RecSpringyParam)
             Else
-                SpringParams.Item(idxYY).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxYY).FullRec_V161 = RecSpringyParam
             End If
 
             RecSpringyParam.K = tbxKzz.Text
@@ -265,7 +265,7 @@ Public Class Edge
             If idxZZ <= 0 Then
                 idxZZ = SpringParams.Add_V161(tmpZZ, RecSpringyParam)
             Else
-                SpringParams.Item(idxZZ).FullRec_V161 = RecSpringyParam
+                SpringParams.get_Item(idxZZ).FullRec_V161 = RecSpringyParam
             End If
 
 
@@ -308,7 +308,7 @@ Public Class Edge
             If iPosition = -1 Then
                 tbxInfo.AppendText("No location for edge connections selected..." & vbCrLf)
                 btnSet.Enabled = True
-                fAxApp.Visible = ELongBoolean.B_TRUE
+                fAxApp.Visible = ELongBoolean.lbTrue
                 Exit Sub
             End If
 
@@ -334,7 +334,7 @@ Public Class Edge
                 tbxInfo.AppendText("selecting all walls" & vbCrLf)
                 ' With "All", every wall is selected in the model here and deselected again after
                 ' the loop.
-                AxisDomains.SelectAllWalls(ELongBoolean.B_TRUE)
+                AxisDomains.SelectAllWalls(ELongBoolean.lbTrue)
             Else
                 If AxisDomains.SelCount <= 0 Then
                     MsgBox("No domains selected!")
@@ -412,7 +412,7 @@ Public Class Edge
                 tbxInfo.AppendText("done" & vbCrLf)
             Else
                 ''delete all existing edges in selected domains 
-                Call AxisEdgeConnections.SelectAll(ELongBoolean.B_FALSE)
+                Call AxisEdgeConnections.SelectAll(ELongBoolean.lbFalse)
                 AxisModel.Refresh()
 
                 Dim NoEdges As Long = AxisEdgeConnections.Count
@@ -430,7 +430,7 @@ Public Class Edge
                     iProgress = iProgress + 1
 
                     If lstDomainsID.Contains(recEC.DomainId) Then
-                        AxisEdgeConnections.Selected(j) = ELongBoolean.B_TRUE
+                        AxisEdgeConnections.set_Selected(j, ELongBoolean.lbTrue)
                     End If
                 Next
 
@@ -549,10 +549,8 @@ Public Class Edge
                     Dim bolExisting As Boolean = False
                     Dim bolMissing As Boolean = False
 
-                    ' This loop exits as soon as one existing and one missing link have been seen.
-                    ' The summary counts, lstMissingLinks and the removals then cover only the
-                    ' lines checked up to that point, and lines not reached stay in
-                    ' FilteredlstLines.
+                    ' Every kept line is checked: lines with a link are counted and removed, so only
+                    ' the missing ones stay in FilteredlstLines.
                     For lNr As Long = FilteredlstLines.Count - 1 To 0 Step -1
                         Application.DoEvents()
                         If bolCancelActivated Then
@@ -565,12 +563,10 @@ Public Class Edge
                             lstMissingLinksResumee(lstMissingLinksResumee.Count - 1)(1) += 1
                             bolExisting = True
                             FilteredlstLines.RemoveAt(lNr)
-                            If bolMissing = True Then Exit For
                         Else
                             lstMissingLinks.Add(New Long(2) {FilteredlstLines.Item(lNr), CLng(lstDomainsID.Item(i1)), 0}) ''not existing
                             lstMissingLinksResumee(lstMissingLinksResumee.Count - 1)(2) += 1
                             bolMissing = True
-                            If bolExisting = True Then Exit For
                         End If
                     Next
 
@@ -648,13 +644,13 @@ Public Class Edge
 
             If bAll = True Then
                 ''deselect domains
-                AxisDomains.SelectAllWalls(ELongBoolean.B_FALSE)
+                AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
             End If
 
             tsTable.Visible = True
             prbLoading.Visible = False
             btnSet.Enabled = True
-            fAxApp.Visible = ELongBoolean.B_TRUE
+            fAxApp.Visible = ELongBoolean.lbTrue
 
             Exit Sub
         End If
@@ -662,6 +658,7 @@ Public Class Edge
 L0:
         bolCancelActivated = False
         btnSet.Enabled = True
+        fAxApp.Visible = ELongBoolean.lbTrue
         prbLoading.Value = 0
         prbLoading.Visible = False
 

@@ -356,6 +356,10 @@ namespace AxisVM
         public virtual extern double Volume { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
         [global::System.Runtime.InteropServices.DispIdAttribute(272)]
         public virtual extern ELongBoolean ElasticFoundationExists { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(273)]
+        public virtual extern int StoreyId { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(274)]
+        public virtual extern ELongBoolean IsWall { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
     }
     
     /// <summary>
