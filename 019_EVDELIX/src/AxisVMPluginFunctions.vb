@@ -243,7 +243,7 @@ Public Class AxisVMPluginFunctions : Implements AxisVMDotNetPluginInterface_v2_3
         End Try
 
         'The following lines are only necessary in case of newer AxisVM versions and closing in the plugin.
-        ClassAxisVMVariables.AxisApp.ApplicationClose = AxisVM.EApplicationClose.Y
+        ClassAxisVMVariables.AxisApp.ApplicationClose = AxisVM.EApplicationClose.acEnableNoWarning
         ' Releases this reference to the application object, so the collection below can free it.
         ClassAxisVMVariables.AxisApp = Nothing
 
@@ -277,9 +277,9 @@ Public Class AxisVMPluginFunctions : Implements AxisVMDotNetPluginInterface_v2_3
     ''' </summary>
     Function GetTranslatedMenuItemText(PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
         Select Case PrgLang
-            Case AxisVM.ELanguage.laGerman : Return "Bemessung von Erdbebenwänden"
-            Case AxisVM.ELanguage.laFrench : Return "Dimensionnement de refends parasismiques"
-            Case AxisVM.ELanguage.laPortuguese : Return "Dimensionamento de paredes sísmicas"
+            Case AxisVM.ELanguage.lngGerman : Return "Bemessung von Erdbebenwänden"
+            Case AxisVM.ELanguage.lngFrench : Return "Dimensionnement de refends parasismiques"
+            Case AxisVM.ELanguage.lngPortuguese : Return "Dimensionamento de paredes sísmicas"
         End Select
         ' Every other language, English included, gets this English text.
         Return "Capacity design of walls"

@@ -26,7 +26,7 @@ Public Class WallDefinition
     Public Function Setup() As String
         ClassAxisVMVariables.ConnectAxisVMVariables()
         ClassAxisVMVariables.AxisVMPath = ClassAxisVMVariables.AxisApp.FullExePath
-        ClassAxisVMVariables.AxisVMPath = ClassAxisVMVariables.AxisVMPath.Substring(0, ClassAxisVMVariables.AxisVMPath.LastIndexOf("\"))
+        ClassAxisVMVariables.AxisVMPath = ClassAxisVMVariables.AxisVMPath.Substring(0, ClassAxisVMVariables.AxisVMPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
         ClassAxisVMVariables.AxisModel.FitInView()
         ' An undo point is saved before the add-in changes the model's selection, storeys or
         ' display.
@@ -38,13 +38,13 @@ Public Class WallDefinition
         ' 0.
         ReDim ArrayWallswithHinges(ClassAxisVMVariables.AxisEdgeConnections.Count)
         ' zu Beginn wird die Sprache festgelegt
-        If ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.T_G Then
+        If ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.lngGerman Then
             ' Setting SelectedItem raises cbSprache_SelectedIndexChanged, which sets
             ' ResourceEnding. Every resource lookup below depends on this having happened first.
             cbSprache.SelectedItem = "DE"
-        ElseIf ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.T_F Then
+        ElseIf ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.T_PT_BR Then
+        ElseIf ClassAxisVMVariables.AxisSettings.ProgramLanguage = AxisVM.ELanguage.lngBrasilianPortuguese Then
             cbSprache.SelectedItem = "PTBR"
         Else
             cbSprache.SelectedItem = "EN"
@@ -64,7 +64,7 @@ Public Class WallDefinition
             Dim updatergebnis As EUpdaterResult = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo)({kapmo}), ubuntu, ClassAxisVMVariables.Lizenznehmer, ClassAxisVMVariables.Dongle, ClassAxisVMVariables.AxisVMPath + "\Plugins\", True, System.Text.RegularExpressions.Regex.Replace(CStr(cbSprache.SelectedItem), "[^a-zA-Z ]", ""))
             ' If an update is already running, the dialog closes and none of the model setup below
             ' runs.
-            If updatergebnis = EUpdaterResult.UpdaterIsRunning Then
+            If updatergebnis = EUpdaterResult.urUpdate Then
                 Me.Close()
                 Return (cbSprache.SelectedItem)
             End If
@@ -80,7 +80,7 @@ Public Class WallDefinition
             btnBerLo.Enabled = False 'Button: Delete Wall, if there are no nodes yet
             btnBerAdd.Enabled = False 'Button: Add Wall, if there are no nodes yet
         End If
-        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False 'don't show AxisVM
+        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse 'don't show AxisVM
 
         If Not ClassAxisVMVariables.bolWithoutModel Then
             ' here all edge connections are checked for free rotations (due to hinges)
@@ -106,7 +106,7 @@ Public Class WallDefinition
                 ' Seismic storeys are read 1-based, so index Count is the highest one. The level
                 ' is rounded to two decimals; for example, 8.456 becomes "8.46".
                 ClassAxisVMVariables.Einspannhorizont = FormatNumber( _
-                    ClassAxisVMVariables.AxisSeismicStoreys.LevelZ(ClassAxisVMVariables.AxisSeismicStoreys.Count), 2)
+                    ClassAxisVMVariables.AxisSeismicStoreys.get_LevelZ(ClassAxisVMVariables.AxisSeismicStoreys.Count), 2)
             Else
                 ClassAxisVMVariables.Einspannhorizont = 0
             End If
@@ -149,7 +149,7 @@ Public Class WallDefinition
         If Not ClassAxisVMVariables.LicenseOK Then ' if there is no licence, close
             Debug.Print("license not ok")
             MsgBox(My.Resources.ResourceManager.GetString("txtFehlerKey" + ResourceEnding) + vbNewLine + My.Resources.ResourceManager.GetString("txtTFehlerSchliessen" + ResourceEnding))
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_True
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbTrue
             ClassAxisVMVariables.UserResult = ClassAxisVMVariables.EUserResult.eurCancel
             Me.Close()
             Return (cbSprache.SelectedItem)
@@ -168,20 +168,20 @@ Public Class WallDefinition
     ''' </summary>
     Public Sub ContinueSetup()
         Debug.Print("continue setup")
-        ClassAxisVMVariables.AxisDomains.SelectAllWalls(AxisVM.ELongBoolean.VB_True)
+        ClassAxisVMVariables.AxisDomains.SelectAllWalls(AxisVM.ELongBoolean.lbTrue)
         Dim aSelDomIds As System.Array = Nothing
         Dim iSelCount As Integer
         iSelCount = ClassAxisVMVariables.AxisDomains.GetSelectedWallIds(aSelDomIds)
         If iSelCount > 0 Then
-            If ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ESR_Nx) <> 1 Or
-                ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ESR_Ny) <> 1 Or
-                ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ESR_Nxy) <> 1 Then
+            If ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).get_StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ssr_Nx) <> 1 Or
+                ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).get_StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ssr_Ny) <> 1 Or
+                ClassAxisVMVariables.AxisDomains.Item(aSelDomIds(1)).get_StiffnessReduction_V153(AxisVM.ESurfaceStiffnessReduction.ssr_Nxy) <> 1 Then
                 MsgBox(My.Resources.ResourceManager.GetString("txtSteifigkeit" + ResourceEnding), MsgBoxStyle.Information)
                 ClassAxisVMVariables.UserResult = ClassAxisVMVariables.EUserResult.eurNothing
             End If
         End If
 
-        ClassAxisVMVariables.AxisDomains.SelectAllWalls(AxisVM.ELongBoolean.VB_False)
+        ClassAxisVMVariables.AxisDomains.SelectAllWalls(AxisVM.ELongBoolean.lbFalse)
         ChangefromUser = True
     End Sub
 
@@ -213,7 +213,7 @@ Public Class WallDefinition
         ' ——————————————————————————————————————————
         On Error GoTo errorTag
         TreeView1.Nodes.Clear()
-        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
 
         Dim hres As Integer
         Dim DomainWallArray As Array
@@ -235,7 +235,7 @@ Public Class WallDefinition
             ClassAxisVMVariables.AxisDomains.Item(DomainWallArray(DomainIndex)).GetSurfaceAttr(sectionAttributes)
 
             ' only process masonry-like walls
-            If (ClassAxisVMVariables.AxisMaterials(sectionAttributes.MaterialId).MaterialType = AxisVM.EMaterialType.MT_Masonry) Then
+            If (ClassAxisVMVariables.AxisMaterials(sectionAttributes.MaterialId).MaterialType = AxisVM.EMaterialType.mtBrick) Then
                 If Not (ArrayWallswithHinges.Contains(DomainWallArray(DomainIndex))) Then
                     DomainWallswithoutHinge.Add(DomainWallArray(DomainIndex))
                 End If
@@ -366,11 +366,11 @@ Public Class WallDefinition
 75:         btnWallBem.Enabled = False
         End If
 76:     If cbAxisZeigen.Checked Then
-77:         ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_True
+77:         ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbTrue
             ClassAxisVMVariables.AxisApp.BringToFront()
             Me.BringToFront()
 78:     Else
-79:         ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+79:         ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
         End If
 80:     Exit Sub
 
@@ -455,10 +455,10 @@ errorTag:
             ' clicked node has parent, so select all child nodes and select them in AxisVM
             If e.Node.Parent Is Nothing Then
                 For Each subnoden In e.Node.Nodes
-                    ClassAxisVMVariables.AxisDomains.Selected(subnoden.Name) = AxisVM.ELongBoolean.VB_True
+                    ClassAxisVMVariables.AxisDomains.set_Selected(subnoden.Name, AxisVM.ELongBoolean.lbTrue)
                 Next
             Else
-                ClassAxisVMVariables.AxisDomains.Selected(e.Node.Name) = AxisVM.ELongBoolean.VB_True
+                ClassAxisVMVariables.AxisDomains.set_Selected(e.Node.Name, AxisVM.ELongBoolean.lbTrue)
             End If
 
             ClassAxisVMVariables.AxisModel.Refresh()
@@ -527,7 +527,7 @@ errorTag:
     Private Sub btnWallBem_Click(sender As Object, e As EventArgs) Handles btnWallBem.Click
         pbLoadWalls.Visible = True
         Me.Cursor = Cursors.WaitCursor
-        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+        ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
         ClassAxisVMVariables.WallQuantity = TreeView1.Nodes.Count
 
         frmBemessung.MainFormWalls = Me
@@ -657,13 +657,13 @@ errorTag:
 
         If cbAxisZeigen.Checked Then
             ClassAxisVMVariables.AxisModel.FitInView()
-            ClassAxisVMVariables.AxisModel.Display = AxisVM.EDisplay.DISP_ALL_OFF
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_True
+            ClassAxisVMVariables.AxisModel.Display = AxisVM.EDisplay.dWireframe
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbTrue
             ClassAxisVMVariables.AxisApp.BringToFront()
             Me.BringToFront()
             ClassAxisVMVariables.ShowAxis = True
         Else
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
             ClassAxisVMVariables.ShowAxis = False
         End If
 
@@ -724,7 +724,7 @@ errorTag:
         Application.DoEvents()
         ' Window 1 is the one being captured. Its display settings are changed here and are not
         ' restored.
-        ClassAxisVMVariables.AxisWindows.Display(1) = AxisVM.EDisplay.DISP_ALL_OFF
+        ClassAxisVMVariables.AxisWindows.set_Display(1, AxisVM.EDisplay.dWireframe)
         pbLoadWalls.Refresh()
         Dim ShowSymbols As AxisVM.RShowSymbols, labels As AxisVM.RShowLabels, showswitches As AxisVM.RShowSwitches
         ClassAxisVMVariables.AxisWindows.GetDisplayOptions(1, ShowSymbols, labels, showswitches)
@@ -739,36 +739,36 @@ errorTag:
         ClassAxisVMVariables.AxisWindows.GetStaticDisplayParameters_V153(1, displayParameters_V153, piCount, gdArrays)
 
         ' modify shading style
-        displayParameters_V153.BasicDispParams.DisplayMode = AxisVM.EDisplayMode.EDM_ColorFillWithoutHiddenLines
+        displayParameters_V153.BasicDispParams.DisplayMode = AxisVM.EDisplayMode.dmIsosurfaces2D
 
         ' modify dispay
-        ClassAxisVMVariables.AxisWindows.SetStaticDisplayParameters_V181(1, displayParameters_V153, 1, 1, gdArrays)
+        ClassAxisVMVariables.AxisWindows.SetStaticDisplayParameters_V153(1, displayParameters_V153, 1, gdArrays)
 
         pbLoadWalls.Refresh()
         Application.DoEvents()
 
         ' switch off symbols
-        ShowSymbols.ObjectContours3D = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.Concentrated = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.DerivedBeamLoad = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.Line = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.LoadDistrScheme = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.Miscel = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.MovingLoadPhases = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.SelfWeight = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.Surface = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowLoads.Temperature = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowGraphicSymbols.Mesh = AxisVM.ELongBoolean.VB_False
-        ShowSymbols.ShowGraphicSymbols.Domain = AxisVM.ELongBoolean.VB_True
+        ShowSymbols.ObjectContours3D = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.Concentrated = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.DerivedBeamLoad = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.Line = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.LoadDistrScheme = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.Miscel = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.MovingLoadPhases = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.SelfWeight = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.Surface = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowLoads.Temperature = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowGraphicSymbols.Mesh = AxisVM.ELongBoolean.lbFalse
+        ShowSymbols.ShowGraphicSymbols.Domain = AxisVM.ELongBoolean.lbTrue
         pbLoadWalls.Refresh()
         ' Show no labels at lines
-        labels.LabelsOnLines = AxisVM.ELongBoolean.VB_False
+        labels.LabelsOnLines = AxisVM.ELongBoolean.lbFalse
         pbLoadWalls.Refresh()
         ' show no infos
-        showswitches.InfoWindowSwitch.ColourCoding = AxisVM.ELongBoolean.VB_False
-        showswitches.InfoWindowSwitch.ColourLegend = AxisVM.ELongBoolean.VB_False
-        showswitches.InfoWindowSwitch.Coordinates = AxisVM.ELongBoolean.VB_False
-        showswitches.InfoWindowSwitch.Info = AxisVM.ELongBoolean.VB_False
+        showswitches.InfoWindowSwitch.ColourCoding = AxisVM.ELongBoolean.lbFalse
+        showswitches.InfoWindowSwitch.ColourLegend = AxisVM.ELongBoolean.lbFalse
+        showswitches.InfoWindowSwitch.Coordinates = AxisVM.ELongBoolean.lbFalse
+        showswitches.InfoWindowSwitch.Info = AxisVM.ELongBoolean.lbFalse
 
 
         'Activating settings
@@ -791,10 +791,10 @@ errorTag:
                 Application.DoEvents()
 
                 For Each subknoten As TreeNode In knoten.Nodes
-                    ClassAxisVMVariables.AxisDomains.Selected(subknoten.Name) = AxisVM.ELongBoolean.VB_True
+                    ClassAxisVMVariables.AxisDomains.set_Selected(subknoten.Name, AxisVM.ELongBoolean.lbTrue)
                 Next
                 ClassAxisVMVariables.AxisModel.Refresh()
-                ClassAxisVMVariables.AxisModel.View = AxisVM.EView.DV_top
+                ClassAxisVMVariables.AxisModel.View = AxisVM.EView.vTop
                 ClassAxisVMVariables.AxisModel.FitInView()
                 ClassAxisVMVariables.AxisModel.Refresh()
                 ClassAxisVMVariables.AxisModel.FitInView()
@@ -802,7 +802,7 @@ errorTag:
                 ' therefore true even when the save failed, so the errorCode > 0 check is what
                 ' tells the cases apart.
                 Dim Path As String = System.IO.Path.GetTempFileName()
-                errorCode = ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, AxisVM.EWindowColourMode.WCM_Color, Path)
+                errorCode = ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, AxisVM.EWindowColourMode.wcmColour, Path)
                 ' A result greater than 0 is treated as a successful save.
                 If errorCode > 0 Then
                     If System.IO.File.Exists(Path) Then
@@ -824,13 +824,13 @@ errorTag:
         Application.DoEvents()
 
         ClassAxisVMVariables.AxisModel.Refresh()
-        ClassAxisVMVariables.AxisWindows.View(1) = AxisVM.EView.DV_top
-        ClassAxisVMVariables.AxisWindows.View(1) = AxisVM.EView.DV_axonometric
+        ClassAxisVMVariables.AxisWindows.set_View(1, AxisVM.EView.vTop)
+        ClassAxisVMVariables.AxisWindows.set_View(1, AxisVM.EView.vPerspective)
         ClassAxisVMVariables.AxisModel.FitInView()
         pbLoadWalls.Refresh()
 
         Dim Path1 As String = System.IO.Path.GetTempFileName()
-        ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, AxisVM.EWindowColourMode.WCM_Color, Path1)
+        ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, AxisVM.EWindowColourMode.wcmColour, Path1)
         If System.IO.File.Exists(Path1) Then
             ClassAxisVMVariables.WallImages(0) = Bitmap.FromFile(Path1)
         End If
@@ -885,7 +885,7 @@ errorTag:
         If Not aTiWSelIds Is Nothing Then
             For Each iteam In aTiWSelIds
 
-                If ClassAxisVMVariables.AxisDomains.Item(iteam).IsWall = AxisVM.ELongBoolean.VB_True Then
+                If ClassAxisVMVariables.AxisDomains.Item(iteam).IsWall = AxisVM.ELongBoolean.lbTrue Then
 
                     ' but firstly check: is it already set as wall? -> Nodes.find
                     If Not TNode.Nodes Is Nothing Then WorkingDomains = TNode.Nodes.Find(iteam, True)
@@ -945,7 +945,7 @@ errorTag:
     Sub AfterSelectionNodeHoriz()
         Dim aSelNodesId As System.Array = Nothing
         If Not cbAxisZeigen.Checked Then
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
         End If
         Dim coord As AxisVM.RPoint3d
         Dim iSelNodesCount As Integer = 0
@@ -956,15 +956,15 @@ errorTag:
             MsgBox(My.Resources.ResourceManager.GetString("txtNurEinen" + ResourceEnding))
         Else
             iSelNodesCount = ClassAxisVMVariables.AxisNodes.GetNodeCoord(aSelNodesId(1), coord)
-            ClassAxisVMVariables.AxisNodes.Selected(aSelNodesId(1)) = AxisVM.ELongBoolean.VB_False
+            ClassAxisVMVariables.AxisNodes.set_Selected(aSelNodesId(1), AxisVM.ELongBoolean.lbFalse)
         End If
 
         If cbAxisZeigen.Checked Then
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_True
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbTrue
             ClassAxisVMVariables.AxisApp.BringToFront()
             Me.BringToFront()
         Else
-            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.VB_False
+            ClassAxisVMVariables.AxisApp.Visible = AxisVM.ELongBoolean.lbFalse
             Me.BringToFront()
         End If
 

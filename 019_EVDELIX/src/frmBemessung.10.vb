@@ -49,14 +49,14 @@ Partial Public Class frmBemessung
 
             ' Preselecting the known domains sets the baseline count tested after selection.
             For Each domId As Integer In DomainListFromWall
-                ClassAxisVMVariables.AxisDomains.Selected(domId) = True
+                ClassAxisVMVariables.AxisDomains.set_Selected(domId, True)
 
             Next domId
 
 
             ClassAxisVMVariables.AxisModel.Refresh()
 
-1:          blSelection = ClassAxisVMVariables.AxisModel.StartSelection("Wählen Sie die Wandfundament aus", False, 17)
+1:          blSelection = ClassAxisVMVariables.AxisModel.StartSelection("Wählen Sie die Wandfundament aus", False, ChrW(17))
 2:          Me.Hide()
             ClassAxisVMVariables.AxisApp.BringToFront()
             'Wand auf Axis auswählen
@@ -73,7 +73,7 @@ Partial Public Class frmBemessung
                 For Each domId As Integer In DomainListFromWall
                     ' The preselected domains are cleared so that only the new pick remains
                     ' selected when the wall ids are read.
-                    ClassAxisVMVariables.AxisDomains.Selected(domId) = False
+                    ClassAxisVMVariables.AxisDomains.set_Selected(domId, False)
 
                 Next
 
@@ -464,7 +464,7 @@ out:
 
             For i As Integer = 1 To ClassAxisVMVariables.AxisLoadCases.Count
 
-                cb_Lastitem.Items.Add(ClassAxisVMVariables.AxisLoadCases.Name(i))
+                cb_Lastitem.Items.Add(ClassAxisVMVariables.AxisLoadCases.get_Name(i))
 
             Next
         ElseIf cb_LastTypeToRead.SelectedIndex = 1 Then
@@ -478,7 +478,7 @@ out:
 
                 For i As Integer = 1 To ClassAxisVMVariables.AxisLoadCombinations.Count
 
-                    cb_Lastitem.Items.Add(ClassAxisVMVariables.AxisLoadCombinations.Name(i))
+                    cb_Lastitem.Items.Add(ClassAxisVMVariables.AxisLoadCombinations.get_Name(i))
 
                 Next
             End If
@@ -491,10 +491,10 @@ out:
 
                 cb_Lastitem.Items.Add("min N")
                 cb_Lastitem.Items.Add("max N")
-                cb_Lastitem.Items.Add("min V")
-                cb_Lastitem.Items.Add("max V")
                 cb_Lastitem.Items.Add("min M")
                 cb_Lastitem.Items.Add("max M")
+                cb_Lastitem.Items.Add("min V")
+                cb_Lastitem.Items.Add("max V")
                 cb_Lastitem.Items.Add("min N/M/V")
                 cb_Lastitem.Items.Add("max N/M/V")
             End If

@@ -206,9 +206,9 @@ Partial Public Class frmBemessung
 
                         ' These values are read back from the formatted cells, so they match the
                         ' two-decimal values shown in the table.
-                        Md = Math.Abs(x.Cells("clMd").Value)     'in kNm und immer im Betrag
+                        Md = Math.Abs(CDbl(x.Cells("clMd").Value))     'in kNm und immer im Betrag
                         Nd = x.Cells("clNd").Value * -1            'Normalkraft ist eine Druckkraft (in Filemaker OK) (in kN)
-                        Vd = Math.Abs(x.Cells("clVd").Value)     'in kN und immer im Betrag
+                        Vd = Math.Abs(CDbl(x.Cells("clVd").Value))     'in kN und immer im Betrag
 
                         tb_MdEG.Text = x.Cells("clMd").Value
                         tb_VdEG.Text = x.Cells("clVd").Value

@@ -1,8 +1,6 @@
 Partial Public Class frmBemessung
     Inherits System.Windows.Forms.Form
 
-    Public Shared Property MainFormWalls As WallDefinition
-
 #Region "Form Sicherheit"
 
     Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
@@ -52,7 +50,7 @@ Partial Public Class frmBemessung
         ' Tag holds a 1-based index into WallDomainArrays, so Tag 3 reads entry 2; a missing or
         ' non-numeric Tag jumps to er_.
         For Each DomInfo In WallDomainArrays(Me.Tag - 1)
-            AxisDomains.Selected(DomInfo.DomainID) = AxisVM.ELongBoolean.lbTrue
+            AxisDomains.set_Selected(DomInfo.DomainID, AxisVM.ELongBoolean.lbTrue)
         Next
 
         ' Without a refresh the host does not show the new selection.

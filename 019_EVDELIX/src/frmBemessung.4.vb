@@ -13,25 +13,25 @@ Partial Public Class frmBemessung
 
         If Not ClassAxisVMVariables.bolWithoutModel Then
             ClassAxisVMVariables.AxisApp.MainFormWindowState = 0
-            ClassAxisVMVariables.AxisWindows.Display(1) = CType(0, EDisplay)
+            ClassAxisVMVariables.AxisWindows.set_Display(1, CType(0, EDisplay))
             ClassAxisVMVariables.AxisDomains.SelectAllWalls(0)
             Dim DomainIDs As New ArrayList
             Dim item As DomainInfos
             ' Tag holds a 1-based wall number, while WallDomainArrays is zero-based.
-            For Each item In ClassAxisVMVariables.WallDomainArrays.Item(Me.Tag - 1)
+            For Each item In ClassAxisVMVariables.WallDomainArrays(Me.Tag - 1)
                 DomainIDs.Add(item.DomainID)
             Next
             ' Sorting makes the report list ascending, e.g. IDs 7, 2, 5 become "2, 5, 7".
             DomainIDs.Sort()
             reportvaluestosendBEREICHE = String.Join(", ", DomainIDs.ToArray)
 
-            For Each item In ClassAxisVMVariables.WallDomainArrays.Item(Me.Tag - 1)
-                ClassAxisVMVariables.AxisDomains.Selected(item.DomainID) = ELongBoolean.lbTrue
+            For Each item In ClassAxisVMVariables.WallDomainArrays(Me.Tag - 1)
+                ClassAxisVMVariables.AxisDomains.set_Selected(item.DomainID, ELongBoolean.lbTrue)
             Next
             ' Refresh, view and fit must come before the capture so the bitmap shows this wall's
             ' selection.
             ClassAxisVMVariables.AxisModel.Refresh()
-            ClassAxisVMVariables.AxisWindows.View(1) = CType(3, EView)
+            ClassAxisVMVariables.AxisWindows.set_View(1, CType(3, EView))
             ClassAxisVMVariables.AxisModel.FitInView()
 
             ' GetTempFileName already creates an empty file, so the Exists check below passes even
@@ -59,8 +59,8 @@ L0:
         On Error GoTo L0
         ClassAxisVMVariables.AxisDomains.SelectAllWalls(0)
         Dim item As DomainInfos
-        For Each item In ClassAxisVMVariables.WallDomainArrays.Item(Me.Tag - 1)
-            ClassAxisVMVariables.AxisDomains.Selected(item.DomainID) = ELongBoolean.lbTrue
+        For Each item In ClassAxisVMVariables.WallDomainArrays(Me.Tag - 1)
+            ClassAxisVMVariables.AxisDomains.set_Selected(item.DomainID, ELongBoolean.lbTrue)
         Next
         ClassAxisVMVariables.AxisModel.Refresh()
         Me.BringToFront()

@@ -33,7 +33,7 @@ Partial Public Class frmBemessung
             Dim intC As Integer = 101
             ' AxisVM stays hidden while sections are created. It is shown again at the end only if
             ' cbAxisZeigen is checked, or when an error occurs.
-            AxisApp.Visible = ELongBoolean.IL_FALSE
+            AxisApp.Visible = ELongBoolean.lbFalse
             Call LoadTexts_Mask3()
             cbSprache.SelectedItem = ResourceEnding.Substring(1)
             intC = 102
@@ -97,7 +97,7 @@ Partial Public Class frmBemessung
             ' bolHasSeismicLoadCases is only ever set to True here and is never reset in this
             ' method. Load cases are indexed from 1.
             For i = 1 To AxisLoadCases.Count
-                If AxisLoadCases(i).LoadCaseType = ELoadCaseType.LC_TYPE_SEISMIC Then
+                If AxisLoadCases.get_LoadCaseType(i) = ELoadCaseType.lctSeismic Then
                     bolHasSeismicLoadCases = True
                 End If
             Next
@@ -114,15 +114,15 @@ Partial Public Class frmBemessung
                 intC = 17
                 ' This block runs only when analysis case 1 has eigenfrequency results. Otherwise
                 ' Tx and Ty are left unchanged, cbT1 stays hidden, and tb_T1 keeps 0.55.
-                If AxisResults.ModeShapeCount(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1) > 0 Then
+                If AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1) > 0 Then
                     ' The arrays hold ModeShapeCount + 1 entries so that mode k is stored at index
                     ' k. Index 0 remains 0.
-                    ReDim epsx(AxisResults.ModeShapeCount(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1))
-                    ReDim epsy(AxisResults.ModeShapeCount(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1))
+                    ReDim epsx(AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1))
+                    ReDim epsy(AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1))
                     Dim k As Integer = 1
                     intC = 18
-                    Do Until k = AxisResults.ModeShapeCount(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1)
-                        AxisResults.GetSeismicEqCoeff(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1, k, SeismicEq)
+                    Do Until k = AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1)
+                        AxisResults.GetSeismicEqCoeff(EAnalysisType.atLinearVibration, 1, k, SeismicEq)
                         epsx(k) = SeismicEq.seEpsX
                         epsy(k) = SeismicEq.seEpsY
                         k += 1
@@ -131,9 +131,9 @@ Partial Public Class frmBemessung
                     ' The period is the reciprocal of the chosen frequency, so 2.5 Hz gives Tx =
                     ' 0.4 s. This is Double division, so a frequency of 0 yields an infinite
                     ' period and not an exception.
-                    Dim Dravolio_x As Double = AxisResults.Frequency(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1, Array.FindIndex(epsx, Function(eps) eps = epsx.Max()))
+                    Dim Dravolio_x As Double = AxisResults.get_Frequency(EAnalysisType.atLinearVibration, 1, Array.FindIndex(epsx, Function(eps) eps = epsx.Max()))
                     intC = 20
-                    Dim Dravolio_y As Double = AxisResults.Frequency(EAnalysisType.ANALYSIS_TYPE_EIGENFREQUENCIES, 1, Array.FindIndex(epsy, Function(eps) eps = epsy.Max()))
+                    Dim Dravolio_y As Double = AxisResults.get_Frequency(EAnalysisType.atLinearVibration, 1, Array.FindIndex(epsy, Function(eps) eps = epsy.Max()))
                     Tx = 1 / Dravolio_x
                     Ty = 1 / Dravolio_y
                     lbl_dravolio.Visible = True
@@ -266,16 +266,16 @@ Partial Public Class frmBemessung
 
                     intC = 37
                     tb_hw.Text = FormatNumber(tb_hw.Text + (z.Max - z.Min), 2)
-                    Sec.SectionType = ESectionType.SECTION_TYPE_GENERAL
-                    Sec.DisplayMode = ESectionDisplayMode.SECTION_DISPLAY_MODE_GENERAL
-                    Sec.InAllResultBlocks = ELongBoolean.IL_TRUE
-                    Sec.ForAllResultComponents = ELongBoolean.IL_TRUE
+                    Sec.SectionType = ESectionType.stSegment
+                    Sec.DisplayMode = ESectionDisplayMode.sdmResultant
+                    Sec.InAllResultBlocks = ELongBoolean.lbTrue
+                    Sec.ForAllResultComponents = ELongBoolean.lbTrue
                     ' The section name is built from the wall text, Tag and StoreyID and serves as
                     ' the lookup key below. Reopening the form for the same wall therefore
                     ' overwrites the existing section instead of adding another.
                     Sec.Name = My.Resources.ResourceManager.GetString("txtWand" & ResourceEnding) & " " & Tag & " - " & Wl.StoreyID
-                    Sec.DiagInPlane = ELongBoolean.IL_TRUE
-                    Sec.Visible = ELongBoolean.IL_TRUE
+                    Sec.DiagInPlane = ELongBoolean.lbTrue
+                    Sec.Visible = ELongBoolean.lbTrue
                     P_ = boundary(1)
                     Sec.P = P_
                     End_Sec_n_r = boundary(0)
@@ -288,7 +288,7 @@ Partial Public Class frmBemessung
                     Sec.N = End_n_r
                     Sec.L = 1
                     Sec.R = 1
-                    Sec.DiagOnBothSide = ELongBoolean.IL_FALSE
+                    Sec.DiagOnBothSide = ELongBoolean.lbFalse
                     ' The section edit is bracketed by BeginUpdate and EndUpdate, and the model is
                     ' refreshed after each storey's section.
                     AxisModel.BeginUpdate()
@@ -376,7 +376,7 @@ Partial Public Class frmBemessung
                         ' Z is the storey level plus the domain height, i.e. the top of the
                         ' domain, shown relative to Einspannhorizont. A level of 3.00 with a
                         ' height of 2.80 and Einspannhorizont 0 gives 5.80.
-                        Z_Elastisch(Wl.StoreyID) = AxisStoreys.LevelZ(Wl.StoreyID) + (z.Max - z.Min)
+                        Z_Elastisch(Wl.StoreyID) = AxisStoreys.get_LevelZ(Wl.StoreyID) + (z.Max - z.Min)
                         Dim tstt As Integer = dgElastisch.Rows.Count
                         dgElastisch.Rows.Add()
                         dgElastisch.Rows(tstt).Cells(clZ.Index).Value = FormatNumber(Z_Elastisch(Wl.StoreyID) - Einspannhorizont, 2)
@@ -463,7 +463,7 @@ Partial Public Class frmBemessung
                             End If
 
 
-                            Z_Elastisch(Wl.StoreyID) = AxisStoreys.LevelZ(Wl.StoreyID) + (z.Max - z.Min)
+                            Z_Elastisch(Wl.StoreyID) = AxisStoreys.get_LevelZ(Wl.StoreyID) + (z.Max - z.Min)
 
                             Dim tstt As Integer = dgElastisch.Rows.Count
                             dgElastisch.Rows.Add()
@@ -528,7 +528,7 @@ Partial Public Class frmBemessung
                 intC = 9
                 ' The model file name is the part after the last backslash. A FileName without a
                 ' backslash makes Substring throw, and the form closes through the Catch.
-                Dim DateiName As String = AxisModel.FileName.Substring(AxisModel.FileName.LastIndexOf("\"))
+                Dim DateiName As String = AxisModel.FileName.Substring(AxisModel.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 DateiName = DateiName.Substring(1, DateiName.Length - 1)
                 reportvaluestosendMODELL = DateiName
 
@@ -551,11 +551,11 @@ Partial Public Class frmBemessung
             If cbAxisZeigen.Checked Then
                 intC = 48
 
-                AxisApp.Visible = ELongBoolean.IL_TRUE
+                AxisApp.Visible = ELongBoolean.lbTrue
                 AxisApp.BringToFront()
                 Me.BringToFront()
             Else
-                AxisApp.Visible = ELongBoolean.IL_FALSE
+                AxisApp.Visible = ELongBoolean.lbFalse
             End If
 
             cbDukti.SelectedIndex = 0
@@ -590,8 +590,8 @@ Partial Public Class frmBemessung
                     ' Shear and moment are used as magnitudes only. Each conversion from text
                     ' throws on an empty box, which ends in the Catch.
                     Nd = tb_Nd.Text * -1
-                    Vd = Math.Abs(tb_Vd.Text)
-                    Md = Math.Abs(tb_Md.Text)
+                    Vd = Math.Abs(CDbl(tb_Vd.Text))
+                    Md = Math.Abs(CDbl(tb_Md.Text))
                 Else
                     ' When no row matches the ground-floor name, Nd, Vd and Md keep their earlier
                     ' values. The same applies to tb_VdEG and tb_MdEG above.
@@ -623,7 +623,7 @@ Partial Public Class frmBemessung
             ' The message lists message, help link, source, stack trace and target site. Then
             ' AxisVM is made visible again, so it is not left hidden after a failed load.
             MsgBox(vbCrLf & "Message ---" & vbCrLf & er.Message & vbCrLf & "HelpLink ---" & vbCrLf & er.HelpLink & vbCrLf & "Source ---" & vbCrLf & er.Source & vbCrLf & "StackTrace ---" & vbCrLf & er.StackTrace & vbCrLf & "TargetSite ---" & vbCrLf & er.TargetSite.ToString)
-            AxisApp.Visible = ELongBoolean.IL_TRUE
+            AxisApp.Visible = ELongBoolean.lbTrue
             Me.Close()
         End Try
     End Sub

@@ -271,7 +271,7 @@ Partial Public Class frmBemessung
                 ttRhow.RemoveAll()
             Else
                 If rhowe < minElBG Then
-                    lbl_BewehrungsgehaltW.Text = My.Resources.ResourceManager.GetString("txtBewGehalt" & ResourceEnding) & " < 0" & minElBG & "%"
+                    lbl_BewehrungsgehaltW.Text = My.Resources.ResourceManager.GetString("txtBewGehalt" & ResourceEnding) & " < " & minElBG & "%"
                     lbl_BewehrungsgehaltW.ForeColor = Color.DodgerBlue
                     reportvaluestosendSTEGGRUNDE &= My.Resources.ResourceManager.GetString("hinwSBewKlein" & ResourceEnding) & " "
                 ElseIf rhowe > maxElSBG Then
@@ -367,7 +367,7 @@ Partial Public Class frmBemessung
                 ttdw.SetToolTip(lbl_dw, My.Resources.ResourceManager.GetString("hinwMaxDurch" & ResourceEnding) & " (D0171, S.166)")
                 blPlVerified = False
                 reportvaluestosendSTEGBEWEHRUNG = " " & My.Resources.ResourceManager.GetString("hinwNicht" & ResourceEnding)
-                reportvaluestosendSTEGGRUNDE &= reportvaluestosendRANDGRUNDE & (My.Resources.ResourceManager.GetString("hinwSDurchGross" & ResourceEnding)) & " "
+                reportvaluestosendSTEGGRUNDE &= (My.Resources.ResourceManager.GetString("hinwSDurchGross" & ResourceEnding)) & " "
             End If
             reportvaluestosendNR = FormatNumber(nr / 2, 0)
             reportvaluestosendSR = FormatNumber(sr, 0)

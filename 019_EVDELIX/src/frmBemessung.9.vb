@@ -85,7 +85,7 @@ ErrorHandler:
 7:
         Dim err As Long
 8:      For i As Integer = 1 To ClassAxisVMVariables.AxisLoadCases.Count
-66:         err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCaseId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.eAnalysisTypeMain, SegmentIntegratedResultantLC1)
+66:         err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCaseId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.atLinearStatic, SegmentIntegratedResultantLC1)
 86:         resultDiction.Add(i, SegmentIntegratedResultantLC1)
 87:
         Next
@@ -98,7 +98,7 @@ ErrorHandler:
         'lastkombis
 163:
 164:    For i As Integer = 1 To ClassAxisVMVariables.AxisLoadCombinations.Count
-165:        err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCombinationId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.eAnalysisTypeMain, SegmentIntegratedResultantLC1)
+165:        err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCombinationId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.atLinearStatic, SegmentIntegratedResultantLC1)
             ' Offset by the load case count so combination keys come after the load case keys.
             ' Dictionary.Add throws on a duplicate key.
             resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + i, SegmentIntegratedResultantLC1)
@@ -108,20 +108,20 @@ ErrorHandler:
 
         'Ausnutzungen
         Dim ComType As AxisVM.ECombinationType
-178:    err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMin, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainMembraneResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+178:    err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_N, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         ' The six envelope keys in order: +1 membrane min, +2 membrane max, +3 bending min, +4
         ' bending max, +5 shear min, +6 shear max. Callers depend on this order.
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 1, SegmentIntegratedResultantLC1)
-        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMax, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainMembraneResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_N, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 2, SegmentIntegratedResultantLC1)
-        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMin, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainBendingResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_M, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 3, SegmentIntegratedResultantLC1)
-        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMax, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainBendingResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_M, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 4, SegmentIntegratedResultantLC1)
 
-        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMin, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainShearResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_Q, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 5, SegmentIntegratedResultantLC1)
-        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.eCombinationTypeSLS, AxisVM.EMinMaxType.eMinMaxTypeMax, AxisVM.EAnalysisType.eAnalysisTypeMain, AxisVM.ESectionSegmentChainIntegratedResultant.ESectionSegmentChainShearResultant, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_Q, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 6, SegmentIntegratedResultantLC1)
 
         GetDomainLoadsforLoadCasesandCombinations = resultDiction
