@@ -148,6 +148,12 @@ namespace AxisVM
         int StoreyId { get; }
         [DispId(274)]
         ELongBoolean IsWall { get; }
+        [DispId(275)]
+        int UID { get; }
+        [DispId(276)]
+        ELongBoolean MeshExists { get; }
+        [DispId(277)]
+        Array MeshSurfaceIds { [return: MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] get; }
     }
 
     /// <summary>

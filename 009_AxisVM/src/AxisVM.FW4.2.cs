@@ -170,6 +170,13 @@ namespace AxisVM {
                     System.Array LineSupports, 
                     [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] 
                     out System.Array Indexes);
+
+        [DispId(0)]
+        AxisVMLineSupport this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(250)]
+        int Count { get; }
+        [DispId(251)]
+        int SelCount { get; }
     }
 
     /// <summary>

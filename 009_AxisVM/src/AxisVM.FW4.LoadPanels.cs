@@ -150,6 +150,8 @@ namespace AxisVM
         /// </summary>
         [DispId(214)]
         int get_IndexOfUID([In()] int UID);
+        [DispId(250)]
+        int Count { get; }
     }
     
     /// <summary>

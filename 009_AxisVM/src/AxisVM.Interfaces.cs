@@ -203,12 +203,26 @@ namespace AxisVM
         EDisplay Display { get; set; }
         [DispId(339)]
         EView View { get; set; }
+        [DispId(340)]
+        AxisVMReferences References { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(341)]
+        AxisVMVirtualBeams VirtualBeams { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(344)]
+        AxisVMNodalSupports NodalSupports { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(345)]
+        AxisVMLineSupports LineSupports { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(342)]
+        AxisVMLayers Layers { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(343)]
+        AxisVMEnvelopes Envelopes { [return: MarshalAs(UnmanagedType.Interface)] get; }
         [DispId(350)]
         string ProjectName { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(351)]
         string AnalysisBy { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(352)]
         string Comment { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(353)]
+        AxisVMLoadPanels LoadPanels { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     public interface IAxisVMModels
@@ -257,6 +271,12 @@ namespace AxisVM
         int DeleteLineElement();
         [DispId(212)]
         int DefineAsBeam([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
+        [DispId(213)]
+        int MemberID { get; }
+        [DispId(220)]
+        ELineGeomType GeomType { get; }
+        [DispId(221)]
+        int get_SectionCount([In] EAnalysisType AnalysisType);
     }
 
     public interface IAxisVMStoreys
@@ -294,6 +314,12 @@ namespace AxisVM
         int GetSegmentChainIntegratedResultantByLoadCombinationId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCombinationId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [In, Out] ref RSectionSegmentIntegratedResultant Resultant);
         [DispId(207)]
         int GetCriticalSegmentChainIntegratedResultant([In] int SectionId, [In] int SegmentChainId, [In] ECombinationType CombinationType, [In] EMinMaxType MinMaxType, [In] EAnalysisType AnalysisType, [In] ESectionSegmentChainIntegratedResultant Component, [In, Out] ref RSectionSegmentIntegratedResultant Resultant, out ECombinationType CriticalCombinationType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] out Array Extrema, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] out Array Failures);
+        [DispId(208)]
+        int Clear();
+        [DispId(220)]
+        int GetSegmentChainCount([In] int SectionId);
+        [DispId(221)]
+        int GetSegmentChainSurfaceForcesByLoadCaseId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCaseId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RSurfaceForceValues))] out Array NyValues, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RSurfaceForceValues))] out Array NzValues);
     }
 
     public interface IAxisVMSeismicStoreys
@@ -337,6 +363,18 @@ namespace AxisVM
         int GetRibData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
         [DispId(258)]
         int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
+        [DispId(259)]
+        int StartNode { get; }
+        [DispId(260)]
+        int EndNode { get; }
+        [DispId(281)]
+        int GetStartReleases([In, Out] ref RReleases Value);
+        [DispId(282)]
+        int GetEndReleases([In, Out] ref RReleases Value);
+        [DispId(283)]
+        int GetTrMatrix([In, Out] ref RMatrix3x3 Value);
+        [DispId(284)]
+        int get_SectionsCount([In] EAnalysisType AnalysisType);
     }
 
     public interface IAxisVMLoadGroup
@@ -358,15 +396,15 @@ namespace AxisVM
         [DispId(201)]
         EMaterialType MaterialType { get; }
         [DispId(202)]
-        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        string Name { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
         [DispId(203)]
-        double ex { get; }
+        double ex { get; set; }
         [DispId(204)]
-        double ey { get; }
+        double ey { get; set; }
         [DispId(205)]
-        double Fck { get; }
+        double Fck { get; set; }
         [DispId(206)]
-        double GammaC { get; }
+        double GammaC { get; set; }
         [DispId(207)]
         double Fy { get; }
         [DispId(208)]
@@ -380,9 +418,31 @@ namespace AxisVM
         [DispId(250)]
         string MaterialDesignName { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(251)]
-        string NationalDesignName { [return: MarshalAs(UnmanagedType.BStr)] get; }
+        string NationalDesignName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: MarshalAs(UnmanagedType.BStr)] set; }
         [DispId(252)]
-        ENationalDesignCode NationalDesignCode { get; }
+        ENationalDesignCode NationalDesignCode { get; set; }
+        [DispId(253)]
+        int UID { get; }
+        [DispId(254)]
+        double Rho { get; set; }
+        [DispId(255)]
+        double ez { get; set; }
+        [DispId(256)]
+        double Nux { get; set; }
+        [DispId(257)]
+        double nuy { get; set; }
+        [DispId(258)]
+        double nuz { get; set; }
+        [DispId(259)]
+        double Alfax { get; set; }
+        [DispId(260)]
+        double Alfay { get; set; }
+        [DispId(261)]
+        double Alfaz { get; set; }
+        [DispId(262)]
+        double Fit { get; set; }
+        [DispId(263)]
+        uint FillColour { get; set; }
     }
 
     public interface StringConstants { }

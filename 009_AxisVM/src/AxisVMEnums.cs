@@ -113,6 +113,9 @@ namespace AxisVM
         /// </summary>
         [DispId(212)]
         public virtual extern int GetSelectedItemIds([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_I4)] out Array ItemIds);
+
+        [DispId(213)]
+        public virtual extern int Count { get; }
     }
 
     [ComImport]

@@ -71,5 +71,7 @@ namespace AxisVM
         public extern virtual int SetResultBlocks([In] int Index, [In, Out, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] ref Array ResultBlocks);
         [DispId(220), SpecialName, MethodImpl(MethodImplOptions.InternalCall)]
         public extern virtual ELongBoolean get_IsUser([In] int Index);
+        [DispId(221), SpecialName, MethodImpl(MethodImplOptions.InternalCall)]
+        public extern virtual int get_EnvelopeUID([In] int Index);
     }
 }

@@ -31,5 +31,11 @@ namespace AxisVM
         public virtual extern int DeleteLineElement();
         [DispId(212), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int DefineAsBeam([In] int MaterialIndex, [In] int StartCrossSectionIndex, [In] int EndCrossSectionIndex, [In, Out] ref RPoint3d StartEccentricity, [In, Out] ref RPoint3d EndEccentricity);
+        [DispId(213)]
+        public virtual extern int MemberID { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(220)]
+        public virtual extern ELineGeomType GeomType { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(221), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int get_SectionCount([In] EAnalysisType AnalysisType);
     }
 }

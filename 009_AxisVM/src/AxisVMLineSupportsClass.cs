@@ -110,5 +110,13 @@ namespace AxisVM {
         [DispId(0xde)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern int BulkAddPasternak([In, MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RBulkWSLineSupport))] Array LineSupports, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array Indexes);
+
+        /// <summary>Item</summary>
+        [DispId(0)]
+        public virtual extern AxisVMLineSupport this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(250)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        [DispId(251)]
+        public virtual extern int SelCount { [MethodImpl(MethodImplOptions.InternalCall)] get; }
     }
 }

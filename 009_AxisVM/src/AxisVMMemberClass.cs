@@ -37,5 +37,21 @@ namespace AxisVM
         [DispId(258)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
+        [DispId(259)]
+        public virtual extern int StartNode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(260)]
+        public virtual extern int EndNode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        [DispId(281)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetStartReleases([In, Out] ref RReleases Value);
+        [DispId(282)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetEndReleases([In, Out] ref RReleases Value);
+        [DispId(283)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int GetTrMatrix([In, Out] ref RMatrix3x3 Value);
+        [DispId(284)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int get_SectionsCount([In] EAnalysisType AnalysisType);
     }
 }

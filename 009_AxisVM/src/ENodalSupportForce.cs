@@ -18,6 +18,8 @@ namespace AxisVM
 		nsfRzz,
 		nsfRr,
 		nsfRrr,
-		nsfRalpha
+		nsfRalpha,
+		/// <summary>The support reactions (rather than the forces in the supports).</summary>
+		nsfReaction
 	}
 }

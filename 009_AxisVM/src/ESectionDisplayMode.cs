@@ -13,6 +13,7 @@ namespace AxisVM
 		sdmDiagramAvg,
 		sdmDiagramRes,
 		sdmResultant,
-		sdmDiagramSegWidth
+		sdmDiagramSegWidth,
+		sdmNone
 	}
 }

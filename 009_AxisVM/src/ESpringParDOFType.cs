@@ -10,6 +10,7 @@ namespace AxisVM
 		/// </summary>
 		spdoftTranslation,
 		spdoftRotation,
-		spdoftWarping
+		spdoftWarping,
+		spdoftAll
 	}
 }

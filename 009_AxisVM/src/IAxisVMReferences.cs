@@ -37,5 +37,7 @@ namespace AxisVM
 		/// </summary>
 		[DispId(212)]
 		int GetSelectedItemIds([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_I4)] out System.Array ItemIds);
+		[DispId(213)]
+		int Count { get; }
 	}
 }

@@ -142,5 +142,8 @@ namespace AxisVM
                 [In()]
                 [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] Array SurfaceIDs, 
                 [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array SurfaceSupportIDs);
+        
+        [DispId(0)]
+        AxisVMSurface this[[In()] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

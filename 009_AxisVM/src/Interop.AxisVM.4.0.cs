@@ -409,6 +409,7 @@ namespace AxisVM {
         lpsDot = 2,
         lpsDashDot = 3,
         lpsDashDotDot = 4,
+        lpsNoDraw = 5,
     }
 
     [System.Runtime.InteropServices.GuidAttribute("19A14F99-53E8-4F00-AE1E-8A7D59936853")]
@@ -741,6 +742,7 @@ namespace AxisVM {
         lgtManualPreStress = 11,
         lgtFire = 12,
         lgtCFD = 13,
+        lgtFatigue = 14,
     }
 
     [System.Runtime.InteropServices.GuidAttribute("B0BCAFEA-9D32-4019-8C31-3661E2E964BC")]
@@ -864,5 +866,7 @@ namespace AxisVM {
         ltMemberDistributed = 50,
         ltLoadPanelConcentrated = 51,
         ltMemberSelfWeight = 52,
+        ltLoadPanelPolyLine = 53,
+        ltLoadPanelPolyArea = 54,
     }
 }

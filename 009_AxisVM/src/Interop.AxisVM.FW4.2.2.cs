@@ -321,6 +321,12 @@ namespace AxisVM
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         int SetSurfaceStiffnessFactors(
             [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref RSurfaceStiffnessFactors Value);
+        
+        [System.Runtime.InteropServices.DispId(235)]
+        int DomainId { get; set; }
+        
+        [System.Runtime.InteropServices.DispId(236)]
+        System.Array ContourLines { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] get; }
     }
     
     /// <summary>

@@ -349,5 +349,7 @@ namespace AxisVM
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(235)]
         int GetFootingParams_V153([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref RPadFootingParams_V153 Params);
+        [System.Runtime.InteropServices.DispIdAttribute(250)]
+        int NodeId { get; }
     }
 }

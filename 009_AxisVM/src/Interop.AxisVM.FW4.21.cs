@@ -87,6 +87,12 @@ namespace AxisVM {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(220)]
         int AddIsolator([In, Out] ref RNodalSupportSpringParams NodalSupportSpringParams, [In] int NodeId);
+        [DispId(0)]
+        AxisVMNodalSupport this[[In] int Index] { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(250)]
+        int Count { get; }
+        [DispId(251)]
+        int SelCount { get; }
     }
 
     /// <summary>

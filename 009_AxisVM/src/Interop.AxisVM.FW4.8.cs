@@ -204,5 +204,7 @@ namespace AxisVM
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.CompilerServices.SpecialNameAttribute]
         public virtual extern int get_IndexOfUID([global::System.Runtime.InteropServices.InAttribute] int UID);
+        [global::System.Runtime.InteropServices.DispIdAttribute(250)]
+        public virtual extern int Count { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
     }
 }

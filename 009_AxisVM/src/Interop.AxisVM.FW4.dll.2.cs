@@ -72,6 +72,10 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [SpecialName]
         ELongBoolean get_IsUser([In] int Index);
+        [DispId(221)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [SpecialName]
+        int get_EnvelopeUID([In] int Index);
     }
     /// <summary>
     /// Dispatch-only outgoing interface; the server raises Error by DispId 201, so that id must not

@@ -74,5 +74,7 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(235)]
         public virtual extern int GetFootingParams_V153([In, Out] ref RPadFootingParams_V153 Params);
+        [DispId(250)]
+        public virtual extern int NodeId { [MethodImpl(MethodImplOptions.InternalCall)] get; }
     }
 }

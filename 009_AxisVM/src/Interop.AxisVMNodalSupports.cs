@@ -98,5 +98,12 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(220)]
         public virtual extern int AddIsolator([In, Out] ref RNodalSupportSpringParams NodalSupportSpringParams, [In] int NodeId);
+
+        [DispId(0)]
+        public virtual extern AxisVMNodalSupport this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(250)]
+        public virtual extern int Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        [DispId(251)]
+        public virtual extern int SelCount { [MethodImpl(MethodImplOptions.InternalCall)] get; }
     }
 }

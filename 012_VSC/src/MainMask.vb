@@ -221,14 +221,15 @@ Public Class MainMask
         Else : AnalysisType = CType(1, EAnalysisType)
         End If
 
-        If AxResults.ResultCaseCount(AnalysisType) <= 0 Then
+        If AxResults.get_ResultCaseCount(AnalysisType) <= 0 Then
             If Not RunCalculation() Then
                 FinalizeApp()
+                GoTo EndSub
             End If
         End If
 
         ' Check vibration analysis
-        If AxResults.ResultCaseCount(CType(2, EAnalysisType)) > 0 Then
+        If AxResults.get_ResultCaseCount(CType(2, EAnalysisType)) > 0 Then
             hasVibration = True
             AxResults.GetVibrationParameters(1, vibParams)
             ' Load cases are numbered first, then combinations. With 5 load cases, number 7 is
@@ -236,10 +237,10 @@ Public Class MainMask
             ' them back.
             If vibParams.LoadCase <= AxModel.LoadCases.Count Then
                 VibLoadCase = True
-                VibLoadCaseorCombUID = AxModel.LoadCases.UID(vibParams.LoadCase)
+                VibLoadCaseorCombUID = AxModel.LoadCases.get_UID(vibParams.LoadCase)
             Else
                 VibLoadCase = False
-                VibLoadCaseorCombUID = AxModel.LoadCombinations.UID(vibParams.LoadCase - AxModel.LoadCases.Count)
+                VibLoadCaseorCombUID = AxModel.LoadCombinations.get_UID(vibParams.LoadCase - AxModel.LoadCases.Count)
             End If
         End If
 
@@ -313,9 +314,9 @@ Public Class MainMask
                         For Each meshsurface In MeshSurfaceIds
                             ' UIDs are kept because indices change as surfaces are edited. Every
                             ' later lookup goes through IndexOfUID.
-                            Dim SurfaceSavedUID As Integer = AxSurfaces.UID(meshsurface)
-                            Dim MaterialSavedUID As Integer = AxMaterials.UID(S0Attr.MaterialId)
-                            Dim DomainSavedUID As Integer = AxDomains.UID(SelectedSlabsIds(i))
+                            Dim SurfaceSavedUID As Integer = AxSurfaces.get_UID(meshsurface)
+                            Dim MaterialSavedUID As Integer = AxMaterials.get_UID(S0Attr.MaterialId)
+                            Dim DomainSavedUID As Integer = AxDomains.get_UID(SelectedSlabsIds(i))
                             Surfaces.Add(New SurfaceInfo(SurfaceSavedUID, MaterialSavedUID, DomainSavedUID))
                         Next
                     End If
@@ -420,7 +421,7 @@ EndSub:
                 Dim layername As String = Translation.GetText("LayerName", ResourceEnding) + " " + CStr(c.HollowCoreMaterialUID)
                 Dim count = .Count
                 For index As Integer = 1 To count
-                    If .Name(index) = layername Then
+                    If .get_Name(index) = layername Then
                         .DeleteLayer(index)
                         Exit For
                     End If
@@ -481,16 +482,16 @@ EndSub:
             For Each Surf In Surfaces
                 ProgressBar1.Refresh()
                 Application.DoEvents()
-                Dim Surfaceindex As Integer = AxSurfaces.IndexOfUID(Surf.AxisVMSurfaceUID)
+                Dim Surfaceindex As Integer = AxSurfaces.get_IndexOfUID(Surf.AxisVMSurfaceUID)
                 Dim Surface As AxisVMSurface = AxSurfaces.Item(Surfaceindex)
                 Dim SurfaceAttribute As New RSurfaceAttr
                 Surface.GetSurfaceAttr(SurfaceAttribute)
-                Dim Domainindex As Integer = AxDomains.IndexOfUID(Surf.OriginalDomainUID)
+                Dim Domainindex As Integer = AxDomains.get_IndexOfUID(Surf.OriginalDomainUID)
                 Dim Domain As AxisVMDomain = AxDomains.Item(Domainindex)
                 Dim SurfaceAttributeDomain As RSurfaceAttr
                 Domain.GetSurfaceAttr(SurfaceAttributeDomain)
 
-                Dim NewMaterialIndex As Integer = AxMaterials.indexOfUID(Surf.MaterialUID)
+                Dim NewMaterialIndex As Integer = AxMaterials.get_IndexOfUID(Surf.MaterialUID)
 
                 If SurfaceAttribute.MaterialId <> NewMaterialIndex Then
                     SurfaceAttribute.MaterialId = NewMaterialIndex                        'Change material
@@ -515,17 +516,17 @@ EndSub:
     Private Sub ResetSlab(slabid As Integer)
         ' slabid is a domain index and is matched by its UID. A slab with no saved data is left
         ' unchanged and not recalculated.
-        Dim slabInfo = savedDataVSC.SavedSlabs.Find(Function(x) x.SlabUID = AxDomains.UID(slabid))
+        Dim slabInfo = savedDataVSC.SavedSlabs.Find(Function(x) x.SlabUID = AxDomains.get_UID(slabid))
 
         If slabInfo IsNot Nothing Then
 
             AxModel.BeginUpdate()
             Dim domain As AxisVMDomain = AxDomains.Item(slabid)
-            Dim originalmaterialindex = AxMaterials.IndexOfUID(slabInfo.OriginalMaterialUID)
+            Dim originalmaterialindex = AxMaterials.get_IndexOfUID(slabInfo.OriginalMaterialUID)
             ' IndexOfUID results above 0 are treated as found.
             If originalmaterialindex > 0 Then
                 For Each hollowcore In slabInfo.HollowCoreSurfaces
-                    Dim hollowcoreindex = AxSurfaces.IndexOfUID(hollowcore)
+                    Dim hollowcoreindex = AxSurfaces.get_IndexOfUID(hollowcore)
                     If hollowcoreindex > 0 Then
                         Dim hollowCoreSurface As AxisVMSurface = AxSurfaces.Item(hollowcoreindex)
                         ' Only detached surfaces are returned to the domain and its original
@@ -556,13 +557,13 @@ EndSub:
             Dim allcorrespondingSurfacesSavedUID As List(Of Integer) = (From t In allcorrespondingSurfaces Select t.AxisVMSurfaceUID).ToList
 
             'Adding domain via first surface
-            Dim SurfaceIndex As Integer = AxSurfaces.IndexOfUID(allcorrespondingSurfaces(0).AxisVMSurfaceUID)
+            Dim SurfaceIndex As Integer = AxSurfaces.get_IndexOfUID(allcorrespondingSurfaces(0).AxisVMSurfaceUID)
             Dim Surface As AxisVMSurface = AxSurfaces.Item(SurfaceIndex)
             Dim SurfaceAttribute As RSurfaceAttr
             Surface.GetSurfaceAttr(SurfaceAttribute)
 
             For Each surf As SurfaceInfo In allcorrespondingSurfaces
-                Dim DomainAddId As Integer = AxDomains.Add_vb(AxSurfaces.Item(AxSurfaces.IndexOfUID(surf.AxisVMSurfaceUID)).ContourLines, SurfaceAttribute)
+                Dim DomainAddId As Integer = AxDomains.Add_vb(AxSurfaces.Item(AxSurfaces.get_IndexOfUID(surf.AxisVMSurfaceUID)).ContourLines, SurfaceAttribute)
             Next
 
         Next
@@ -599,11 +600,11 @@ EndSub:
         Dim errortext As String
         Dim vibLcc As Integer
         If VibLoadCase Then
-            vibLcc = AxModel.LoadCases.IndexOfUID(VibLoadCaseorCombUID)
+            vibLcc = AxModel.LoadCases.get_IndexOfUID(VibLoadCaseorCombUID)
         Else
             ' The reverse of the numbering above. With 5 load cases, combination index 2 becomes
             ' 7.
-            vibLcc = AxModel.LoadCombinations.IndexOfUID(VibLoadCaseorCombUID) + AxModel.LoadCases.Count
+            vibLcc = AxModel.LoadCombinations.get_IndexOfUID(VibLoadCaseorCombUID) + AxModel.LoadCases.Count
         End If
 
         vibParams.LoadCase = vibLcc
@@ -635,7 +636,7 @@ EndSub:
             Dim layername As String = Translation.GetText("LayerName", ResourceEnding) + " " + CStr(c.HollowCoreMaterialUID)
             ' Layer names carry the hollow-core material UID, for example "<LayerName> 12".
             For index = 1 To layer.Count
-                If layer.Name(index) = layername Then
+                If layer.get_Name(index) = layername Then
                     layer.DeleteLayer(index)
                     Exit For
                 End If
@@ -662,7 +663,7 @@ EndSub:
                         ProgressBar1.Refresh()
                         Application.DoEvents()
                         Dim lines3d As AxisVMLines3d = New AxisVMLines3dClass()
-                        Dim neosurfaceindex As Integer = AxSurfaces.IndexOfUID(Surface.AxisVMSurfaceUID)
+                        Dim neosurfaceindex As Integer = AxSurfaces.get_IndexOfUID(Surface.AxisVMSurfaceUID)
                         Dim nodeids As Array = Nothing
                         Dim nodenumber As Integer = AxSurfaces.Item(neosurfaceindex).GetContourPoints(nodeids)
                         Dim nodelist As New List(Of RPoint3d)
@@ -719,7 +720,7 @@ EndSub:
 
     Private Sub CreateNewMaterials()
         For Each line As MaterialCorrespondence In MaterialCorrespondences
-            Dim Materialindex As Integer = AxMaterials.IndexOfUID(line.OriginalMaterialUID)
+            Dim Materialindex As Integer = AxMaterials.get_IndexOfUID(line.OriginalMaterialUID)
             Dim Material As AxisVMMaterial = AxMaterials.Item(Materialindex)
             ' Only Rho, ex and ey are scaled, and ez is copied unchanged. For example, Rho 25 ×
             ' 0.75 = 18.75 and ex 33000 × 0.95 = 31350.
@@ -770,7 +771,7 @@ EndSub:
             End If
 
 
-            If newMaterialIndex > 0 Then line.HollowCoreMaterialUID = AxMaterials.UID(newMaterialIndex)
+            If newMaterialIndex > 0 Then line.HollowCoreMaterialUID = AxMaterials.get_UID(newMaterialIndex)
             ' A missing material aborts with an exception instead of a return code.
             If newMaterialIndex <= 0 Then Throw New Exception(Translation.GetText("MaterialNotAdded", ResourceEnding))
 
@@ -795,7 +796,7 @@ EndSub:
             Dim ForceInfoMax = New RSurfaceForces
 
 
-            Dim SurfaceIndex = AxSurfaces.IndexOfUID(HCSurface.AxisVMSurfaceUID)
+            Dim SurfaceIndex = AxSurfaces.get_IndexOfUID(HCSurface.AxisVMSurfaceUID)
             Dim r As Integer = AxForces.SurfaceForcesByLoadCaseId(SurfaceIndex, ForceInfo)
 
             If ExtDispParams.ResultsType = CType(0, EResultType) Then                ' *** When extendedDispParams are : specified loadcase ***
@@ -811,7 +812,7 @@ EndSub:
             ElseIf ExtDispParams.ResultsType = CType(2, EResultType) Then                   ' *** When : specified envelope ***
 
                 AxForces.SurfaceForceComponent = CType(8, ESurfaceForce)                              ' *** envelope min. => max. of abs. value ***
-                AxForces.EnvelopeUID = AxModel.Envelopes.EnvelopeUID(SelLoadCaseCombEnvID)
+                AxForces.EnvelopeUID = AxModel.Envelopes.get_EnvelopeUID(SelLoadCaseCombEnvID)
 
                 ' Type 2 reads type 1 into ForceInfo and type 0 into ForceInfoMax. Both sets go
                 ' into the maximum.
@@ -904,8 +905,8 @@ EndSub:
 
             ' originalmaterialindex holds the hollow-core index and replacingmaterialindex the
             ' original one, as assigned here.
-            Dim originalmaterialindex = AxMaterials.IndexOfUID(c.HollowCoreMaterialUID)
-            Dim replacingmaterialindex = AxMaterials.IndexOfUID(c.OriginalMaterialUID)
+            Dim originalmaterialindex = AxMaterials.get_IndexOfUID(c.HollowCoreMaterialUID)
+            Dim replacingmaterialindex = AxMaterials.get_IndexOfUID(c.OriginalMaterialUID)
 
             ' FindAll never returns Nothing, so only the index checks decide this.
             If (originalmaterialindex > 0 And excessSurfaces IsNot Nothing) Or (replacingmaterialindex > 0 And shearreducedsurfaces IsNot Nothing) Then
@@ -916,7 +917,7 @@ EndSub:
                     Application.DoEvents()
 
                     If excessSurfaces.Contains(t) Then
-                        Dim HCsurfaceindex = AxSurfaces.IndexOfUID(t.AxisVMSurfaceUID)
+                        Dim HCsurfaceindex = AxSurfaces.get_IndexOfUID(t.AxisVMSurfaceUID)
                         Dim HCsurface As AxisVMSurface = AxSurfaces.Item(HCsurfaceindex)
                         Dim HCsurfaceAttribute As New RSurfaceAttr
                         HCsurface.GetSurfaceAttr(HCsurfaceAttribute)
@@ -931,14 +932,14 @@ EndSub:
 
                     '' *** On the other places where possible, replace surface with no domain ***
                     If shearreducedsurfaces.Contains(t) Then
-                        Dim originalsurfaceindex = AxSurfaces.IndexOfUID(t.AxisVMSurfaceUID)
+                        Dim originalsurfaceindex = AxSurfaces.get_IndexOfUID(t.AxisVMSurfaceUID)
                         Dim originalsurface As AxisVMSurface = AxSurfaces.Item(originalsurfaceindex)
                         Dim SurfaceAttribute As New RSurfaceAttr
                         originalsurface.GetSurfaceAttr(SurfaceAttribute)
                         SurfaceAttribute.MaterialId = replacingmaterialindex                      'Change material
                         originalsurface.SetSurfaceAttr(SurfaceAttribute)                         'Set Parameter of surface
                         t.MaterialUID = c.OriginalMaterialUID
-                        Dim domainindex As Integer = AxDomains.IndexOfUID(t.OriginalDomainUID)
+                        Dim domainindex As Integer = AxDomains.get_IndexOfUID(t.OriginalDomainUID)
                         originalsurface.DomainId = domainindex                                                    'New domain
                     End If
                 Next

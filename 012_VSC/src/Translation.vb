@@ -24,9 +24,9 @@ Public Class Translation
     ''' </summary>
     Public Shared Function getLanguage(lang As ELanguage) As String
         Select Case lang
-            Case ELanguage.LNG_GERMAN
+            Case ELanguage.lngGerman
                 Return "DE"
-            Case ELanguage.LNG_FRENCH
+            Case ELanguage.lngFrench
                 Return "FR"
             Case Else
                 Return "EN"

@@ -157,5 +157,8 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(223)]
         public virtual extern int BulkGetSurfaceSupports([In(), MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] System.Array SurfaceIDs, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out System.Array SurfaceSupportIDs);
+
+        [DispId(0)]
+        public virtual extern AxisVMSurface this[[In()] int Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

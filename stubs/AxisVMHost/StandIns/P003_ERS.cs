@@ -420,11 +420,11 @@ namespace AxisVMHost
         {
             double X(string key) => P003.X(Data, key);
             public override EMaterialType MaterialType => Data.Extra != null && Data.Extra.TryGetValue("Type", out var t) ? (EMaterialType)Enum.Parse(typeof(EMaterialType), (string)t) : EMaterialType.mtOther;
-            public override string Name => Data.Name;
-            public override double ex => X("ex");
-            public override double ey => X("ey");
-            public override double Fck => X("Fck");
-            public override double GammaC => X("GammaC");
+            public override string Name { get => Data.Name; set => Data.Name = value; }
+            public override double ex { get => X("ex"); set => P014.Extra(Data)["ex"] = value; }
+            public override double ey { get => X("ey"); set => P014.Extra(Data)["ey"] = value; }
+            public override double Fck { get => X("Fck"); set => P014.Extra(Data)["Fck"] = value; }
+            public override double GammaC { get => X("GammaC"); set => P014.Extra(Data)["GammaC"] = value; }
             public override double Fy => X("Fy");
             public override double Fu => X("Fu");
             public override double Gmean => X("Gmean");
@@ -443,7 +443,7 @@ namespace AxisVMHost
             public override int GetRec(int Index, ref REdgeConnectionRec EdgeConnectionRec)
             {
                 var e = Model.Data.EdgeConnections[Index - 1];
-                EdgeConnectionRec.LineId = e.Line; EdgeConnectionRec.DomainId = e.Domain; EdgeConnectionRec.Stiffnesses.x = e.Kx;
+                EdgeConnectionRec.LineId = e.Line; EdgeConnectionRec.DomainId = e.Domain; EdgeConnectionRec.Stiffnesses.x = e.Kx; EdgeConnectionRec.Stiffnesses.xx = e.Kxx;
                 return Index;
             }
         }
