@@ -204,11 +204,6 @@ Public Class castellatedbeam
         MsbStyle = vbYesNo + vbQuestion + vbSystemModal
         answer = MsgBox(msg, MsbStyle, MsbTitle)
 
-        AxisMembers.SelectAll(1)
-        AxisMembers.DeleteMeshFromSelectedItems() ' cancella TUTTE le aree con mesh
-        AxisMembers.SelectAll(0)
-        AxisModel.Refresh()
-
         If answer = vbNo Then
 
 
@@ -216,6 +211,11 @@ Public Class castellatedbeam
 
             Exit Sub
         End If
+
+        AxisMembers.SelectAll(1)
+        AxisMembers.DeleteMeshFromSelectedItems() ' cancella TUTTE le aree con mesh
+        AxisMembers.SelectAll(0)
+        AxisModel.Refresh()
 
         fAxApp.Visible = 1
 
@@ -293,8 +293,9 @@ ErrorHandler:
         Dim NumberOfProcess As Integer = 0
 
         For i As Integer = 0 To MyAxis.Length - 1
-            ' ProcessName has no file extension, so the names are compared without ".exe".
-            Nprocess = MyAxis(i).ProcessName
+            ' ProcessName has no file extension, so the names are compared without ".exe". Mono reads the name
+            ' live and throws for a process that has ended since GetProcesses; such a process is not counted.
+            Try : Nprocess = MyAxis(i).ProcessName : Catch ex As InvalidOperationException : Nprocess = "" : End Try
             If Nprocess = "AxisVM_x64" Or Nprocess = "AxisVM_x32" Then
                 NumberOfProcess = NumberOfProcess + 1
             End If
@@ -425,13 +426,13 @@ ErrorHandler:
         For N_of_sections = 0 To (UBound(arr_SelectedIds, 1) - 1) Step 1
             AxisLine = AxisLines.Item(arr_SelectedIds(N_of_sections + 1))
 
-            If AxisLine.LineType = ELineType.eltBeam Or AxisLine.LineType = ELineType.eltRib Then
+            If AxisLine.LineType = ELineType.ltBeam Or AxisLine.LineType = ELineType.ltRib Then
 
                 'controllo se è uno degli elementi ammessi per il programma (o beam e rib)
                 arraycheck(N_of_sections) = True
                 'controllo lo spessore dell'elemento
                 'prima se è una linea allora è un beam
-                If AxisLine.LineType = ELineType.eltBeam Then
+                If AxisLine.LineType = ELineType.ltBeam Then
                     i = AxisLine.GetBeamData(j, Section_Index, Section_Index2, PStart, PEnd)
 
                     If Not Section_Index = Section_Index2 Then
@@ -439,7 +440,7 @@ ErrorHandler:
                     End If
 
 
-                ElseIf AxisLine.LineType = ELineType.eltRib Then
+                ElseIf AxisLine.LineType = ELineType.ltRib Then
                     i = AxisLine.GetRibData(j, Section_Index, Section_Index2, PStart, PEnd)
                     If Not Section_Index = Section_Index2 Then
 
@@ -447,7 +448,7 @@ ErrorHandler:
                     End If
                 End If
 
-                SectionName = AxisCrossSections.Item(AxisCrossSections.IndexOfUID(AxisCrossSections.UID(Section_Index)))
+                SectionName = AxisCrossSections.Item(AxisCrossSections.get_IndexOfUID(AxisCrossSections.get_UID(Section_Index)))
                 ' Side effect: SectionProcess keeps the process of the last beam or rib
                 ' checked, and ChangeBeam uses it for every section it creates.
                 SectionProcess = SectionName.Process
@@ -562,11 +563,11 @@ ErrorHandler:
         While i <= UBound(SelectedLines)
             SelectedLinesInfo(i) = New LineInfo
             AxisLine = AxisLines.Item(SelectedLines(i))
-            If AxisLine.LineType = ELineType.eltBeam Then
+            If AxisLine.LineType = ELineType.ltBeam Then
                 tmpLineType = AxisLine.GetBeamData(tmpMatID, tmpCsUID, tmpCsUID2, tmpPStart, tmpPEnd)
-            ElseIf AxisLine.LineType = ELineType.eltRib Then
+            ElseIf AxisLine.LineType = ELineType.ltRib Then
                 tmpLineType = AxisLine.GetRibData(tmpMatID, tmpCsUID, tmpCsUID2, tmpPStart, tmpPEnd)
-            ElseIf AxisLine.LineType = ELineType.eltTruss Then
+            ElseIf AxisLine.LineType = ELineType.ltTruss Then
 
                 tmpLineType = AxisLine.GetTrussData(tmpMatID, tmpCsUID, tmpLineNonLinearity, tmpForceEccentricity)
             End If
@@ -582,11 +583,11 @@ ErrorHandler:
                 answer = MsgBox(msg, MsbStyle, MsbTitle)
                 Count = 1
             End If
-            SelectedLinesInfo(i).UID = AxisLines.UID(SelectedLines(i))
+            SelectedLinesInfo(i).UID = AxisLines.get_UID(SelectedLines(i))
             SelectedLinesInfo(i).MaterialID = tmpMatID
             ' tmpCsUID holds the section index written by GetBeamData or GetRibData; it is
             ' stored here as a UID.
-            SelectedLinesInfo(i).CrossSectionUID = AxisCrossSections.UID(tmpCsUID)
+            SelectedLinesInfo(i).CrossSectionUID = AxisCrossSections.get_UID(tmpCsUID)
 
             i = i + 1
         End While
@@ -1071,7 +1072,7 @@ ErrorHandler:
         Dim id As Long
         ' The stored UIDs are turned back into indexes here, after earlier lines may already
         ' have been split.
-        id = AxisCrossSections.IndexOfUID(SelectedLinesInfo(ArrayIndextoRead).CrossSectionUID)
+        id = AxisCrossSections.get_IndexOfUID(SelectedLinesInfo(ArrayIndextoRead).CrossSectionUID)
         Dim CrossSection1 As AxisVMCrossSection
         CrossSection1 = AxisCrossSections.Item(id)
         'acquisizione proprietà Materiale (Snervamento e modulo lineare elastico
@@ -1280,7 +1281,7 @@ ErrorHandler:
 
         Dim li As Integer
 
-        li = AxisLines.IndexOfUID(SelectedLinesInfo(ArrayIndextoRead).UID)
+        li = AxisLines.get_IndexOfUID(SelectedLinesInfo(ArrayIndextoRead).UID)
 
         AxisLine = AxisLines.Item(li)
 
@@ -1402,12 +1403,12 @@ ErrorHandler:
                 End If
                 L1 = AxisLines.Item(id_d1)
                 point_newlines = AxisLines.Item(id_d2)
-                If AxisLine.LineType = ELineType.eltBeam Then
+                If AxisLine.LineType = ELineType.ltBeam Then
                     ' A beam segment has its element removed and is defined again with this
                     ' segment's start and end section. Origin is passed for both end points.
                     Dim beam1unsplitted As Integer = L1.DeleteLineElement()
                     Dim error_id1 As Integer = L1.DefineAsBeam(SelectedLinesInfo(ArrayIndextoRead).MaterialID, ind_F_N(iz - 1, 0), ind_F_N(iz - 1, 1), Origin, Origin)
-                ElseIf AxisLine.LineType = ELineType.eltRib Then
+                ElseIf AxisLine.LineType = ELineType.ltRib Then
 
                     ' The rib's current end data PStart and PEnd are read from the segment
                     ' first, so that DefineAsRib can pass them back.
@@ -1421,10 +1422,10 @@ ErrorHandler:
         End While
         ' What is left after the last full cycle gets section (a) at both ends, matching the
         ' solid piece at the start.
-        If (point_newlines.LineType = ELineType.eltBeam) = True Then
+        If (point_newlines.LineType = ELineType.ltBeam) = True Then
             Dim error_id2 As Integer = point_newlines.DefineAsBeam(SelectedLinesInfo(ArrayIndextoRead).MaterialID, swissCustomIndex_0, swissCustomIndex_0, Origin, Origin)
 
-        ElseIf (AxisLine.LineType = ELineType.eltRib) Then
+        ElseIf (AxisLine.LineType = ELineType.ltRib) Then
             Dim result_rib_data As Integer = point_newlines.GetRibData(SelectedLinesInfo(ArrayIndextoRead).MaterialID, rib_cs_start, rib_cs_end, PStart, PEnd)
             Dim error_id2 As Integer = point_newlines.DefineAsRib(SelectedLinesInfo(ArrayIndextoRead).MaterialID, swissCustomIndex_0, swissCustomIndex_0, PStart, PEnd)
 
@@ -1502,7 +1503,7 @@ ErrorHandler:     'Fehler
         nresult = Polygon4.AddLine(PolygonLine1)
 
         PolygonLine2 = AxisObjectCreator.NewLine2d()
-        PolygonLine2.LineType = ELine2dType.edLine2dARC
+        PolygonLine2.LineType = ELine2dType.ltCircleArc
         PolygonLine2.SetCircleArcCenter(arc_center_left_top)
         PolygonLine2.SetLinePoints(PolygonPoint2, PolygonPoint3)
         nresult = Polygon4.AddLine(PolygonLine2)
@@ -1512,7 +1513,7 @@ ErrorHandler:     'Fehler
         nresult = Polygon4.AddLine(PolygonLine3)
 
         PolygonLine4 = AxisObjectCreator.NewLine2d()
-        PolygonLine4.LineType = ELine2dType.edLine2dARC
+        PolygonLine4.LineType = ELine2dType.ltCircleArc
         PolygonLine4.SetCircleArcCenter(arc_center_left_bott)
         PolygonLine4.SetLinePoints(PolygonPoint3bis, PolygonPoint2bis)
         nresult = Polygon4.AddLine(PolygonLine4)
@@ -1538,7 +1539,7 @@ ErrorHandler:     'Fehler
         nresult = Polygon4.AddLine(PolygonLine9)
 
         PolygonLine10 = AxisObjectCreator.NewLine2d()
-        PolygonLine10.LineType = ELine2dType.edLine2dARC
+        PolygonLine10.LineType = ELine2dType.ltCircleArc
         PolygonLine10.SetCircleArcCenter(arc_center_right_bott)
         PolygonLine10.SetLinePoints(PolygonPoint7bis, PolygonPoint6bis)
         nresult = Polygon4.AddLine(PolygonLine10)
@@ -1548,7 +1549,7 @@ ErrorHandler:     'Fehler
         nresult = Polygon4.AddLine(PolygonLine11)
 
         PolygonLine12 = AxisObjectCreator.NewLine2d()
-        PolygonLine12.LineType = ELine2dType.edLine2dARC
+        PolygonLine12.LineType = ELine2dType.ltCircleArc
         PolygonLine12.SetCircleArcCenter(arc_center_right_top)
         PolygonLine12.SetLinePoints(PolygonPoint6, PolygonPoint7)
         nresult = Polygon4.AddLine(PolygonLine12)
@@ -1628,7 +1629,7 @@ ErrorHandler:
         nresult = Polygon0.AddLine(PolygonLine1)
 
         PolygonLine2 = AxisObjectCreator.NewLine2d()
-        PolygonLine2.LineType = ELine2dType.edLine2dARC
+        PolygonLine2.LineType = ELine2dType.ltCircleArc
         PolygonLine2.SetCircleArcCenter(arc_center_left_top)
         PolygonLine2.SetLinePoints(PolygonPoint2, PolygonPoint3)
 
@@ -1648,7 +1649,7 @@ ErrorHandler:
 
 
         PolygonLine6 = AxisObjectCreator.NewLine2d()
-        PolygonLine6.LineType = ELine2dType.edLine2dARC
+        PolygonLine6.LineType = ELine2dType.ltCircleArc
         PolygonLine6.SetCircleArcCenter(arc_center_right_top)
         PolygonLine6.SetLinePoints(PolygonPoint6, PolygonPoint7)
         nresult = Polygon0.AddLine(PolygonLine6)
@@ -1705,7 +1706,7 @@ ErrorHandler:
         nresult = Polygon1.AddLine(PolygonLine4)
 
         PolygonLine5 = AxisObjectCreator.NewLine2d()
-        PolygonLine5.LineType = ELine2dType.edLine2dARC
+        PolygonLine5.LineType = ELine2dType.ltCircleArc
         PolygonLine5.SetCircleArcCenter(arc_center_right_bott)
         PolygonLine5.SetLinePoints(PolygonPoint7, PolygonPoint6)
         nresult = Polygon1.AddLine(PolygonLine5)
@@ -1725,7 +1726,7 @@ ErrorHandler:
         PolygonLine9 = AxisObjectCreator.NewLine2d()
 
 
-        PolygonLine9.LineType = ELine2dType.edLine2dARC
+        PolygonLine9.LineType = ELine2dType.ltCircleArc
         PolygonLine9.SetCircleArcCenter(arc_center_left_bott)
         PolygonLine9.SetLinePoints(PolygonPoint3, PolygonPoint2)
         nresult = Polygon1.AddLine(PolygonLine9)
@@ -1870,7 +1871,7 @@ ErrorHandler:
         nresult = Polygon2.AddLine(PolygonLine1)
 
         PolygonLine2 = AxisObjectCreator.NewLine2d()
-        PolygonLine2.LineType = ELine2dType.edLine2dARC
+        PolygonLine2.LineType = ELine2dType.ltCircleArc
         PolygonLine2.SetCircleArcCenter(arc_center_left_top)
         PolygonLine2.SetLinePoints(PolygonPoint2, PolygonPoint3)
 
@@ -1890,7 +1891,7 @@ ErrorHandler:
 
 
         PolygonLine6 = AxisObjectCreator.NewLine2d()
-        PolygonLine6.LineType = ELine2dType.edLine2dARC
+        PolygonLine6.LineType = ELine2dType.ltCircleArc
         PolygonLine6.SetCircleArcCenter(arc_center_right_top)
         PolygonLine6.SetLinePoints(PolygonPoint6, PolygonPoint7)
         nresult = Polygon2.AddLine(PolygonLine6)
@@ -1945,7 +1946,7 @@ ErrorHandler:
 
 
         PolygonLine5 = AxisObjectCreator.NewLine2d()
-        PolygonLine5.LineType = ELine2dType.edLine2dARC
+        PolygonLine5.LineType = ELine2dType.ltCircleArc
         PolygonLine5.SetCircleArcCenter(arc_center_right_bott)
         PolygonLine5.SetLinePoints(PolygonPoint7, PolygonPoint6)
 
@@ -1967,7 +1968,7 @@ ErrorHandler:
         nresult = Polygon3.AddLine(PolygonLine8)
         PolygonLine9 = AxisObjectCreator.NewLine2d()
 
-        PolygonLine9.LineType = ELine2dType.edLine2dARC
+        PolygonLine9.LineType = ELine2dType.ltCircleArc
         PolygonLine9.SetCircleArcCenter(arc_center_left_bott)
         PolygonLine9.SetLinePoints(PolygonPoint3, PolygonPoint2)
 
@@ -2083,8 +2084,8 @@ ErrorHandler:
         End If
 
         Path = fAxApp.FullExePath
-        ' Keeps everything before the last backslash, that is, the folder of the executable.
-        Path = Path.Substring(0, Path.LastIndexOf("\"))
+        ' Keeps everything before the last directory separator (a backslash on Windows), that is, the folder of the executable.
+        Path = Path.Substring(0, Path.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
         ' Only the first two characters of the version string are kept.
         AxisVMVersion = fAxApp.Version.Substring(0, 2)
@@ -2243,6 +2244,7 @@ ErrorHandler:
 
         On Error GoTo ErrorHandler
         UserResult = EUserResult.eurOK
+        initDisplay = AxisModel.Display
 
         SZS_names = get_Section_Names()
 
@@ -2511,22 +2513,22 @@ ErrorHandler:
                 Application.DoEvents()
 
                 AxisLine = AxisLines.Item(useful_linesid(i))
-                If AxisLine.LineType = ELineType.eltBeam Or AxisLine.LineType = ELineType.eltRib Then
+                If AxisLine.LineType = ELineType.ltBeam Or AxisLine.LineType = ELineType.ltRib Then
 
                     'Berechnung in Profilnumer Ändern
 
                     Application.DoEvents()
 
                     'Acquisisce cosa è definito sotto
-                    If AxisLine.LineType = ELineType.eltBeam Then
+                    If AxisLine.LineType = ELineType.ltBeam Then
                         ' sid receives the material index and is passed back unchanged to
                         ' DefineAsBeam or DefineAsRib.
                         resulting_unsvd = AxisLine.GetBeamData(sid, lSectionIndex, eid, Pstart, Pend)
-                    ElseIf AxisLine.LineType = ELineType.eltRib Then
+                    ElseIf AxisLine.LineType = ELineType.ltRib Then
                         resulting_unsvd = AxisLine.GetRibData(sid, lSectionIndex, eid, Pstart, Pend)
                     End If
 
-                    CrossSection = AxisCrossSections.Item(AxisCrossSections.IndexOfUID(AxisCrossSections.UID(lSectionIndex)))
+                    CrossSection = AxisCrossSections.Item(AxisCrossSections.get_IndexOfUID(AxisCrossSections.get_UID(lSectionIndex)))
 
                     'Abfangen, ob Wabenträger bereits erstellt wurde
                     CrossSectionName = CrossSection.Name
@@ -2542,7 +2544,7 @@ ErrorHandler:
                     ElseIf CrossSection.Name.Substring(0, 2) = "HE" And CrossSection.Name.Length > 9 Then
                         CrossSectionName = CrossSection.Name.Remove(9)
                     ElseIf CrossSection.Name.Substring(0, 3) = "IPE" And CrossSection.Name.Length > 7 Then
-                        CrossSectionName = CrossSection.Name.Remove(8)
+                        CrossSectionName = CrossSection.Name.Remove(7)
 
                     End If
 
@@ -2554,12 +2556,12 @@ ErrorHandler:
 
                     End If
 
-                    If (AxisLine.LineType = ELineType.eltBeam) = True Then
+                    If (AxisLine.LineType = ELineType.ltBeam) = True Then
                         AxisLine.DeleteLineElement()
 
                         resulting_unsvd = AxisLine.DefineAsBeam(sid, lSectionIndex, lSectionIndex, Pstart, Pend)
 
-                    ElseIf AxisLine.LineType = ELineType.eltRib Then
+                    ElseIf AxisLine.LineType = ELineType.ltRib Then
                         AxisLine.DeleteLineElement()
 
 
