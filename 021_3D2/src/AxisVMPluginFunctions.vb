@@ -49,6 +49,23 @@ Public Class AxisVMPluginFunctions
         Return 1
     End Function
 
+    Public Function MenuItemClick_v2(ByVal iAxisVMApp As AxisVM.AxisVMApplicationClass) As Integer Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.MenuItemClick_v2
+        Dim f As New frm3Dto2D
+        f.AxApp = iAxisVMApp
+        f.Setup()
+        Do Until f.UserResult = eUserResult.eurOK Or f.UserResult = eUserResult.eurCancel Or f.IsDisposed
+            f.ShowDialog()
+            If f.UserResult = eUserResult.eurSelect Then
+                f.AxModel.StartModalSelection("", AxisVM.ELongBoolean.lbTrue, ChrW(17))
+                f.UserResult = eUserResult.eurAfterSelect
+            End If
+        Loop
+        f.Dispose()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Return 0
+    End Function
+
     Public Sub InitPlugin(ByVal iAxisVMApp As AxisVM.AxisVMApplicationClass) Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.InitPlugin
 
 
@@ -65,11 +82,11 @@ Public Class AxisVMPluginFunctions
     ''' </summary>
     Public Function GetTranslatedMenuItemText(ByVal PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
         Select Case PrgLang
-            Case AxisVM.ELanguage.L_FRENCH
+            Case AxisVM.ELanguage.lngFrench
                 Return "3D2"
-            Case AxisVM.ELanguage.L_SPANISH
+            Case AxisVM.ELanguage.lngSpanish
                 Return "3D2"
-            Case AxisVM.ELanguage.L_GERMAN
+            Case AxisVM.ELanguage.lngGerman
                 Return "3D2"
             Case Else
                 Return "3D2"

@@ -46,7 +46,7 @@ Partial Public Class frm3Dto2D
         If Me.cbExportLoads.Checked Then
             ' With no linear static result cases, OK turns off both load options and the export
             ' continues. Cancel aborts it.
-            If AxResults.ResultCaseCount(EAnalysisType.atLinearStatic) <= 0 Then
+            If AxResults.get_ResultCaseCount(EAnalysisType.atLinearStatic) <= 0 Then
                 Dim ret1 = MsgBox(My.Resources.ResourceManager.GetString("str_keine_Ergebnisse" & ResourceEnding), vbOKCancel)
                 If ret1 = MsgBoxResult.Ok Then
                     Me.cbExportLoads.Checked = False

@@ -55,7 +55,7 @@ Partial Public Class frm3Dto2D
         Loop
 
 
-        If AxModel.NeedsSaving = ELongBoolean.TRUE Then bwReadInfo.RunWorkerAsync()
+        If AxModel.NeedsSaving = ELongBoolean.lbTrue Then bwReadInfo.RunWorkerAsync()
 
 
         ' Waits for the worker while keeping the form responsive, so the steps below never overlap
@@ -74,12 +74,12 @@ Partial Public Class frm3Dto2D
             Application.DoEvents()
             If BolCancelClicked Then GoTo ErrorHandler
 102:
-            UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Preparing_Domain" & ResourceEnding) & " " & AxDomains.UID(DomainSelected(intSelectedDomains)))
+            UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Preparing_Domain" & ResourceEnding) & " " & AxDomains.get_UID(DomainSelected(intSelectedDomains)))
             ' Only positive ids are prepared, and a domain is only queued when PrepareDomain
             ' returns something.
             If DomainSelected(intSelectedDomains) > 0 Then
 103:
-                Dim newDomain As MyDomain = PrepareDomain(AxDomains.UID(DomainSelected(intSelectedDomains)))
+                Dim newDomain As MyDomain = PrepareDomain(AxDomains.get_UID(DomainSelected(intSelectedDomains)))
                 If Not IsNothing(newDomain) Then DomainsToExport.Add(newDomain)
             End If
         Next
@@ -117,7 +117,7 @@ Partial Public Class frm3Dto2D
         Next
 
         ' Clears the selection so the later domain and node selections start from a known state.
-        AxModel.SelectAll(ELongBoolean.FALSE)
+        AxModel.SelectAll(ELongBoolean.lbFalse)
         AxModel.Refresh()
 
 
@@ -196,7 +196,7 @@ Partial Public Class frm3Dto2D
 
                 ' The code treats a True result as a successful save. On False, the dialog loop
                 ' below takes over.
-                BolDidntSave = AxModel.SaveToFile(SavedModelName & ".axs", ELongBoolean.TRUE)
+                BolDidntSave = AxModel.SaveToFile(SavedModelName & ".axs", ELongBoolean.lbTrue)
 
                 If Not BolDidntSave Then
                     MsgBox(My.Resources.ResourceManager.GetString("str_Error_saving_model" & ResourceEnding))
@@ -219,7 +219,7 @@ Partial Public Class frm3Dto2D
                 Do While Result <> DialogResult.OK
                     Result = DialogOFN.ShowDialog()
                     If Result = DialogResult.OK Then
-                        BolDidntSave = AxModel.SaveToFile(DialogOFN.FileName, AxisVM.ELongBoolean.TRUE)
+                        BolDidntSave = AxModel.SaveToFile(DialogOFN.FileName, AxisVM.ELongBoolean.lbTrue)
                     End If
                 Loop
                 If Not BolDidntSave Then
@@ -229,7 +229,7 @@ Partial Public Class frm3Dto2D
             Loop
 
 20:
-            AxApp.Visible = ELongBoolean.FALSE
+            AxApp.Visible = ELongBoolean.lbFalse
 
             ModifySavedCopyOfModel(DomainsToExport, thisDomainGroup)
 
@@ -238,28 +238,28 @@ Partial Public Class frm3Dto2D
             'we end up with only relevant domains being alone on the model
 23:
             ' Selects every domain, unselects the ones in this group, and deletes the rest.
-            AxDomains.SelectAllOthers(ELongBoolean.TRUE)
-            AxDomains.SelectAllSlabs(ELongBoolean.TRUE)
-            AxDomains.SelectAllWalls(ELongBoolean.TRUE)
+            AxDomains.SelectAllOthers(ELongBoolean.lbTrue)
+            AxDomains.SelectAllSlabs(ELongBoolean.lbTrue)
+            AxDomains.SelectAllWalls(ELongBoolean.lbTrue)
 
 24:
             ' Domain indexes run from 1 to Count.
             For intnewCount = 1 To AxDomains.Count
                 For ID = 0 To thisDomainGroup.DomainsExpIds.Count - 1
-                    If AxDomains.UID(intnewCount) = DomainsToExport(thisDomainGroup.DomainsExpIds.Item(ID)).DomainUID Then
-                        AxDomains.Selected(intnewCount) = False
+                    If AxDomains.get_UID(intnewCount) = DomainsToExport(thisDomainGroup.DomainsExpIds.Item(ID)).DomainUID Then
+                        AxDomains.set_Selected(intnewCount, ELongBoolean.lbFalse)
                     End If
                 Next
             Next
 
             AxDomains.DeleteSelected()
 
-            AxApp.MainFormTab = EMainFormTab.MAIN_FORM_TAB_GENERAL
+            AxApp.MainFormTab = EMainFormTab.mftGeometry
 22:
             UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Cleaning_up_model" & ResourceEnding))
             ' Saves after the domains are deleted and before the nodes are cleaned.
-            BolDidntSave = AxModel.SaveToFile(AxModel.FileName)
-            AxApp.MainFormTab = EMainFormTab.MAIN_FORM_TAB_FE
+            BolDidntSave = AxModel.SaveToFile(AxModel.FileName, ELongBoolean.lbTrue)
+            AxApp.MainFormTab = EMainFormTab.mftElements
             AxModel.BeginUpdate()
 
             ' step 4: delete all loose nodes left, these nodes are not contained in the domains to keep
@@ -268,14 +268,14 @@ Partial Public Class frm3Dto2D
 25:
             ' Every node starts selected. Only nodes in ListofNodes that lie within 0.001 of the
             ' group level are unselected, so all other nodes are deleted.
-            AxNodes.SelectAll(AxisVM.ELongBoolean.TRUE)
+            AxNodes.SelectAll(AxisVM.ELongBoolean.lbTrue)
 
             For Each Node4Del In ListofNodes.Values
-                Debug.Print("UID = " & Node4Del.NodeUID & " ID = " & AxNodes.IndexOfUID(Node4Del.NodeUID) & ", X " & Node4Del.NodeX & ", Y " & Node4Del.NodeY & ", Z " & Node4Del.NodeZ)
+                Debug.Print("UID = " & Node4Del.NodeUID & " ID = " & AxNodes.get_IndexOfUID(Node4Del.NodeUID) & ", X " & Node4Del.NodeX & ", Y " & Node4Del.NodeY & ", Z " & Node4Del.NodeZ)
 
                 If Math.Abs(Node4Del.NodeZ - thisDomainGroup.Level) < 0.001 Then
                     Debug.Print("Not Deleted")
-                    AxNodes.Selected(AxNodes.IndexOfUID(Node4Del.NodeUID)) = False
+                    AxNodes.set_Selected(AxNodes.get_IndexOfUID(Node4Del.NodeUID), ELongBoolean.lbFalse)
                 End If
             Next
 
@@ -295,7 +295,7 @@ Partial Public Class frm3Dto2D
             ' re-checks the case that moved into the freed index. For example, if cases 2 and 3
             ' are seismic, deleting 2 moves 3 to 2, which is tested next.
             Do While i <= AxLoadCases.Count
-                If AxLoadCases.LoadCaseType(i) = ELoadCaseType.LC_TYPE_SEISMIC Then
+                If AxLoadCases.get_LoadCaseType(i) = ELoadCaseType.lctSeismic Then
                     If bolContinueEraseLoad Then
                         MsgBox(My.Resources.ResourceManager.GetString("str_seismicLoad" & ResourceEnding), MsgBoxStyle.Information)
                         bolContinueEraseLoad = False
@@ -310,7 +310,7 @@ Partial Public Class frm3Dto2D
             AxModel.EndUpdate()
 
             AxModel.Refresh()
-            AxModel.SaveToFile(AxModel.FileName)
+            AxModel.SaveToFile(AxModel.FileName, ELongBoolean.lbTrue)
 
             ' A cancel is only seen after the current group has been saved.
             If BolCancelClicked Then GoTo ErrorHandler
@@ -325,7 +325,7 @@ Partial Public Class frm3Dto2D
         ' Leaves the application showing the original model rather than the last reduced copy.
         AxModel.LoadFromFile(OriginalFileName)
 
-        AxApp.Visible = ELongBoolean.TRUE
+        AxApp.Visible = ELongBoolean.lbTrue
 
         If cbOpenFolder.Checked Then Process.Start(tbDirectory.Text)
 
@@ -369,7 +369,7 @@ ErrorHandler:
     Public Sub CloseApp()
         ' Each object is checked for Nothing because this also runs from the error path.
         If AxModel IsNot Nothing Then AxModel.LoadFromFile(OriginalFileName)
-        If AxApp IsNot Nothing Then AxApp.Visible = ELongBoolean.TRUE
+        If AxApp IsNot Nothing Then AxApp.Visible = ELongBoolean.lbTrue
         Cursor = Cursors.Default
         UserResult = eUserResult.eurCancel
         Me.Close()

@@ -22,7 +22,7 @@ Partial Public Class frm3Dto2D
         ' UIDs are collected before any case is added. Otherwise the cases added inside the loop
         ' would raise Count and be copied again.
         For LCNew = 1 To AxLoadCases.Count
-            ExistingLoadCases.Add(AxLoadCases.UID(LCNew))
+            ExistingLoadCases.Add(AxLoadCases.get_UID(LCNew))
         Next
 
         Dim lCaseIndex As Integer
@@ -33,36 +33,36 @@ Partial Public Class frm3Dto2D
             If cbNewLoadCases.Checked = True Then
                 Dim lroup As Integer
 
-                lCaseIndex = AxLoadCases.IndexOfUID(lCaseUID)
+                lCaseIndex = AxLoadCases.get_IndexOfUID(lCaseUID)
 
-                If AxLoadCases.GroupID(lCaseIndex) > 0 Then
-                    lroup = AxLoadCases.GroupID(lCaseIndex)
+                If AxLoadCases.get_GroupID(lCaseIndex) > 0 Then
+                    lroup = AxLoadCases.get_GroupID(lCaseIndex)
                     ' Cases in a group other than permanent, prestress or fatigue are copied
                     ' without a group, as permanent cases. The German note above gives the reason:
                     ' conflicts with temperature and self-weight groups.
-                    If AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.eLoad_GT_Permanent _
-                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.eLoad_GT_Prestress _
-                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.eLoad_GT_Fatigue Then
-                        lNewLCIndex = AxLoadCases.Add("3D2_" & AxLoadCases.Name(lCaseIndex), ELoadCaseType.eLoadCase_Permanent)
+                    If AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtPermanent _
+                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtPrestress _
+                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtFatigue Then
+                        lNewLCIndex = AxLoadCases.Add("3D2_" & AxLoadCases.get_Name(lCaseIndex), ELoadCaseType.lctStandard)
                     Else
                         ' Ground acceleration cases keep their group but become permanent cases.
                         ' All others in these groups keep their type and group.
-                        If AxLoadCases.LoadCaseType(lCaseIndex) <> ELoadCaseType.eLoadCase_GroundAcceleration Then
-                            lNewLCIndex = AxLoadCases.AddWithGroup("3D2_" & AxLoadCases.Name(lCaseIndex),
-                                        AxLoadCases.LoadCaseType(lCaseIndex), AxLoadCases.GroupID(lCaseIndex))
+                        If AxLoadCases.get_LoadCaseType(lCaseIndex) <> ELoadCaseType.lctDynamic Then
+                            lNewLCIndex = AxLoadCases.AddWithGroup("3D2_" & AxLoadCases.get_Name(lCaseIndex),
+                                        AxLoadCases.get_LoadCaseType(lCaseIndex), AxLoadCases.get_GroupID(lCaseIndex))
                         Else
-                            lNewLCIndex = AxLoadCases.AddWithGroup("3D2_" & AxLoadCases.Name(lCaseIndex),
-                                        ELoadCaseType.eLoadCase_Permanent, AxLoadCases.GroupID(lCaseIndex))
+                            lNewLCIndex = AxLoadCases.AddWithGroup("3D2_" & AxLoadCases.get_Name(lCaseIndex),
+                                        ELoadCaseType.lctStandard, AxLoadCases.get_GroupID(lCaseIndex))
                         End If
                     End If
                 Else
                     ' Cases without a group (GroupID 0 or less) are copied as permanent cases
                     ' without a group.
-                    lNewLCIndex = AxLoadCases.Add("3D2_" & AxLoadCases.Name(lCaseIndex), ELoadCaseType.eLoadCase_Permanent)
+                    lNewLCIndex = AxLoadCases.Add("3D2_" & AxLoadCases.get_Name(lCaseIndex), ELoadCaseType.lctStandard)
                 End If
                 ' The map holds UIDs, and loads convert them back with IndexOfUID when they are
                 ' created.
-                lCaseExpPair.Add(lCaseUID, AxLoadCases.UID(lNewLCIndex))
+                lCaseExpPair.Add(lCaseUID, AxLoadCases.get_UID(lNewLCIndex))
             Else
                 ' Without copies, each case maps to itself, so the loads go into the original
                 ' cases.
@@ -73,11 +73,11 @@ Partial Public Class frm3Dto2D
         ' One constant spring set with K = 10 in all six directions is shared by every nodal
         ' support made in this call. Each call adds another "baseStiffnesses" entry.
         Dim lSpringParams As New RSpringParam_V161
-        lSpringParams.SpringType = ESpringParType.eSpring_Constant
-        lSpringParams.DOFType = ESpringParDOFType.eSpring_All
+        lSpringParams.SpringType = ESpringParType.sptNodal
+        lSpringParams.DOFType = ESpringParDOFType.spdoftAll
         lSpringParams.K = 10
         lSpringParams.KVib = 10
-        lSpringParams.DampingType = ESpringParDampingType.eSpringDampValid
+        lSpringParams.DampingType = ESpringParDampingType.spdtKelvin
         lSpringParams.C = 1.0#
         Dim lSpringUID As Integer = AxModel.SpringParams.Add_V161("baseStiffnesses", lSpringParams)
 
@@ -101,7 +101,7 @@ Partial Public Class frm3Dto2D
                     lNodalSupport.SpringParamIndexes.yy = lSpringUID
                     lNodalSupport.SpringParamIndexes.zz = lSpringUID
                     Dim lRefDXD2 As New RReference
-                    lRefDXD2.ReferenceType = EReferenceType.eRefLocalSystem
+                    lRefDXD2.ReferenceType = EReferenceType.rtVector
                     Dim lRDXD2 As New RRefData
                     lRDXD2.Vector = New RRefVector
                     lRDXD2.Vector.P1.x = 0.0#
@@ -115,7 +115,7 @@ Partial Public Class frm3Dto2D
                     lRefDXD2.ReferenceData = lRDXD2
 
                     Dim lRefDYD2 As New RReference
-                    lRefDYD2.ReferenceType = EReferenceType.eRefLocalSystem
+                    lRefDYD2.ReferenceType = EReferenceType.rtVector
                     Dim lRDYD2 As New RRefData
                     lRDYD2.Vector = New RRefVector
                     lRDYD2.Vector.P1 = New RPoint3d
@@ -138,7 +138,7 @@ Partial Public Class frm3Dto2D
                     Dim Ref1UID As Integer = AxModel.References.Add(lRefDXD2)
                     Dim Ref2UID As Integer = AxModel.References.Add(lRefDYD2)
 
-                    Dim IDexp As Integer = AxNodes.IndexOfUID(lColumn.NodeUID)
+                    Dim IDexp As Integer = AxNodes.get_IndexOfUID(lColumn.NodeUID)
                     Dim lNodalSupportUID As Integer = AxNodalSupports.AddNodalLocal_V153(lNodalSupport, IDexp, Ref1UID, Ref2UID)
 
                     Dim lNodalStiff As RNodalSupportStiffParams
@@ -204,13 +204,13 @@ Partial Public Class frm3Dto2D
 107:
                         Dim loadD As RLoadDomainConcentrated
                         ' The API takes indexes, so UIDs are converted at each use.
-                        loadD.DomainId = AxDomains.IndexOfUID(lDom.DomainUID)
+                        loadD.DomainId = AxDomains.get_IndexOfUID(lDom.DomainUID)
 108:
                         ' Only Fz is set, so each column load becomes a single vertical force at
                         ' the column node in global coordinates.
                         loadD.Fz = lLoad.SLoadIntensity
 109:
-                        loadD.LoadCaseId = AxLoadCases.IndexOfUID(lCaseExpPair(lLoad.LoadCaseUID))
+                        loadD.LoadCaseId = AxLoadCases.get_IndexOfUID(lCaseExpPair(lLoad.LoadCaseUID))
 110:
                         loadD.x = lColumn.NodeCoord.x
 111:
@@ -218,7 +218,7 @@ Partial Public Class frm3Dto2D
 112:
                         loadD.z = lColumn.NodeCoord.z
 113:
-                        loadD.SystemGLR = ESystem.eGlobal
+                        loadD.SystemGLR = ESystem.sysGlobal
                         AxLoads.AddDomainConcentrated(loadD)
                     Next
 
@@ -253,7 +253,7 @@ Partial Public Class frm3Dto2D
                     Dim lIndex, lIndexEx As Integer
                     Dim lAxLineSup As AxisVMLineSupport
                     Dim lM As AxisVMMember = Nothing
-                    lIndexEx = AxMembers.IndexOfUID(lDom.WallsAsSupport(lWa).MemberUID)
+                    lIndexEx = AxMembers.get_IndexOfUID(lDom.WallsAsSupport(lWa).MemberUID)
 
                     'check that the member exists
                     If Not AllAxMembers.TryGetValue(lDom.WallsAsSupport(lWa).MemberUID, lM) _
@@ -265,14 +265,14 @@ Partial Public Class frm3Dto2D
                     ' LinesOfMember stays Nothing and the For Each below raises an error that ends
                     ' in Fehler.
                     Dim bollines As Boolean = LineUIDsOfMembers.TryGetValue(lDom.WallsAsSupport(lWa).MemberUID, LinesOfMember)
-                    Dim DomainIndexEx As Integer = AxDomains.IndexOfUID(lDom.DomainUID)
+                    Dim DomainIndexEx As Integer = AxDomains.get_IndexOfUID(lDom.DomainUID)
 
 24:
                     'Loop through all Lines In member
                     Dim iLiUid As Integer
                     For Each iLiUid In LinesOfMember
                         'generate line support at line coord in extended model
-                        lIndex = AxLineSupports.AddEdgeRelative(lStiff, Nothing, Nothing, AxLines.IndexOfUID(iLiUid), 0, 0, AxDomains.IndexOfUID(lDom.DomainUID), 0)
+                        lIndex = AxLineSupports.AddEdgeRelative(lStiff, Nothing, Nothing, AxLines.get_IndexOfUID(iLiUid), 0, 0, AxDomains.get_IndexOfUID(lDom.DomainUID), 0)
                         If lIndex > 0 Then
 
                             lAxLineSup = AxLineSupports.Item(lIndex)
@@ -343,7 +343,7 @@ Partial Public Class frm3Dto2D
 39:
                         lLine = AxObjectCreator.NewLines3d()
 40:
-                        lLinePoints.LineType = ELine3dType.eL3d_PolyLine
+                        lLinePoints.LineType = ELine3dType.ltStraightLine3d
 41:
                         lLinePoints.P1 = lLoad.SNode
 42:
@@ -365,9 +365,9 @@ Partial Public Class frm3Dto2D
                         ' lLoadPar is declared inside the loop without New, so in VB it keeps its
                         ' values from the previous load. That is why px, py and pm are reset below
                         ' and pz is set on every path.
-                        lLoadPar.DistributionType = EDistributionType.eDistributionConstant
+                        lLoadPar.DistributionType = EDistributionType.dtGlobal
 47:
-                        lLoadPar.LoadCaseId = AxLoadCases.IndexOfUID(lCaseExpPair(lLoad.LoadCaseUID))
+                        lLoadPar.LoadCaseId = AxLoadCases.get_IndexOfUID(lCaseExpPair(lLoad.LoadCaseUID))
 
 50:
 51:

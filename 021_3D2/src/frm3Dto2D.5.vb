@@ -60,7 +60,7 @@ Partial Public Class frm3Dto2D
 19:                 If myLoads.SLoadIntensity >= 0 And myLoads.ELoadIntensity >= 0 And myLoadsNew.SLoadIntensity < 0 Or myLoads.SLoadIntensity <= 0 And myLoads.ELoadIntensity <= 0 And myLoadsNew.SLoadIntensity > 0 Then
 20:                     LLinesNew.Add(myLoadsNew)
                         ' On a sign change the finished group is emitted and the candidate seeds
-                        ' the next one. The candidate stays in LLines.
+                        ' the next one. The candidate leaves LLines, as a merged load does.
                         myLoadsNew = New myLoads
                         ' Load case and group come from the seed, and the merge test looks only at
                         ' positions and signs.
@@ -74,6 +74,7 @@ Partial Public Class frm3Dto2D
                         LoadTot = (LLines(i).SLoadIntensity + LLines(i).ELoadIntensity) / 2 * LTot
                         myLoadsNew.SLoadIntensity = LoadTot / LTot
                         myLoadsNew.ELoadIntensity = LoadTot / LTot
+                        LLines.RemoveAt(i) : i -= 1
                     Else
                         ' The group's matched endpoint moves to the candidate's far end. Only x
                         ' and y change, so z keeps the seed's value.
@@ -99,6 +100,7 @@ Partial Public Class frm3Dto2D
                         LoadTot = (LLines(i).SLoadIntensity + LLines(i).ELoadIntensity) / 2 * LTot
                         myLoadsNew.SLoadIntensity = LoadTot / LTot
                         myLoadsNew.ELoadIntensity = LoadTot / LTot
+                        LLines.RemoveAt(i) : i -= 1
                     Else
                         myLoadsNew.ENode.x = myLoads.ENode.x
                         myLoadsNew.ENode.y = myLoads.ENode.y
@@ -118,6 +120,7 @@ Partial Public Class frm3Dto2D
                         LoadTot = (LLines(i).SLoadIntensity + LLines(i).ELoadIntensity) / 2 * LTot
                         myLoadsNew.SLoadIntensity = LoadTot / LTot
                         myLoadsNew.ELoadIntensity = LoadTot / LTot
+                        LLines.RemoveAt(i) : i -= 1
                     Else
                         myLoadsNew.SNode.x = myLoads.SNode.x
                         myLoadsNew.SNode.y = myLoads.SNode.y
@@ -137,6 +140,7 @@ Partial Public Class frm3Dto2D
                         LoadTot = (LLines(i).SLoadIntensity + LLines(i).ELoadIntensity) / 2 * LTot
                         myLoadsNew.SLoadIntensity = LoadTot / LTot
                         myLoadsNew.ELoadIntensity = LoadTot / LTot
+                        LLines.RemoveAt(i) : i -= 1
                     Else
                         myLoadsNew.ENode.x = myLoads.SNode.x
                         myLoadsNew.ENode.y = myLoads.SNode.y
@@ -169,9 +173,9 @@ error_handler:
     End Function
 
     Private Sub frm3Dto2D_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Only a user close without an OK result counts as a cancel. Other close reasons and OK
-        ' closes keep the COM references.
-        If e.CloseReason = CloseReason.UserClosing And UserResult <> eUserResult.eurOk Then
+        ' Only a user close without an OK or select result counts as a cancel. Other close reasons,
+        ' OK closes and closes for a selection keep the COM references.
+        If e.CloseReason = CloseReason.UserClosing And UserResult <> eUserResult.eurOk And UserResult <> eUserResult.eurSelect Then
             UserResult = eUserResult.eurCancel
             DisconnectAxisVMVariables()
             If bwReadInfo IsNot Nothing Then
@@ -213,7 +217,7 @@ error_handler:
                                                                                                        Dongle,
                                                                                                        _directory & "\Plugins\",
                                                                                                        True,
-                                                                                                       Regex.Replace(ResourceEnding, "[^a-zA-Z ]", "")) = EUpdaterResult.Restart Then
+                                                                                                       Regex.Replace(ResourceEnding, "[^a-zA-Z ]", "")) = EUpdaterResult.urUpdate Then
             Close()
             Return
         End If
@@ -224,6 +228,7 @@ error_handler:
             frm.ShowDialog()
             frm.Dispose()
             Me.Close()
+            Return
         End If
 
         ' The selection is cleared before and after the domain check, so the count reflects only
@@ -342,18 +347,14 @@ error_handler:
         AxSurfaces = AxModel.Surfaces
         AxDomains = AxModel.Domains
         AxMembers = AxModel.Members
-        If AxSettings.ProgramLanguage = ELanguage.eWGerman Then
+        If AxSettings.ProgramLanguage = ELanguage.lngGerman Then
             cbSprache.SelectedIndex = 0
-        ElseIf AxSettings.ProgramLanguage = ELanguage.eWEnglish Then
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngEnglish Then
+            cbSprache.SelectedIndex = 2
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngFrench Then
             cbSprache.SelectedIndex = 1
-        ElseIf AxSettings.ProgramLanguage = ELanguage.eWFrench Then
-            cbSprache.SelectedIndex = 3
-        ElseIf AxSettings.ProgramLanguage = ELanguage.eWHungarian Then
-            cbSprache.SelectedIndex = 4
-        ElseIf AxSettings.ProgramLanguage = ELanguage.eWItalian Then
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngHungarian Then
             cbSprache.SelectedIndex = 5
-        ElseIf AxSettings.ProgramLanguage = ELanguage.eWTurkish Then
-            cbSprache.SelectedIndex = 6
         Else
             ' Index 2 is the fallback for any language not listed. The indices follow the item
             ' order in cbSprache.

@@ -40,7 +40,7 @@ Partial Public Class frm3Dto2D
 
                 UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Reading_domain_contour" & ResourceEnding))
 
-                Dim aluid = AxLines.UID(ln)
+                Dim aluid = AxLines.get_UID(ln)
 
                 If (AllUsedAxLines.TryGetValue(aluid, al) = False) Then
 
@@ -73,7 +73,7 @@ Partial Public Class frm3Dto2D
             ' The slab level is the Z of the first contour node, so the slab is taken to be
             ' horizontal. An empty contour makes plist(0) throw, and that lands in the Catch
             ' below.
-            If (ListofNodes.TryGetValue(AxNodes.UID(plist(0)), mn2) = False) Then Throw New Exception("Node not found !")
+            If (ListofNodes.TryGetValue(AxNodes.get_UID(plist(0)), mn2) = False) Then Throw New Exception("Node not found !")
             ds.LevelZ = mn2.NodeZ
 
             Dim mc As MyChecks = Nothing
@@ -152,7 +152,7 @@ Partial Public Class frm3Dto2D
                     Dim r2 As RReleases
 38:                 mm.GetEndReleases(r2)
 39:
-                    If (mm.IsColumn = ELongBoolean.__True) Then
+                    If (mm.IsColumn = ELongBoolean.lbTrue) Then
 
                         'outdir, top ,down for the convention
                         Dim inodes As New List(Of Integer)
@@ -229,7 +229,7 @@ Partial Public Class frm3Dto2D
                                 ' fields and the end releases to the Below fields; otherwise the
                                 ' mapping is swapped. Only rigid releases are written, and other
                                 ' types leave the fields at their defaults.
-                                If (mm.StartNode = AxNodes.IndexOfUID(pn.NodeUID)) Then
+                                If (mm.StartNode = AxNodes.get_IndexOfUID(pn.NodeUID)) Then
 65:                                 If (r1.xx.ReleaseType = EReleaseType.rtRigid) Then
 
                                         'local releases
@@ -308,11 +308,11 @@ Partial Public Class frm3Dto2D
 
 94:                             mLoad.Loads = New List(Of myLoads)
 
-                                Dim mm_indx As Integer = AxMembers.IndexOfUID(pn.ConMembersUIDS(i))
+                                Dim mm_indx As Integer = AxMembers.get_IndexOfUID(pn.ConMembersUIDS(i))
                                 ' The arrays are sized to the member's static section count with a
                                 ' lower bound of 1, matching the 1-based indexing of the force
                                 ' values below.
-                                Dim uindexes() As Integer = New Integer() {AxMembers(mm_indx).SectionsCount(EAnalysisType.atStaticAnalysis)}
+                                Dim uindexes() As Integer = New Integer() {AxMembers(mm_indx).get_SectionsCount(EAnalysisType.atLinearStatic)}
                                 Dim uindexes2() As Integer = New Integer() {1}
 95:
                                 Dim forcevals As Array = Array.CreateInstance(GetType(RLineForceValues), uindexes, uindexes2)
@@ -329,16 +329,16 @@ Partial Public Class frm3Dto2D
                                     ' no upper bound above 0 adds nothing to Loads. Otherwise Nx
                                     ' is taken at the first section when the slab node is the
                                     ' start node, and at the last section when it is the end node.
-                                    Dim mcount As Integer = AxForces.GetMemberForcesByLoadCaseId(mm_indx, i2, 0, EAnalysisType.atStaticAnalysis, forcevals, forcevals3)
+                                    Dim mcount As Integer = AxForces.GetMemberForcesByLoadCaseId(mm_indx, i2, 0, EAnalysisType.atLinearStatic, forcevals, forcevals3)
 
                                     'Statics
                                     If (UBound(forcevals, 1) > 0) Then
-101:                                    If (mm.StartNode = AxNodes.IndexOfUID(pn.NodeUID)) Then
-102:                                        lds.LoadCaseUID = AxLoadCases.UID(i2)
+101:                                    If (mm.StartNode = AxNodes.get_IndexOfUID(pn.NodeUID)) Then
+102:                                        lds.LoadCaseUID = AxLoadCases.get_UID(i2)
 103:                                        lds.SLoadIntensity = forcevals(1).lfvNx
 104:
                                         Else
-106:                                        lds.LoadCaseUID = AxLoadCases.UID(i2)
+106:                                        lds.LoadCaseUID = AxLoadCases.get_UID(i2)
 107:                                        lds.SLoadIntensity = forcevals(UBound(forcevals, 1)).lfvNx
 108:
                                         End If
@@ -391,7 +391,7 @@ Partial Public Class frm3Dto2D
 
                     ' Only wall domains act as supports or loads, so other slab domains touching
                     ' the node are skipped.
-                    If (ldm2.IsWall() = ELongBoolean.__False) Then Continue For
+                    If (ldm2.IsWall() = ELongBoolean.lbFalse) Then Continue For
 
                     Dim ldln = New List(Of Integer)
 
@@ -401,8 +401,8 @@ Partial Public Class frm3Dto2D
 
                         ' Contour lines are mapped to their members, and only lines whose member
                         ' index is positive are kept. Each member is listed once.
-                        Dim uid = AxMembers.IndexOfUID(MemberUIDofLineUID(AxLines.UID(ln2)))
-                        Dim muid = MemberUIDofLineUID(AxLines.UID(ln2))
+                        Dim uid = AxMembers.get_IndexOfUID(MemberUIDofLineUID(AxLines.get_UID(ln2)))
+                        Dim muid = MemberUIDofLineUID(AxLines.get_UID(ln2))
 
                         If (uid > 0) Then
 
@@ -460,8 +460,8 @@ Partial Public Class frm3Dto2D
                                 Dim pn1 As myNode = Nothing
                                 Dim pn2 As myNode = Nothing
 
-                                If (ListofNodes.TryGetValue(AxNodes.UID(ldm4.StartNode), pn1) = False Or IsNothing(pn1)) Then Throw New System.Exception("Start node not found !")
-                                If (ListofNodes.TryGetValue(AxNodes.UID(ldm4.EndNode), pn2) = False Or IsNothing(pn2)) Then Throw New System.Exception("End node not found !")
+                                If (ListofNodes.TryGetValue(AxNodes.get_UID(ldm4.StartNode), pn1) = False Or IsNothing(pn1)) Then Throw New System.Exception("Start node not found !")
+                                If (ListofNodes.TryGetValue(AxNodes.get_UID(ldm4.EndNode), pn2) = False Or IsNothing(pn2)) Then Throw New System.Exception("End node not found !")
 
                                 Dim ndp1 As RPoint3d
 
@@ -536,7 +536,7 @@ Partial Public Class frm3Dto2D
 
                     If (AllAxDomains.TryGetValue(ldu, ldm2) = False Or IsNothing(ldm2)) Then Throw New System.Exception(String.Format("Domain uid {0} not found !", ldu))
 
-                    If (ldm2.IsWall = ELongBoolean.__False) Then Continue For
+                    If (ldm2.IsWall = ELongBoolean.lbFalse) Then Continue For
 
                     Dim plist2 As List(Of Integer) = Nothing
 
@@ -563,7 +563,7 @@ Partial Public Class frm3Dto2D
 
                         For Each bntp In ldln
 
-                            Dim bnidx = AxMembers.IndexOfUID(bntp)
+                            Dim bnidx = AxMembers.get_IndexOfUID(bntp)
                             Dim bnm As AxisVMMember = AxMembers(bnidx)
                             Dim pt1 = bnm.StartNode
                             Dim pt2 = bnm.EndNode
@@ -586,7 +586,7 @@ Partial Public Class frm3Dto2D
 
                         For Each bntp In ldln
 
-                            Dim bnidx = AxMembers.IndexOfUID(bntp)
+                            Dim bnidx = AxMembers.get_IndexOfUID(bntp)
 
                             Dim dm2 As AxisVMMember = Nothing
 
@@ -595,8 +595,8 @@ Partial Public Class frm3Dto2D
                             Dim sn As myNode = Nothing
                             Dim sn2 As myNode = Nothing
 
-                            If (ListofNodes.TryGetValue(AxNodes.UID(dm2.StartNode), sn) = False Or IsNothing(sn)) Then Throw New System.Exception("Start node not found !")
-                            If (ListofNodes.TryGetValue(AxNodes.UID(dm2.EndNode), sn2) = False Or IsNothing(sn2)) Then Throw New System.Exception("End node not found !")
+                            If (ListofNodes.TryGetValue(AxNodes.get_UID(dm2.StartNode), sn) = False Or IsNothing(sn)) Then Throw New System.Exception("Start node not found !")
+                            If (ListofNodes.TryGetValue(AxNodes.get_UID(dm2.EndNode), sn2) = False Or IsNothing(sn2)) Then Throw New System.Exception("End node not found !")
 
                             ' For a wall entirely below, each contour edge lying on the level
                             ' gives one support entry.
@@ -629,7 +629,7 @@ Partial Public Class frm3Dto2D
                                         Dim erec As REdgeConnectionRec
                                         AxEdgeConnections.GetRec(idx3, erec)
 
-                                        If (erec.DomainId = AxDomains.IndexOfUID(ldu) Or erec.DomainId = AxDomains.IndexOfUID(aDomainUID)) Then
+                                        If (erec.DomainId = AxDomains.get_IndexOfUID(ldu) Or erec.DomainId = AxDomains.get_IndexOfUID(aDomainUID)) Then
                                             If (AxLines(erec.LineId).MemberID = grouptop) Then
                                                 nd.TopHinge.Rxx = erec.Stiffnesses.xx
                                             ElseIf (AxLines(erec.LineId).MemberID = groupbottom) Then
@@ -723,7 +723,7 @@ Partial Public Class frm3Dto2D
                                                 Dim erec As REdgeConnectionRec
                                                 AxEdgeConnections.GetRec(idx3, erec)
 
-                                                If (erec.DomainId = AxDomains.IndexOfUID(ldu) Or erec.DomainId = AxDomains.IndexOfUID(aDomainUID)) Then
+                                                If (erec.DomainId = AxDomains.get_IndexOfUID(ldu) Or erec.DomainId = AxDomains.get_IndexOfUID(aDomainUID)) Then
                                                     If (AxLines(erec.LineId).MemberID = grouptop) Then
                                                         nd.TopHinge.Rxx = erec.Stiffnesses.xx
                                                     ElseIf (AxLines(erec.LineId).MemberID = groupbottom) Then
@@ -734,7 +734,7 @@ Partial Public Class frm3Dto2D
 
                                             Next
 
-151:                                        nd.MemberUID = AxMembers.UID(idx)
+151:                                        nd.MemberUID = AxMembers.get_UID(idx)
 152:                                        ds.WallsAsSupport.Add(nd)
 153:
                                         Next

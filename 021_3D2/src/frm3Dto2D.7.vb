@@ -167,7 +167,7 @@ Err_Handler:
         Dim nChains As Integer = AxSections.GetSegmentChainCount(NewWall.SectionID)
         For i = 1 To nChains
             'SectionIDs is recognizable in WallAbove part!
-            aError = AxSections.GetSegmentChainIntegratedResultantByLoadCaseId(NewWall.SectionID, i, LoadCaseIndex, 0, , aSeg)
+            aError = AxSections.GetSegmentChainIntegratedResultantByLoadCaseId(NewWall.SectionID, i, LoadCaseIndex, 0, EAnalysisType.atLinearStatic, aSeg)
 
             If aError <= 0 Then
                 'Section is not within resultblock...
@@ -181,8 +181,8 @@ Err_Handler:
         Next
         Dim NewLoad As New myLoads
 
-        NewLoad.LoadCaseUID = AxLoadCases.UID(LoadCaseIndex)
-        NewLoad.LoadGroupID = AxLoadCases.GroupID(LoadCaseIndex)
+        NewLoad.LoadCaseUID = AxLoadCases.get_UID(LoadCaseIndex)
+        NewLoad.LoadGroupID = AxLoadCases.get_GroupID(LoadCaseIndex)
 
         'At this moment I have the total force on 1m Wall
         'Now I have to calculate the start and endnode of the WallAbove- PART
@@ -229,7 +229,7 @@ Err_Handler:
             Dim NyCoords As Array
             Dim NzCoords As Array
 
-            errValue = AxSections.GetSegmentChainSurfaceForcesByLoadCaseId(NewWall.SectionID, i, LoadCaseIndex, 0, , PointCoords, NyCoords, NzCoords)
+            errValue = AxSections.GetSegmentChainSurfaceForcesByLoadCaseId(NewWall.SectionID, i, LoadCaseIndex, 0, EAnalysisType.atLinearStatic, PointCoords, NyCoords, NzCoords)
 
             If errValue <= 0 Then
                 'Section is not within resultblock...
@@ -241,8 +241,8 @@ Err_Handler:
             For j = 1 To UBound(NyCoords, 1) - 1
                 Dim NewLoad As New myLoads
 
-                NewLoad.LoadCaseUID = AxLoadCases.UID(LoadCaseIndex)
-                NewLoad.LoadGroupID = AxLoadCases.GroupID(LoadCaseIndex)
+                NewLoad.LoadCaseUID = AxLoadCases.get_UID(LoadCaseIndex)
+                NewLoad.LoadGroupID = AxLoadCases.get_GroupID(LoadCaseIndex)
 
                 'At this moment I have no nodecoords withing wall!
                 'Now I have to calculate the start and endnode of the WallAbove- PART
@@ -293,7 +293,7 @@ Err_Handler:
         On Error GoTo Err_Handler
         Dim newSection As AxisVM.RSection
         newSection = New AxisVM.RSection
-        newSection.InAllResultBlocks = AxisVM.ELongBoolean.BTrue
+        newSection.InAllResultBlocks = AxisVM.ELongBoolean.lbTrue
 
         newSection.P.x = Wall.SNode.x
         newSection.P.y = Wall.SNode.y
@@ -310,14 +310,14 @@ Err_Handler:
         newSection.N.x = 0
         newSection.N.z = 1
 
-        newSection.SectionType = ESectionType.STPolyLine
+        newSection.SectionType = ESectionType.stSegment
         ' AxSections.Count grows by one per added section, so walls sharing a ListID still get
         ' different names.
         newSection.Name = "Wall " & Wall.ListID & " to 3d " & AxSections.Count
-        newSection.DiagInPlane = ELongBoolean.BFalse
-        newSection.ForAllResultComponents = ELongBoolean.BTrue
-        newSection.Visible = ELongBoolean.BFalse
-        newSection.DisplayMode = ESectionDisplayMode.STDisplayModeNone
+        newSection.DiagInPlane = ELongBoolean.lbFalse
+        newSection.ForAllResultComponents = ELongBoolean.lbTrue
+        newSection.Visible = ELongBoolean.lbFalse
+        newSection.DisplayMode = ESectionDisplayMode.sdmNone
         Wall.SectionID = AxSections.Add(newSection)
 
         If Wall.SectionID <= 0 Then
@@ -379,7 +379,7 @@ Err_Handler:
             Dim aNode As myNode = Nothing
             ' NodesIDs holds node indices, while ListofNodes is keyed by UID as filled in
             ' ReadInfoOfNode. ListofNodes must be filled before this is called, or it throws.
-            NodeId = AxNodes.UID(NodesIDs(i))
+            NodeId = AxNodes.get_UID(NodesIDs(i))
             If ListofNodes.TryGetValue(NodeId, aNode) = False Or IsNothing(aNode) Then
                 'NodeIds (3D)
                 Throw New System.Exception(String.Format("Node with UID = {0}not found !", NodeId))
@@ -413,7 +413,7 @@ Err_Handler:
             Dim NodeId As Integer = (i)
             Dim aNode As myNode = Nothing
 
-            If ListofNodes.TryGetValue(AxNodes.UID(NodesIDs(NodeId)), aNode) = False Or IsNothing(aNode) Then
+            If ListofNodes.TryGetValue(AxNodes.get_UID(NodesIDs(NodeId)), aNode) = False Or IsNothing(aNode) Then
                 'NodeIds (3D)
                 Throw New System.Exception("Node not found !")
             End If
@@ -555,94 +555,31 @@ Err_Handler:
 
     Private Function GetDomainsSurfaceUIDs() As ConcurrentDictionary(Of Integer, List(Of Integer))
         Dim DomainSurfaceIDlist As New ConcurrentDictionary(Of Integer, List(Of Integer))
-        Dim Parameters As Array
-        Dim ErrorValue As Integer
         Dim DomainUIDs As New List(Of Integer)
 
         '**** Get List of Surfaces ****
 
         For DomainNo = 1 To AxDomains.Count
-            DomainUIDs.Add(AxDomains.UID(DomainNo))
+            DomainUIDs.Add(AxDomains.get_UID(DomainNo))
         Next
 
         ' Results go into a ConcurrentDictionary because the iterations run in parallel. A domain
-        ' without parameters maps to an empty list.
-        Parallel.ForEach(DomainUIDs, Sub(DomainUID)
-
-
-                                         Dim SurfaceList As New List(Of Integer)
-                                         Dim Domain As AxisVM.RDomain
-
-                                         AxDomains.GetItem(DomainUID, Domain)
-
-                                         If Domain.ParameterCount >= 1 Then
-                                             ErrorValue = AxDomains.GetParameters(DomainUID, Parameters)
-                                             For Each aParam As AxisVM.RParameter In Parameters
-                                                 Debug.Print(aParam.SurfIDs)
-
-                                                 'Convert IDs to Array
-                                                 Dim ChainSurfaceIDs() As String = aParam.SurfIDs.Split(" ")
-
-
-                                                 'Convert Array to List and add to total list
-                                                 For Each aElement As String In ChainSurfaceIDs
-                                                     ' SurfIDs is split on single spaces, and an empty
-                                                     ' piece from two adjacent spaces makes
-                                                     ' Convert.ToInt32 throw.
-                                                     SurfaceList.Add(Convert.ToInt32(aElement))
-                                                 Next aElement
-
-                                             Next aParam
-                                         End If
-
-                                         'Add list of surface UIDs
-                                         DomainSurfaceIDlist.TryAdd(DomainUID, SurfaceList)
-
-                                     End Sub)
+        ' without a mesh maps to an empty list.
+        Parallel.ForEach(DomainUIDs, Sub(DomainUID) AddDomainSurfaceUIDs(DomainUID, DomainSurfaceIDlist))
 
         Return DomainSurfaceIDlist
     End Function
 
     Private Function GetMembersLineUIDs() As ConcurrentDictionary(Of Integer, List(Of Integer))
         Dim MemberLineIDList As New ConcurrentDictionary(Of Integer, List(Of Integer))
-        Dim Parameters As Array
-        Dim ErrorValue As Integer
         Dim MemberUIDs As New List(Of Integer)
 
         For LineNo = 1 To AxMembers.Count
-            Dim MemberNo As Integer = AxMembers.UID(LineNo)
+            Dim MemberNo As Integer = AxMembers.get_UID(LineNo)
             MemberUIDs.Add(MemberNo)
         Next
 
-        Parallel.ForEach(MemberUIDs, Sub(MemberID)
-                                         Dim Member As AxisVM.RMember
-
-                                         Dim LineList As New List(Of Integer)
-                                         Dim ChainLineIDs() As String
-                                         AxMembers.GetItem(MemberID, Member)
-
-                                         If Member.ParameterCount >= 1 Then
-                                             ErrorValue = AxMembers.GetParameters(MemberID, Parameters)
-                                             For Each aParameter As AxisVM.RParameter In Parameters
-                                                 Debug.Print(aParameter.LineIDs)
-                                                 'Convert IDs to Array
-                                                 ChainLineIDs = aParameter.LineIDs.Split(" ")
-
-
-                                                 'Convert Array to List and add to total list
-                                                 For Each aElement As String In ChainLineIDs
-                                                     LineList.Add(Convert.ToInt32(aElement))
-                                                 Next aElement
-                                             Next
-
-                                         Else
-                                             'Member without Parameters (Loop closing) are not processed
-                                         End If
-
-                                         ' Members without parameters still get an entry, with an
-                                         ' empty list. TryAdd keeps the first entry for a UID.
-                                         MemberLineIDList.TryAdd(MemberID, LineList)
-                                     End Sub)
+        Parallel.ForEach(MemberUIDs, Sub(MemberID) AddMemberLineUIDs(MemberID, MemberLineIDList))
 
         Return MemberLineIDList
     End Function
@@ -657,7 +594,7 @@ Err_Handler:
         aNode.ConMembersUIDS = New List(Of Integer)
         aNode.ConDomainsUIDs = New List(Of Integer)
 
-        aNode.NodeUID = AxNodes.UID(aNodeId)
+        aNode.NodeUID = AxNodes.get_UID(aNodeId)
         Dim ppt As AxisVM.RPoint3d
         AxNodes.GetNodeCoord(aNodeId, ppt)
 
@@ -677,7 +614,7 @@ Err_Handler:
         If Not SurfaceIds Is Nothing Then
             For index = 1 To UBound(SurfaceIds, 1)
                 Dim currentSurfaceID As Integer = SurfaceIds(index)
-                Dim surfaceUID As Integer = AxSurfaces.UID(currentSurfaceID)
+                Dim surfaceUID As Integer = AxSurfaces.get_UID(currentSurfaceID)
                 DomainUID = Me.DomainUIDofSurfaceUID(surfaceUID)
                 'check if DomainUID is already in DomainUIDList
                 DomainUIDAdded = aNode.ConDomainsUIDs.Contains(DomainUID)
@@ -689,7 +626,7 @@ Err_Handler:
 
             For index = 1 To maxi
                 Dim currentLineID As Integer = LineIds(index)
-                Dim lineUID As Integer = AxLines.UID(currentLineID)
+                Dim lineUID As Integer = AxLines.get_UID(currentLineID)
                 MemberUID = MemberUIDofLineUID(lineUID)
                 If MemberUID > 0 Then
                     'If not added to ConnectedMembersList already then add it 

@@ -117,7 +117,7 @@ Partial Public Class frm3Dto2D
         ' index for the connection queries.
         For NodeUID = 1 To NoOfNodes
             node = New myNode()
-            node.NodeUID = AxNodes.UID(NodeUID)
+            node.NodeUID = AxNodes.get_UID(NodeUID)
 
             AxNodes.GetNodeCoord(NodeUID, Coord)
             node.NodeX = Coord.x
@@ -127,7 +127,7 @@ Partial Public Class frm3Dto2D
 
             ConnectedSurfaces = Nothing
             ConnectedLines = Nothing
-            Dim NodeIndexOfNodeUID As Long = AxNodes.IndexOfUID(node.NodeUID)
+            Dim NodeIndexOfNodeUID As Long = AxNodes.get_IndexOfUID(node.NodeUID)
             result = AxNodes.GetConnectedSurfaces(NodeIndexOfNodeUID, ConnectedSurfaces)
 
             result = AxNodes.GetConnectedLines(NodeIndexOfNodeUID, ConnectedLines)
@@ -146,13 +146,13 @@ Partial Public Class frm3Dto2D
                 For SurfaceIndex = 1 To UBound(ConnectedSurfaces)
                     AxSurface = AxSurfaces(ConnectedSurfaces(SurfaceIndex))
                     Dim DomainID As Integer = AxSurface.DomainId
-                    DomainUID = AxDomains.UID(DomainID)
+                    DomainUID = AxDomains.get_UID(DomainID)
                     If Not node.ConDomainsUIDs.Contains(DomainUID) Then node.ConDomainsUIDs.Add(DomainUID)
                     AxSurface = Nothing
                 Next
                 For LineIndex = 1 To UBound(ConnectedLines)
                     AxLine = AxLines(ConnectedLines(LineIndex))
-                    MemberUID = AxMembers.UID(AxLine.MemberID)
+                    MemberUID = AxMembers.get_UID(AxLine.MemberID)
                     ' Lines whose member UID is not positive are skipped, and Contains keeps each
                     ' UID once per node.
                     If MemberUID > 0 Then
@@ -415,7 +415,7 @@ Partial Public Class frm3Dto2D
     Private Sub AddDomainSurfaceUIDs(aDomainUID As Integer, aDomainsList As ConcurrentDictionary(Of Integer, List(Of Integer)))
         Dim AxDomain As AxisVMDomain
         Dim SurfaceIds As Array = Nothing
-        Dim DomainIndex As Integer = AxDomains.IndexOfUID(aDomainUID)
+        Dim DomainIndex As Integer = AxDomains.get_IndexOfUID(aDomainUID)
         AxDomain = AxDomains(DomainIndex)
         Dim DomainUID As Integer = AxDomain.UID
         ' The domain is registered even when it has no mesh.
@@ -425,9 +425,9 @@ Partial Public Class frm3Dto2D
         Dim SurfaceUIDs As New List(Of Integer)
         If SurfaceIds IsNot Nothing Then
             ' Mesh surface indexes are converted to UIDs so lookups match the UIDs read per node.
-            SurfaceIndexes = SurfaceIds.Cast(Of Integer)().ToList()
+            SurfaceIndexes = SurfaceIds.OfType(Of Integer)().ToList()
             For Each SurfaceIndex In SurfaceIndexes
-                SurfaceUIDs.Add(AxSurfaces.UID(SurfaceIndex))
+                SurfaceUIDs.Add(AxSurfaces.get_UID(SurfaceIndex))
             Next
         End If
         aDomainsList.TryAdd(DomainUID, SurfaceUIDs)
@@ -442,7 +442,7 @@ Partial Public Class frm3Dto2D
         Dim LineIds As Array = Nothing
         Dim NoOfLines As Integer
         Dim MemberUID As Integer = aMemberUID
-        Dim MemberIndex As Integer = AxMembers.IndexOfUID(MemberUID)
+        Dim MemberIndex As Integer = AxMembers.get_IndexOfUID(MemberUID)
         AxMember = AxMembers(MemberIndex)
         AllAxMembers.TryAdd(MemberUID, AxMember)
         NoOfLines = AxMember.GetLines(LineIds)
@@ -450,9 +450,9 @@ Partial Public Class frm3Dto2D
         If NoOfLines > 0 Then
             LineIndexes = New List(Of Integer)
             LineUIDs = New List(Of Integer)
-            LineIndexes = LineIds.Cast(Of Integer)().ToList()
+            LineIndexes = LineIds.OfType(Of Integer)().ToList()
             For Each LineIndex In LineIndexes
-                LineUIDs.Add(AxLines.UID(LineIndex))
+                LineUIDs.Add(AxLines.get_UID(LineIndex))
             Next
             ' TryAdd keeps the first list stored for a member UID.
             aLinesList.TryAdd(MemberUID, LineUIDs)

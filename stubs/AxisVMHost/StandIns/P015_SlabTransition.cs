@@ -224,9 +224,12 @@ namespace AxisVMHost
         public partial class Material
         {
             string Text(string key) => Data.Extra != null && Data.Extra.TryGetValue(key, out var v) ? (string)v : "";
-            public override string NationalDesignName => Text("NationalDesignName");
-            public override ENationalDesignCode NationalDesignCode =>
-                Text("NationalDesignCode") is var s && s != "" ? (ENationalDesignCode)Enum.Parse(typeof(ENationalDesignCode), s) : Model.Data.NationalDesignCode;
+            public override string NationalDesignName { get => Text("NationalDesignName"); set => P014.Extra(Data)["NationalDesignName"] = value; }
+            public override ENationalDesignCode NationalDesignCode
+            {
+                get => Text("NationalDesignCode") is var s && s != "" ? (ENationalDesignCode)Enum.Parse(typeof(ENationalDesignCode), s) : Model.Data.NationalDesignCode;
+                set => P014.Extra(Data)["NationalDesignCode"] = value.ToString();
+            }
         }
 
         public partial class LinkElements : AxisVMLinkElementsClass
