@@ -384,6 +384,7 @@ Partial Public Class ErsatzKraftMaske
 12326:              Dim z As Integer = 0
 12327:              Do Until i > UBound(stmembId, 1)
 12328:                  AxisMembers.Item(stmembId(i)).GetBeamData(MaterialTypeColumn(i - 1), LfDimXColumn(i - 1), LfDimXColumn(i - 1), Beam_xo, Beam_yo)
+                        MaterialTypeColumn(i - 1) = AxisMaterial.Item(MaterialTypeColumn(i - 1)).MaterialType
 12329:                  i = i + 1
                         SurfaceAttrmemb = Nothing
                     Loop

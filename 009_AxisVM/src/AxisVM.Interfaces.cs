@@ -344,7 +344,7 @@ namespace AxisVM
         [DispId(203)]
         int GetLines([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array LineIds);
         [DispId(204)]
-        int GetBeamData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        int GetBeamData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
         [DispId(250)]
         ELineType MemberType { get; }
         [DispId(251)]
@@ -360,9 +360,9 @@ namespace AxisVM
         [DispId(256)]
         int UID { get; }
         [DispId(257)]
-        int GetRibData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        int GetRibData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
         [DispId(258)]
-        int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
+        int GetTrussData(out int MaterialIndex, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
         [DispId(259)]
         int StartNode { get; }
         [DispId(260)]

@@ -16,7 +16,7 @@ namespace AxisVM
         public virtual extern int GetLines([MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array LineIds);
         [DispId(204)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern int GetBeamData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        public virtual extern int GetBeamData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
         [DispId(250)]
         public virtual extern ELineType MemberType { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(251)]
@@ -33,10 +33,10 @@ namespace AxisVM
         public virtual extern int UID { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(257)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern int GetRibData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
+        public virtual extern int GetRibData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity);
         [DispId(258)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
+        public virtual extern int GetTrussData(out int MaterialIndex, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance);
         [DispId(259)]
         public virtual extern int StartNode { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(260)]

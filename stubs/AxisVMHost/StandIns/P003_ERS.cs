@@ -406,10 +406,9 @@ namespace AxisVMHost
             public override double Weight => P003.X(Data, "Weight");
             public override double Length => Data.Lines.Sum(i => Model.Lines[i].Length);
             public override int GetLines(out Array LineIds) { LineIds = P003.Ints(Data.Lines); return Data.Lines.Length; }
-            public override int GetBeamData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity)
+            public override int GetBeamData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity)
             {
-                var mat = P003.Material(Model.Data, Data.Material);
-                MaterialType = mat?.Extra != null && mat.Extra.TryGetValue("Type", out var t) ? (EMaterialType)Enum.Parse(typeof(EMaterialType), (string)t) : EMaterialType.mtOther;
+                MaterialIndex = Data.Material;
                 StartCrossSectionId = EndCrossSectionId = Data.CrossSection;
                 StartEccentricity = EndEccentricity = new RPoint3d();
                 return Index;

@@ -69,13 +69,13 @@ namespace AxisVMHost
             public override ELongBoolean IsOtherType => StandIn.Bool(!Horizontal && !P003.IsColumn(Model.Data, Data));
             public override string Name => Data.Name;
             public override int UID => Model.Members.get_UID(Index);
-            public override int GetRibData(out EMaterialType MaterialType, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity)
-                => GetBeamData(out MaterialType, out StartCrossSectionId, out EndCrossSectionId, out StartEccentricity, out EndEccentricity);
-            public override int GetTrussData(out EMaterialType MaterialType, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance)
+            public override int GetRibData(out int MaterialIndex, out int StartCrossSectionId, out int EndCrossSectionId, out RPoint3d StartEccentricity, out RPoint3d EndEccentricity)
+                => GetBeamData(out MaterialIndex, out StartCrossSectionId, out EndCrossSectionId, out StartEccentricity, out EndEccentricity);
+            public override int GetTrussData(out int MaterialIndex, out int CrossSectionId, out ELineNonLinearity NonLinearity, out double Resistance)
             {
                 NonLinearity = ELineNonLinearity.lnlTensionAndCompression;
                 Resistance = 0;
-                return GetBeamData(out MaterialType, out CrossSectionId, out _, out _, out _);
+                return GetBeamData(out MaterialIndex, out CrossSectionId, out _, out _, out _);
             }
         }
 
