@@ -46,11 +46,11 @@ namespace Welravik.Apps.TWKManager
 
                     var mil = new List<ModulInfo> { mi };
                     var iRes = WelravikUpdater.RunUpdateCheck(mil, lockID, "", silent, catalog, true, "DE");
-                    // Exit code 0 only when the updater has nothing to do. Any other updater
-                    // result, including update offered or failure, becomes 1.
+                    // Exit code 1 only when the update was chosen; nothing to do, an offer left
+                    // alone or a failure (all urIgnore) give 0.
                     switch (iRes)
                     {
-                        case Welravik.Apps.Core.EUpdaterResult.ResultOKNothingToDo:
+                        case Welravik.Apps.Core.EUpdaterResult.urIgnore:
                             {
                                 result = 0;
                                 break;
