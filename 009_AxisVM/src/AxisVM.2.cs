@@ -154,6 +154,17 @@ namespace AxisVM
         ELongBoolean MeshExists { get; }
         [DispId(277)]
         Array MeshSurfaceIds { [return: MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] get; }
+        [DispId(278)]
+        int HoleCount { get; }
+        [DispId(279)]
+        [return: MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)]
+        Array get_HoleLines([In] int Index);
+        [DispId(280)]
+        ELongBoolean ReinforcementParametersExists { get; }
+        [DispId(281)]
+        ELongBoolean IsSlab { get; }
+        [DispId(282)]
+        ELongBoolean IsOtherType { get; }
     }
 
     /// <summary>

@@ -223,6 +223,12 @@ namespace AxisVM
         string Comment { [return: MarshalAs(UnmanagedType.BStr)] get; }
         [DispId(353)]
         AxisVMLoadPanels LoadPanels { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(354)]
+        AxisVMActualReinforcement ActualReinforcement { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(355)]
+        AxisVMDimensions Dimensions { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(356)]
+        AxisVMCustomParts CustomParts { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     public interface IAxisVMModels
@@ -240,9 +246,17 @@ namespace AxisVM
         [DispId(201)]
         ELanguage ProgramLanguage { get; set; }
         [DispId(202)]
-        ENationalDesignCode NationalDesignCode { get; }
+        ENationalDesignCode NationalDesignCode { get; set; }
         [DispId(203)]
         int GetGravity(out RPoint3d Direction, out double Gravity);
+        [DispId(204)]
+        int GetUnitParams_RC_design([In] ERCDesignUnitType UnitType, [In] ELongBoolean ForPrinting, [In] ELongBoolean ForDXF, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array UnitNames, out RUnitParameters UnitParameters);
+        [DispId(205)]
+        int GetUnitParams_Geometry([In] EGeometryUnitType UnitType, [In] ELongBoolean ForPrinting, [In] ELongBoolean ForDXF, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array UnitNames, out RUnitParameters UnitParameters);
+        [DispId(206)]
+        int GetUnitParams_Properties([In] EPropertiesUnitType UnitType, [In] ELongBoolean ForPrinting, [In] ELongBoolean ForDXF, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array UnitNames, out RUnitParameters UnitParameters);
+        [DispId(207)]
+        double EditingTolerance { get; }
     }
 
     public interface IAxisVMLine
@@ -277,6 +291,22 @@ namespace AxisVM
         ELineGeomType GeomType { get; }
         [DispId(221)]
         int get_SectionCount([In] EAnalysisType AnalysisType);
+        [DispId(214)]
+        int SetStartReleases([In, Out] ref RReleases Releases);
+        [DispId(215)]
+        int SetEndReleases([In, Out] ref RReleases Releases);
+        [DispId(216)]
+        int Reference { get; set; }
+        [DispId(217)]
+        int ChangeLocalDirection();
+        [DispId(222)]
+        ELongBoolean IsBeam { get; }
+        [DispId(223)]
+        ELongBoolean IsColumn { get; }
+        [DispId(224)]
+        ELongBoolean IsOtherType { get; }
+        [DispId(225)]
+        double Volume { get; }
     }
 
     public interface IAxisVMStoreys
@@ -320,6 +350,18 @@ namespace AxisVM
         int GetSegmentChainCount([In] int SectionId);
         [DispId(221)]
         int GetSegmentChainSurfaceForcesByLoadCaseId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCaseId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RSurfaceForceValues))] out Array NyValues, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RSurfaceForceValues))] out Array NzValues);
+        [DispId(222)]
+        int GetSegmentIntegratedResultantChainCount([In] int SectionId);
+        [DispId(223)]
+        int GetSegmentChainCalculatedReinforcementsByLoadCaseId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCaseId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodeReinforcementValues))] out Array Values, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array Messages);
+        [DispId(224)]
+        int GetSegmentChainCalculatedReinforcementsByLoadCombinationId([In] int SectionId, [In] int SegmentChainId, [In] int LoadCombinationId, [In] int LoadLevel, [In] EAnalysisType AnalysisType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodeReinforcementValues))] out Array Values, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array Messages);
+        [DispId(225)]
+        int GetEnvelopeSegmentChainCalculatedReinforcements([In] int SectionId, [In] int SegmentChainId, [In] EMinMaxType MinMaxType, [In] EAnalysisType AnalysisType, [In] EReinforcement Component, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodeReinforcementValues))] out Array Values, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array Messages);
+        [DispId(226)]
+        int GetCriticalSegmentChainCalculatedReinforcements([In] int SectionId, [In] int SegmentChainId, [In] EMinMaxType MinMaxType, [In] ECombinationType CombinationType, [In] EAnalysisType AnalysisType, [In] EReinforcement Component, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RPoint3d))] out Array Points, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(RNodeReinforcementValues))] out Array Values, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_BSTR)] out Array Messages);
+        [DispId(227)]
+        int EnvelopeUID { get; set; }
     }
 
     public interface IAxisVMSeismicStoreys

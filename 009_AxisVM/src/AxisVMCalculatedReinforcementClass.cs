@@ -86,5 +86,9 @@ namespace AxisVM
         public virtual extern int EnvelopeCalculatedReinforcements2([In] int SurfaceId, [In, Out] ref RReinforcements Reinforcements, out int LoadCaseOrCombinationId, out int LoadLevel);
         [DispId(0xe9), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern int CriticalCalculatedReinforcements2([In] int SurfaceId, [In, Out] ref RReinforcements Reinforcements, out ECombinationType CriticalCombinationType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] out Array Factors, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] out Array LoadCaseIds);
+        [DispId(225)]
+        public virtual extern int EnvelopeUID { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(226)]
+        public virtual extern EAnalysisType AnalysisType { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
     }
 }

@@ -167,5 +167,10 @@ string Name);
         [System.Runtime.InteropServices.DispId(221)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern int AddPartItemsToPart([System.Runtime.InteropServices.In()] int PartIndex, [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType = System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType = typeof(AxisVM.RPartItem))] ref System.Array PartItems);
+
+        [System.Runtime.InteropServices.DispId(222)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern int get_PartId([System.Runtime.InteropServices.In()] int PartIndex);
     }
 }

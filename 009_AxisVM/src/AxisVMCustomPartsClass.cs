@@ -114,5 +114,11 @@ namespace AxisVM
         [System.Runtime.CompilerServices.SpecialName()]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string get_FullName([System.Runtime.InteropServices.In()] int PartId);
+
+        [System.Runtime.InteropServices.DispId(218)]
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+        public virtual extern string get_Name([System.Runtime.InteropServices.In()] int PartId);
     }
 }

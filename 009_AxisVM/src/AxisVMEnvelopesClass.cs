@@ -73,5 +73,7 @@ namespace AxisVM
         public extern virtual ELongBoolean get_IsUser([In] int Index);
         [DispId(221), SpecialName, MethodImpl(MethodImplOptions.InternalCall)]
         public extern virtual int get_EnvelopeUID([In] int Index);
+        [DispId(201)]
+        public extern virtual int Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
     }
 }

@@ -23,6 +23,16 @@ namespace AxisVM
         void set_Colour([In] int Index, [In] int Value);
         [DispId(212)]
         void set_PenStyle([In] int Index, [In] ELayerPenStyle Value);
+        [DispId(211)]
+        int get_Colour([In] int Index);
+        [DispId(212)]
+        ELayerPenStyle get_PenStyle([In] int Index);
+        [DispId(213)]
+        double get_PenWidth([In] int Index);
+        [DispId(214)]
+        ELongBoolean IsEmpty([In] int Index);
+        [DispId(215)]
+        int AddText([In, MarshalAs(UnmanagedType.BStr)] string Text, [In, MarshalAs(UnmanagedType.BStr)] string FontName, [In, Out] ref RLayerTextParams TextParams);
     }
 
     [CoClass(typeof(AxisVMLayersClass))]
@@ -55,5 +65,20 @@ namespace AxisVM
         [DispId(212)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_PenStyle([In] int Index, [In] ELayerPenStyle Value);
+        [DispId(211)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int get_Colour([In] int Index);
+        [DispId(212)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELayerPenStyle get_PenStyle([In] int Index);
+        [DispId(213)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern double get_PenWidth([In] int Index);
+        [DispId(214)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern ELongBoolean IsEmpty([In] int Index);
+        [DispId(215)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        public virtual extern int AddText([In, MarshalAs(UnmanagedType.BStr)] string Text, [In, MarshalAs(UnmanagedType.BStr)] string FontName, [In, Out] ref RLayerTextParams TextParams);
     }
 }

@@ -208,5 +208,7 @@ namespace AxisVM {
         public virtual extern int get_ResultCaseCount([In] EAnalysisType AnalysisType);
         [DispId(262)]
         public virtual extern AxisVMForces Forces { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(263)]
+        public virtual extern AxisVMCalculatedReinforcement CalculatedReinforcement { [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

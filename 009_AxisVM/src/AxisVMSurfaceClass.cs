@@ -124,6 +124,8 @@ namespace AxisVM
 
         [System.Runtime.InteropServices.DispIdAttribute(236)]
         public virtual extern System.Array ContourLines { [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] get; }
+        [System.Runtime.InteropServices.DispIdAttribute(237)]
+        public virtual extern int PointCount { [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
         #endregion
     }
 }

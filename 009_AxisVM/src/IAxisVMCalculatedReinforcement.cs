@@ -128,5 +128,11 @@ namespace AxisVM
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(233)]
 		int CriticalCalculatedReinforcements2([In] int SurfaceId, [In] [Out] ref RReinforcements Reinforcements, out ECombinationType CriticalCombinationType, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_R8)] [Out] out Array Factors, [MarshalAs(UnmanagedType.SafeArray, SafeArraySubType=VarEnum.VT_I4)] [Out] out Array LoadCaseIds);
+		
+		[DispId(225)]
+		int EnvelopeUID { get; set; }
+		
+		[DispId(226)]
+		EAnalysisType AnalysisType { get; set; }
 	}
 }

@@ -117,5 +117,7 @@ namespace AxisVM {
         double aZ { get; set; }
         [DispId(283)]
         int StressPointCount { get; }
+        [DispId(284)]
+        double OuterPerimeter { get; }
     }
 }

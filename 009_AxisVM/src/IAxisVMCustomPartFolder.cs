@@ -122,5 +122,8 @@ namespace AxisVM
         [DispId(221)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         int AddPartItemsToPart([In()][MarshalAs(UnmanagedType.I4)] int PartIndex, [In()][Out()][MarshalAs(UnmanagedType.SafeArray, SafeArraySubType = VarEnum.VT_RECORD, SafeArrayUserDefinedSubType = typeof(RPartItem))] ref System.Array PartItems);
+        [DispId(222)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        int get_PartId([In()][MarshalAs(UnmanagedType.I4)] int PartIndex);
     }
 }

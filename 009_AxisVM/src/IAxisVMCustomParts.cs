@@ -86,5 +86,9 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
         string get_FullName([In()][MarshalAs(UnmanagedType.I4)] int PartId);
+        [DispId(218)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        string get_Name([In()][MarshalAs(UnmanagedType.I4)] int PartId);
     }
 }

@@ -71,6 +71,10 @@ namespace AxisVM
         /// </summary>
         [System.Runtime.InteropServices.DispId(217)]
         int AddPolygonReinforcement_vb([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] AxisVM.AxisVMLines3d Polygon, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(AxisVM.RActualReinforcement))] ref System.Array X_Bottom, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(AxisVM.RActualReinforcement))] [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref System.Array X_Top, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(AxisVM.RActualReinforcement))] [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref System.Array Y_Bottom, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_RECORD, SafeArrayUserDefinedSubType=typeof(AxisVM.RActualReinforcement))] [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref System.Array Y_Top);
+        [System.Runtime.InteropServices.DispId(203)]
+        AxisVM.ELongBoolean get_Selected([System.Runtime.InteropServices.In] int Index);
+        [System.Runtime.InteropServices.DispId(203)]
+        void set_Selected([System.Runtime.InteropServices.In] int Index, [System.Runtime.InteropServices.In] AxisVM.ELongBoolean Value);
     }
 
     /// <summary>

@@ -327,6 +327,8 @@ namespace AxisVM
         
         [System.Runtime.InteropServices.DispId(236)]
         System.Array ContourLines { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.SafeArray, SafeArraySubType=System.Runtime.InteropServices.VarEnum.VT_I4)] get; }
+        [System.Runtime.InteropServices.DispId(237)]
+        int PointCount { get; }
     }
     
     /// <summary>

@@ -234,6 +234,8 @@ namespace AxisVM
         int get_ResultCaseCount([In] EAnalysisType AnalysisType);
         [DispId(262)]
         AxisVMForces Forces { [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(263)]
+        AxisVMCalculatedReinforcement CalculatedReinforcement { [return: MarshalAs(UnmanagedType.Interface)] get; }
 	}
 
 	/// <summary>

@@ -76,6 +76,8 @@ namespace AxisVM
         [MethodImpl(MethodImplOptions.InternalCall)]
         [SpecialName]
         int get_EnvelopeUID([In] int Index);
+        [DispId(201)]
+        int Count { get; }
     }
     /// <summary>
     /// Dispatch-only outgoing interface; the server raises Error by DispId 201, so that id must not

@@ -46,7 +46,7 @@ Public Class Deckenabsatz
         btnGo.Enabled = False
         ' AxisVM is hidden while the model is changed; the successful path shows it again after
         ' EndUpdate.
-        fAxApp.Visible = AxisVM.ELongBoolean.zlFalse
+        fAxApp.Visible = AxisVM.ELongBoolean.lbFalse
         prbProcess.Visible = True
         prbProcess.Value = 0
 
@@ -54,7 +54,8 @@ Public Class Deckenabsatz
         AxisModel.BeginUpdate()
         'lines, Z-Coordinate of Nodes, find centerline, find line at wall, connecting nodes, expand lines, merge lists, connect nodes 
         If Not IsNumeric(tbxWidth.Text) Then
-            fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+            AxisModel.EndUpdate()
+            fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
             btnGo.Enabled = True
             prbProcess.Visible = False
             MsgBox(My.Resources.ResourceManager.GetString("ErrWidth" & ResourceEnding), MsgBoxStyle.Exclamation, "")
@@ -70,14 +71,15 @@ Public Class Deckenabsatz
         ' checked one, but ticking boxes directly can leave several checked.
         For Each NodeMaterial As TreeNode In trvMaterial.Nodes
             If NodeMaterial.Checked Then
-                MaterialIndex = AxisMaterials.IndexOfUID(NodeMaterial.ToolTipText)
+                MaterialIndex = AxisMaterials.get_IndexOfUID(NodeMaterial.ToolTipText)
             End If
         Next
 
         ' MaterialIndex stays 0 when no node is checked.
         If MaterialIndex = 0 Then
             MsgBox(My.Resources.ResourceManager.GetString("ErrMaterial" & ResourceEnding), MsgBoxStyle.Exclamation, "")
-            fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+            AxisModel.EndUpdate()
+            fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
             btnGo.Enabled = True
             prbProcess.Visible = False
             Exit Sub
@@ -89,7 +91,8 @@ Public Class Deckenabsatz
 
         ' Exactly two slab domains must be selected; GetThickness relies on that.
         If Not returnDomains = 2 Then
-            fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+            AxisModel.EndUpdate()
+            fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
             btnGo.Enabled = True
             MsgBox(My.Resources.ResourceManager.GetString("ErrDomains" & ResourceEnding), MsgBoxStyle.Exclamation, "")
             Exit Sub
@@ -105,7 +108,8 @@ Public Class Deckenabsatz
         ' Both slabs at one height leave no offset to model.
         If Math.Abs(dblMinZ - dblMaxZ) < dblTol Then
             MsgBox(My.Resources.ResourceManager.GetString("ErrDeviation" & ResourceEnding), MsgBoxStyle.Exclamation, "")
-            fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+            AxisModel.EndUpdate()
+            fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
             btnGo.Enabled = True
             prbProcess.Visible = False
             Exit Sub
@@ -149,7 +153,8 @@ Public Class Deckenabsatz
             ii = ii + 1
             If ii > 100 Then
                 MsgBox(My.Resources.ResourceManager.GetString("ErrCS" & ResourceEnding))
-                fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+                AxisModel.EndUpdate()
+                fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
                 btnGo.Enabled = True
                 prbProcess.Visible = False
                 Exit Sub
@@ -238,7 +243,7 @@ Public Class Deckenabsatz
         tbxInformation.AppendText("Updating model...")
         AxisModel.EndUpdate()
         tbxInformation.AppendText("done" & vbCrLf)
-        fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
 
         tbxInformation.AppendText("Finished!")
         MsgBox(My.Resources.ResourceManager.GetString("Finish" & ResourceEnding))
@@ -336,7 +341,7 @@ error_handler:
         stLLElement.MasterStartLink = dblMaster
         stLLElement.MasterEndLink = dblSlave
         stLLElement.Position = 1
-        stLLElement.PositionType = AxisVM.EBeamRibDistributionType.ebdtRelative
+        stLLElement.PositionType = AxisVM.EBeamRibDistributionType.brdtLength
         stLLElement.SlaveLine = dblSlaveLine
         stLLElement.Stiffnesses.x = 1E+08
         stLLElement.Stiffnesses.xx = 1E+08
@@ -779,7 +784,7 @@ error_handler:
     Private Sub Deckenabsatz_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If UserResult = EUserResult.eurOK Then
             'Destroy AxisVM Instance
-            fAxApp.Visible = AxisVM.ELongBoolean.zlTrue
+            fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
             AxisCatalog = Nothing
             AxisCrossSections = Nothing
             AxisDomains = Nothing
@@ -818,20 +823,20 @@ error_handler:
         AxisModel.SaveUndo(My.Resources.ResourceManager.GetString("title" & ResourceEnding))
         ' Setting SelectedItem raises SelectedIndexChanged, which sets ResourceEnding and the
         ' captions.
-        If AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.zlDeutsch Then
+        If AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.lngGerman Then
             cbSprache.SelectedItem = "DE"
-        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.zlFrench Then
+        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.zlItalian Then
+        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.lngItalian Then
             cbSprache.SelectedItem = "IT"
-        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.zlHungarian Then
+        ElseIf AxisModel.Settings.ProgramLanguage = AxisVM.ELanguage.lngHungarian Then
             cbSprache.SelectedItem = "HU"
         Else
             cbSprache.SelectedItem = "EN"
         End If
         AxisCatalog = fAxApp.Catalog
         Dim arrMaterialNames As Array = Nothing
-        Dim iRet As Long = AxisCatalog.GetMaterialNames(AxisVM.ENationalDesignCode.zl_ANY_CODE, arrMaterialNames)
+        Dim iRet As Long = AxisCatalog.GetMaterialNames(CType(-84542731, AxisVM.ENationalDesignCode), arrMaterialNames)
 
         Dim iCode As Integer
         Dim stVersion As String
@@ -851,7 +856,7 @@ error_handler:
         For i As Long = 1 To lngNumberofMaterials
             trvMaterial.Nodes.Add(AxisMaterials(i).Name & "(" & AxisMaterials(i).NationalDesignName & ", " & AxisMaterials(i).NationalDesignCode & ")")
             ' btnGo maps the UID in ToolTipText back to a material index.
-            trvMaterial.Nodes(trvMaterial.Nodes.Count - 1).ToolTipText = AxisMaterials.UID(i)
+            trvMaterial.Nodes(trvMaterial.Nodes.Count - 1).ToolTipText = AxisMaterials.get_UID(i)
         Next
 
         UserResult = EUserResult.eurNothing
