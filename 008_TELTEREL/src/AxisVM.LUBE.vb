@@ -81,6 +81,14 @@ Public Class MyRPoint3d
         Return Not (Math.Abs(p3d1.x - p3d2.x) < 0.001 And Math.Abs(p3d1.y - p3d2.y) < 0.001 And Math.Abs(p3d1.z - p3d2.z) < 0.001)
     End Operator
 
+    Public Function IsSamePointAsP1(line As MyLine3D) As Boolean
+        Return Me = line.P1
+    End Function
+
+    Public Function IsSamePointAsP2(line As MyLine3D) As Boolean
+        Return Me = line.P2
+    End Function
+
 End Class
 
 Public Class MyMatrix3x3

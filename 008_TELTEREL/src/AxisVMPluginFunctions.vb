@@ -33,6 +33,42 @@ Public Class AxisVMPluginFunctions
         Return 1
     End Function
 
+    ''' <summary>
+    ''' The menu click: the form after Setup, shown again after each pick in the model that it closes for (an origin node
+    ''' whose coordinates the origin fields take over, or the supports and domains to export), until it closes for good.
+    ''' </summary>
+    Public Function MenuItemClick_v2(iAxisVMApp As AxisVM.AxisVMApplicationClass) As Integer Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.MenuItemClick_v2
+        Dim f As New frmMain With {.AxApp = iAxisVMApp}
+        f.Setup()
+        Execute(f)
+        System.GC.Collect()
+        System.GC.WaitForPendingFinalizers()
+        Return 0
+    End Function
+
+    Public Shared Sub Execute(f As frmMain)
+        While Not f.IsDisposed AndAlso f.UserResult <> EUserResult.eurOK
+            f.ShowDialog()
+            Select Case f.UserResult
+                Case EUserResult.eurSelectExport, EUserResult.eurSelectImport
+                    Dim ids As Array = Nothing, p As AxisVM.RPoint3d
+                    If f.AxModel.StartModalSelection("", AxisVM.ELongBoolean.lbTrue, ChrW(AxisVM.ESelectionType.seltNode)) = 1 AndAlso f.AxNodes.GetSelectedItemIds(ids) = 1 Then
+                        f.AxNodes.GetNodeCoord(CInt(ids.GetValue(1)), p)
+                        If f.UserResult = EUserResult.eurSelectExport Then
+                            f.nudExpX.Value = CDec(p.x) : f.nudExpY.Value = CDec(p.y) : f.nudExpZ.Value = CDec(p.z)
+                        Else
+                            f.nudImpX.Value = CDec(p.x) : f.nudImpY.Value = CDec(p.y) : f.nudImpZ.Value = CDec(p.z)
+                        End If
+                    End If
+                    f.UserResult = EUserResult.eurNothing
+                Case EUserResult.eurSelDomains
+                    f.AxModel.StartModalSelection("", AxisVM.ELongBoolean.lbTrue, ChrW(AxisVM.ESelectionType.seltAllDomains) & ChrW(AxisVM.ESelectionType.seltNodalSupport) & ChrW(AxisVM.ESelectionType.seltLineSupport))
+                    f.UserResult = EUserResult.eurNothing
+            End Select
+        End While
+        f.DisconnectAxisVMVariables()
+    End Sub
+
     Public Sub InitPlugin(iAxisVMApp As AxisVM.AxisVMApplicationClass) Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.InitPlugin
 
         ' Same forced collection as on deinit.
@@ -51,17 +87,17 @@ Public Class AxisVMPluginFunctions
     Public Function GetTranslatedMenuItemText(PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
         ' Languages without a case, English among them, get the English text.
         Select Case PrgLang
-            Case AxisVM.ELanguage.LanguageGerman
+            Case AxisVM.ELanguage.lngGerman
                 Return "Lastübertragung"
-            Case AxisVM.ELanguage.LanguageFrench
+            Case AxisVM.ELanguage.lngFrench
                 Return "Transfert de charge"
-            Case AxisVM.ELanguage.LanguageItalian
+            Case AxisVM.ELanguage.lngItalian
                 Return "Trasferimento di carico"
-            Case AxisVM.ELanguage.LanguageCzech
+            Case AxisVM.ELanguage.lngCzech
                 Return "Přenos zatížení"
-            Case AxisVM.ELanguage.LanguageSlovak
+            Case AxisVM.ELanguage.lngSlovakian
                 Return "Prenos zaťaženia"
-            Case AxisVM.ELanguage.LanguagePolish
+            Case AxisVM.ELanguage.lngPolish
                 Return "Import/eksport obciążeń"
             Case Else
                 Return "Load transference"

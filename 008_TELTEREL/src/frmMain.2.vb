@@ -78,7 +78,7 @@ Partial Public Class frmMain
         ' The numeric labels in this method are what Err.Erl reports in the handler. Keep them if
         ' you add steps, so the error line stays meaningful. Only entries 1 to 3 of Licenses are
         ' read below.
-        Dummy = AxCatalog.GetMaterialNames(lcCodeTurkey, Licenses)     'Lizenz abrufen
+        Dummy = AxCatalog.GetMaterialNames(CType(-84542731, ENationalDesignCode), Licenses)     'Lizenz abrufen
 
 2:
         ' When entry 3 is 3 or 4, the method returns before the version and dongle checks. Dongle
@@ -103,7 +103,7 @@ Partial Public Class frmMain
 
         ' The plugin folder is the AxisVM executable folder plus "\Plugins\", with a trailing
         ' backslash. Setup builds the same path for the updater.
-        If LicenseCheck.IsLicenseOK(Dongle, Modul, Version, Path.GetDirectoryName(AxApp.FullExePath) & "\Plugins\") = False Then
+        If LicenseCheck.IsLicenseOK(Dongle, Modul, Me.Version, Path.GetDirectoryName(AxApp.FullExePath) & "\Plugins\") = False Then
 9:
             LicenseOK = False
 
@@ -115,14 +115,14 @@ FehlerBehandlung:
     End Sub
 #End Region
     ''' <summary>
-    ''' Closing for a selection step (coordinates or domains) keeps the AxisVM references. Every
-    ''' other close releases them and resets UserResult to eurOK.
+    ''' Closing for a selection step (coordinates or domains) keeps UserResult. Every other close
+    ''' resets it to eurOK; the runner releases the references once the form is closed for good (a
+    ''' button's DialogResult may close the form before its Click handler has run).
     ''' </summary>
     Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         If UserResult <> EUserResult.eurSelectExport And UserResult <> EUserResult.eurSelectImport And UserResult <> EUserResult.eurSelDomains Then
 
-            DisconnectAxisVMVariables()
             UserResult = EUserResult.eurOK
         End If
 
@@ -161,6 +161,7 @@ FehlerBehandlung:
             demoLink.ShowDialog()
             demoLink.Dispose()
             Me.Close()
+            Exit Sub
         End If
 
 
@@ -177,7 +178,7 @@ FehlerBehandlung:
             ' updater.
             Dim result As EUpdaterResult = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo) From {IngwModul}, CPU, Lizenznehmer, Dongle, pfad & "\Plugins\", True, Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
 
-            If result = EUpdaterResult.eurInstallerStarted Then Me.Close()
+            If result = EUpdaterResult.urUpdate Then Me.Close()
         End If
 
 
@@ -266,21 +267,21 @@ FehlerBehandlung:
             MsgBox(My.Resources.ResourceManager.GetString("str_dieerdbeschleunigungwirktnicht" & ResourceEnding))
         End If
 
-        ' The combo box order is German, Turkish, Italian, French, Croatian, and every other
-        ' language falls to index 5.
-        If AxSettings.ProgramLanguage = ELanguage.lGerman Then
+        ' The combo box order is German, French, Czech, Slovak, Polish, and every other
+        ' language falls to index 5 (English).
+        If AxSettings.ProgramLanguage = ELanguage.lngGerman Then
             cbSprache.SelectedIndex = 0
         Else
-            If AxSettings.ProgramLanguage = ELanguage.lTurkish Then
+            If AxSettings.ProgramLanguage = ELanguage.lngFrench Then
                 cbSprache.SelectedIndex = 1
             Else
-                If AxSettings.ProgramLanguage = ELanguage.lItalian Then
+                If AxSettings.ProgramLanguage = ELanguage.lngCzech Then
                     cbSprache.SelectedIndex = 2
                 Else
-                    If AxSettings.ProgramLanguage = ELanguage.lFrench Then
+                    If AxSettings.ProgramLanguage = ELanguage.lngSlovakian Then
                         cbSprache.SelectedIndex = 3
                     Else
-                        If AxSettings.ProgramLanguage = ELanguage.lCroatian Then
+                        If AxSettings.ProgramLanguage = ELanguage.lngPolish Then
                             cbSprache.SelectedIndex = 4
                         Else
                             cbSprache.SelectedIndex = 5

@@ -41,7 +41,7 @@ Partial Public Class frmMain
         ' AxLoadCases.LoadCaseType.
         clImportLC.Items.Add(My.Resources.ResourceManager.GetString("str_neuerlastfall" & ResourceEnding))
         For j = 1 To AxLoadCases.Count
-            clImportLC.Items.Add(AxLoadCases.Name(j))
+            clImportLC.Items.Add(AxLoadCases.get_Name(j))
         Next
         clImportLC.Items.Add(My.Resources.ResourceManager.GetString("str_nichtimportieren" & ResourceEnding))
 
@@ -49,7 +49,7 @@ Partial Public Class frmMain
             ' An imported case maps to an existing one only on an exact name match with a
             ' permanent load case. Every other case is set up as a new case in the independent
             ' group.
-            If ((clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value) > 0) And ((AxLoadCases.LoadCaseType(clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value)) = ELoadCaseType.LC_PERMANENT))) Then
+            If ((clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value) > 0) And ((AxLoadCases.get_LoadCaseType(clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value)) = ELoadCaseType.lctStandard))) Then
                 dgLoads.Rows(j).Cells("clLoadCase").Value = clImportLC.Items(clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value))
                 dgLoads.UpdateCellValue(dgLoads.Columns("clLoadCase").Index, j)
 
@@ -75,6 +75,9 @@ Partial Public Class frmMain
                     i += 1
                 End While
                 dgLoads.Rows(j).Cells("clNewName").Value = LoadcaseNewName
+                ' The assignment that the cell events make from these values, also where the grid raises none for
+                ' its read-only cells (Mono).
+                LoadCasesOrganization(j).LoadCaseinModel = 0 : LoadCasesOrganization(j).LoadGroupinModel = 0 : LoadCasesOrganization(j).NewName = LoadcaseNewName
 
                 dgLoads.UpdateCellValue(dgLoads.Columns("clLoadCase").Index, j)
 
@@ -119,7 +122,7 @@ Partial Public Class frmMain
         For j = 1 To AxLoadCases.Count
             ' This is a case-insensitive text comparison, and the loop checks every case without
             ' stopping early. It returns False when there are no load cases.
-            If StrComp(AxLoadCases.Name(j), LCname, CompareMethod.Text) = 0 Then
+            If StrComp(AxLoadCases.get_Name(j), LCname, CompareMethod.Text) = 0 Then
                 LoadNameExistsinAxisVMLoadCases = True
             End If
         Next j
@@ -133,7 +136,7 @@ Partial Public Class frmMain
 
         ' The AxisVM window stays minimized during the import and is restored on success. The undo
         ' point that follows is saved before any load is written.
-        AxApp.MainFormWindowState = EWindowState.EWS_MINIMIZED
+        AxApp.MainFormWindowState = EWindowState.wsMinimized
 1:      AxModel.SaveUndo(My.Resources.ResourceManager.GetString("str_importiertelastenloschen" & ResourceEnding))
 2:      LoadPanelsIDs = New List(Of Integer)
 3:      Me.Cursor = Cursors.WaitCursor
@@ -178,7 +181,7 @@ Partial Public Class frmMain
         ' refreshed as well.
         ReApplyAllLoads()
 
-        AxApp.MainFormWindowState = EWindowState.EWS_MAXIMIZED
+        AxApp.MainFormWindowState = EWindowState.wsMaximized
 
 20:     Me.Cursor = Cursors.Default
 21:     MsgBox(My.Resources.ResourceManager.GetString("str_done" & ResourceEnding))
@@ -201,21 +204,21 @@ Hell:
     Sub ReApplyAllLoads()
 
         On Error GoTo Hell
-1:      AxApp.MainFormWindowState = EWindowState.EWS_MINIMIZED
+1:      AxApp.MainFormWindowState = EWindowState.wsMinimized
 2:      Dim lOwnPanelLoadGeo As New List(Of LoadPanelPolyArea)
 
 3:      Dim iLoadType As ELoadType
 
 4:      For i As Integer = 1 To AxLoads.Count
-5:          iLoadType = AxLoads.LoadType(i)
-6:          If iLoadType = ELoadType.LT_PANEL_PERIM Or iLoadType = ELoadType.LT_PANEL_PLANE Then
+5:          iLoadType = AxLoads.get_LoadType(i)
+6:          If iLoadType = ELoadType.ltLoadPanelPolyLine Or iLoadType = ELoadType.ltLoadPanelPolyArea Then
 7:              Dim Lines As AxisVMLines3d
 8:              AxLoads.GetPoly(i, Lines)
 9:              AxLoads.SetPoly(i, Lines)
             End If
         Next
 
-        AxApp.MainFormWindowState = EWindowState.EWS_MAXIMIZED
+        AxApp.MainFormWindowState = EWindowState.wsMaximized
         Exit Sub
 Hell:
         MsgBox("Error: " & Err.Number & vbCrLf _
@@ -312,6 +315,11 @@ Hell:
             .Fz = (NLine.Load.Fz + NLine.Load2.Fz) / 2.0 * newLine.Length,
             .Mx = (NLine.Load.Mx + NLine.Load2.Mx) / 2.0 * newLine.Length
         }
+            ' The seed gets its own average at once, so a line with no partner still carries a uniform load.
+            If newLine.Length > 0 Then
+                newLine.Load = TTAVG / newLine.Length
+                newLine.Load2 = TTAVG / newLine.Length
+            End If
 
             Dim gefunden As Boolean = True
             While gefunden

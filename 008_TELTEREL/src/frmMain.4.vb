@@ -234,9 +234,9 @@ ErrorHandler:
     Public Function MyLine3DtoAxisLine3D(ByVal MyLine As MyLine3D) As RLine3d
         Dim AxisLine3D As New RLine3d
         If MyLine.LineType = MyELine3dType.StraightLine Then
-            AxisLine3D.LineType = ELine3dType.l3dStraightLine
+            AxisLine3D.LineType = ELine3dType.ltStraightLine3d
         Else
-            AxisLine3D.LineType = ELine3dType.l3dArc
+            AxisLine3D.LineType = ELine3dType.ltCircleArc3d
         End If
 
         AxisLine3D.P1.x = ImpXDisplacement + MyLine.P1.x
@@ -276,21 +276,21 @@ ErrorHandler:
                 ' group LoadGroupinModel unless that is 0. Any other value is an existing case id.
                 If ML.IsValid = False Then Continue For
 10:             Dim myLC As LoadCaseOrganization
-11:             myLC = LoadCasesOrganization.Find(Function(it) (it.Name = ML.LoadCaseName) And (it.GroupName = ML.LoadGroupName))
+11:             myLC = LoadCasesOrganization.Find(Function(it) it.ImportedLoadCase = ML.LoadCaseName)
 12:             If Not myLC.LoadCaseinModel = -1 And (Not ML.Load.Fz = 0 Or Not ML.Load2.Fz = 0) Then
 13:
 14:
 15:                 If myLC.LoadCaseinModel = 0 Then
 16:                     If myLC.LoadGroupinModel = 0 Then
-17:                         LcId = AxLoadCases.Add(myLC.NewName, ELoadCaseType.lctDead)
+17:                         LcId = AxLoadCases.Add(myLC.NewName, ELoadCaseType.lctStandard)
 18:
                         Else
-19:                         LcId = AxLoadCases.AddWithGroup(myLC.NewName, ELoadCaseType.lctDead, myLC.LoadGroupinModel)
+19:                         LcId = AxLoadCases.AddWithGroup(myLC.NewName, ELoadCaseType.lctStandard, myLC.LoadGroupinModel)
 20:
                         End If
 21:                     If LcId < 0 Then
 22:                         For k = 1 To AxLoadCases.Count
-23:                             If AxLoadCases.Name(k) = myLC.NewName Then
+23:                             If AxLoadCases.get_Name(k) = myLC.NewName Then
 24:                                 LcId = k
 25:
                                 End If
@@ -304,7 +304,7 @@ ErrorHandler:
 30:                     LineLoadPanel.LoadCaseId = myLC.LoadCaseinModel
 31:
                     End If
-32:                 LineLoadPanel.DistributionType = EDistributionType.ldtConstant
+32:                 LineLoadPanel.DistributionType = EDistributionType.dtGlobal
 33:
 39:                 LineLoadPanel.Nx = 0
 40:                 LineLoadPanel.Ny = 0
@@ -313,7 +313,7 @@ ErrorHandler:
 43:                 LoadLines = AxisVMObjectCreator.NewLines3d()
                     Line = New RLine3d
 44:
-45:                 Line.LineType = ELine3dType.l3dStraightLine
+45:                 Line.LineType = ELine3dType.ltStraightLine3d
                     LineLoadPanel.px1 = ML.Load.Fx
 34:                 LineLoadPanel.py1 = ML.Load.Fy
 46:                 LineLoadPanel.pz1 = ML.Load.Fz
@@ -378,20 +378,20 @@ ErrorHandler:
                     ML.Load.Mz = GeometriVectorM.Z
                 End If
                 Dim myLC As LoadCaseOrganization
-                myLC = LoadCasesOrganization.Find(Function(it) (it.Name = ML.LoadCaseName) And (it.GroupName = ML.LoadGroupName))
+                myLC = LoadCasesOrganization.Find(Function(it) it.ImportedLoadCase = ML.LoadCaseName)
                 Dim LcId As Integer
                 If myLC.LoadCaseinModel = 0 Then
                     If myLC.LoadGroupinModel = 0 Then
-                        LcId = AxLoadCases.Add(myLC.NewName, ELoadCaseType.lctDead)
+                        LcId = AxLoadCases.Add(myLC.NewName, ELoadCaseType.lctStandard)
                     Else
-                        LcId = AxLoadCases.AddWithGroup(myLC.NewName, ELoadCaseType.lctDead, myLC.LoadGroupinModel)
+                        LcId = AxLoadCases.AddWithGroup(myLC.NewName, ELoadCaseType.lctStandard, myLC.LoadGroupinModel)
                     End If
                     ' When Add returns a negative code, the load case is found by name instead,
                     ' and the last match wins. LoadCaseinModel is not updated here, so later loads
                     ' of the same case go through Add again and are resolved the same way.
                     If LcId < 0 Then
                         For i = 1 To AxLoadCases.Count
-                            If AxLoadCases.Name(i) = myLC.NewName Then
+                            If AxLoadCases.get_Name(i) = myLC.NewName Then
                                 LcId = i
                             End If
                         Next
@@ -406,7 +406,7 @@ ErrorHandler:
                     ' node as a nodal force. All others become concentrated loads on a load panel.
                     If Not Round(ML.Load.Mz, 5) = 0 Then
                         Dim NodeID As Integer
-                        NodeID = AxNodes.Add(ML.Node.x, ML.Node.y, ML.Node.z)
+                        NodeID = AxNodes.Add(ML.Node.x + ImpXDisplacement, ML.Node.y + ImpYDisplacement, ML.Node.z + ImpZDisplacement)
 9:                      Dim NodalLoad As RLoadNodalForce
                         NodalLoad.Fx = Round(ML.Load.Fx, 5)
                         NodalLoad.Fy = Round(ML.Load.Fy, 5)
@@ -497,7 +497,7 @@ ErrorHandler:
         Dim ExportString As String
         On Error GoTo ErrorHandler
 1:
-2:      If Not AxResults.ResultCaseCount(EAnalysisType.atLinearStatic) > 0 Then
+2:      If Not AxResults.get_ResultCaseCount(EAnalysisType.atLinearStatic) > 0 Then
 3:          MsgBox(My.Resources.ResourceManager.GetString("str_essindkeineergebnissevorhanden" & ResourceEnding))
             Exit Sub
         End If

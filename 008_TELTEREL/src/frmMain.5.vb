@@ -337,8 +337,8 @@ ErrHandler:
 
                             ' The result settings are set again before every query: linear
                             ' analysis, the reaction component, and load level or time step 1.
-                            Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.eNodalSupportForceReaction
-                            Forces.AnalysisType = AxisVM.EAnalysisType.eAnalysisTypeLinear
+                            Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.nsfReaction
+                            Forces.AnalysisType = AxisVM.EAnalysisType.atLinearStatic
 295:                        Forces.LoadLevelOrTimeStep = 1
                             If rbNachLastfall.Checked = True Then
                                 Forces.LoadCaseId = TVSets.Tag
@@ -408,8 +408,8 @@ ErrHandler:
                     NodalSupportIndex = SelectedNodalSupports(n)
                 End If
 421:            ActNodalSupport = AxNodalSupports.Item(NodalSupportIndex)
-                Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.eNodalSupportForceReaction
-                Forces.AnalysisType = AxisVM.EAnalysisType.eAnalysisTypeLinear
+                Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.nsfReaction
+                Forces.AnalysisType = AxisVM.EAnalysisType.atLinearStatic
 2905:           Forces.LoadLevelOrTimeStep = 1
                 Forces.LoadCaseId = 0
                 ' If the selected item is the localized new load case entry, the name comes from
@@ -431,7 +431,7 @@ ErrHandler:
                 ' Self-weight is taken only from the bottom element of the stiffness parameters. A
                 ' support with no parameters, or with no elements, still gets an entry with Fz =
                 ' 0.
-                If AxNodalSupports.HaveStiffnessCalcParams(NodalSupportIndex) = AxisVM.ELongBoolean.lbTrue Then
+                If AxNodalSupports.get_HaveStiffnessCalcParams(NodalSupportIndex) = AxisVM.ELongBoolean.lbTrue Then
                     ElementCount = ActNodalSupport.GetStiffnessCalcParams(StiffCalcParams)
                     If ElementCount > 0 Then 'the parameters have to be evaluated
                         CrossSecId = StiffCalcParams.Bottom.CrossSectionID
@@ -464,8 +464,8 @@ ErrHandler:
                     NodalSupportIndex = SelectedNodalSupports(n)
                 End If
 415:            ActNodalSupport = AxNodalSupports.Item(NodalSupportIndex)
-                Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.eNodalSupportForceReaction
-                Forces.AnalysisType = AxisVM.EAnalysisType.eAnalysisTypeLinear
+                Forces.NodalSupportForceComponent = AxisVM.ENodalSupportForce.nsfReaction
+                Forces.AnalysisType = AxisVM.EAnalysisType.atLinearStatic
 29005:          Forces.LoadLevelOrTimeStep = 1
                 Forces.LoadCaseId = 0
                 If cbbZusatzPoint.Items(cbbZusatzPoint.SelectedIndex) = My.Resources.ResourceManager.GetString("str_neuerlastfall" & ResourceEnding) Then
@@ -475,11 +475,11 @@ ErrHandler:
                 End If
                 newPoint.LoadGroupName = ""
                 Dim EigengewichtP As Double = 0#
-                ' The two negations cancel, so Fz equals the entered value; for example, 12.5
-                ' gives Fz = 12.5. CDbl parses with the current culture, and text that is not a
+                ' Fz is the entered value downwards, as for the walls; for example, 12.5 gives
+                ' Fz = -12.5. CDbl parses with the current culture, and text that is not a
                 ' number raises an error and runs the handler.
                 EigengewichtP = -CDbl(tbZusatzPoint.Text)
-1003:           newPoint.Load.Fz = -EigengewichtP
+1003:           newPoint.Load.Fz = EigengewichtP
                 newPoint.NodalLoadType = LoadType.ltAdditionalWeight
 1004:
 1005:           NodeNumber = ActNodalSupport.NodeId

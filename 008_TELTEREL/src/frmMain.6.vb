@@ -98,7 +98,7 @@ Partial Public Class frmMain
 91:                         momid = AxLine.MemberID
 
 
-110:                        Dim sectionLengths() As Integer = {AxLine.SectionCount(EAnalysisType.atLinearStatic)}
+110:                        Dim sectionLengths() As Integer = {AxLine.get_SectionCount(EAnalysisType.atLinearStatic)}
 111:                        Dim sectionLowerBounds() As Integer = {1}
 112:                        Dim sectionRxvalues As Array = Array.CreateInstance(GetType(RLineSupportForceValues), sectionLengths, sectionLowerBounds)
 113:                        Dim sectionRyvalues As Array = Array.CreateInstance(GetType(Double), sectionLengths, sectionLowerBounds)
@@ -142,7 +142,7 @@ Partial Public Class frmMain
 1131:                       Dim selfweightlinelinesupport As Double = 0
 132:                        If (cbEigengewichtLine.Checked And (LL_LoadCase.LoadCaseName = cbbEigengewichtLine.Items.Item(cbbEigengewichtLine.SelectedIndex))) Then
 
-25:                             If AxLineSupports.HaveStiffnessCalcParams(lng) = ELongBoolean.lbTrue Then
+25:                             If AxLineSupports.get_HaveStiffnessCalcParams(lng) = ELongBoolean.lbTrue Then
 
                                     ' Self-weight is added only when the support has stiffness
                                     ' parameters and the read returns a positive result. Otherwise
@@ -317,7 +317,7 @@ Partial Public Class frmMain
 1023:
 1024:
 10131:          Dim eigengwicht As Double = 0
-205:            If AxLineSupports.HaveStiffnessCalcParams(lng) = ELongBoolean.lbTrue Then
+205:            If AxLineSupports.get_HaveStiffnessCalcParams(lng) = ELongBoolean.lbTrue Then
                     Dim LineSupportStifflgnessCalcParams As AxisVM.RLineSupportStiffParams
                     Dim StiffnessResult As Long
 1026:               StiffnessResult = AxLineSupport.GetStiffnessCalcParams(LineSupportStifflgnessCalcParams)
@@ -517,9 +517,9 @@ err_:
 
                 nodeItemGroup.Tag = lctIdx
                 For lcIdx = 1 To AxLoadCases.Count
-3:                  If AxLoadCases.GroupID(lcIdx) = lctIdx Then
+3:                  If AxLoadCases.get_GroupID(lcIdx) = lctIdx Then
 
-4:                      nodeItem = nodeItemGroup.Nodes.Add(AxLoadCases.Name(lcIdx))
+4:                      nodeItem = nodeItemGroup.Nodes.Add(AxLoadCases.get_Name(lcIdx))
                         ' The tag is the load case index, later assigned to LoadCaseId. Group
                         ' nodes without children are skipped by the reader.
                         nodeItem.Tag = lcIdx
@@ -534,7 +534,7 @@ err_:
 56:         nodeItemGroup = tvLoadCases.Nodes.Add(My.Resources.ResourceManager.GetString("str_benutzerdefinierte" & ResourceEnding))
 6:          For index = 1 To AxLoadCombinations.Count
 7:
-8:              nodeItem = nodeItemGroup.Nodes.Add(AxLoadCombinations.Name(index))
+8:              nodeItem = nodeItemGroup.Nodes.Add(AxLoadCombinations.get_Name(index))
                 ' The tag is the combination index, later assigned to LoadCombinationId.
                 nodeItem.Tag = index
 9:

@@ -196,8 +196,8 @@ Partial Public Class frmMain
                 ' The chosen case's GroupID serves both as the index into the group column's items
                 ' and as the stored group link. This only holds while those items are listed in
                 ' group ID order.
-                dgLoads("clLoadgroup", dgLoads.CurrentCell.RowIndex).Value = comboboxLG.Items(AxLoadCases.GroupID(cbb.SelectedIndex))
-                LoadCaseOrg.LoadGroupinModel = AxLoadCases.GroupID(cbb.SelectedIndex)
+                dgLoads("clLoadgroup", dgLoads.CurrentCell.RowIndex).Value = comboboxLG.Items(AxLoadCases.get_GroupID(cbb.SelectedIndex))
+                LoadCaseOrg.LoadGroupinModel = AxLoadCases.get_GroupID(cbb.SelectedIndex)
 
                 dgLoads.Rows(dgLoads.CurrentCell.RowIndex).Cells("clNewName").Value = ""
 
@@ -239,7 +239,7 @@ Partial Public Class frmMain
         If (DialogResult1 = System.Windows.Forms.DialogResult.OK) Then
 
             ' The export is started from the model tab.
-            AxApp.MainFormTab = EMainFormTab_Modell
+            AxApp.MainFormTab = mftGeometry
 
             Dim axwindow As AxisVMWindow
             axwindow = AxModel.Windows.ActiveWindow
@@ -255,7 +255,7 @@ Partial Public Class frmMain
             axwindow.SetDisplayOptions(axDisplayOptionsII, axDisplayOptionsIII, axDisplayOptionsIV)
 
             Dim result As Integer
-            result = AxModel.ExportToDXF(SaveFileDialog1.FileName, EDXFVersion_R12, ELengthUnit_m, 1)
+            result = AxModel.ExportToDXF(SaveFileDialog1.FileName, dxfR12, lu_m, 1)
 
             ' -100013 is the result this code reports as the DXF module not being available. Any
             ' other negative result is reported as a general export error.
@@ -295,12 +295,12 @@ Partial Public Class frmMain
 11:         Dim params As RDXFimportParameters
 
 12:         params.ActivateDXFonAllDrawings = ELongBoolean.lbTrue
-13:         params.BasePlane = EFileImportPlane_XY
+13:         params.BasePlane = fipPlaneXY
 14:         params.CoordinateScaleFactor = 1.0
-15:         params.CoordinateUnit = ELengthUnit_m
-16:         params.ImportAs = EFileImportAs_Layers
+15:         params.CoordinateUnit = lu_m
+16:         params.ImportAs = fiaBackgroundLayer
 17:         params.ImportHatch = ELongBoolean.lbFalse
-18:         params.ImportMode = EFileImportMode_New
+18:         params.ImportMode = fimOverwrite
 19:         params.VisibleLayersOnly = ELongBoolean.lbFalse
 
 20:         If OpenFileDialog1.FileName <> "" Then
@@ -322,18 +322,18 @@ Partial Public Class frmMain
 31:         Dim LayerId As Integer
 32:         LayerId = 1
 33:         While LayerId <= AxLayers.Count
-34:             If AxLayers.LayerType(LayerId) = ELayerType_Standard Then
-35:                 If AxLayers.Name(LayerId) = My.Resources.ResourceManager.GetString("str_auflager" & ResourceEnding) Then
-36:                     AxLayers.Colour(LayerId) = 136 * 256 * 256 + 142 * 256 + 152
-37:                     AxLayers.PenStyle(LayerId) = ELayerPenStyle.ELayerPenStyle_Dash
+34:             If AxLayers.get_LayerType(LayerId) = ltAxisVM Then
+35:                 If AxLayers.get_Name(LayerId) = My.Resources.ResourceManager.GetString("str_auflager" & ResourceEnding) Then
+36:                     AxLayers.set_Colour(LayerId, 136 * 256 * 256 + 142 * 256 + 152)
+37:                     AxLayers.set_PenStyle(LayerId, ELayerPenStyle.lpsDash)
 38:
-                    ElseIf AxLayers.Name(LayerId) = My.Resources.ResourceManager.GetString("str_profile" & ResourceEnding) Then
-39:                     AxLayers.Colour(LayerId) = 136 * 256 * 256 + 142 * 256 + 152
-40:                     AxLayers.PenStyle(LayerId) = ELayerPenStyle.ELayerPenStyle_Continuous
+                    ElseIf AxLayers.get_Name(LayerId) = My.Resources.ResourceManager.GetString("str_profile" & ResourceEnding) Then
+39:                     AxLayers.set_Colour(LayerId, 136 * 256 * 256 + 142 * 256 + 152)
+40:                     AxLayers.set_PenStyle(LayerId, ELayerPenStyle.lpsSolid)
 41:
-                    ElseIf AxLayers.Name(LayerId) = My.Resources.ResourceManager.GetString("str_rander" & ResourceEnding) Then
-42:                     AxLayers.Colour(LayerId) = 136 * 256 * 256 + 142 * 256 + 152
-43:                     AxLayers.PenStyle(LayerId) = ELayerPenStyle.ELayerPenStyle_NoDraw
+                    ElseIf AxLayers.get_Name(LayerId) = My.Resources.ResourceManager.GetString("str_rander" & ResourceEnding) Then
+42:                     AxLayers.set_Colour(LayerId, 136 * 256 * 256 + 142 * 256 + 152)
+43:                     AxLayers.set_PenStyle(LayerId, ELayerPenStyle.lpsNoDraw)
 44:
                     Else
 45:                     AxLayers.DeleteLayer(LayerId)
@@ -350,7 +350,7 @@ Partial Public Class frmMain
 51:         AxModel.EndUpdate()
 52:         AxModel.SelectAll(ELongBoolean.lbFalse)
             ' Clears the selection left by the import and shows the result in the isometric view.
-            AxModel.View = EView.EView_Iso
+            AxModel.View = EView.vPerspective
 53:         AxModel.Refresh()
             AxApp.Visible = ELongBoolean.lbTrue
 54:
@@ -410,8 +410,8 @@ Err_Handler:
         gbWandsegment.Visible = rbDurchschnitt.Checked
     End Sub
 
-    Private Sub nudImpX_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudImpY.ValueChanged, nudImpX.ValueChanged, nudImpZ.ValueChanged, nudExpX.ValueChanged, nudExpY.ValueChanged
-        If sender Is btnCoordExp Then
+    Private Sub nudImpX_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudImpY.ValueChanged, nudImpX.ValueChanged, nudImpZ.ValueChanged, nudExpX.ValueChanged, nudExpY.ValueChanged, nudExpZ.ValueChanged
+        If sender Is nudExpX Or sender Is nudExpY Or sender Is nudExpZ Then
             ExpXDisplacement = Convert.ToDouble(nudExpX.Value)
             ExpYDisplacement = Convert.ToDouble(nudExpY.Value)
             ExpZDisplacement = Convert.ToDouble(nudExpZ.Value)

@@ -31,6 +31,8 @@ namespace AxisVMHost
             {
                 var main = Assembly.LoadFrom(run).EntryPoint;
                 code = main.Invoke(null, main.GetParameters().Length == 0 ? null : new object[] { runArgs }) is int c ? c : 0;
+                // A program that made AxisVM visible and let it go leaves it open (as AxisVM stays open after such a program).
+                if (form.Visible) System.Windows.Forms.Application.Run(form);
             }
             else System.Windows.Forms.Application.Run(form);
             // Ends the process also where a plug-in or the run program left threads or forms open.

@@ -8,6 +8,6 @@ namespace AxisVMHost.StandIns
         internal Model Model;
 
         public override int Count => Model.Data.LoadCases.Count;
-        public override ELoadCaseType get_LoadCaseType(int Index) => Model.Data.LoadCases[Index - 1].Type;
+        public override ELoadCaseType get_LoadCaseType(int Index) => P003.In(Model.Data.LoadCases, Index) ? Model.Data.LoadCases[Index - 1].Type : (ELoadCaseType)P003.OutOfRange;
     }
 }

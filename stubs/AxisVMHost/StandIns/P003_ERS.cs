@@ -121,7 +121,7 @@ namespace AxisVMHost
 
         public partial class Settings
         {
-            public override ENationalDesignCode NationalDesignCode => Model.Data.NationalDesignCode;
+            public override ENationalDesignCode NationalDesignCode { get => Model.Data.NationalDesignCode; set => Model.Data.NationalDesignCode = value; }
         }
 
         public partial class Nodes
@@ -234,6 +234,7 @@ namespace AxisVMHost
             public override int get_GroupID(int Index) => P003.In(C, Index) ? C[Index - 1].Group : P003.OutOfRange;
             public override int Add(string Name, ELoadCaseType LoadCaseType)
             {
+                if (C.Any(c => c.Name == Name)) return (int)ELoadCasesError.lcaeNameExists;
                 C.Add(new LoadCaseData { Name = Name, Type = LoadCaseType, UID = P003.NewUid(C.Select(c => c.UID)) });
                 Model.Changed();
                 return C.Count;

@@ -219,7 +219,7 @@ namespace AxisVMHost
             public override int AddWithGroup(string Name, ELoadCaseType LoadCaseType, int GroupID)
             {
                 int i = Add(Name, LoadCaseType);
-                C[i - 1].Group = GroupID;
+                if (i > 0) C[i - 1].Group = GroupID;
                 return i;
             }
         }
