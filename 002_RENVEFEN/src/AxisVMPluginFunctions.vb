@@ -63,7 +63,7 @@ Public Class AxisVMPluginFunctions
                     If nResults > 0 Then
                         frmRENVEFEN.UserResult = eUserResult.eurAfterSelect
                     Else
-                        MsgBox(My.Resources.Resources.ResourceManager.GetString("str_no_slab_selected" & AxisVMVariables.ResourceEnding))
+                        MsgBox(My.Resources.Resources.ResourceManager.GetString("str_no_slab_selected" & VirtualBeamsSectionSegments.ResourceEnding))
                         frmRENVEFEN.UserResult = eUserResult.eurSelect
                     End If
                 End If
@@ -97,13 +97,13 @@ Public Class AxisVMPluginFunctions
     Public Function GetTranslatedMenuItemText(ByVal PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
         ' Languages not listed fall back to the English text that MenuItemText also returns.
         Select Case PrgLang
-            Case AxisVM.ELanguage.eGerman
+            Case AxisVM.ELanguage.lngGerman
                 Return "Virtuelle Stäbe und Segmentschnitte"
-            Case AxisVM.ELanguage.eFrench
+            Case AxisVM.ELanguage.lngFrench
                 Return "Poutres virtuelles et segments de section"
-            Case AxisVM.ELanguage.eCzech
+            Case AxisVM.ELanguage.lngCzech
                 Return "Virtuální nosníky a segmenty řezů"
-            Case AxisVM.ELanguage.eSlovak
+            Case AxisVM.ELanguage.lngSlovakian
                 Return "Virtuálne nosníky a segmenty rezov"
             Case Else
                 Return "Virtual beams and section segments"

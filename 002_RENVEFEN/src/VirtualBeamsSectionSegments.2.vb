@@ -16,10 +16,10 @@ Partial Public Class VirtualBeamsSectionSegments
         abbrechen = False
 
         bw = New BackgroundWorker
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
-        fAxApp.CloseOnLastReleased = AxisVM.ELongBoolean.B_TRUE
-        fAxApp.AskCloseOnLastReleased = AxisVM.ELongBoolean.B_FALSE
-        fAxApp.ApplicationClose = AxisVM.EApplicationClose.CLOSE_ON_LAST_RELEASED
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
+        fAxApp.CloseOnLastReleased = AxisVM.ELongBoolean.lbTrue
+        fAxApp.AskCloseOnLastReleased = AxisVM.ELongBoolean.lbFalse
+        fAxApp.ApplicationClose = AxisVM.EApplicationClose.acEnableNoWarning
         AxisModels = fAxApp.Models
         ' Keeps only the first two characters of the host version string, e.g. "13..." becomes
         ' "13". Substring throws if the string is shorter than two characters.
@@ -64,13 +64,13 @@ Partial Public Class VirtualBeamsSectionSegments
 
             ' Resource keys are a base name plus this suffix, e.g. "title" & "_DE". Any language
             ' not listed falls back to "_EN".
-            If AppSprache = AxisVM.ELanguage.L_GERMAN Then
+            If AppSprache = AxisVM.ELanguage.lngGerman Then
                 ResourceEnding = "_DE"
-            ElseIf AppSprache = AxisVM.ELanguage.L_FRENCH Then
+            ElseIf AppSprache = AxisVM.ELanguage.lngFrench Then
                 ResourceEnding = "_FR"
-            ElseIf AppSprache = AxisVM.ELanguage.L_CZECH Then
+            ElseIf AppSprache = AxisVM.ELanguage.lngCzech Then
                 ResourceEnding = "_CZ"
-            ElseIf AppSprache = AxisVM.ELanguage.L_SLOVAK Then
+            ElseIf AppSprache = AxisVM.ELanguage.lngSlovakian Then
                 ResourceEnding = "_SK"
             Else
                 ResourceEnding = "_EN"
@@ -82,7 +82,7 @@ Partial Public Class VirtualBeamsSectionSegments
             cbSprache.SelectedItem = ResourceEnding.Substring(1)
             changefromcode = False
 
-            Dim Folder As String = Path.GetDirectoryName(fAxApp.FullExePath)
+            Dim Folder As String = System.IO.Path.GetDirectoryName(fAxApp.FullExePath)
 
 
             ' A stored index outside the item range makes SelectedIndex throw
@@ -190,7 +190,7 @@ Partial Public Class VirtualBeamsSectionSegments
             True,
             System.Text.RegularExpressions.Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
 
-                If results = EUpdaterResult.updaterClose Then
+                If results = EUpdaterResult.urUpdate Then
                     Close()
                     Return
                 End If
@@ -375,14 +375,14 @@ Partial Public Class VirtualBeamsSectionSegments
         Dim myVB = New AxisVM.RVirtualBeamParams
 
         If CheckBoxInnerDomains.Checked Then
-            myVB.InnerDomains = AxisVM.ELongBoolean.B_TRUE
+            myVB.InnerDomains = AxisVM.ELongBoolean.lbTrue
         Else
-            myVB.InnerDomains = AxisVM.ELongBoolean.B_FALSE
+            myVB.InnerDomains = AxisVM.ELongBoolean.lbFalse
         End If
         If ComboBoxVB.SelectedIndex = 0 Then
-            myVB.DefinitionType = AxisVM.EVBDefinitionType.VB_DEFINITION_LINE
+            myVB.DefinitionType = AxisVM.EVBDefinitionType.vbdtCentroid
         Else
-            myVB.DefinitionType = AxisVM.EVBDefinitionType.VB_DEFINITION_NODE
+            myVB.DefinitionType = AxisVM.EVBDefinitionType.vbdtStraight
         End If
         Dim poi1 = New AxisVM.RPoint3d
         poi1.x = 0
@@ -406,7 +406,7 @@ Partial Public Class VirtualBeamsSectionSegments
         Dim ref = New AxisVM.RReference
 
 
-        ref.ReferenceType = AxisVM.EReferenceType.REFERENCE_TYPE_VECTOR
+        ref.ReferenceType = AxisVM.EReferenceType.rtVector
         ref.ReferenceData = refdata
 
         Dim loc As Integer = 0
@@ -439,7 +439,7 @@ errhand:
             MsgBox(error_information)
 
         End If
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
     End Function
     ''' <summary>
     ''' Ends the dialog with ClosedbyCode = True and UserResult = eurSelect. This separates a
@@ -502,7 +502,7 @@ errhand:
             error_information = "Error: " & Err.Number & vbNewLine & "Description: " & Err.Description & vbNewLine & "Error Line: " & Err.Erl & vbNewLine & Err.Source & vbNewLine & vbNewLine & System.Reflection.MethodInfo.GetCurrentMethod.Name
             MsgBox(error_information)
         End If
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
     End Sub
     ''' <summary>
     ''' Counts processes named exactly "AxisVM_x64" or "AxisVM". The comparison is case-sensitive
@@ -549,7 +549,7 @@ errhand:
         lblTime.Visible = False
         BtnSet.Visible = True
         EnableMask()
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
     End Sub
 
 
@@ -606,7 +606,7 @@ errhand:
 errhand:
         MsgBox("Error: " & Err.Number & vbNewLine & "Description: " & Err.Description & vbNewLine & "Error Line: " & Err.Erl & vbNewLine & Err.Source & vbNewLine & vbNewLine & System.Reflection.MethodInfo.GetCurrentMethod.Name)
         Call DoInErrorHandler()
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
 
     End Function
     Public Function VectorSelector(vec As AxisVM.RNode, i As Integer) As Double
@@ -626,7 +626,7 @@ errhand:
 
         MsgBox("Error: " & Err.Number & vbNewLine & "Description: " & Err.Description & vbNewLine & "Error Line: " & Err.Erl & vbNewLine & Err.Source & vbNewLine & vbNewLine & System.Reflection.MethodInfo.GetCurrentMethod.Name)
         Call DoInErrorHandler()
-        fAxApp.Visible = AxisVM.ELongBoolean.B_TRUE
+        fAxApp.Visible = AxisVM.ELongBoolean.lbTrue
     End Function
 
 

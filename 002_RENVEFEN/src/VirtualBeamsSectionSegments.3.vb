@@ -226,7 +226,7 @@ ErrorHandler:
             ' And binds tighter than Or, so this reads (selected And selection2) Or Not
             ' selection2. In "all walls" mode every wall passes; in "selection" mode only the
             ' selected walls do.
-            If AxisDomains.Selected(Walldomains(i)) = 1 And RDB_SEGWalls_selection2.Checked Or RDB_SEGWalls_selection2.Checked = False Then
+            If AxisDomains.get_Selected(Walldomains(i)) = 1 And RDB_SEGWalls_selection2.Checked Or RDB_SEGWalls_selection2.Checked = False Then
 
 
                 Dim DomainLineIds As System.Array = AxisDomain.ContourLines
@@ -525,6 +525,7 @@ ErrorHandler:
         ' The same button starts a run and cancels it; booRunningSection records which of the two
         ' a click means.
         If booRunningSection = False Then
+            bw = New BackgroundWorker
             bw.WorkerSupportsCancellation = True
             bw.WorkerReportsProgress = True
 
@@ -550,7 +551,7 @@ ErrorHandler:
 
 
         Else
-            BtnSet.Text = My.Resources.ResourceManager.GetString("setsection" & ResourceEnding)
+            BtnSet.Text = My.Resources.ResourceManager.GetString("SetSection" & ResourceEnding)
             booRunningSection = False
             ' Cancelling only sets a flag; the worker stops at its next check.
             bw.CancelAsync()
@@ -608,6 +609,10 @@ ErrorHandler:
 
         fAxApp.Visible = 1
 
+    End Sub
+    Private Sub bw_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs)
+        pbProgress.Value = e.ProgressPercentage
+        lblTime.Text = e.UserState
     End Sub
     ''' <summary>
     ''' Clicking forces the horizontal option on and clears the parallel option.

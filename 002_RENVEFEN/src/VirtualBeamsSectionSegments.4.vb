@@ -61,7 +61,7 @@ Partial Public Class VirtualBeamsSectionSegments
         On Error GoTo ErrH
         ' Counts completions. Only the first completion (countBW = 1) shows the done message.
         countBW += 1
-300:    BtnSet.Text = My.Resources.ResourceManager.GetString("setsection" & ResourceEnding)
+300:    BtnSet.Text = My.Resources.ResourceManager.GetString("SetSection" & ResourceEnding)
 301:    booRunningSection = False
 302:    BtnSet.Visible = True
 303:    pbProgress.Visible = False

@@ -37,7 +37,7 @@ Partial Public Class VirtualBeamsSectionSegments
         ' used.
         If RDB_Slabs_selection1.Checked = True Then
 
-            AxisDomains.SelectAllSlabs(AxisVM.ELongBoolean.TRUE_)
+            AxisDomains.SelectAllSlabs(AxisVM.ELongBoolean.lbTrue)
             AxisModel.Refresh()
 
         End If
@@ -68,23 +68,23 @@ Partial Public Class VirtualBeamsSectionSegments
                 ' This sub gets the information of a domain and tries to set section segments on all sides of it.
                 'select slab and add to the model
                 Dim slab As New MySlab
-                slab.UID = AxisDomains.UID(selectedIDs(i))
-                slab.Domain = AxisDomains.Item(AxisDomains.IndexOfUID(slab.UID))
+                slab.UID = AxisDomains.get_UID(selectedIDs(i))
+                slab.Domain = AxisDomains.Item(AxisDomains.get_IndexOfUID(slab.UID))
                 slab.arrContourLines = slab.Domain.ContourLines
                 ' Kept for the messages and the error handler, so the slab being processed can be
                 ' named and reselected.
-                ProblemDomain_ID = AxisDomains.IndexOfUID(slab.UID) ' Index of the domain, used when a section segment cannot be placed automatically.
+                ProblemDomain_ID = AxisDomains.get_IndexOfUID(slab.UID) ' Index of the domain, used when a section segment cannot be placed automatically.
                 Dim polygon() As Integer = Nothing
                 ' Members are created on all lines before any contour line's MemberID is read.
                 ' This repeats for every slab.
-                AxisLines.SelectAll(AxisVM.ELongBoolean.TRUE_)
+                AxisLines.SelectAll(AxisVM.ELongBoolean.lbTrue)
                 Dim arrAllLines As Array
                 AxisLines.GetSelectedItemIds(arrAllLines)
                 AxisMembers.Add(arrAllLines)
 
                 For j = LBound(slab.arrContourLines) To UBound(slab.arrContourLines)
                     Dim eachLine = New MyContourLine()
-                    eachLine.UID = AxisLines.UID(slab.arrContourLines(j))
+                    eachLine.UID = AxisLines.get_UID(slab.arrContourLines(j))
                     Dim memberID As Integer = AxisLines.Item(slab.arrContourLines(j)).MemberID
                     ' A contour line without a member stops the whole run. Sections already added
                     ' for earlier slabs stay in the model.
@@ -121,14 +121,14 @@ Partial Public Class VirtualBeamsSectionSegments
                     Dim myID As String = ""
                     ' The name is built from the prefix, the slab index and an edge counter that
                     ' starts at 1, so names stay unique within a slab.
-                    myID = TbxSlabs.Text & My.Resources.ResourceManager.GetString("Slab" & ResourceEnding) & " " & AxisDomains.IndexOfUID(slab.UID) & "-" & My.Resources.ResourceManager.GetString("Edge" & ResourceEnding) & " " & secSeg
+                    myID = TbxSlabs.Text & My.Resources.ResourceManager.GetString("Slab" & ResourceEnding) & " " & AxisDomains.get_IndexOfUID(slab.UID) & "-" & My.Resources.ResourceManager.GetString("Edge" & ResourceEnding) & " " & secSeg
                     secSeg = secSeg + 1
                     If myID = "" Then
                         MsgBox("At least one section segment for slab " & ProblemDomain_ID & " could not be set. Please check the slab and contact Fabrikam.")
                     End If
                     Dim memberEachLine = New MyContourLine()
                     Dim myMember As AxisVM.AxisVMMember
-                    memberEachLine.UID = AxisLines.UID(polygon(k))
+                    memberEachLine.UID = AxisLines.get_UID(polygon(k))
                     myMember = AxisMembers.Item(polygon(k))
                     AxisNodes.GetNodeCoord(myMember.StartNode, myCenter)
                     memberEachLine.SNode = myCenter
@@ -151,8 +151,8 @@ Partial Public Class VirtualBeamsSectionSegments
                     ' set again here before Add.
                     myNewSection.Name = myID
                     myNewSection.Visible = 1
-                    myNewSection.InAllResultBlocks = AxisVM.ELongBoolean.TRUE_
-                    myNewSection.ForAllResultComponents = AxisVM.ELongBoolean.TRUE_
+                    myNewSection.InAllResultBlocks = AxisVM.ELongBoolean.lbTrue
+                    myNewSection.ForAllResultComponents = AxisVM.ELongBoolean.lbTrue
                     Dim SegmentAdd As Integer
 
 
@@ -173,17 +173,15 @@ Partial Public Class VirtualBeamsSectionSegments
                     ' If the index is outside 0–3, DisplayMode keeps the value from the previous
                     ' segment.
                     If CbxSegWalls.SelectedIndex = 0 Then
-                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.DISPLAY_MODE_NONE
+                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.sdmDiagramOnly
                     ElseIf CbxSegWalls.SelectedIndex = 1 Then
-                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.DISPLAY_MODE_NAME
+                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.sdmDiagramAvg
                     ElseIf CbxSegWalls.SelectedIndex = 2 Then
-                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.DISPLAY_MODE_ARROW
+                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.sdmDiagramRes
                     ElseIf CbxSegWalls.SelectedIndex = 3 Then
-                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.DISPLAY_MODE_ALL
+                        myNewSection.DisplayMode = AxisVM.ESectionDisplayMode.sdmResultant
                     End If
                     myNewSection.N = myUnitDirectionVector
-                    'set section segment to active window
-                    SegmentAdd = AxisSections.Add(myNewSection)
 
 
                     'Check if section segment is in a domain. Check position of segment by calculating the center of the segment.
@@ -195,6 +193,7 @@ Partial Public Class VirtualBeamsSectionSegments
                     segmentCenter.z = myNewSectionSegmentPoint.z
 
                     Dim segmentOnCorrectSide As Boolean = isInside(arrPolygon, arrPolygon.Length, segmentCenter)
+                    If segmentOnCorrectSide Then SegmentAdd = AxisSections.Add(myNewSection)
 
                     'Check every newly set section segment, i.e. if it is on the right side of the slab.
                     'If it is on wrong side just set a segment on the other side of the edge.
@@ -220,7 +219,7 @@ Partial Public Class VirtualBeamsSectionSegments
                         ' If neither side tests inside, the user is told and the loop goes on with
                         ' the next edge.
                         If segmentOnCorrectSide = False Then
-                            MsgBox("Section segment in domain of ID " & AxisDomains.IndexOfUID(slab.UID) & " could not be set properly. Please contact Fabrikam.")
+                            MsgBox("Section segment in domain of ID " & AxisDomains.get_IndexOfUID(slab.UID) & " could not be set properly. Please contact Fabrikam.")
                         End If
                     End If
                 Next
@@ -231,7 +230,7 @@ Partial Public Class VirtualBeamsSectionSegments
             ' only the section plane contour switched on.
             lWindowIndex = AxisWindows.GetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
             ExtDispParams.SectPlaneContour = True
-            lWindowIndex = AxisWindows.SetStaticDisplayParameters_V181(ActiveWindow, ExtDispParams, lStaticParametersID, 1, oArray)
+            lWindowIndex = AxisWindows.SetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
 
             'Refresh Model, necessary
             AxisModel.Refresh()
@@ -246,7 +245,7 @@ Partial Public Class VirtualBeamsSectionSegments
             pbProgress.Value = 0
             lblTime.Visible = False
             oldView = AxisModel.View
-            AxisModel.View = AxisVM.EView.V_A3
+            AxisModel.View = AxisVM.EView.vPerspective
             ' The view is switched away and back, so the user ends up on the same view as before.
             AxisModel.View = oldView
 
@@ -258,7 +257,7 @@ Partial Public Class VirtualBeamsSectionSegments
             ' Yes saves over the model's current file name.
             If answer = MsgBoxResult.Yes Then
                 Dim filename As String = AxisModel.FileName
-                Dim save As AxisVM.ELongBoolean = AxisModel.SaveToFile(filename, AxisVM.ELongBoolean.TRUE_)
+                Dim save As AxisVM.ELongBoolean = AxisModel.SaveToFile(filename, AxisVM.ELongBoolean.lbTrue)
             End If
             Me.Focus()
             Me.BringToFront()
@@ -272,7 +271,7 @@ Err_IDsecholen:
             If Not abbrechen Then
                 Dim ErrBESCHREIB As String = "Error: " & Err.Number & vbNewLine & "Description: " & Err.Description & vbNewLine & "Error Line: " & Err.Erl & vbNewLine & Err.Source & vbNewLine & vbNewLine & System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & "ProblemDomain_ID" & ProblemDomain_ID & vbNewLine & vbNewLine & error_information
                 MsgBox(ErrBESCHREIB)
-                AxisDomains.Selected(ProblemDomain_ID) = AxisVM.ELongBoolean.TRUE_
+                AxisDomains.set_Selected(ProblemDomain_ID, AxisVM.ELongBoolean.lbTrue)
             End If
             DoInErrorHandler()
         End If

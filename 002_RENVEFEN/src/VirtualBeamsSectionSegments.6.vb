@@ -29,9 +29,9 @@ Partial Public Class VirtualBeamsSectionSegments
         End If
 
 12:         If CbxDeleteAllVB.Checked Then
-13:             fAxApp.Visible = ELongBoolean.B_FALSE
+13:             fAxApp.Visible = ELongBoolean.lbFalse
 14:             Dim vbCleared As Integer = AxisVirtualBeams.Clear()
-15:             fAxApp.Visible = ELongBoolean.B_TRUE
+15:             fAxApp.Visible = ELongBoolean.lbTrue
 16:
         End If
 
@@ -39,7 +39,7 @@ Partial Public Class VirtualBeamsSectionSegments
 
         'Bedingungen Startpunkte festlegen
 18:         If RDB_VB_selection1.Checked Then
-19:             AxisDomains.SelectAllWalls(ELongBoolean.B_TRUE)
+19:             AxisDomains.SelectAllWalls(ELongBoolean.lbTrue)
 20:             AxisModel.Refresh()
 21:
         End If
@@ -180,7 +180,7 @@ Partial Public Class VirtualBeamsSectionSegments
                 ' A wall without any vertical contour line is reported and never added to
                 ' wallList, so it gets no virtual beam in this mode.
                 If line_X Is Nothing Or line_Y Is Nothing Then
-                    msg = My.Resources.ResourceManager.GetString("InformationWalls" & ResourceEnding & vbCrLf & "ConcernedWalls" & ResourceEnding & " " & myWall.ID)
+                    msg = My.Resources.ResourceManager.GetString("InformationWalls" & ResourceEnding) & vbCrLf & My.Resources.ResourceManager.GetString("ConcernedWalls" & ResourceEnding) & " " & myWall.ID
                     MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
                     MsbStyle = MsgBoxStyle.SystemModal + MsgBoxStyle.Information   ' Sets the style of the message box
                     answer = MsgBox(msg, MsbStyle, MsbTitle)
@@ -362,7 +362,7 @@ Partial Public Class VirtualBeamsSectionSegments
                     '--------------------------------------------
                     If wallGroup.LineA Is Nothing And wallGroup.LineB Is Nothing Then
                         error_information = error_information & " NB: LineA and LineB of WallGroup " & wallGroup.Wall(0).ID & " is nothing. "
-                        msg = My.Resources.ResourceManager.GetString("ErrorNoStraightBorder" & ResourceEnding & vbCrLf & "ConcernedWalls " & wallList(index).ID)
+                        msg = My.Resources.ResourceManager.GetString("ErrorNoStraightBorder" & ResourceEnding) & vbCrLf & My.Resources.ResourceManager.GetString("ConcernedWalls" & ResourceEnding) & " " & wallList(index).ID
                         MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
                         MsbStyle = MsgBoxStyle.SystemModal + MsgBoxStyle.Information   ' Sets the style of the message box
                         answer = MsgBox(msg, MsbStyle, MsbTitle)
@@ -758,7 +758,7 @@ Partial Public Class VirtualBeamsSectionSegments
             Dim VBDictSegments As Integer
             Dim WallGroupBuff As MyWallGroup
             ' Walls are deselected before grouping starts.
-            AxisDomains.SelectAllWalls(ELongBoolean.B_FALSE)
+            AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
 
 2920:           VBDictSegments = 0
             WallGroupBuff = Nothing
@@ -954,7 +954,7 @@ Partial Public Class VirtualBeamsSectionSegments
             data_Ref.Vector = vector_Ref
 
 3044:           Dim ref_sel As New AxisVM.RReference
-            ref_sel.ReferenceType = EReferenceType.REF_TYPE_VECTOR
+            ref_sel.ReferenceType = EReferenceType.rtVector
             ref_sel.ReferenceData = data_Ref
 
             Dim ref_str As AxisVM.RReference
@@ -983,7 +983,7 @@ Partial Public Class VirtualBeamsSectionSegments
 305:            Aktion.LocZVid = refIdVB
 
 306:            If RDB_overwriteVB.Checked Then
-307:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.DOMAINS_DUPLICATE_MODE_OVERWRITE, Aktion)
+307:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, Aktion)
                 ' Codes below -114 are reported as an invalid domain index. -114 itself is
                 ' handled by the retry loop below.
                 If vb_error < -114 Then
@@ -996,7 +996,7 @@ Partial Public Class VirtualBeamsSectionSegments
                 addedVBCounter = addedVBCounter + 1
 308:
             Else
-309:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.DOMAINS_DUPLICATE_MODE_DUPLICATE, Aktion)
+309:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, Aktion)
                 If vb_error < -114 Then
                     'Domain index is invalid
                     MsgBox("Domain index is invalid. Virtual beam could not be set." & vbCrLf & "Concerned wall group: group containing wall ID" & groups(indexGroup).Wall(0).ID)
@@ -1016,11 +1016,11 @@ Partial Public Class VirtualBeamsSectionSegments
 313:                    Aktion.Name = Me.Name
 
 314:                    If RDB_overwriteVB.Checked Then
-315:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.DOMAINS_DUPLICATE_MODE_OVERWRITE, Aktion)
+315:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, Aktion)
                         addedVBCounter = addedVBCounter + 1
 316:
                     Else
-317:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.DOMAINS_DUPLICATE_MODE_DUPLICATE, Aktion)
+317:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, Aktion)
                         addedVBCounter = addedVBCounter + 1
 318:
                     End If
@@ -1032,19 +1032,19 @@ Partial Public Class VirtualBeamsSectionSegments
         Next
 356:        Application.DoEvents()
         If abbrechen = True Then GoTo Error_exit
-357:        AxisDomains.SelectAllWalls(ELongBoolean.B_FALSE)
+357:        AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
 358:        AxisModel.Refresh()
 359:        AxisModel.BeginUpdate()
 360:        AxisModel.EndUpdate()
 361:        pbProgress.Visible = False
-362:        fAxApp.Visible = ELongBoolean.B_TRUE
+362:        fAxApp.Visible = ELongBoolean.lbTrue
 363:        BtnSet.Visible = True
 364:        pbProgress.Value = 0
 365:        lblTime.Visible = False
         ' Switching to VIEW_REFRESH and back forces a redraw while keeping the user's current
         ' view.
         Dim oldView As EView = AxisModel.View
-366:        AxisModel.View = EView.VIEW_REFRESH
+366:        AxisModel.View = EView.vPerspective
 367:        AxisModel.View = oldView
 
 368:        ToDoBeforeExit()
@@ -1055,7 +1055,7 @@ Partial Public Class VirtualBeamsSectionSegments
 372:        answer = MsgBox(msg, MsbStyle, MsbTitle)
 373:        If answer = MsgBoxResult.Yes Then
 374:            Dim modelName = AxisModel.FileName
-375:            Dim retSavetoFile = AxisModel.SaveToFile(modelName, ELongBoolean.B_TRUE)
+375:            Dim retSavetoFile = AxisModel.SaveToFile(modelName, ELongBoolean.lbTrue)
 376:
         End If
 
@@ -1078,7 +1078,7 @@ Error_exit:
 
         ' DoInErrorHandler runs first, then all walls are deselected.
         DoInErrorHandler()
-        AxisDomains.SelectAllWalls(ELongBoolean.B_FALSE)
+        AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
     End Sub
 
 End Class

@@ -79,13 +79,13 @@ Partial Public Class VirtualBeamsSectionSegments
         On Error GoTo L0
 
         Dim axcat As AxisVM.AxisVMCatalog
-        Dim arrMaterialNames(-1) As String
+        Dim arrMaterialNames As Array
         Dim nMaterialCount
 
         axcat = fAxApp.Catalog
-        ' The array starts empty and is filled by the call. Indexes 1 to 3 are read below, so
-        ' fewer than four entries raise an error that lands in L0.
-        nMaterialCount = axcat.GetMaterialNames(ENationalDesignCode.eNDCNone, arrMaterialNames)
+        ' The array is filled by the call. Indexes 1 to 3 are read below, so an array without
+        ' them raises an error that lands in L0.
+        nMaterialCount = axcat.GetMaterialNames(CType(-84542731, ENationalDesignCode), arrMaterialNames)
 
         ' When element 3 of the returned names equals 3 or 4, the demo flag is cleared and the
         ' method returns before the host version and licence checks run.

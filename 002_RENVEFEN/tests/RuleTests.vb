@@ -1,0 +1,96 @@
+Imports AxisVMHost
+Imports Xunit
+
+''' <summary>The rules and error paths the jobs rest on (model: see JobTests).</summary>
+Public Class RuleTests
+
+    ''' <summary>A grid of segments over the wall's height, the offset kept free at bottom and top: a number of
+    ''' segments, or a spacing rounded to whole intervals; the offset in cm or in % of the height (W1: 3 m high).</summary>
+    <Theory>
+    <InlineData("rbAnzahl", "5", "rbnCMeters", "15", "0.15 0.825 1.5 2.175 2.85")>
+    <InlineData("rbCM", "50", "rbnCMeters", "15", "0.15 0.69 1.23 1.77 2.31 2.85")>
+    <InlineData("rbAnzahl", "3", "rbnPercentage", "10", "0.3 1.5 2.7")>
+    Public Sub J1_GridOfSegments(mode As String, value As String, unit As String, position As String, levels As String)
+        Using host = OpenHost(Sub(d) d.Domains(0).Selected = True), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageSectionSegments")
+                                 Check(f, "RDB_SEGWalls_selection2")
+                                 Ctl(Of CheckBox)(f, "cbRaster").Checked = True
+                                 Check(f, mode)
+                                 Ctl(Of TextBox)(f, "tbRasterAbstand").Text = value
+                                 Check(f, unit)
+                                 Ctl(Of TextBox)(f, "tbxPosition").Text = position
+                                 Ctl(Of TextBox)(f, "tbxPrefix").Text = "G-"
+                                 SetAndWait(f)
+                             End Sub)
+            Dim s = host.App.Model.Data.Sections
+            Assert.Equal(levels, String.Join(" ", s.Select(Function(x) F3(x.Section.P.z))))
+            Assert.Equal(Enumerable.Range(1, s.Count).Select(Function(i) "G-W1 - " & i), s.Select(Function(x) x.Name))
+        End Using
+    End Sub
+
+    ''' <summary>A second run in the same dialog sets each segment once more, under a free name.</summary>
+    <Fact>
+    Public Sub J1_TwiceInOneDialog_EachRunSetsItsSegmentsOnce()
+        Using host = OpenHost(), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageSectionSegments")
+                                 Ctl(Of TextBox)(f, "tbxPrefix").Text = "S-"
+                                 SetAndWait(f)
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Equal({"S-W1", "S-W2", "S-W3", "S-W4", "S-W1_1", "S-W2_1", "S-W3_1", "S-W4_1"}, host.App.Model.Data.Sections.Select(Function(s) s.Name))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J1_PercentageOf100OrMore_IsRefused()
+        Using host = OpenHost(), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageSectionSegments")
+                                 Check(f, "rbnPercentage")
+                                 Ctl(Of TextBox)(f, "tbxPosition").Text = "100"
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Equal("The percentage must be less than 100.", user.Messages.Last())
+            Assert.Empty(host.App.Model.Data.Sections)
+        End Using
+    End Sub
+
+    ''' <summary>Vertically: walls stacked on a shared horizontal edge (W3 on W1) form one beam; separately: one per wall.</summary>
+    <Theory>
+    <InlineData("RDB_VB_setVBgroupesVertical", "RENVEFEN_01: 1 3|RENVEFEN_02: 2|RENVEFEN_03: 4")>
+    <InlineData("RDB_VB_setVBseparately", "RENVEFEN_01: 1|RENVEFEN_02: 2|RENVEFEN_03: 3|RENVEFEN_04: 4")>
+    Public Sub J2_OtherGroupings(mode As String, expected As String)
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.EndsWith("Save the model now?"), "No", Nothing)
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageVirtualBeams")
+                                 Check(f, mode)
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Equal(expected, String.Join("|", Beams(host)))
+        End Using
+    End Sub
+
+    ''' <summary>A wall without a vertical contour line (a triangle) gets no beam when walls are grouped horizontally;
+    ''' the user is told which.</summary>
+    <Fact>
+    Public Sub J2_WallWithoutVerticalEdge_IsLeftOutAndNamed()
+        Using host = OpenHost(Sub(d)
+                                  d.Nodes.AddRange({New NodeData With {.Y = 5}, New NodeData With {.X = 4, .Y = 5}, New NodeData With {.X = 2, .Y = 5, .Z = 3}})
+                                  d.Lines.AddRange({New LineData With {.Node1 = 13, .Node2 = 14}, New LineData With {.Node1 = 14, .Node2 = 15}, New LineData With {.Node1 = 15, .Node2 = 13}})
+                                  d.Domains.Add(New DomainData With {.Name = "T", .Lines = {17, 18, 19}})
+                              End Sub), user As New User()
+            user.Answer = Function(t) If(t.EndsWith("Save the model now?"), "No", Nothing)
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageVirtualBeams")
+                                 Check(f, "RDB_VB_setVBgroupes")
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Contains("Walls without a vertical contour line get no virtual beam." & vbCrLf & "Concerned walls: 6", user.Messages)
+            Assert.DoesNotContain(Beams(host), Function(b) b.EndsWith(" 6"))
+        End Using
+    End Sub
+
+End Class
