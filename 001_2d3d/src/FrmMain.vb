@@ -82,6 +82,7 @@ ErrorHandler:
             frm.ShowDialog()
             frm.Dispose()
             Me.Close()
+            Exit Sub
         End If
 
 
@@ -94,7 +95,7 @@ ErrorHandler:
         If WelravikUpdater.CheckOnStart(app & "\Plugins\") Then
             ' Non-letters are stripped from the suffix, so "_DE" is passed as "DE".
             Dim result As EUpdaterResult = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo)({currentModul}), ver, Lizenznehmer, Dongle, app & "\Plugins\", True, Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
-            If result = EUpdaterResult.ExitApp Then Close()
+            If result = EUpdaterResult.urUpdate Then Close()
         End If
     End Sub
 
@@ -122,15 +123,15 @@ ErrorHandler:
     ''' </summary>
     Sub StartAxisVM()
         AxApp = New AxisVM.AxisVMApplicationClass()
-        While (AxApp.Loaded = ELongBoolean.IS_FALSE)
+        While (AxApp.Loaded = ELongBoolean.lbFalse)
             Application.DoEvents()
         End While
         If AxApp Is Nothing Then
             Me.Close()
         End If
-        AxApp.CloseOnLastReleased = ELongBoolean.IS_TRUE
-        AxApp.AskCloseOnLastReleased = ELongBoolean.IS_FALSE
-        AxApp.ApplicationClose = EApplicationClose.AVM_CLOSE_ON_SCRIPT_ERROR
+        AxApp.CloseOnLastReleased = ELongBoolean.lbTrue
+        AxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
+        AxApp.ApplicationClose = EApplicationClose.acEnableShowWarning
         ' Version 9.1 is rejected here and in the minor check below; 9.2 and 10.0 are accepted.
         If AxApp.LibraryMajorVersion < 9 Then
             MsgBox(My.Resources.ResourceManager.GetString("str_axisvm_com_server_version_ist_nicht" + ResourceEnding), MsgBoxStyle.OkOnly)
@@ -148,7 +149,7 @@ ErrorHandler:
 
         End If
 
-        AxApp.Visible = ELongBoolean.IS_FALSE
+        AxApp.Visible = ELongBoolean.lbFalse
         AxModels = AxApp.Models
         ' Models is one-based; the first model is the working model used for every load and save.
         AxModel = AxModels(1)
@@ -167,15 +168,15 @@ ErrorHandler:
         ' Setting SelectedIndex fires the cbSprache handler, which sets ResourceEnding and loads
         ' the texts. The indices follow the item order DE, FR, EN, CZ, SK, PL, and EN (index 2) is
         ' the fallback.
-        If AxSettings.ProgramLanguage = ELanguage.AVLANG_GERMAN Then 'German
+        If AxSettings.ProgramLanguage = ELanguage.lngGerman Then 'German
             cbSprache.SelectedIndex = 0
-        ElseIf AxSettings.ProgramLanguage = ELanguage.AVLANG_FRENCH Then 'French
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngFrench Then 'French
             cbSprache.SelectedIndex = 1
-        ElseIf AxSettings.ProgramLanguage = ELanguage.AVLANG_CZECH Then 'Czech
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngCzech Then 'Czech
             cbSprache.SelectedIndex = 3
-        ElseIf AxSettings.ProgramLanguage = ELanguage.AVLANG_SLOVAK Then 'Slovak
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngSlovakian Then 'Slovak
             cbSprache.SelectedIndex = 4
-        ElseIf AxSettings.ProgramLanguage = ELanguage.AVLANG_POLISH Then 'Polish
+        ElseIf AxSettings.ProgramLanguage = ELanguage.lngPolish Then 'Polish
             cbSprache.SelectedIndex = 5
         Else
             cbSprache.SelectedIndex = 2
@@ -201,10 +202,10 @@ ErrorHandler:
             AxApp.BringToFront()
             ' With CloseOnLastReleased off and no prompts, dropping the reference leaves AxisVM
             ' open with the generated model.
-            AxApp.CloseOnLastReleased = ELongBoolean.IS_FALSE
-            AxApp.AskCloseOnLastReleased = ELongBoolean.IS_FALSE
-            AxApp.AskSaveOnLastReleased = ELongBoolean.IS_FALSE
-            AxApp.ApplicationClose = EApplicationClose.AVM_CLOSE_ALWAYS
+            AxApp.CloseOnLastReleased = ELongBoolean.lbFalse
+            AxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
+            AxApp.AskSaveOnLastReleased = ELongBoolean.lbFalse
+            AxApp.ApplicationClose = EApplicationClose.acEnableNoWarning
             AxApp = Nothing
         End If
 
@@ -268,35 +269,35 @@ ErrorHandler:
 
         ' The empty working model is saved to the target file first so ImportModels has a combined
         ' file to open.
-        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.IS_FALSE)
+        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.lbFalse)
 
-        AxApp.Visible = ELongBoolean.IS_FALSE
+        AxApp.Visible = ELongBoolean.lbFalse
         ' Values other than 0, 1 and 2 leave the design code of the working model as it is.
         If My.Settings.DesignCode = 0 Then
-            AxSettings.NationalDesignCode = ENationalDesignCode.AVS_EURODESIGNCODES
+            AxSettings.NationalDesignCode = ENationalDesignCode.ndcSwiss_SIA26x
         ElseIf My.Settings.DesignCode = 1 Then
-            AxSettings.NationalDesignCode = ENationalDesignCode.AVS_US_CANADACODE_SET
+            AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode
         ElseIf My.Settings.DesignCode = 2 Then
-            AxSettings.NationalDesignCode = ENationalDesignCode.AVS_EURODESIGNCODES_NATOPTION3
+            AxSettings.NationalDesignCode = ENationalDesignCode.ndcGerman_DIN1045_1
         End If
 
         AxModel.Refresh()
-        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.IS_FALSE)
+        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.lbFalse)
 
-        AxApp.Visible = ELongBoolean.IS_FALSE
+        AxApp.Visible = ELongBoolean.lbFalse
 
         If Not ImportModels() Then Exit Sub
-        AxModel.SelectAll(ELongBoolean.IS_FALSE)
+        AxModel.SelectAll(ELongBoolean.lbFalse)
         AxModel.Refresh()
         ProgressBar1.Visible = False
         lblprogress.Text = ""
         Me.Cursor = Cursors.Default
         MsgBox(My.Resources.ResourceManager.GetString("str_das_modell_wurde_erfolgreich" & ResourceEnding))
-        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.IS_FALSE)
+        AxModel.SaveToFile(tbModelname.Text, ELongBoolean.lbFalse)
 
-        AxApp.Visible = ELongBoolean.IS_TRUE
-        AxApp.CloseOnLastReleased = ELongBoolean.IS_FALSE
-        AxApp.AskCloseOnLastReleased = ELongBoolean.IS_FALSE
+        AxApp.Visible = ELongBoolean.lbTrue
+        AxApp.CloseOnLastReleased = ELongBoolean.lbFalse
+        AxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
 
         Me.Close()
         Exit Sub
@@ -380,7 +381,7 @@ failed:
                         ' source, and the row is pointed at it so ImportAXS reads the converted
                         ' version while the source file is left as it was.
                         Dim CopyPath As String = IO.Path.Combine(IO.Path.GetDirectoryName(Blist(i).StoreyModel), IO.Path.GetFileNameWithoutExtension(Blist(i).StoreyModel) + "Kopie.axs")
-                        AxModel.SaveToFile(CopyPath, ELongBoolean.IS_TRUE)
+                        AxModel.SaveToFile(CopyPath, ELongBoolean.lbTrue)
                         Blist(i).StoreyModel = CopyPath
 
                     End If
@@ -393,7 +394,7 @@ failed:
                     ' saved again below.
                     Dim answ As Boolean = AxModel.LoadFromFile(Combined)
 
-                    AxApp.Visible = ELongBoolean.IS_FALSE
+                    AxApp.Visible = ELongBoolean.lbFalse
                     ProgressBar1.PerformStep()
                     lblprogress.Text = My.Resources.ResourceManager.GetString("str_importing_model" + ResourceEnding) + " " + Blist(i).StoreyName
 
@@ -408,12 +409,14 @@ failed:
                     ProgressBar1.PerformStep()
                     ' The storey level is added even when the import above failed.
                     AxStoreys.Add(Blist(i).StoreyZ, Blist(i).StoreyName)
-                    AxModel.SaveToFile(Combined, ELongBoolean.IS_FALSE)
+                    AxModel.SaveToFile(Combined, ELongBoolean.lbFalse)
 
                     AxApp.Visible = CType(-1, ELongBoolean)
                 End If
 
             Next
+            ' CheckModel loads each storey file, so a skipped last storey would otherwise be what is edited and saved.
+            AxModel.LoadFromFile(Combined)
 
             ' Every domain in the combined model is set to wall type, not only those created from
             ' line supports.
@@ -424,7 +427,7 @@ failed:
                 mod2Domain = AxDomains(DomainID)
                 Dim Domain_att As RSurfaceAttr
                 mod2Domain.GetSurfaceAttr(Domain_att)
-                Domain_att.SurfaceType = ESurfaceType.Surface_Wall
+                Domain_att.SurfaceType = ESurfaceType.stShell
                 mod2Domain.SetSurfaceAttr(Domain_att)
                 Domain_att = Nothing 'delete Values
             Next
@@ -445,7 +448,7 @@ failed:
         CheckModel = New ModelChecks
         Dim answ As Boolean
         ProgressBar1.PerformStep()
-        AxApp.Visible = ELongBoolean.IS_FALSE
+        AxApp.Visible = ELongBoolean.lbFalse
         answ = AxModel.LoadFromFile(Modelname)
         Dim nodecount As Double = AxNodes.Count
         If nodecount > 0 Then
@@ -473,7 +476,7 @@ failed:
                 CheckModel.IsOneLevel = True
             End If
             CheckModel.LevelZ = level.Min
-            AxApp.Visible = ELongBoolean.IS_FALSE
+            AxApp.Visible = ELongBoolean.lbFalse
         Else
             MsgBox(My.Resources.ResourceManager.GetString("str_das_modell" + ResourceEnding) & " " & Modelname & " " & My.Resources.ResourceManager.GetString("str_ist_leer" + ResourceEnding))
             CheckModel = Nothing
@@ -507,7 +510,7 @@ failed:
                     LS = LineSupports.Item(i)
                     ProgressBar1.PerformStep()
                     lblprogress.Text = My.Resources.ResourceManager.GetString("str_converting_line_support" + ResourceEnding) + " " & i
-                    If LineSupports.HaveStiffnessCalcParams(i) = ELongBoolean.IS_FALSE Then
+                    If LineSupports.get_HaveStiffnessCalcParams(i) = ELongBoolean.lbFalse Then
                         If My.Settings.UseStdWall = True Then
                             ' stdWMid is created once per storey and reused for every later
                             ' support of that storey; 0 or less means no standard material exists
@@ -594,17 +597,17 @@ failed:
 
                             Dim domain_att As RSurfaceAttr
                             domain_att.MaterialId = LSstiffness.Bottom.CalcParams.MaterialId
-                            domain_att.SurfaceType = ESurfaceType.Surface_Wall
+                            domain_att.SurfaceType = ESurfaceType.stShell
                             domain_att.Thickness = LSstiffness.Bottom.WallThickness
                             ' The selection is cleared first because GetSelectedItemIds returns
                             ' every selected line, and anything left selected would become part of
                             ' the domain outline.
-                            AxModel.SelectAll(ELongBoolean.IS_FALSE)
+                            AxModel.SelectAll(ELongBoolean.lbFalse)
                             AxModel.Refresh()
-                            AxLines.Selected(j) = ELongBoolean.IS_TRUE
-                            AxLines.Selected(LineBoH) = ELongBoolean.IS_TRUE
-                            AxLines.Selected(LineQuer) = ELongBoolean.IS_TRUE
-                            AxLines.Selected(LineBoU) = ELongBoolean.IS_TRUE
+                            AxLines.set_Selected(j, ELongBoolean.lbTrue)
+                            AxLines.set_Selected(LineBoH, ELongBoolean.lbTrue)
+                            AxLines.set_Selected(LineQuer, ELongBoolean.lbTrue)
+                            AxLines.set_Selected(LineBoU, ELongBoolean.lbTrue)
                             AxModel.Refresh()
                             Dim selectedlines As Array = Nothing
                             AxLines.GetSelectedItemIds(selectedlines)
@@ -613,7 +616,7 @@ failed:
                                 Dim hinge As AxisVM.REdgeConnectionRec
 
                                 ' Taken  Place hinge between Domain And Line
-                                If LSstiffness.Bottom.CalcParams.EndReleaseXBottom = ELongBoolean.IS_TRUE Then
+                                If LSstiffness.Bottom.CalcParams.EndReleaseXBottom = ELongBoolean.lbTrue Then
                                     hinge.DomainId = domainid
                                     hinge.LineId = LineQuer
                                     hinge.Stiffnesses.x = 100000000
@@ -638,7 +641,7 @@ failed:
 
                                 ' Same rule for the top edge, which is the original supported line
                                 ' j.
-                                If LSstiffness.Bottom.CalcParams.EndReleaseXTop = ELongBoolean.IS_TRUE Then
+                                If LSstiffness.Bottom.CalcParams.EndReleaseXTop = ELongBoolean.lbTrue Then
                                     hinge.DomainId = domainid
                                     hinge.LineId = j
                                     hinge.Stiffnesses.x = 100000000
@@ -718,7 +721,7 @@ failed:
                 ProgressBar1.PerformStep()
                 lblprogress.Text = My.Resources.ResourceManager.GetString("str_converting_nodal_support" + ResourceEnding) + " " & i
 
-                If NodeSupports.HaveStiffnessCalcParams(i) = ELongBoolean.IS_FALSE Then
+                If NodeSupports.get_HaveStiffnessCalcParams(i) = ELongBoolean.lbFalse Then
                     If My.Settings.UseStdCol = True Then
                         If stdCMid <= 0 Then
                             If My.Settings.ColMaterialDesignCode <> False And My.Settings.ColMaterialName <> "" Then
@@ -775,7 +778,7 @@ failed:
 
 
                     Hasp = AxLines.IndexOf(NS.NodeId, IntKnoten2)
-                    If Hasp < 0 Then
+                    If Hasp <= 0 Then
                         Hasp = AxLines.Add(NS.NodeId, IntKnoten2, 0, Line)
                     End If
 
@@ -787,30 +790,30 @@ failed:
                         ' The column line runs from the support node (start) down to the new lower
                         ' node (end), so the start gets the Top release flags and the end gets the
                         ' Bottom flags.
-                        If Stiffness.Bottom.EndReleaseYTop = ELongBoolean.IS_TRUE Then
-                            releases.zz.ReleaseType = EReleaseType.RT_VARIABLE
+                        If Stiffness.Bottom.EndReleaseYTop = ELongBoolean.lbTrue Then
+                            releases.zz.ReleaseType = EReleaseType.rtHinged
                         Else
-                            releases.zz.ReleaseType = EReleaseType.RT_NONE
+                            releases.zz.ReleaseType = EReleaseType.rtRigid
                         End If
 
-                        If Stiffness.Bottom.CalcParams.EndReleaseXTop = ELongBoolean.IS_TRUE Then
-                            releases.yy.ReleaseType = EReleaseType.RT_VARIABLE
+                        If Stiffness.Bottom.CalcParams.EndReleaseXTop = ELongBoolean.lbTrue Then
+                            releases.yy.ReleaseType = EReleaseType.rtHinged
                         Else
-                            releases.yy.ReleaseType = EReleaseType.RT_NONE
+                            releases.yy.ReleaseType = EReleaseType.rtRigid
                         End If
                         newLine.SetStartReleases(releases)
 
                         ' The same releases record is reused; both zz and yy are set again here
                         ' before SetEndReleases, so nothing carries over from the start releases.
-                        If Stiffness.Bottom.EndReleaseYBottom = ELongBoolean.IS_TRUE Then
-                            releases.zz.ReleaseType = EReleaseType.RT_VARIABLE
+                        If Stiffness.Bottom.EndReleaseYBottom = ELongBoolean.lbTrue Then
+                            releases.zz.ReleaseType = EReleaseType.rtHinged
                         Else
-                            releases.zz.ReleaseType = EReleaseType.RT_NONE
+                            releases.zz.ReleaseType = EReleaseType.rtRigid
                         End If
-                        If Stiffness.Bottom.CalcParams.EndReleaseXBottom = ELongBoolean.IS_TRUE Then
-                            releases.yy.ReleaseType = EReleaseType.RT_VARIABLE
+                        If Stiffness.Bottom.CalcParams.EndReleaseXBottom = ELongBoolean.lbTrue Then
+                            releases.yy.ReleaseType = EReleaseType.rtHinged
                         Else
-                            releases.yy.ReleaseType = EReleaseType.RT_NONE
+                            releases.yy.ReleaseType = EReleaseType.rtRigid
                         End If
                         newLine.SetEndReleases(releases)
 
@@ -818,7 +821,7 @@ failed:
                         NodeSupports.GetTrMatrix(i, TrMatrix)
                         ' Each column gets its own new Beta reference of π/2, a quarter turn about
                         ' the member axis.
-                        ref.ReferenceType = EReferenceType.RT_BETA
+                        ref.ReferenceType = EReferenceType.rtBeta
                         Dim refBeta As RRefBeta
                         refBeta.Beta = Math.PI / 2
                         ref.ReferenceData.Beta = refBeta

@@ -6,9 +6,9 @@ Public Class frmSettings
         ' alle settings laden
         tbCT.Text = FormatNumber(My.Settings.CheckTolerance, 3)
 
-        If My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.eaxs_cp_None Then
+        If My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.aicpToActiveCustomParts Then
             rbCP_0.Checked = True
-        ElseIf My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.eaxs_cp_WithOriginalName Then
+        ElseIf My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.aicpPreserveNames Then
             rbCP_1.Checked = True
         Else
             rbCP_2.Checked = True
@@ -138,11 +138,11 @@ Public Class frmSettings
             ' set and save settings in My.Settings
             My.Settings.CheckTolerance = tbCT.Text
             If rbCP_2.Checked = True Then
-                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.eaxs_cp_ImportToActive
+                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.aicpNoCustomParts
             ElseIf rbCP_1.Checked = True Then
-                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.eaxs_cp_WithOriginalName
+                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.aicpPreserveNames
             Else
-                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.eaxs_cp_None
+                My.Settings.CustomParts = AxisVM.EaxsImportCustomParts.aicpToActiveCustomParts
             End If
 
             If rbIDC_yes.Checked = True Then
