@@ -3,6 +3,7 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using System.Windows.Forms;
 using AxisVMHost;
 using Xunit;
@@ -100,6 +101,48 @@ namespace AxisVMHost.Tests
             Assert.Equal(2, Seen("lines3d"));
             Assert.Equal(1, Seen("other lines3d"));
             Assert.Equal(example, Seen("new application"));
+        }
+
+        // A mouse click on the control as the X server gives it: posted, so that the open dialog's message loop dispatches it.
+        static void Click(Control c)
+        {
+            var swf = typeof(Form).Assembly;
+            var msg = swf.GetType("System.Windows.Forms.Msg");
+            var post = swf.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static | BindingFlags.NonPublic, null,
+                new[] { typeof(IntPtr), msg, typeof(IntPtr), typeof(IntPtr) }, null);
+            foreach (var (m, buttons) in new[] { (0x201, 1), (0x202, 0) }) // WM_LBUTTONDOWN, WM_LBUTTONUP at (5, 5)
+                post.Invoke(null, new object[] { c.Handle, Enum.ToObject(msg, m), (IntPtr)buttons, (IntPtr)0x50005 });
+        }
+
+        [Fact]
+        public void APluginWhoseWindowFailsInAnEventHandlerEndsWithMinusOneAndTheHostShowsItAndStaysUsable()
+        {
+            host.Show();
+            string shown = null;
+            var user = new Timer { Interval = 100 };
+            user.Tick += (s, e) =>
+            {
+                var forms = System.Windows.Forms.Application.OpenForms.Cast<Form>().ToList();
+                if (forms.FirstOrDefault(f => f.GetType().Name == "MessageBoxForm") is Form box)
+                {
+                    user.Stop();
+                    shown = (string)box.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(box);
+                    box.DialogResult = DialogResult.OK;
+                }
+                else if (forms.FirstOrDefault(f => f.Name == "Failing" && f.Tag == null) is Form failing)
+                {
+                    failing.Tag = "clicked";
+                    Click(failing.Controls.Find("Fail", true)[0]);
+                }
+            };
+            user.Start();
+
+            Assert.Equal(-1, RunV23("fail"));
+
+            Assert.Equal("InvalidOperationException: Button failed", shown);
+            Assert.True(host.Visible && host.Enabled);
+            Assert.Equal(new Form[] { host }, System.Windows.Forms.Application.OpenForms.Cast<Form>());
+            Assert.Equal(0, RunV23("read"));
         }
 
         [Fact]

@@ -6,6 +6,9 @@ using System.Collections.Generic;
 using System.Drawing;
 using System.IO;
 using System.Linq;
+using System.Reflection;
+using System.Runtime.ExceptionServices;
+using System.Threading;
 using System.Windows.Forms;
 using AxisVMDotNetAddonPluginServer_v1_0_FW4;
 using AxisVMDotNetPluginServer;
@@ -24,6 +27,14 @@ namespace AxisVMHost
         readonly AxisVMDotNetPluginServerClass_v2 v2 = new AxisVMDotNetPluginServerClass_v2();
         readonly AxisVMDotNetPluginServerClass v1 = new AxisVMDotNetPluginServerClass();
         readonly AxisVMDotNetAddonPluginServerClass_v1_0_FW4 addons = new AxisVMDotNetAddonPluginServerClass_v1_0_FW4();
+
+        bool running;
+        Exception failure;
+        // Mono's thread state of its message loops, and its call that enables a window for input (both internal).
+        static readonly Type Mwf = typeof(System.Windows.Forms.Application).GetNestedType("MWFThread", BindingFlags.NonPublic);
+        static readonly PropertyInfo LoopContext = Mwf.GetProperty("Context");
+        static object MwfThread => Mwf.GetProperty("Current").GetValue(null);
+        static readonly MethodInfo EnableWindow = typeof(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("EnableWindow", BindingFlags.Static | BindingFlags.NonPublic);
 
         /// <summary>What a menu item or button runs through its loader, and how the loader asks whether it is enabled and visible.</summary>
         class Plugin { public string File; public Func<string, int> Enabled, Visible, Run; }
@@ -48,6 +59,8 @@ namespace AxisVMHost
             MainMenuStrip = menu;
             FindPlugins();
             ShowModel();
+            System.Windows.Forms.Application.ThreadException += Failed;
+            Disposed += (s, e) => System.Windows.Forms.Application.ThreadException -= Failed;
             FormClosed += (s, e) => { foreach (var f in AddonFiles()) { addons.Plugin_Deinit(f, App); addons.Addon_Deinit(f, App); } };
         }
 
@@ -105,14 +118,45 @@ namespace AxisVMHost
             }
         }
 
-        /// <summary>Runs a plug-in's menu item or button through its loader with the application object; returns the loader's result.</summary>
+        /// <summary>Runs a plug-in's menu item or button through its loader with the application object; returns the loader's result.
+        /// A plug-in whose window fails in an event handler ends there (the loader returns -1); its windows go and the error is shown.</summary>
         public int Run(ToolStripItem item)
         {
             var p = (Plugin)item.Tag;
+            var open = System.Windows.Forms.Application.OpenForms.Cast<Form>().ToList();
+            var enabled = open.Where(f => f.Enabled).ToList();
+            var context = LoopContext.GetValue(MwfThread);
+            (running, failure) = (true, null);
             int result = p.Run(p.File);
+            running = false;
+            // A modal loop that an exception left skips its end: the thread keeps the dialog's loop context (closing the
+            // dialog would then end the host's own loop), the dialog stays and the other windows stay disabled.
+            var cut = System.Windows.Forms.Application.OpenForms.Cast<Form>().Where(f => f.Modal && !open.Contains(f)).ToList();
+            if (failure != null || cut.Count > 0)
+            {
+                LoopContext.SetValue(MwfThread, context);
+                cut.ForEach(f => f.Dispose());
+                foreach (var f in enabled.Where(f => !f.IsDisposed)) { f.Enabled = true; EnableWindow.Invoke(null, new object[] { f.Handle, true }); }
+                if (failure != null) ShowFailure(item.Text.Trim(), failure);
+            }
             ShowModel();
             AskStates(Addons.Items.Cast<ToolStripItem>());
             return result;
+        }
+
+        /// <summary>An exception that an event handler left (Mono raises ThreadException for it; unhandled, Mono prints it and
+        /// closes every window): during a plug-in's run it ends the run, as it ends the plug-in's call; else it is shown.</summary>
+        void Failed(object sender, ThreadExceptionEventArgs e)
+        {
+            if (!running) { BeginInvoke((Action)(() => ShowFailure(Text, e.Exception))); return; }
+            failure = e.Exception;
+            ExceptionDispatchInfo.Capture(e.Exception).Throw();
+        }
+
+        void ShowFailure(string caption, Exception e)
+        {
+            Console.Error.WriteLine(e);
+            MessageBox.Show(this, e.GetType().Name + ": " + e.Message, caption, MessageBoxButtons.OK, MessageBoxIcon.Error);
         }
 
         internal void OnUi(Action action)

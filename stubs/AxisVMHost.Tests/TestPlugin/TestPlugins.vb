@@ -62,6 +62,12 @@ Public Class V23Plugin
                 Dim other As New AxisVMLines3d
                 Seen("other lines3d", other.Add(r))
                 Seen("new application", New AxisVMApplication().Models(1).FileName)
+            Case "fail"
+                Dim f As New Form With {.Name = "Failing"}
+                Dim b As New Button With {.Name = "Fail"}
+                AddHandler b.Click, Sub() Throw New InvalidOperationException("Button failed")
+                f.Controls.Add(b)
+                f.ShowDialog()
             Case Else
                 Seen("nodes", AxModel.Nodes.Count)
                 Seen("version", CInt(fAxApp.Version.Substring(0, 2)))
