@@ -58,14 +58,14 @@ Module AxisVMInputData
                 ' Load case and combination ids are taken as 1 to Count.
                 For myIndex As Integer = 1 To AxLoadCases.Count
                     Dim rReinforcements As AxisVM.RReinforcements
-                    AxCalculatedReinforcement.GetCalculatedReinforcementsByLoadCaseId(vArr(iSurface), myIndex, 1, AxisVM.EAnalysisType.AT_LINEAR, rReinforcements, sMessage)
+                    AxCalculatedReinforcement.GetCalculatedReinforcementsByLoadCaseId(vArr(iSurface), myIndex, 1, AxisVM.EAnalysisType.atLinearStatic, rReinforcements, sMessage)
                     AxCalculatedReinforcementbyLC.Add(rReinforcements)
                 Next
 
 
                 For myIndex As Integer = 1 To AxLoadCombinations.Count
                     Dim rReinforcements As AxisVM.RReinforcements
-                    AxCalculatedReinforcement.GetCalculatedReinforcementsByLoadCombinationId(vArr(iSurface), myIndex, 1, AxisVM.EAnalysisType.AT_LINEAR, rReinforcements, sMessage)
+                    AxCalculatedReinforcement.GetCalculatedReinforcementsByLoadCombinationId(vArr(iSurface), myIndex, 1, AxisVM.EAnalysisType.atLinearStatic, rReinforcements, sMessage)
                     AxCalculatedReinforcementbyLC.Add(rReinforcements)
                 Next
 
@@ -73,13 +73,13 @@ Module AxisVMInputData
                     Dim rReinforcements As AxisVM.RReinforcements
                     ' The envelope is chosen through these properties, because
                     ' GetEnvelopeCalculatedReinforcements takes no envelope id.
-                    AxCalculatedReinforcement.EnvelopeUID = AxEnvelopes.EnvelopeUID(myIndex)
-                    AxCalculatedReinforcement.AnalysisType = AxEnvelopes.AnalysisType(myIndex)
+                    AxCalculatedReinforcement.EnvelopeUID = AxEnvelopes.get_EnvelopeUID(myIndex)
+                    AxCalculatedReinforcement.AnalysisType = AxEnvelopes.get_AnalysisType(myIndex)
                     ' Envelopes with no result cases for their analysis type add no entry. The
                     ' Results list of a node is therefore shorter than the envelope count, and
                     ' later indexes shift.
-                    If AxResults.ResultCaseCount(AxEnvelopes.AnalysisType(myIndex)) > 0 Then
-                        AxCalculatedReinforcement.GetEnvelopeCalculatedReinforcements(vArr(iSurface), AxEnvelopes.AnalysisType(myIndex), rReinforcements, sMessage)
+                    If AxResults.get_ResultCaseCount(AxEnvelopes.get_AnalysisType(myIndex)) > 0 Then
+                        AxCalculatedReinforcement.GetEnvelopeCalculatedReinforcements(vArr(iSurface), AxEnvelopes.get_AnalysisType(myIndex), rReinforcements, sMessage)
 
                         AxCalculatedReinforcementbyLC.Add(rReinforcements)
                     End If
@@ -98,10 +98,10 @@ Module AxisVMInputData
                         ' Critical results come back one reinforcement component per call. The
                         ' four results are merged below into a single entry per combination type,
                         ' so every node gets exactly one result for each type.
-                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.AT_LINEAR, AxisVM.EReinforcement.RE_ASTOP, rvCritFactorsElementXt, sMessage)
-                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.AT_LINEAR, AxisVM.EReinforcement.RE_ASBOTTOM, rvCritFactorsElementYt, sMessage)
-                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.AT_LINEAR, AxisVM.EReinforcement.RE_ASLTOP, rvCritFactorsElementXb, sMessage)
-                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.AT_LINEAR, AxisVM.EReinforcement.RE_ASLBOTTOM, rvCritFactorsElementYb, sMessage)
+                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.atLinearStatic, AxisVM.EReinforcement.rAstx, rvCritFactorsElementXt, sMessage)
+                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.atLinearStatic, AxisVM.EReinforcement.rAsbx, rvCritFactorsElementXb, sMessage)
+                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.atLinearStatic, AxisVM.EReinforcement.rAsty, rvCritFactorsElementYt, sMessage)
+                        AxCalculatedReinforcement.GetCriticalCalculatedReinforcements(vArr(iSurface), enumerationtypeItem, AxisVM.EAnalysisType.atLinearStatic, AxisVM.EReinforcement.rAsby, rvCritFactorsElementYb, sMessage)
 
                         Dim CombinedCriticalCombis As AxisVM.RReinforcements
                         CombinedCriticalCombis = CombineAllCritical(rvCritFactorsElementXt, rvCritFactorsElementXb, rvCritFactorsElementYt, rvCritFactorsElementYb)

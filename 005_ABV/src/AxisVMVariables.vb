@@ -52,6 +52,10 @@ Public Module AxisVMVariables
         Public Property ID As Integer
         Public Property Results As List(Of ReinfResults)
 
+        ''' <summary>True when other stands at the same (rounded) coordinates.</summary>
+        Public Function ColCoordEqual(other As ColInfo) As Boolean
+            Return ColCoord.x = other.ColCoord.x And ColCoord.y = other.ColCoord.y And ColCoord.z = other.ColCoord.z
+        End Function
     End Class
 
     ''' <summary>

@@ -64,7 +64,7 @@ Module ReinforcementGridFunctions
         Next
 
         ' A single warning is shown if any cell still has DrawAsProblem set after all layers.
-        If SharedVariables.GridInfo.Exists(Function(x As List(Of GridItemInfo)) x.Exists(Function(y As GridItemInfo) y.DrawAsProblem)) Then MsgBox(My.Resources.ResourceManager.GetString("str_RebarsTooShort_" + SharedVariables.Resourcelang))
+        If SharedVariables.GridInfo.Exists(Function(x As List(Of GridItemInfo)) x.Exists(Function(y As GridItemInfo) y.DrawAsProblem)) Then MsgBox(My.Resources.Resources.ResourceManager.GetString("str_RebarsTooShort_" + SharedVariables.Resourcelang))
 
         Exit Sub
 
@@ -97,7 +97,7 @@ Module ReinforcementGridFunctions
 
         Section.DiagInPlane = ELongBoolean.lbFalse
         Section.DiagOnBothSide = ELongBoolean.lbTrue
-        Section.DisplayMode = ESectionDisplayMode.SDM_EXCLUSIVE_STRESS
+        Section.DisplayMode = ESectionDisplayMode.sdmDiagramOnly
         Section.ForAllResultComponents = ELongBoolean.lbTrue
         Section.InAllResultBlocks = ELongBoolean.lbTrue
         Section.L = SharedVariables.bs / 2
@@ -110,7 +110,7 @@ Module ReinforcementGridFunctions
 
         Section.N = New RPoint3d With {.x = 0, .y = 1, .z = 0}
 
-        Section.SectionType = ESectionType.ST_REINFORCED
+        Section.SectionType = ESectionType.stSegment
 
         Dim ResultSection As Integer = AxisVMVariables.AxSections.Add(Section)
 
@@ -164,7 +164,7 @@ Module ReinforcementGridFunctions
                 Dim neworigincoord As Array = Array.CreateInstance(GetType(RPoint3d), iDimensions, iLbounds)
 
                 'read only longitudinal calculated reinforcement
-                Dim nret As Integer = AxisVMVariables.AxSections.GetSegmentChainCalculatedReinforcementsByLoadCaseId(SectionID, 1, i, 1, EAnalysisType.AT_LINEAR, neworigincoord, lnodpropvals, dmmString)
+                Dim nret As Integer = AxisVMVariables.AxSections.GetSegmentChainCalculatedReinforcementsByLoadCaseId(SectionID, 1, i, 1, EAnalysisType.atLinearStatic, neworigincoord, lnodpropvals, dmmString)
 
                 ' Each component keeps its largest value over all points of the section, so a
                 ' column gets the worst value along its section.
@@ -208,7 +208,7 @@ Module ReinforcementGridFunctions
                 Dim neworigincoord As Array = Array.CreateInstance(GetType(RPoint3d), iDimensions, iLbounds)
 
                 'read only longitudinal calculated reinforcement
-                AxisVMVariables.AxSections.GetSegmentChainCalculatedReinforcementsByLoadCombinationId(SectionID, 1, i, 1, EAnalysisType.AT_LINEAR, neworigincoord, lnodpropvals, dmmString)
+                AxisVMVariables.AxSections.GetSegmentChainCalculatedReinforcementsByLoadCombinationId(SectionID, 1, i, 1, EAnalysisType.atLinearStatic, neworigincoord, lnodpropvals, dmmString)
 
                 For j = LBound(lnodpropvals) To UBound(lnodpropvals)
 
@@ -246,14 +246,14 @@ Module ReinforcementGridFunctions
             Dim lnodpropvalsBx As Array = Array.CreateInstance(GetType(RNodeReinforcementValues), iDimensions, iLbounds)
             Dim lnodpropvalsBy As Array = Array.CreateInstance(GetType(RNodeReinforcementValues), iDimensions, iLbounds)
             Dim singleresults As New ReinfResults
-            Dim anatype As EAnalysisType = AxisVMVariables.AxEnvelopes.AnalysisType(i)
+            Dim anatype As EAnalysisType = AxisVMVariables.AxEnvelopes.get_AnalysisType(i)
 
-            AxisVMVariables.AxCalculatedReinforcement.EnvelopeUID = AxisVMVariables.AxEnvelopes.EnvelopeUID(i)
-            AxisVMVariables.AxCalculatedReinforcement.AnalysisType = AxisVMVariables.AxEnvelopes.AnalysisType(i)
+            AxisVMVariables.AxCalculatedReinforcement.EnvelopeUID = AxisVMVariables.AxEnvelopes.get_EnvelopeUID(i)
+            AxisVMVariables.AxCalculatedReinforcement.AnalysisType = AxisVMVariables.AxEnvelopes.get_AnalysisType(i)
 
             ' An envelope without result cases for its analysis type adds no entry, which moves
             ' every later entry one position earlier.
-            If AxisVMVariables.AxResults.ResultCaseCount(AxisVMVariables.AxEnvelopes.AnalysisType(i)) > 0 Then
+            If AxisVMVariables.AxResults.get_ResultCaseCount(AxisVMVariables.AxEnvelopes.get_AnalysisType(i)) > 0 Then
 
                 If ListSectionresults.Count = SharedVariables.SelectedNodeInfoList Then
 
@@ -261,14 +261,14 @@ Module ReinforcementGridFunctions
                     Dim dmmString As Array = Array.CreateInstance(GetType(String), iDimensions, iLbounds)
                     Dim neworigincoord As Array = Array.CreateInstance(GetType(RPoint3d), iDimensions, iLbounds)
 
-                    AxisVMVariables.AxSections.EnvelopeUID = AxisVMVariables.AxEnvelopes.EnvelopeUID(i)
+                    AxisVMVariables.AxSections.EnvelopeUID = AxisVMVariables.AxEnvelopes.get_EnvelopeUID(i)
 
                     'read the results for each reinforcement direction
 
-                    Dim nret As Integer = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, anatype, EReinforcement.RT_XBOTTOM_EXACT, neworigincoord, lnodpropvalsBx, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, anatype, EReinforcement.RT_XTOP_EXACT, neworigincoord, lnodpropvalsTx, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, anatype, EReinforcement.RT_YBOTTOM_EXACT, neworigincoord, lnodpropvalsBy, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, anatype, EReinforcement.RT_YTOP_EXACT, neworigincoord, lnodpropvalsTy, dmmString)
+                    Dim nret As Integer = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsbx, neworigincoord, lnodpropvalsBx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAstx, neworigincoord, lnodpropvalsTx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsby, neworigincoord, lnodpropvalsBy, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsty, neworigincoord, lnodpropvalsTy, dmmString)
                     Dim maxTx As RNodeReinforcementValues
                     Dim maxTy As RNodeReinforcementValues
                     Dim maxBx As RNodeReinforcementValues
@@ -344,14 +344,14 @@ Module ReinforcementGridFunctions
 
                 If ListSectionresults.Count = SharedVariables.SelectedNodeInfoList Then
 
-                    Dim nret As Integer = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, ResType, EAnalysisType.AT_LINEAR, EReinforcement.RT_YTOP_EXACT, neworigincoord, nodestTy, dmmString)
+                    Dim nret As Integer = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsty, neworigincoord, nodestTy, dmmString)
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, ResType, EAnalysisType.AT_LINEAR, EReinforcement.RT_XTOP_EXACT, neworigincoord, nodestTx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAstx, neworigincoord, nodestTx, dmmString)
 
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, ResType, EAnalysisType.AT_LINEAR, EReinforcement.RT_XBOTTOM_EXACT, neworigincoord, nodestBx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsbx, neworigincoord, nodestBx, dmmString)
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.MMT_MINIMUM, ResType, EAnalysisType.AT_LINEAR, EReinforcement.RT_YBOTTOM_EXACT, neworigincoord, nodestBy, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsby, neworigincoord, nodestBy, dmmString)
 
                     Dim maxTx As RNodeReinforcementValues
                     Dim maxTy As RNodeReinforcementValues
@@ -805,7 +805,7 @@ Module ReinforcementGridFunctions
                         'several holes can be inside the domain
                         For j = 1 To AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).DomainsfromAxisVM(i).HoleCount
                             Dim arrPolyLines() As Integer
-                            Dim Holelines As Array = AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).DomainsfromAxisVM(i).HoleLines(j)
+                            Dim Holelines As Array = AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).DomainsfromAxisVM(i).get_HoleLines(j)
                             For itemindex = LBound(Holelines) To UBound(Holelines)
                                 Dim memberid As Integer = AxisVMVariables.AxLines(CInt(Holelines(itemindex))).MemberID
                                 'now with each member find the Start and EndNodes
@@ -947,7 +947,7 @@ Module ReinforcementGridFunctions
                     'add first a layer wich is the rectangular grid of all possibilites
                     Dim cc As Integer = AxisVMVariables.AxLayers.Count
                     For m = 1 To cc
-                        If AxisVMVariables.AxLayers.Name(m) = "TEST" Then
+                        If AxisVMVariables.AxLayers.get_Name(m) = "TEST" Then
                             AxisVMVariables.AxLayers.DeleteLayer(m)
                             Exit For
                         End If
@@ -1055,16 +1055,16 @@ ErrorHandler:
         fdimsparam.DisplayUnit = ELongBoolean.lbTrue
         fdimsparam.LabelDistance = 0
         fdimsparam.LabelInside = ELongBoolean.lbTrue
-        fdimsparam.LabelOrientation = EDimensionLabelOrientation.DLO_DIMENSION_LINE
+        fdimsparam.LabelOrientation = EDimensionLabelOrientation.dloAligned
         fdimsparam.LayerID = LayID
-        fdimsparam.TickMarkStyle = EDimensionStyle.DS_CLOSED_FILLED
+        fdimsparam.TickMarkStyle = EDimensionStyle.dsTriangleFilled
 
 
         Dim layershapeparam As RLayerShapeAttributes
-        layershapeparam.Colour = AxisVMVariables.AxLayers.Colour(LayID)
+        layershapeparam.Colour = AxisVMVariables.AxLayers.get_Colour(LayID)
         layershapeparam.LayerIndex = LayID
-        layershapeparam.PenStyle = AxisVMVariables.AxLayers.PenStyle(LayID)
-        layershapeparam.PenWidth = AxisVMVariables.AxLayers.PenWidth(LayID)
+        layershapeparam.PenStyle = AxisVMVariables.AxLayers.get_PenStyle(LayID)
+        layershapeparam.PenWidth = AxisVMVariables.AxLayers.get_PenWidth(LayID)
 
         Dim textparam As RLayerTextParams
 
@@ -1078,10 +1078,10 @@ ErrorHandler:
         Dim zcoord As Double
         Dim idxShape As Integer
         If isOutside Then
-            idxShape = AxisVMVariables.AxLayers.AddShape(ELayerShapeType.LST_LINE_CHAIN, Polygon, layershapeparam)
+            idxShape = AxisVMVariables.AxLayers.AddShape(ELayerShapeType.lst3DLine, Polygon, layershapeparam)
         Else
             layershapeparam.Colour = 1
-            idxShape = AxisVMVariables.AxLayers.AddShape(ELayerShapeType.LST_LINE_CHAIN, Polygon, layershapeparam)
+            idxShape = AxisVMVariables.AxLayers.AddShape(ELayerShapeType.lst3DLine, Polygon, layershapeparam)
         End If
 
         Dim centerpoint As AxisVM.RPoint3d
@@ -1112,14 +1112,14 @@ ErrorHandler:
 
         textparam.AlignmentPoint2 = centerpoint
         textparam.Angle = 0
-        textparam.Colour = AxisVMVariables.AxLayers.Colour(LayID)
+        textparam.Colour = AxisVMVariables.AxLayers.get_Colour(LayID)
         textparam.FontSize = 0.12
-        textparam.HorizontalAlignment = ETextHorizontalAlignment.THA_CENTER
-        textparam.VerticalAlignment = ETextVerticalAlignment.TVA_MIDDLE
+        textparam.HorizontalAlignment = ETextHorizontalAlignment.thaCenter
+        textparam.VerticalAlignment = ETextVerticalAlignment.tvaCenter
         textparam.LayerIndex = LayID
         textparam.NormalVector = XDir
-        textparam.PenStyle = AxisVMVariables.AxLayers.PenStyle(LayID)
-        textparam.PenWidth = AxisVMVariables.AxLayers.PenWidth(LayID)
+        textparam.PenStyle = AxisVMVariables.AxLayers.get_PenStyle(LayID)
+        textparam.PenWidth = AxisVMVariables.AxLayers.get_PenWidth(LayID)
 
 
         textnodes = ""

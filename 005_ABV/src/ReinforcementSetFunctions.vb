@@ -22,8 +22,8 @@ Module ReinforcementSetFunctions
     ''' <summary>
     ''' Rebuilds the problem and dimension layers, groups each requested layer (0 X top, 1 X bottom,
     ''' 2 Y top, 3 Y bottom, as in SetActualReinforcement) and returns the IDs of the created
-    ''' reinforcement polygons. When cancelled through BolAbbrechen, it returns Nothing instead of
-    ''' the list.
+    ''' reinforcement polygons. When cancelled through BolAbbrechen, it returns an empty list (the
+    ''' run's reinforcement is undone).
     ''' </summary>
     Public Function SetReinforcement(LayerstoDo As List(Of Integer)) As List(Of Integer)
         CreatedReinfID = New List(Of Integer)
@@ -34,25 +34,26 @@ Module ReinforcementSetFunctions
         Dim layerColor As Color, colorint As Integer
         Dim LayerNames As New List(Of String)
 
-        LayerNames.Add(My.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang))
-        LayerNames.Add(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang))
+        LayerNames.Add(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang))
 
         ' Layers are deleted and created only for DomainListIndex 0. For any other index, the
         ' layer IDs already held in the module fields are used.
         If AxisVMVariables.DomainListIndex = 0 Then
+            LayersforProblemsHasDrawings = False
             Dim i As Integer = 1
             If AxLayers.Count > 0 Then
                 ' Layer indices start at 1. After a delete, i steps back so the same index is read
                 ' again on the next pass, which keeps the scan in step when the following layers
                 ' move down by one.
-                While i <> AxLayers.Count
-                    If LayerNames.Contains(AxLayers.Name(i)) Then
+                While i <= AxLayers.Count
+                    If LayerNames.Contains(AxLayers.get_Name(i)) Then
                         AxLayers.DeleteLayer(i)
                         i -= 1
                     End If
@@ -65,19 +66,19 @@ Module ReinforcementSetFunctions
             ' Packs the colour as R * 65536 + G * 256 + B; for LightCoral (240, 128, 128) that is
             ' 15728640 + 32768 + 128 = 15761536.
             colorint = layerColor.R * (256 * 256) + layerColor.G * 256 + layerColor.B
-            LayerofProblemXt = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang), colorint, 3, 0.2)
+            LayerofProblemXt = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang), colorint, 3, 0.2)
 
             layerColor = Color.LightSteelBlue
             colorint = layerColor.R * (256 * 256) + layerColor.G * 256 + layerColor.B
-            LayerofProblemXb = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang), colorint, 3, 0.2)
+            LayerofProblemXb = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang), colorint, 3, 0.2)
 
             layerColor = Color.Khaki
             colorint = layerColor.R * (256 * 256) + layerColor.G * 256 + layerColor.B
-            LayerofProblemYt = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang), colorint, 3, 0.2)
+            LayerofProblemYt = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang), colorint, 3, 0.2)
 
             layerColor = Color.LightGreen
             colorint = layerColor.R * (256 * 256) + layerColor.G * 256 + layerColor.B
-            LayerofProblemYb = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang), colorint, 3, 0.2)
+            LayerofProblemYb = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang), colorint, 3, 0.2)
 
             ' Dimension Layers
 
@@ -85,13 +86,13 @@ Module ReinforcementSetFunctions
                 ' All four dimension layers share this one colour.
                 layerColor = Color.MediumVioletRed
                 colorint = layerColor.R * (256 * 256) + layerColor.G * 256 + layerColor.B
-                LayerDimensionsXt = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang), colorint, 0, 0.2)
+                LayerDimensionsXt = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrXtop_HeaderText_" & Resourcelang), colorint, 0, 0.2)
 
-                LayerDimensionsXb = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang), colorint, 0, 0.2)
+                LayerDimensionsXb = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrXbottom_HeaderText_" & Resourcelang), colorint, 0, 0.2)
 
-                LayerDimensionsYt = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang), colorint, 0, 0.2)
+                LayerDimensionsYt = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrYtop_HeaderText_" & Resourcelang), colorint, 0, 0.2)
 
-                LayerDimensionsYb = AxLayers.AddLayer(My.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang), colorint, 0, 0.2)
+                LayerDimensionsYb = AxLayers.AddLayer(My.Resources.Resources.ResourceManager.GetString("strDimensions_" & Resourcelang) & " " & My.Resources.Resources.ResourceManager.GetString("clReinfConstrYbottom_HeaderText_" & Resourcelang), colorint, 0, 0.2)
             End If
         End If
 
@@ -108,7 +109,7 @@ Module ReinforcementSetFunctions
         Debug.Print("yb" & AxLayers.IsEmpty(LayerofProblemYb))
         ' The message is shown once, after all layers, when a problem layer has been drawn on.
         If LayersforProblemsHasDrawings Then
-            MsgBox(My.Resources.ResourceManager.GetString("str_ProblemLayers_" & Resourcelang))
+            MsgBox(My.Resources.Resources.ResourceManager.GetString("str_ProblemLayers_" & Resourcelang))
         End If
         Dim LayerList As Array
         AxWindows.SetVisibleLayerIDs(AxWindows.ActiveWindowIndex, LayerList)
@@ -116,7 +117,7 @@ Module ReinforcementSetFunctions
 
 Abbruchfehler:
         DoInErrorHandler()
-        Exit Function
+        Return New List(Of Integer)
     End Function
 
     ''' <summary>
@@ -593,28 +594,28 @@ Abbruchfehler:
             Dim reinfline As AxisVM.RLine3d
             'Line1
             reinfline = New AxisVM.RLine3d With {
-                .LineType = AxisVM.ELine3dType.l3dtLine,
+                .LineType = AxisVM.ELine3dType.ltStraightLine3d,
                 .P1 = GridItem.BLCorner,
                 .P2 = GridItem.TLCorner
             }
             linesAroundReinfZones.Add(reinfline)
             'Line2
             reinfline = New AxisVM.RLine3d With {
-                .LineType = AxisVM.ELine3dType.l3dtLine,
+                .LineType = AxisVM.ELine3dType.ltStraightLine3d,
                 .P1 = GridItem.TRCorner,
                 .P2 = GridItem.TLCorner
             }
             linesAroundReinfZones.Add(reinfline)
             'Line3
             reinfline = New AxisVM.RLine3d With {
-                .LineType = AxisVM.ELine3dType.l3dtLine,
+                .LineType = AxisVM.ELine3dType.ltStraightLine3d,
                 .P1 = GridItem.BRCorner,
                 .P2 = GridItem.TRCorner
             }
             linesAroundReinfZones.Add(reinfline)
             'Line4
             reinfline = New AxisVM.RLine3d With {
-                .LineType = AxisVM.ELine3dType.l3dtLine,
+                .LineType = AxisVM.ELine3dType.ltStraightLine3d,
                 .P1 = GridItem.BRCorner,
                 .P2 = GridItem.BLCorner
             }
@@ -682,14 +683,14 @@ Abbruchfehler:
             If index < ListLine.Count Then
                 If SortedListLine.Count > 0 Then
                     If IsSamePoint(SortedListLine.Item(SortedListLine.Count - 1).P2, ListLine.Item(index).P2, True) Then
-                        NewSortedLine.LineType = AxisVM.ELine3dType.l3dtLine
+                        NewSortedLine.LineType = AxisVM.ELine3dType.ltStraightLine3d
                         NewSortedLine.P1 = ListLine.Item(index).P2
                         NewSortedLine.P2 = ListLine.Item(index).P1
                         SortedListLine.Add(NewSortedLine)
                         ListLine.RemoveAt(index)
                         index = -1
                     ElseIf IsSamePoint(SortedListLine.Item(SortedListLine.Count - 1).P2, ListLine.Item(index).P1, True) Then
-                        NewSortedLine.LineType = AxisVM.ELine3dType.l3dtLine
+                        NewSortedLine.LineType = AxisVM.ELine3dType.ltStraightLine3d
                         NewSortedLine.P1 = ListLine.Item(index).P1
                         NewSortedLine.P2 = ListLine.Item(index).P2
                         SortedListLine.Add(NewSortedLine)
@@ -697,7 +698,7 @@ Abbruchfehler:
                         index = -1
                     End If
                 Else
-                    NewSortedLine.LineType = AxisVM.ELine3dType.l3dtLine
+                    NewSortedLine.LineType = AxisVM.ELine3dType.ltStraightLine3d
                     NewSortedLine.P1 = ListLine.Item(index).P1
                     NewSortedLine.P2 = ListLine.Item(index).P2
                     SortedListLine.Add(NewSortedLine)
@@ -811,7 +812,7 @@ Abbruchfehler:
             dyb = structtempror_SIA.dyb
         End If
 
-        If DirectionTop = AxisVM.EReinforcementDirection.rdirX Then
+        If DirectionTop = AxisVM.EReinforcementDirection.rdX Then
 12:         zoneList.AddRange(ZonesXTop)
             ' The last zone of each list is the remainder zone that goes to the problem layer, so
             ' it is left out of the diameter maximum. An empty zone list raises an error here,
@@ -842,7 +843,7 @@ Abbruchfehler:
                 CoverXTop = bottomcovertop + dyt / 2
             End If
         End If
-        If DirectionBottom = AxisVM.EReinforcementDirection.rdirX Then
+        If DirectionBottom = AxisVM.EReinforcementDirection.rdX Then
 14:         zoneList.AddRange(ZonesXBottom)
             zoneList.RemoveAt(zoneList.Count - 1)
             If Not bolCoverfromSlab Then
@@ -946,13 +947,13 @@ Abbruchfehler:
         RDimensionParams.DisplayUnit = 1
         RDimensionParams.LabelDistance = 0
         RDimensionParams.LabelInside = 1
-        RDimensionParams.LabelOrientation = AxisVM.EDimensionLabelOrientation.dimlblAlwaysHorizontal
+        RDimensionParams.LabelOrientation = AxisVM.EDimensionLabelOrientation.dloHorizontal
         RDimensionParams.LayerID = LayID
-        RDimensionParams.TickMarkStyle = AxisVM.EDimensionStyle.dimTickmark
-        RLayerShapeAttributes.Colour = AxLayers.Colour(LayID)
+        RDimensionParams.TickMarkStyle = AxisVM.EDimensionStyle.dsNormalTick
+        RLayerShapeAttributes.Colour = AxLayers.get_Colour(LayID)
         RLayerShapeAttributes.LayerIndex = LayID
-        RLayerShapeAttributes.PenStyle = AxLayers.PenStyle(LayID)
-        RLayerShapeAttributes.PenWidth = AxLayers.PenWidth(LayID)
+        RLayerShapeAttributes.PenStyle = AxLayers.get_PenStyle(LayID)
+        RLayerShapeAttributes.PenWidth = AxLayers.get_PenWidth(LayID)
         For n As Integer = 1 To Polygon.Count
             Dim line1 As AxisVM.RLine3d
             Polygon.GetItem(n, line1)
@@ -1023,12 +1024,12 @@ Abbruchfehler:
             NewLine3.Add(LineTickP1_2)
             NewLine4.Add(LineTickP2_2)
             RLayerShapeAttributes.PenWidth = 0.2
-            AxLayers.AddShape(AxisVM.ELayerShapeType.lstLines3d, Dimlines, RLayerShapeAttributes)
+            AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DLine, Dimlines, RLayerShapeAttributes)
             RLayerShapeAttributes.PenWidth = 0.4
-            AxLayers.AddShape(AxisVM.ELayerShapeType.lstLines3d, NewLine1, RLayerShapeAttributes)
-            AxLayers.AddShape(AxisVM.ELayerShapeType.lstLines3d, NewLine2, RLayerShapeAttributes)
-            AxLayers.AddShape(AxisVM.ELayerShapeType.lstLines3d, NewLine3, RLayerShapeAttributes)
-            AxLayers.AddShape(AxisVM.ELayerShapeType.lstLines3d, NewLine4, RLayerShapeAttributes)
+            AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DLine, NewLine1, RLayerShapeAttributes)
+            AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DLine, NewLine2, RLayerShapeAttributes)
+            AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DLine, NewLine3, RLayerShapeAttributes)
+            AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DLine, NewLine4, RLayerShapeAttributes)
             Dim textPos As New AxisVM.RPoint3d
             textPos.x = (NewP1.x + NewP2.x) / 2
             textPos.y = (NewP1.y + NewP2.y) / 2
@@ -1037,7 +1038,7 @@ Abbruchfehler:
             RlayerTextParams.AlignmentPoint1 = textPos
             RlayerTextParams.AlignmentPoint2 = textPos
             RlayerTextParams.Angle = 0
-            RlayerTextParams.Colour = AxLayers.Colour(LayID)
+            RlayerTextParams.Colour = AxLayers.get_Colour(LayID)
             RlayerTextParams.FontSize = 0.12
             ' A nonzero x in the normal means a vertical edge, so the label is turned 90 degrees
             ' and moved 0.1 in -x.
@@ -1045,21 +1046,21 @@ Abbruchfehler:
                 RlayerTextParams.Angle = 90
                 RlayerTextParams.AlignmentPoint1.x -= 0.1
                 RlayerTextParams.AlignmentPoint2.x -= 0.1
-                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.htaCenter
-                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.vtaBottom
+                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.thaCenter
+                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.tvaBottom
             ElseIf DirectionVector.y <> 0 Then
                 RlayerTextParams.Angle = 0
-                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.htaLeft
-                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.vtaCenterV
+                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.thaLeft
+                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.tvaCenter
             Else
-                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.htaLeft
-                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.vtaBottom
+                RlayerTextParams.HorizontalAlignment = AxisVM.ETextHorizontalAlignment.thaLeft
+                RlayerTextParams.VerticalAlignment = AxisVM.ETextVerticalAlignment.tvaBottom
             End If
 
             RlayerTextParams.LayerIndex = LayID
             RlayerTextParams.NormalVector = DirectionVector
-            RlayerTextParams.PenStyle = AxLayers.PenStyle(LayID)
-            RlayerTextParams.PenWidth = AxLayers.PenWidth(LayID)
+            RlayerTextParams.PenStyle = AxLayers.get_PenStyle(LayID)
+            RlayerTextParams.PenWidth = AxLayers.get_PenWidth(LayID)
 
 
             ' FormatNumber with 0 decimals rounds the length to whole units: 2.4 prints as "2 m"
@@ -1175,10 +1176,10 @@ Abbruchfehler:
     ''' </summary>
     Public Function MarkZoneNotEnoughReinf(Pol As AxisVM.AxisVMLines3d, LayerID As Integer) As Object
         Dim RShapeAttr As New AxisVM.RLayerShapeAttributes
-        RShapeAttr.Colour = AxLayers.Colour(LayerID)
+        RShapeAttr.Colour = AxLayers.get_Colour(LayerID)
         RShapeAttr.LayerIndex = LayerID
-        RShapeAttr.PenStyle = AxLayers.PenStyle(LayerID)
-        RShapeAttr.PenWidth = AxLayers.PenWidth(LayerID)
+        RShapeAttr.PenStyle = AxLayers.get_PenStyle(LayerID)
+        RShapeAttr.PenWidth = AxLayers.get_PenWidth(LayerID)
         AxLayers.AddShape(CType(2, AxisVM.ELayerShapeType), Pol, RShapeAttr)
         LayersforProblemsHasDrawings = True
         Return Nothing

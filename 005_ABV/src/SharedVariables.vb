@@ -51,17 +51,17 @@ Module SharedVariables
 #End Region
     ''' <summary>
     ''' The message and Undo run only while AlreadyShown is False. Nothing here resets it, so later
-    ''' calls skip both. BolAbbrechen is cleared on every call.
+    ''' calls skip both. BolAbbrechen stays set, so the callers up to the run's end stop too; the
+    ''' next run or selection clears it.
     ''' </summary>
     Public Sub DoInErrorHandler()
         If SharedVariables.AlreadyShown = False Then
             ' The resource key ends in the language code, as in str_ProzedurAbgebrochen_en.
-            MsgBox(My.Resources.ResourceManager.GetString("str_ProzedurAbgebrochen_" & Resourcelang))
+            MsgBox(My.Resources.Resources.ResourceManager.GetString("str_ProzedurAbgebrochen_" & Resourcelang))
             SharedVariables.AlreadyShown = True
             AxisVMVariables.AxApp.Visible = AxisVM.ELongBoolean.lbTrue
             AxisVMVariables.AxModel.Undo()
         End If
-        SharedVariables.BolAbbrechen = False
     End Sub
     Public Function FileExists(ByVal File As String) As Boolean
         'Diese Prozedur prüft, ob die Datei vorhanden ist

@@ -120,8 +120,8 @@ Partial Public Class frmMain
         My.Settings.Dybottom = nudDyBottom.Value * SharedVariables.Units.RebarDiaMultiplier
         My.Settings.Sybottom = nudSyBottom.Value * SharedVariables.Units.RebarDistanceMultiplier
 
-        tbGrid.Text = My.Settings.tbGridSize
-        nudMaxIt.Value = My.Settings.MaxIter
+        My.Settings.tbGridSize = tbGrid.Text
+        My.Settings.MaxIter = nudMaxIt.Value
 
 
         ' Writes the changed values to the per-user settings file; without this call the values
@@ -182,7 +182,7 @@ Partial Public Class frmMain
         SharedVariables.Lizenznehmer = oMaterialName(2)
 
 
-        Dim LicFolder As String = Path.GetDirectoryName(AxisVMVariables.AxApp.FullExePath) & "\Plugins\"
+        Dim LicFolder As String = System.IO.Path.GetDirectoryName(AxisVMVariables.AxApp.FullExePath) & "\Plugins\"
         If Not LicenseCheck.IsLicenseOK(SharedVariables.Dongle, "ABV", SharedVariables.Version, LicFolder) Then ' License check.
 
             SharedVariables.DEMOVERSION = True
@@ -226,7 +226,7 @@ Err_handler:
 
         DKeyCheck = False
 
-        SharedVariables.Path = Path.GetDirectoryName(AxisVMVariables.AxApp.FullExePath)
+        SharedVariables.Path = System.IO.Path.GetDirectoryName(AxisVMVariables.AxApp.FullExePath)
 
         If FileExists(SharedVariables.Path & "\plugins\Lizenz.ikey") = True Then
             'DKey test
@@ -331,7 +331,7 @@ Err_handler:
                 ' A return value of 0 means no slab is selected, so the result state is reset to
                 ' eurOK and the form stays as it was.
                 If AxisVMVariables.AxDomains.GetSelectedSlabIds(SelDomains) = 0 Then
-                    MsgBox(My.Resources.ResourceManager.GetString("strNoSlab_" & SharedVariables.Resourcelang))
+                    MsgBox(My.Resources.Resources.ResourceManager.GetString("strNoSlab_" & SharedVariables.Resourcelang))
                     SharedVariables.UserResult = EUserResult.eurOK
                     Exit Sub
                 End If
@@ -340,7 +340,7 @@ Err_handler:
                 ' them stops the whole selection.
                 For n As Integer = LBound(SelDomains) To UBound(SelDomains)
                     If AxisVMVariables.AxDomains.Item(SelDomains(n)).ReinforcementParametersExists = ELongBoolean.lbFalse Then
-                        MsgBox(My.Resources.ResourceManager.GetString("strNoParameter_" & SharedVariables.Resourcelang), MsgBoxStyle.Exclamation)
+                        MsgBox(My.Resources.Resources.ResourceManager.GetString("strNoParameter_" & SharedVariables.Resourcelang), MsgBoxStyle.Exclamation)
                         SharedVariables.UserResult = EUserResult.eurOK
                         Exit Sub
                     End If
@@ -410,10 +410,10 @@ Err_handler:
             Dim nrOfEnvelopes As Integer = 0
             Dim Etype As AxisVM.EAnalysisType
             For i As Integer = 1 To AxisVMVariables.AxEnvelopes.Count
-                Etype = AxisVMVariables.AxEnvelopes.AnalysisType(i)
+                Etype = AxisVMVariables.AxEnvelopes.get_AnalysisType(i)
                 ' Only envelopes whose analysis type has result cases are counted, matching how
                 ' many envelope entries come before the critical ones.
-                If (AxisVMVariables.AxResults.ResultCaseCount(AxisVMVariables.AxEnvelopes.AnalysisType(i)) > 0) Then
+                If (AxisVMVariables.AxResults.get_ResultCaseCount(AxisVMVariables.AxEnvelopes.get_AnalysisType(i)) > 0) Then
                     nrOfEnvelopes += 1
                 End If
 
@@ -457,7 +457,7 @@ Err_handler:
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         Dim release As String = Assembly.GetExecutingAssembly().GetName().Version.ToString()
 
-        AppInfo.ShowInfo(Me, My.Resources.ResourceManager.GetString("str_PluginTitle_" & SharedVariables.Resourcelang), release, My.Resources.ReleaseNotes, AxisVMVariables.AxApp.FullExePath, SharedVariables.DEMOVERSION)
+        AppInfo.ShowInfo(Me, My.Resources.Resources.ResourceManager.GetString("str_PluginTitle_" & SharedVariables.Resourcelang), release, My.Resources.Resources.ReleaseNotes, AxisVMVariables.AxApp.FullExePath, SharedVariables.DEMOVERSION)
 
     End Sub
 

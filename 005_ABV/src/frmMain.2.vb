@@ -110,14 +110,14 @@ Partial Public Class frmMain
 
         InitiateAxisVMVariables()
 
-        AxApp.MainFormTab = EMainFormTab.eMainTab_Reinf
+        AxApp.MainFormTab = EMainFormTab.mftRCDesign
 
         ' Einheiten-Variable setzen
         Dim paramNames As Array
         Dim UnitParam As AxisVM.RUnitParameters
 
         ' Einheit ReinfArea
-        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.eRC_Reinforcement, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.rcdut_ReinfArea, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         ' Multiplier converts a displayed value to the base value, as fillAdmissibleReinfParams
         ' does. UsedID indexes paramNames for the unit name. paramNames and UnitParam are
         ' overwritten by every query below.
@@ -131,7 +131,7 @@ Partial Public Class frmMain
         Debug.Print("Multiplier = " & Units.ReinfAreaMultiplier)
 
         ' Einheit RebarDia
-        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.eRC_RebarDia, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.rcdut_RebarDia, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.RebarDiaMultiplier = UnitParam.Multiplier
         Units.RebarDiaUnit = paramNames(UnitParam.UsedID)
         Units.RebarDiaDec = UnitParam.DecimalPlaces
@@ -142,7 +142,7 @@ Partial Public Class frmMain
         Debug.Print("Multiplier = " & UnitParam.Multiplier)
 
         ' Einheit RebarDistance
-        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.eRC_RebarDistance, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_RC_design(ERCDesignUnitType.rcdut_RebarDistance, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.RebarDistanceMultiplier = UnitParam.Multiplier
         Units.RebarDistanceUnit = paramNames(UnitParam.UsedID)
         Units.RebarDistanceDec = UnitParam.DecimalPlaces
@@ -153,7 +153,7 @@ Partial Public Class frmMain
         Debug.Print("Multiplier = " & UnitParam.Multiplier)
 
         ' Einheit GeoDistance
-        AxSettings.GetUnitParams_Geometry(EGeometryUnitType.eGeo_Distance, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_Geometry(EGeometryUnitType.gut_Geom_Distance, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.GeoDistanceMultiplier = UnitParam.Multiplier
         Units.GeoDistanceUnit = paramNames(UnitParam.UsedID)
         Units.GeoDistanceDec = UnitParam.DecimalPlaces
@@ -164,7 +164,7 @@ Partial Public Class frmMain
         Debug.Print("Multiplier = " & UnitParam.Multiplier)
 
         ' Einheit PropThickness
-        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.ePropUnits_Thickness, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.put_Thickness, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.PropThicknessMultiplier = UnitParam.Multiplier
         Units.PropThicknessUnit = paramNames(UnitParam.UsedID)
         Units.PropThicknessDec = UnitParam.DecimalPlaces
@@ -175,13 +175,13 @@ Partial Public Class frmMain
         Debug.Print("Multiplier = " & UnitParam.Multiplier)
 
         ' Einheit PropVolume
-        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.ePropUnits_Volume, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.put_Volume, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.PropVolumeMultiplier = UnitParam.Multiplier
         Units.PropVolumeUnit = paramNames(UnitParam.UsedID)
         Units.PropVolumeDec = UnitParam.DecimalPlaces
 
         ' Einheit PropMass
-        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.ePropUnits_Mass, ELongBoolean.ECOM_FALSE, ELongBoolean.ECOM_FALSE, paramNames, UnitParam)
+        AxSettings.GetUnitParams_Properties(EPropertiesUnitType.put_Mass, ELongBoolean.lbFalse, ELongBoolean.lbFalse, paramNames, UnitParam)
         Units.PropMassMultiplier = UnitParam.Multiplier
         Units.PropMassUnit = paramNames(UnitParam.UsedID)
         Units.PropMassDec = UnitParam.DecimalPlaces
@@ -191,13 +191,13 @@ Partial Public Class frmMain
 
         Try
             ' Any host language other than these four falls back to English.
-            If AxModel.Settings.ProgramLanguage = ELanguage.eLanguage_Deutsch Then
+            If AxModel.Settings.ProgramLanguage = ELanguage.lngGerman Then
                 ChangeLanguage("DE")
-            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.eLanguage_Francais Then
+            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngFrench Then
                 ChangeLanguage("FR")
-            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.eLanguage_Italiani Then
+            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngItalian Then
                 ChangeLanguage("IT")
-            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.eLanguage_Czech Then
+            ElseIf AxModel.Settings.ProgramLanguage = ELanguage.lngCzech Then
                 ChangeLanguage("CZ")
             Else
                 ChangeLanguage("EN")
@@ -239,7 +239,7 @@ Partial Public Class frmMain
 
             ' The updater can request that the window close; in that case setup stops and
             ' Setupdone stays False.
-            If ergebnis = EUpdaterResult.oberflaecheSchliessen Then
+            If ergebnis = EUpdaterResult.urUpdate Then
                 Close()
                 Exit Sub
             End If
@@ -263,7 +263,7 @@ Partial Public Class frmMain
         ' AxisVM Window sichtbar schalten
         ' **********************************
 
-        AxApp.Visible = ELongBoolean.ECOM_TRUE
+        AxApp.Visible = ELongBoolean.lbTrue
 
         ' Load user settings from MySettingData
         LoadMySettingData()

@@ -19,6 +19,9 @@ Partial Public Class frmMain
 
         BolAbbrechen = False
         AlreadyShown = False
+        ' The options are module flags that outlive the form: take them from this form's boxes.
+        DrawDimensions = cbDimensions.Checked
+        bolRecheckPolygon = CheckBoxRecheck.Checked
         ' Everything except Cancel is locked. The DoEvents calls below let a Cancel click set
         ' BolAbbrechen, which is checked after each long step.
         For Each bEnabled As Control In Controls
@@ -52,7 +55,7 @@ Partial Public Class frmMain
             ' before. Reinforcement placed by others stays.
             AxModel.SelectAll(ELongBoolean.lbFalse)
             For Each Listitem In ReinfSetByApp
-                AxActualReinforcement.Selected(Listitem) = ELongBoolean.lbTrue
+                AxActualReinforcement.set_Selected(Listitem, ELongBoolean.lbTrue)
             Next
             Dim result As Integer = AxActualReinforcement.DeleteSelected
             Debug.Print("deleted reinforcement  delete result" & result)
@@ -61,7 +64,7 @@ Partial Public Class frmMain
             Dim result As MsgBoxResult
             ' Only on the first run, when no ids are known yet. Yes removes all reinforcement in
             ' the model, and No keeps it and adds on top.
-            result = MsgBox(My.Resources.ResourceManager.GetString("str_MsgDeleteReinf_" & Resourcelang) & vbNewLine & My.Resources.ResourceManager.GetString("str_MsgDeleteReinf2_" & Resourcelang), MsgBoxStyle.YesNo)
+            result = MsgBox(My.Resources.Resources.ResourceManager.GetString("str_MsgDeleteReinf_" & Resourcelang) & vbNewLine & My.Resources.Resources.ResourceManager.GetString("str_MsgDeleteReinf2_" & Resourcelang), MsgBoxStyle.YesNo)
             If result = MsgBoxResult.Yes Then
                 AxActualReinforcement.Clear()
                 Debug.Print("deleted all reinforcement")
@@ -71,7 +74,11 @@ Partial Public Class frmMain
         ReinfSetByApp = New List(Of Integer)
         '----------------------------------------------------------------------------------------------------------
         If GridReinfParams.Rows.Count = 0 Then
-            MsgBox(My.Resources.ResourceManager.GetString("strMsgNoReinf_" & Resourcelang))
+            MsgBox(My.Resources.Resources.ResourceManager.GetString("strMsgNoReinf_" & Resourcelang))
+            For Each bEnabled As Control In Controls
+                bEnabled.Enabled = True
+            Next
+            btnCancel.Enabled = False
         Else
             ' AxisVM stays hidden for the whole run and is shown again both after success and on
             ' cancel.
@@ -116,13 +123,13 @@ Partial Public Class frmMain
                 Dim Zone As ZoneInfo = New ZoneInfo()
                 Zone.ActualReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
                 If CbxRebarType.SelectedIndex = 0 Then
-                    Zone.ActualReinf.RebarType = ERebarType.RT_RebarA
+                    Zone.ActualReinf.RebarType = ERebarType.rtRibbed
                 ElseIf CbxRebarType.SelectedIndex = 1 Then
-                    Zone.ActualReinf.RebarType = ERebarType.RT_RebarB
+                    Zone.ActualReinf.RebarType = ERebarType.rtWelded
                 ElseIf CbxRebarType.SelectedIndex = 2 Then
-                    Zone.ActualReinf.RebarType = ERebarType.RT_RebarC
+                    Zone.ActualReinf.RebarType = ERebarType.rtSmooth
                 Else
-                    Zone.ActualReinf.RebarType = ERebarType.RT_RebarA
+                    Zone.ActualReinf.RebarType = ERebarType.rtRibbed
                 End If
                 Zone.ActualReinf.ds = liste(i).Diameter
                 Zone.ActualReinf.spacing = liste(i).Spacing
@@ -184,16 +191,16 @@ Partial Public Class frmMain
             Dim Zone1 As ZoneInfo = New ZoneInfo()
             Zone1.ActualReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
             If CbxRebarType.SelectedIndex = 0 Then
-                Zone1.ActualReinf.RebarType = ERebarType.RT_RebarA
+                Zone1.ActualReinf.RebarType = ERebarType.rtRibbed
             ElseIf CbxRebarType.SelectedIndex = 1 Then
-                Zone1.ActualReinf.RebarType = ERebarType.RT_RebarB
+                Zone1.ActualReinf.RebarType = ERebarType.rtWelded
             ElseIf CbxRebarType.SelectedIndex = 2 Then
-                Zone1.ActualReinf.RebarType = ERebarType.RT_RebarC
+                Zone1.ActualReinf.RebarType = ERebarType.rtSmooth
             Else
                 ' Only this check warns about an unknown bar type; the zone loop above falls back
                 ' to type A silently.
-                MsgBox(My.Resources.ResourceManager.GetString("strMsgRebarType_" & Resourcelang))
-                Zone1.ActualReinf.RebarType = ERebarType.RT_RebarA
+                MsgBox(My.Resources.Resources.ResourceManager.GetString("strMsgRebarType_" & Resourcelang))
+                Zone1.ActualReinf.RebarType = ERebarType.rtRibbed
             End If
             Zone1.ActualReinf.ds = 0.03
             Zone1.ActualReinf.spacing = 0.1
@@ -267,26 +274,26 @@ Partial Public Class frmMain
                         Dim ddsTop, ddsBottom, iSxTop, iSyTop As RActualReinforcement
 
                         If CbxRebarType.SelectedIndex = 0 Then
-                            ddsTop.RebarType = ERebarType.RT_RebarA
-                            ddsBottom.RebarType = ERebarType.RT_RebarA
-                            iSxTop.RebarType = ERebarType.RT_RebarA
-                            iSyTop.RebarType = ERebarType.RT_RebarA
+                            ddsTop.RebarType = ERebarType.rtRibbed
+                            ddsBottom.RebarType = ERebarType.rtRibbed
+                            iSxTop.RebarType = ERebarType.rtRibbed
+                            iSyTop.RebarType = ERebarType.rtRibbed
                         ElseIf CbxRebarType.SelectedIndex = 1 Then
-                            ddsTop.RebarType = ERebarType.RT_RebarB
-                            ddsBottom.RebarType = ERebarType.RT_RebarB
-                            iSxTop.RebarType = ERebarType.RT_RebarB
-                            iSyTop.RebarType = ERebarType.RT_RebarB
+                            ddsTop.RebarType = ERebarType.rtWelded
+                            ddsBottom.RebarType = ERebarType.rtWelded
+                            iSxTop.RebarType = ERebarType.rtWelded
+                            iSyTop.RebarType = ERebarType.rtWelded
                         ElseIf CbxRebarType.SelectedIndex = 2 Then
-                            ddsTop.RebarType = ERebarType.RT_RebarC
-                            ddsBottom.RebarType = ERebarType.RT_RebarC
-                            iSxTop.RebarType = ERebarType.RT_RebarC
-                            iSyTop.RebarType = ERebarType.RT_RebarC
+                            ddsTop.RebarType = ERebarType.rtSmooth
+                            ddsBottom.RebarType = ERebarType.rtSmooth
+                            iSxTop.RebarType = ERebarType.rtSmooth
+                            iSyTop.RebarType = ERebarType.rtSmooth
                         Else
-                            MsgBox(My.Resources.ResourceManager.GetString("strMsgRebarType_" & Resourcelang))
-                            ddsTop.RebarType = ERebarType.RT_RebarA
-                            ddsBottom.RebarType = ERebarType.RT_RebarA
-                            iSxTop.RebarType = ERebarType.RT_RebarA
-                            iSyTop.RebarType = ERebarType.RT_RebarA
+                            MsgBox(My.Resources.Resources.ResourceManager.GetString("strMsgRebarType_" & Resourcelang))
+                            ddsTop.RebarType = ERebarType.rtRibbed
+                            ddsBottom.RebarType = ERebarType.rtRibbed
+                            iSxTop.RebarType = ERebarType.rtRibbed
+                            iSyTop.RebarType = ERebarType.rtRibbed
                         End If
                         ddsTop.ds = Convert.ToDouble(nudDxTop.Value) * Units.RebarDiaMultiplier
                         ddsTop.spacing = Convert.ToDouble(nudSxTop.Value) * Units.RebarDistanceMultiplier
@@ -302,7 +309,7 @@ Partial Public Class frmMain
                         End If
 
                         ' Looks up the domain's current index in AxDomains from its UID.
-                        Dim DomainUID = AxDomains.IndexOfUID(DomainstoDesign(indexDomainList).DomainsfromAxisVM(indexDomainListDomain).UID)
+                        Dim DomainUID = AxDomains.get_IndexOfUID(DomainstoDesign(indexDomainList).DomainsfromAxisVM(indexDomainListDomain).UID)
                         'new dialog to get material parameters
                         If rbCoverfromSlab.Checked = True Then
                             Dim rp As RReinforcementParameters
@@ -311,7 +318,7 @@ Partial Public Class frmMain
                             Dim ct, cb As Double
                             Dim MainDirectionTop, MainDirectionBottom As EReinforcementDirection
                             Dim diaxt, diaxb, diayt, diayb As Double
-                            If AxSettings.NationalDesignCode = ENationalDesignCode.DC_SIA_262 Then
+                            If AxSettings.NationalDesignCode = ENationalDesignCode.ndcSwiss_SIA26x Then
                                 ' The raw parameter array is reinterpreted as the SIA layout. The
                                 ' EC branch uses a different struct for the same bytes, so the
                                 ' layout must follow the design code.
@@ -324,7 +331,7 @@ Partial Public Class frmMain
                                 diaxb = reinfsia.dxb
                                 diayt = reinfsia.dyt
                                 diayb = reinfsia.dyb
-                            ElseIf AxSettings.NationalDesignCode = ENationalDesignCode.DC_EC2 Or AxSettings.NationalDesignCode = ENationalDesignCode.CodeA Or AxSettings.NationalDesignCode = ENationalDesignCode.CodeB Or AxSettings.NationalDesignCode = ENationalDesignCode.CodeCN Or AxSettings.NationalDesignCode = ENationalDesignCode.ENV1991_1 Or AxSettings.NationalDesignCode = ENationalDesignCode.ENV1994_1_1 Or AxSettings.NationalDesignCode = ENationalDesignCode.ENV1996_1_1 Or AxSettings.NationalDesignCode = ENationalDesignCode.OEN2000 Or AxSettings.NationalDesignCode = ENationalDesignCode.SNV177 Or AxSettings.NationalDesignCode = ENationalDesignCode.DIN97311 Or AxSettings.NationalDesignCode = ENationalDesignCode.DS4102 Or AxSettings.NationalDesignCode = ENationalDesignCode.Fib61 Or AxSettings.NationalDesignCode = ENationalDesignCode.UNI_EN_V_1991_1 Or AxSettings.NationalDesignCode = ENationalDesignCode.UNI_EN_V_1992_1_1_2004 Then
+                            ElseIf AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_GER Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_Austrian Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_UK Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_NL Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_FIN Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_HU Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_RO Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_CZ Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_B Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_PL Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_DK Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_S Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_SK Then
                                 Dim reinfec As RReinforcementParameters_EC = CType(ByteArrayToStruct(DirectCast(ConvertToBytes(matparams), Byte()), GetType(RReinforcementParameters_EC)), RReinforcementParameters_EC)
                                 ct = reinfec.ct
                                 cb = reinfec.cb
@@ -338,7 +345,7 @@ Partial Public Class frmMain
                             ' The layer in the main direction lies at the slab cover, and the
                             ' crossing layer is offset by half the main bar's diameter. For
                             ' example, ct 0.030 and dxt 0.016 give 0.038.
-                            If MainDirectionTop = EReinforcementDirection.RD_Xdirection Then
+                            If MainDirectionTop = EReinforcementDirection.rdX Then
                                 ddsTop.Cover = ct
                                 iSxTop.Cover = ct + diaxt / 2.0
                             Else
@@ -347,7 +354,7 @@ Partial Public Class frmMain
                             End If
                             ' Same rule for the bottom. With main direction X, iSyTop (x bottom)
                             ' gets cb and ddsBottom (y bottom) gets cb plus half of dxb.
-                            If MainDirectionBottom = EReinforcementDirection.RD_Xdirection Then
+                            If MainDirectionBottom = EReinforcementDirection.rdX Then
                                 iSyTop.Cover = cb
                                 ddsBottom.Cover = cb + diaxb / 2.0
                             Else
@@ -467,7 +474,7 @@ Partial Public Class frmMain
                     ListofRebartypes.Add(3)
                 End If
                 ' The AxisVM window is kept minimized while the grid design runs.
-                AxApp.MainFormWindowState = EWindowState.EWS_Minimized
+                AxApp.MainFormWindowState = EWindowState.wsMinimized
                 If BolAbbrechen = True Then
                     GoTo EndOfforLoop
                 End If
@@ -507,7 +514,7 @@ Partial Public Class frmMain
                 GoTo EndOfforLoop
             End If
             AxApp.Visible = ELongBoolean.lbTrue
-            AxApp.MainFormWindowState = EWindowState.EWS_Standard
+            AxApp.MainFormWindowState = EWindowState.wsNormal
             BtnSet.Enabled = True
             Me.Cursor = Cursors.Default
 
@@ -546,7 +553,7 @@ Partial Public Class frmMain
             kgmin3 = TotalWeightOfReinf / TotalVolumeOfStructure
             ' Totals are held in model units and divided by the unit multipliers for display. The
             ' ratio is scaled by the mass multiplier over the volume multiplier.
-            MsgBox(String.Format(My.Resources.ResourceManager.GetString("strMsgDone_" & Resourcelang), Math.Round(TotalWeightOfReinf / Units.PropMassMultiplier, Units.PropMassDec), Units.PropMassUnit, Math.Round(TotalVolumeOfStructure / Units.PropVolumeMultiplier, Units.PropVolumeDec), Units.PropVolumeUnit, Math.Round(kgmin3 / (Units.PropMassMultiplier / Units.PropVolumeMultiplier), Units.PropVolumeDec), Units.PropMassUnit & "/" & Units.PropVolumeUnit))
+            MsgBox(String.Format(My.Resources.Resources.ResourceManager.GetString("strMsgDone_" & Resourcelang), Math.Round(TotalWeightOfReinf / Units.PropMassMultiplier, Units.PropMassDec), Units.PropMassUnit, Math.Round(TotalVolumeOfStructure / Units.PropVolumeMultiplier, Units.PropVolumeDec), Units.PropVolumeUnit, Math.Round(kgmin3 / (Units.PropMassMultiplier / Units.PropVolumeMultiplier), Units.PropVolumeDec), Units.PropMassUnit & "/" & Units.PropVolumeUnit))
             TopMost = False
 
             ' Only a full run sets OK; Exit Sub skips the cancel cleanup below.
@@ -562,7 +569,7 @@ EndOfforLoop:
             btnCancel.Enabled = False
 
             AxApp.Visible = ELongBoolean.lbTrue
-            AxApp.MainFormWindowState = EWindowState.EWS_Standard
+            AxApp.MainFormWindowState = EWindowState.wsNormal
             Me.Cursor = Cursors.Default
             ProgressBar1.Visible = False
 

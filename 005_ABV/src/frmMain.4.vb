@@ -157,7 +157,7 @@ Partial Public Class frmMain
                 indextoselect = SelDomain(nextindex)
 
                 Debug.Print("Domain in list of seldomain" & indextoselect & "DOMAINUID = " & AxDomains(indextoselect).UID)
-                AxDomains.Selected(indextoselect) = ELongBoolean.B_TRUE
+                AxDomains.set_Selected(indextoselect, ELongBoolean.lbTrue)
                 Domains.Add(AxDomains.Item(indextoselect))
 
                 SelDomain.Remove(SelDomain(nextindex))
@@ -171,7 +171,7 @@ Partial Public Class frmMain
 
             Loop
             For k = 0 To Domains.Count - 1
-                Debug.Print("Domain added (id) " & AxDomains.IndexOfUID(Domains(k).UID) & "Sel Domain UID " & Domains(k).UID)
+                Debug.Print("Domain added (id) " & AxDomains.get_IndexOfUID(Domains(k).UID) & "Sel Domain UID " & Domains(k).UID)
             Next
 
             DomainToDesign.DomainsfromAxisVM = Domains
@@ -230,21 +230,21 @@ Abbrechen:
 
                     ' A candidate is joined only if both domains already have reinforcement
                     ' parameters. A domain without them never joins a group.
-                    If DomainList(0).ReinforcementParametersExists = ELongBoolean.B_TRUE And dominlist.ReinforcementParametersExists = ELongBoolean.B_TRUE Then
+                    If DomainList(0).ReinforcementParametersExists = ELongBoolean.lbTrue And dominlist.ReinforcementParametersExists = ELongBoolean.lbTrue Then
                         DomainList(0).GetReinforcementParameters(reinfparam1, reinfparam1a)
                         dominlist.GetReinforcementParameters(reinfparam2, reinfparam2a)
 
                         ' ND_Z parameters are read with the SIA layout, and the codes listed below
                         ' with the EC layout. Under any other design code no domain is ever
                         ' joined.
-                        If AxSettings.NationalDesignCode = ENationalDesignCode.ND_Z Then
+                        If AxSettings.NationalDesignCode = ENationalDesignCode.ndcSwiss_SIA26x Then
                             Dim sia1 As RReinforcementParameters_SIA = ByteArrayToStruct(ConvertToBytes(reinfparam1a), GetType(RReinforcementParameters_SIA))
                             Dim sia2 As RReinforcementParameters_SIA = ByteArrayToStruct(ConvertToBytes(reinfparam2a), GetType(RReinforcementParameters_SIA))
                             If sia1.ct = sia2.ct And sia1.cb = sia2.cb And sia1.AlphaAngle = sia2.AlphaAngle And sia1.BetaAngle = sia2.BetaAngle Then
                                 Return i
                             End If
 
-                        ElseIf AxSettings.NationalDesignCode = ENationalDesignCode.ND_EC1 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_EC112 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_SIA Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_CP65 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_ACI Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_ACI09 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_RAS Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_CSN Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_SP63 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_NTP82 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_BRA Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_IS Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_SP52 Or AxSettings.NationalDesignCode = ENationalDesignCode.ND_SP101 Then
+                        ElseIf AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_GER Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_Austrian Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_UK Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_NL Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_FIN Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_HU Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_RO Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_CZ Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_B Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_PL Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_DK Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_S Or AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_SK Then
                             Dim EC1 As RReinforcementParameters_EC = ByteArrayToStruct(ConvertToBytes(reinfparam1a), GetType(RReinforcementParameters_EC))
                             Dim EC2 As RReinforcementParameters_EC = ByteArrayToStruct(ConvertToBytes(reinfparam2a), GetType(RReinforcementParameters_EC))
 
@@ -301,7 +301,7 @@ Abbrechen:
         On Error GoTo Abbrechen
         Dim filename = AxModel.FileName
         ' Overwrites the model's current file.
-        Dim result = AxModel.SaveToFile(filename, ELongBoolean.B_TRUE)
+        Dim result = AxModel.SaveToFile(filename, ELongBoolean.lbTrue)
 Abbrechen:
     End Sub
 
@@ -352,10 +352,9 @@ Abbrechen:
             row.ErrorText = ""
             ' Validation runs only when both cells hold a value.
             If dCell.Value IsNot Nothing And sCell.Value IsNot Nothing Then
-                ' And evaluates both checks, so both cells receive their error text. The row is
-                ' rejected here only when both checks fail; otherwise it goes on to the duplicate
-                ' check.
-                If Not IsDiameterGood(dCell) And Not IsSpacingGood(sCell) Then
+                ' Or evaluates both checks, so both cells receive their error text. The row is
+                ' rejected when either check fails; otherwise it goes on to the duplicate check.
+                If Not IsDiameterGood(dCell) Or Not IsSpacingGood(sCell) Then
                     e.Cancel = True
                     row.ErrorText = My.Resources.Resources.ResourceManager.GetString("str_errortext1_" & Resourcelang)
                 Else

@@ -7,54 +7,9 @@ Imports AxisVM
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GridReinfParams As System.Windows.Forms.DataGridView
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents tbGrid As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBoxRecheck As System.Windows.Forms.CheckBox
-    Friend WithEvents gbBaseReinf As System.Windows.Forms.GroupBox
-    Friend WithEvents rbBaseAdditional As System.Windows.Forms.RadioButton
-    Friend WithEvents tcBaseReinf As System.Windows.Forms.TabControl
-    Friend WithEvents tpBaseAllLayers As System.Windows.Forms.TabPage
-    Friend WithEvents tpBasexDirection As System.Windows.Forms.TabPage
-    Friend WithEvents tpBaseyDirection As System.Windows.Forms.TabPage
-    Friend WithEvents tpBaseTopReinf As System.Windows.Forms.TabPage
-    Friend WithEvents tpBaseBottomReinf As System.Windows.Forms.TabPage
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents nudSAll As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDAll As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents nudSxDirection As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDxDirection As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSyDirection As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDyDirection As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSTopReinf As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDTopReinf As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSBottomReinf As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDBottomReinf As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSxTop As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDxTop As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSxBottom As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDxBottom As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSyTop As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDyTop As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudSyBottom As System.Windows.Forms.NumericUpDown
-    Friend WithEvents nudDyBottom As System.Windows.Forms.NumericUpDown
-    Friend WithEvents ColumnDiameter As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ColumnSpacing As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ColumnOptionAll As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionTop As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionBottom As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionX As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionY As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionXTop As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionXBottom As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionYTop As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents ColumnOptionYBottom As System.Windows.Forms.DataGridViewCheckBoxColumn
 
 #If Not _UNIT_ Then
 
-    Private ChangeFromCode As Boolean
 
     ''' <summary>
     ''' Everything here sits inside #If DEBUG, so in other builds the button does nothing. The same
@@ -70,11 +25,11 @@ Partial Public Class frmMain
         NewForm.myCaller = Me
 
 
-        NewForm.Label1.Text = My.Resources.ResourceManager.GetString("Label1_Text_" & Resourcelang) & "[" & Units.RebarDistanceUnit & "]"
-        NewForm.Label2.Text = My.Resources.ResourceManager.GetString("lbl2Help_" & Resourcelang)
-        NewForm.Label3.Text = My.Resources.ResourceManager.GetString("lbl3Help_" & Resourcelang) & "[" & Units.RebarDiaUnit & "]"
+        NewForm.Label1.Text = My.Resources.Resources.ResourceManager.GetString("Label1_Text_" & Resourcelang) & "[" & Units.RebarDistanceUnit & "]"
+        NewForm.Label2.Text = My.Resources.Resources.ResourceManager.GetString("lbl2Help_" & Resourcelang)
+        NewForm.Label3.Text = My.Resources.Resources.ResourceManager.GetString("lbl3Help_" & Resourcelang) & "[" & Units.RebarDiaUnit & "]"
 
-        NewForm.Text = My.Resources.ResourceManager.GetString("frmHelp_Text_" & Resourcelang)
+        NewForm.Text = My.Resources.Resources.ResourceManager.GetString("frmHelp_Text_" & Resourcelang)
 
         NewForm.GridReinfParams.Rows.Add(1)
 
@@ -84,7 +39,7 @@ Partial Public Class frmMain
             ' columns.
             NewForm.GridReinfParams.Item(ColumnCurrent.Index, 0).Value = True
 
-            ColumnCurrent.HeaderText = My.Resources.ResourceManager.GetString(ColumnCurrent.Name & "_HeaderText_" & Resourcelang)
+            ColumnCurrent.HeaderText = My.Resources.Resources.ResourceManager.GetString(ColumnCurrent.Name & "_HeaderText_" & Resourcelang)
             ' Visibility is looked up by column name, so every column in the help grid needs a
             ' column of the same name in GridReinfParams.
             ColumnCurrent.Visible = GridReinfParams.Columns.Item(ColumnCurrent.Name).Visible
@@ -261,7 +216,7 @@ Partial Public Class frmMain
         dlgOpen.DefaultExt = "xml"
         dlgOpen.Filter = "Xml files (*.xml)|*.xml|All files (*.*)|*.*"
         dlgOpen.FileName = ""
-        dlgOpen.InitialDirectory = Path.GetDirectoryName(AxisVMVariables.AxModel.FileName)
+        dlgOpen.InitialDirectory = System.IO.Path.GetDirectoryName(AxisVMVariables.AxModel.FileName)
         s = dlgOpen.ShowDialog
 
         If s = Windows.Forms.DialogResult.OK Then
@@ -287,9 +242,9 @@ Partial Public Class frmMain
         Debug.Print("deserialize worked")
         For Each ReinfItemCurrent As ReinfItemXML In bewliste.Reinfs
             Debug.Print("reading elements in FOR EACH")
-            ' ReinfExists is given base-unit values as they come from the file. Items for which it
-            ' does not return -1 are skipped, and their option flags are not applied.
-            If ReinfExists(ReinfItemCurrent.Durchmesser, ReinfItemCurrent.Abstand) = -1 Then
+            ' ReinfExists compares in display units, as the grid holds them. Items for which it does
+            ' not return -1 are skipped, and their option flags are not applied.
+            If ReinfExists(ReinfItemCurrent.Durchmesser / Units.RebarDiaMultiplier, ReinfItemCurrent.Abstand / Units.RebarDistanceMultiplier) = -1 Then
                 GridReinfParams.Rows.Add(1)
 
                 ' The row just added is taken as the last row of the grid.
@@ -327,7 +282,7 @@ Partial Public Class frmMain
         If tbGrid.Text <> "" Then
             If IsNumeric(tbGrid.Text) Then
                 If CDbl(tbGrid.Text) < 0.5 Then
-                    MsgBox(My.Resources.ResourceManager.GetString("strGrid_" & Resourcelang))
+                    MsgBox(My.Resources.Resources.ResourceManager.GetString("strGrid_" & Resourcelang))
                     e.Cancel = True
                 Else
                     e.Cancel = False

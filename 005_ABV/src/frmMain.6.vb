@@ -91,15 +91,15 @@ Partial Public Class frmMain
             ' its unit in parentheses. Math.Max keeps it at zero when the provided area exceeds
             ' the required one: required 10 and provided 7.54 gives 2.46, while required 5 and
             ' provided 7.54 gives 0.
-            GridReinfParams.Columns("ColumnOptionAll").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionAll_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqAll - ReinfAreaAll, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionTop").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqTopx - ReinfAreaTopx, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionBottom").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqBottomx - ReinfAreaBottomx, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionX").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionX_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(Reqx - ReinfAreax, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionY").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionY_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(Reqy - ReinfAreay, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionXTop").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionXTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqxTop - ReinfAreaxTop, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionXBottom").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionXBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqxBottom - ReinfAreaxBottom, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionYTop").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionYTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqyTop - ReinfAreayTop, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
-            GridReinfParams.Columns("ColumnOptionYBottom").HeaderText = My.Resources.ResourceManager.GetString("ColumnOptionYBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqyBottom - ReinfAreayBottom, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionAll").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionAll_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqAll - ReinfAreaAll, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionTop").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqTopx - ReinfAreaTopx, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionBottom").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqBottomx - ReinfAreaBottomx, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionX").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionX_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(Reqx - ReinfAreax, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionY").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionY_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(Reqy - ReinfAreay, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionXTop").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionXTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqxTop - ReinfAreaxTop, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionXBottom").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionXBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqxBottom - ReinfAreaxBottom, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionYTop").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionYTop_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqyTop - ReinfAreayTop, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
+            GridReinfParams.Columns("ColumnOptionYBottom").HeaderText = My.Resources.Resources.ResourceManager.GetString("ColumnOptionYBottom_HeaderText_" & Resourcelang) & vbNewLine & "(" & Math.Round(Math.Max(ReqyBottom - ReinfAreayBottom, 0) / Units.ReinfAreaMultiplier, Units.ReinfAreaDec) & " " & (Units.ReinfAreaUnit) & ")"
 
         Catch ex As Exception
 
@@ -312,7 +312,7 @@ Partial Public Class frmMain
         Resourcelang = lang
         ' Resource keys are built as name, "_Text_" and the language suffix.
         ' ResourceManager.GetString returns Nothing for a missing key.
-        Me.Text = My.Resources.ResourceManager.GetString(Me.Name & "_Text_" & lang)
+        Me.Text = My.Resources.Resources.ResourceManager.GetString(Me.Name & "_Text_" & lang)
         For Each ctl As Control In Me.Controls
             ChangeControlLanguage(ctl, lang)
         Next
@@ -361,9 +361,9 @@ Partial Public Class frmMain
         lblUnitRebarDistance8.Text = Units.RebarDistanceUnit
         lblUnitRebarDistance9.Text = Units.RebarDistanceUnit
         ' Tooltips append the unit in square brackets after the localized text.
-        GridReinfParams.Columns("ColumnDiameter").ToolTipText = My.Resources.ResourceManager.GetString("ColumnDiameter_ToolTipText_" & lang) & " [" & Units.RebarDiaUnit & "]"
-        GridReinfParams.Columns("ColumnSpacing").ToolTipText = My.Resources.ResourceManager.GetString("ColumnSpacing_ToolTipText_" & lang) & " [" & Units.RebarDistanceUnit & "]"
-        GridReinfParams.Columns("clAs").ToolTipText = My.Resources.ResourceManager.GetString("clAs_ToolTipText_" & lang) & " [" & Units.ReinfAreaUnit & "]"
+        GridReinfParams.Columns("ColumnDiameter").ToolTipText = My.Resources.Resources.ResourceManager.GetString("ColumnDiameter_ToolTipText_" & lang) & " [" & Units.RebarDiaUnit & "]"
+        GridReinfParams.Columns("ColumnSpacing").ToolTipText = My.Resources.Resources.ResourceManager.GetString("ColumnSpacing_ToolTipText_" & lang) & " [" & Units.RebarDistanceUnit & "]"
+        GridReinfParams.Columns("clAs").ToolTipText = My.Resources.Resources.ResourceManager.GetString("clAs_ToolTipText_" & lang) & " [" & Units.ReinfAreaUnit & "]"
 
     End Sub
 

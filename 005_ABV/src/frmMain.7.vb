@@ -6,12 +6,12 @@ Partial Public Class frmMain
 
     Private Sub ChangeControlLanguage(ctrl As Control, lang As String)
         If ctrl.GetType = GetType(NumericUpDown) Then Exit Sub
-        ' Unit labels and the two selector combo boxes keep their text; every other control takes
-        ' "<Name>_Text_<lang>" from the resources.
-        If Not ctrl.Name.Contains("lblUnit") And ctrl.Name <> "cbSprache" And ctrl.Name <> "cbComponent" Then ctrl.Text = My.Resources.ResourceManager.GetString(ctrl.Name & "_Text_" & lang)
+        ' Unit labels, text boxes and the two selector combo boxes keep their text; every other
+        ' control takes "<Name>_Text_<lang>" from the resources.
+        If Not ctrl.Name.Contains("lblUnit") And ctrl.Name <> "cbSprache" And ctrl.Name <> "cbComponent" And Not TypeOf ctrl Is TextBox Then ctrl.Text = My.Resources.Resources.ResourceManager.GetString(ctrl.Name & "_Text_" & lang)
         ' ResourceManager.GetString returns Nothing for a missing key, so a control without a
         ' "_ToolTip_" entry loses its tooltip.
-        ToolTip1.SetToolTip(ctrl, My.Resources.ResourceManager.GetString(ctrl.Name & "_ToolTip_" & lang))
+        ToolTip1.SetToolTip(ctrl, My.Resources.Resources.ResourceManager.GetString(ctrl.Name & "_ToolTip_" & lang))
 
         If ctrl.GetType = GetType(DataGridView) Then
             Dim dgv As DataGridView = CType(ctrl, DataGridView)
@@ -19,8 +19,8 @@ Partial Public Class frmMain
                 Try
                     ' Column captions use the keys "<ColumnName>_HeaderText_<lang>" and
                     ' "<ColumnName>_ToolTipText_<lang>".
-                    column.HeaderText = My.Resources.ResourceManager.GetString(column.Name & "_HeaderText_" & lang)
-                    column.ToolTipText = My.Resources.ResourceManager.GetString(column.Name & "_ToolTipText_" & lang)
+                    column.HeaderText = My.Resources.Resources.ResourceManager.GetString(column.Name & "_HeaderText_" & lang)
+                    column.ToolTipText = My.Resources.Resources.ResourceManager.GetString(column.Name & "_ToolTipText_" & lang)
                 Catch
                 End Try
             Next
@@ -43,7 +43,7 @@ Partial Public Class frmMain
                     Else
                         s = CStr(i) & "_"
                     End If
-                    combobox.Items.Add(My.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
+                    combobox.Items.Add(My.Resources.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
                 Next
             End If
         End If
@@ -56,8 +56,8 @@ Partial Public Class frmMain
                 Dim dgv As DataGridView = CType(cb, DataGridView)
                 For Each column As DataGridViewColumn In dgv.Columns
                     Try
-                        column.HeaderText = My.Resources.ResourceManager.GetString(column.Name & "_HeaderText_" & lang)
-                        column.ToolTipText = My.Resources.ResourceManager.GetString(column.Name & "_ToolTipText_" & lang)
+                        column.HeaderText = My.Resources.Resources.ResourceManager.GetString(column.Name & "_HeaderText_" & lang)
+                        column.ToolTipText = My.Resources.Resources.ResourceManager.GetString(column.Name & "_ToolTipText_" & lang)
                     Catch
                     End Try
 
@@ -76,7 +76,7 @@ Partial Public Class frmMain
                         Else
                             s = CStr(i) & "_"
                         End If
-                        combobox.Items.Add(My.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
+                        combobox.Items.Add(My.Resources.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
                     Next
                 End If
             End If
@@ -130,8 +130,13 @@ Partial Public Class frmMain
 
     Private Sub GridReinfParams_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles GridReinfParams.CellValueChanged
         ' Handle creation and row index -1 are checked so that changes made while the grid is
-        ' being built, and header-row events, are not propagated.
-        If GridReinfParams.IsHandleCreated And e.RowIndex <> -1 Then UpdateGridReinf(e.RowIndex)
+        ' being built, and header-row events, are not propagated. Mono raises the event also for a
+        ' value set to the one the cell holds: dgvIsChanging keeps the copies from calling back.
+        If GridReinfParams.IsHandleCreated And e.RowIndex <> -1 And Not dgvIsChanging Then
+            dgvIsChanging = True
+            UpdateGridReinf(e.RowIndex)
+            dgvIsChanging = False
+        End If
     End Sub
 
     Public Sub UpdateReinfConstr(rid As Integer)
@@ -162,7 +167,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub dgvReinfConstr_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgvReinfConstr.CellValueChanged
-        If dgvReinfConstr.IsHandleCreated And e.RowIndex <> -1 And Not dgvIsChanging Then UpdateReinfConstr(e.RowIndex)
+        If dgvReinfConstr.IsHandleCreated And e.RowIndex <> -1 And Not dgvIsChanging Then
+            dgvIsChanging = True
+            UpdateReinfConstr(e.RowIndex)
+            dgvIsChanging = False
+        End If
     End Sub
 
     Private Sub rbCoverValue_CheckedChanged(sender As Object, e As EventArgs) Handles rbCoverValue.CheckedChanged
@@ -171,6 +180,7 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub afterSelection()
+        SharedVariables.BolAbbrechen = False
         ' AxisVM stays hidden while domains and results are read, and is shown again only after
         ' the form is fully set up.
         AxisVMVariables.AxApp.Visible = 0

@@ -19,12 +19,12 @@ Partial Public Class frmMain
         Dim pline() As Integer
         Dim sline As Array
 
-        With AxisVMVariables
+        With AxisVMVariables.DomainstoDesign(i)
             ' Both lists are rebuilt on every call, so running it again replaces earlier results
             ' for this domain. If the scan stops early, the lists keep only the points added so
             ' far.
-            .DomainstoDesign(i).FixedCoords = New List(Of AxisVM.RPoint3d)
-            .DomainstoDesign(i).ColumnsCoord = New List(Of AxisVMVariables.ColInfo)
+            .FixedCoords = New List(Of AxisVM.RPoint3d)
+            .ColumnsCoord = New List(Of AxisVMVariables.ColInfo)
         End With
 
         Dim coordlist As New List(Of AxisVM.RPoint3d)
@@ -95,7 +95,7 @@ Partial Public Class frmMain
                 If .HoleCount > 0 Then
                     ' HoleLines is indexed from 1 to HoleCount.
                     For ii = 1 To .HoleCount
-                        Dim holelines As Array = .HoleLines(ii)
+                        Dim holelines As Array = .get_HoleLines(ii)
                         For hln = LBound(holelines) To UBound(holelines)
                             coord = AxisVMVariables.AxLines(holelines(hln)).MemberID
                             If coord > 0 Then
@@ -330,12 +330,12 @@ EndSub:
             If rbCase.Checked = True Then
                 Dim cntlc As Integer = AxisVMVariables.AxLoadCases.Count
                 For ilc = 1 To cntlc
-                    cbComponent.Items.Add(AxisVMVariables.AxLoadCases.Name(ilc))
+                    cbComponent.Items.Add(AxisVMVariables.AxLoadCases.get_Name(ilc))
                 Next
 
                 Dim cntlco As Integer = AxisVMVariables.AxLoadCombinations.Count
                 For ilco = 1 To cntlco
-                    cbComponent.Items.Add(AxisVMVariables.AxLoadCombinations.Name(ilco))
+                    cbComponent.Items.Add(AxisVMVariables.AxLoadCombinations.get_Name(ilco))
                 Next
 
                 If cbComponent.Items.Count > 0 Then cbComponent.SelectedIndex = 0
@@ -345,7 +345,7 @@ EndSub:
                 For i = 1 To cntl
                     ' An envelope is listed only if its analysis type has at least one result
                     ' case, so envelopes with no results never appear.
-                    If Not AxisVMVariables.AxResults.ResultCaseCount(AxisVMVariables.AxEnvelopes.AnalysisType(i)) <= 0 Then cbComponent.Items.Add(AxisVMVariables.AxEnvelopes.Name(i))
+                    If Not AxisVMVariables.AxResults.get_ResultCaseCount(AxisVMVariables.AxEnvelopes.get_AnalysisType(i)) <= 0 Then cbComponent.Items.Add(AxisVMVariables.AxEnvelopes.get_Name(i))
                 Next
                 If cbComponent.Items.Count > 0 Then cbComponent.SelectedIndex = 0
             ElseIf rbCritical.Checked = True Then
@@ -360,7 +360,7 @@ EndSub:
                             cbComponent.Items.Add(EcombTypetoString(itype))
                             ' Records where the all-ULS type lands so it becomes the default
                             ' selection. If it is absent, the first entry is selected.
-                            If itype = AxisVM.ECombinationType.CT_ULS_ALL Then ulsind = cbComponent.Items.Count - 1
+                            If itype = AxisVM.ECombinationType.ctULSALL Then ulsind = cbComponent.Items.Count - 1
                         End If
                     Next
                     If cbComponent.Items.Count > 0 Then
@@ -380,46 +380,46 @@ EndSub:
     ''' </summary>
     Public Function EcombTypetoString(ByVal combitem As AxisVM.ECombinationType) As String
 
-        If combitem = AxisVM.ECombinationType.CT_NON_DESIGN Then
-            Return My.Resources.ResourceManager.GetString("Other_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_SLS_1 Or combitem = AxisVM.ECombinationType.CT_SLS_CHAR Then
-            Return My.Resources.ResourceManager.GetString("SLS1_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_SLS_2 Or combitem = AxisVM.ECombinationType.CT_SLS_FREQ Then
-            Return My.Resources.ResourceManager.GetString("SLS2_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_SLS_3 Or combitem = AxisVM.ECombinationType.CT_SLS_QUSI_PERM Then
-            Return My.Resources.ResourceManager.GetString("SLS3_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_1 Or combitem = AxisVM.ECombinationType.CT_ULS_STAT_1 Then
-            Return My.Resources.ResourceManager.GetString("ULS1_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_2 Or combitem = AxisVM.ECombinationType.CT_ULS_STAT_2 Then
-            Return My.Resources.ResourceManager.GetString("ULS2_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_3 Or combitem = AxisVM.ECombinationType.CT_ULS_STAT_3 Then
-            Return My.Resources.ResourceManager.GetString("ULS3_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_ALL Then
-            Return My.Resources.ResourceManager.GetString("ULSALL_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_a Then
-            Return My.Resources.ResourceManager.GetString("ULSa_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_b Then
-            Return My.Resources.ResourceManager.GetString("ULSb_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_ab Then
-            Return My.Resources.ResourceManager.GetString("ULSab_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_ALL_ab Then
-            Return My.Resources.ResourceManager.GetString("ULSALLab_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_1A Then
-            Return My.Resources.ResourceManager.GetString("ULSA1_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_2A Then
-            Return My.Resources.ResourceManager.GetString("ULSA2_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_3A Then
-            Return My.Resources.ResourceManager.GetString("ULSA3_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_4A Then
-            Return My.Resources.ResourceManager.GetString("ULSA4_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_5A Then
-            Return My.Resources.ResourceManager.GetString("ULSA5_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_6A Then
-            Return My.Resources.ResourceManager.GetString("ULSA6_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_7A Then
-            Return My.Resources.ResourceManager.GetString("ULSA7_" & Resourcelang)
-        ElseIf combitem = AxisVM.ECombinationType.CT_ULS_8A Then
-            Return My.Resources.ResourceManager.GetString("ULSA8_" & Resourcelang)
+        If combitem = AxisVM.ECombinationType.ctOther Then
+            Return My.Resources.Resources.ResourceManager.GetString("Other_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctSLS1 Or combitem = AxisVM.ECombinationType.ctSLSChar Then
+            Return My.Resources.Resources.ResourceManager.GetString("SLS1_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctSLS2 Or combitem = AxisVM.ECombinationType.ctSLSFreq Then
+            Return My.Resources.Resources.ResourceManager.GetString("SLS2_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctSLS3 Or combitem = AxisVM.ECombinationType.ctSLSQuasi Then
+            Return My.Resources.Resources.ResourceManager.GetString("SLS3_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULS1 Or combitem = AxisVM.ECombinationType.ctULS Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULS1_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULS2 Or combitem = AxisVM.ECombinationType.ctULSSeismic Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULS2_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULS3 Or combitem = AxisVM.ECombinationType.ctULSExceptional Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULS3_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSALL Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSALL_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSa Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSa_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSb Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSb_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSab Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSab_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSALLab Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSALLab_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA1 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA1_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA2 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA2_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA3 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA3_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA4 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA4_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA5 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA5_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA6 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA6_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA7 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA7_" & Resourcelang)
+        ElseIf combitem = AxisVM.ECombinationType.ctULSA8 Then
+            Return My.Resources.Resources.ResourceManager.GetString("ULSA8_" & Resourcelang)
         End If
 
         ' Any type not matched above gives an empty string, and the caller still adds it to the

@@ -11,28 +11,28 @@ Partial Public Class frmMain
         ' type is String, so each code comes back as text, for example "4" for ULS1. A name with
         ' no match returns "".
         Select Case CStr(cbComponent.Items.Item(item))
-            Case My.Resources.ResourceManager.GetString("Other_" & Resourcelang) : Return 0
-            Case My.Resources.ResourceManager.GetString("SLS1_" & Resourcelang) : Return 1
-            Case My.Resources.ResourceManager.GetString("SLS2_" & Resourcelang) : Return 2
-            Case My.Resources.ResourceManager.GetString("SLS3_" & Resourcelang) : Return 3
-            Case My.Resources.ResourceManager.GetString("ULS1_" & Resourcelang) : Return 4
-            Case My.Resources.ResourceManager.GetString("ULS2_" & Resourcelang) : Return 5
-            Case My.Resources.ResourceManager.GetString("ULS3_" & Resourcelang) : Return 6
-            Case My.Resources.ResourceManager.GetString("ULSALL_" & Resourcelang) : Return 7
-            Case My.Resources.ResourceManager.GetString("ULSa_" & Resourcelang) : Return 9
-            Case My.Resources.ResourceManager.GetString("ULSb_" & Resourcelang) : Return 10
+            Case My.Resources.Resources.ResourceManager.GetString("Other_" & Resourcelang) : Return 0
+            Case My.Resources.Resources.ResourceManager.GetString("SLS1_" & Resourcelang) : Return 1
+            Case My.Resources.Resources.ResourceManager.GetString("SLS2_" & Resourcelang) : Return 2
+            Case My.Resources.Resources.ResourceManager.GetString("SLS3_" & Resourcelang) : Return 3
+            Case My.Resources.Resources.ResourceManager.GetString("ULS1_" & Resourcelang) : Return 4
+            Case My.Resources.Resources.ResourceManager.GetString("ULS2_" & Resourcelang) : Return 5
+            Case My.Resources.Resources.ResourceManager.GetString("ULS3_" & Resourcelang) : Return 6
+            Case My.Resources.Resources.ResourceManager.GetString("ULSALL_" & Resourcelang) : Return 7
+            Case My.Resources.Resources.ResourceManager.GetString("ULSa_" & Resourcelang) : Return 9
+            Case My.Resources.Resources.ResourceManager.GetString("ULSb_" & Resourcelang) : Return 10
             ' The codes do not follow the item order. ULSab gives 8, while ULSa and ULSb give 9
             ' and 10.
-            Case My.Resources.ResourceManager.GetString("ULSab_" & Resourcelang) : Return 8
-            Case My.Resources.ResourceManager.GetString("ULSALLab_" & Resourcelang) : Return 11
-            Case My.Resources.ResourceManager.GetString("ULSA1_" & Resourcelang) : Return 12
-            Case My.Resources.ResourceManager.GetString("ULSA2_" & Resourcelang) : Return 13
-            Case My.Resources.ResourceManager.GetString("ULSA3_" & Resourcelang) : Return 14
-            Case My.Resources.ResourceManager.GetString("ULSA4_" & Resourcelang) : Return 15
-            Case My.Resources.ResourceManager.GetString("ULSA5_" & Resourcelang) : Return 16
-            Case My.Resources.ResourceManager.GetString("ULSA6_" & Resourcelang) : Return 17
-            Case My.Resources.ResourceManager.GetString("ULSA7_" & Resourcelang) : Return 18
-            Case My.Resources.ResourceManager.GetString("ULSA8_" & Resourcelang) : Return 19
+            Case My.Resources.Resources.ResourceManager.GetString("ULSab_" & Resourcelang) : Return 8
+            Case My.Resources.Resources.ResourceManager.GetString("ULSALLab_" & Resourcelang) : Return 11
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA1_" & Resourcelang) : Return 12
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA2_" & Resourcelang) : Return 13
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA3_" & Resourcelang) : Return 14
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA4_" & Resourcelang) : Return 15
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA5_" & Resourcelang) : Return 16
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA6_" & Resourcelang) : Return 17
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA7_" & Resourcelang) : Return 18
+            Case My.Resources.Resources.ResourceManager.GetString("ULSA8_" & Resourcelang) : Return 19
             Case Else : Return ""
         End Select
 
@@ -256,8 +256,8 @@ Partial Public Class frmMain
 
             ' Row headers need both rows, so they are set only when at least two exist.
             If dgvReinfConstr.RowCount >= 2 Then
-                dgvReinfConstr.Rows(0).HeaderCell.Value = My.Resources.ResourceManager.GetString("strMaxLength_" & Resourcelang) & "[" & Units.GeoDistanceUnit & "]"
-                dgvReinfConstr.Rows(1).HeaderCell.Value = My.Resources.ResourceManager.GetString("strMinRebar_" & Resourcelang)
+                dgvReinfConstr.Rows(0).HeaderCell.Value = My.Resources.Resources.ResourceManager.GetString("strMaxLength_" & Resourcelang) & "[" & Units.GeoDistanceUnit & "]"
+                dgvReinfConstr.Rows(1).HeaderCell.Value = My.Resources.Resources.ResourceManager.GetString("strMinRebar_" & Resourcelang)
             End If
 
             'base reinforcement

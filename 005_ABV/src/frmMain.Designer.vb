@@ -611,7 +611,6 @@ Partial Class frmMain
         '
         'ToolTip1
         '
-        Me.ToolTip1.BackColor = System.Drawing.Color.Transparent
         '
         'btnClearAll
         '

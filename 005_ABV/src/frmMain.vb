@@ -1,4 +1,3 @@
-Imports Interop.AxisVM
 Imports IWSetEngine
 Imports System.ComponentModel
 Imports System.Windows.Forms.DataVisualization.Charting

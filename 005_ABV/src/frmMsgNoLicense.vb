@@ -7,8 +7,8 @@ Public Class frmMsgNoLicense
     Private Sub frmMsgNoLicense_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The key is the base name plus SharedVariables.Resourcelang. An unknown key returns
         ' Nothing, which replaces the designer text.
-        Me.Text = My.Resources.ResourceManager.GetString("str_ungultige_lizenz_" + SharedVariables.Resourcelang)
-        Me.Label1.Text = My.Resources.ResourceManager.GetString("str_keine_gultige_lizenz_fur_das_app_" + SharedVariables.Resourcelang)
+        Me.Text = My.Resources.Resources.ResourceManager.GetString("str_ungultige_lizenz_" + SharedVariables.Resourcelang)
+        Me.Label1.Text = My.Resources.Resources.ResourceManager.GetString("str_keine_gultige_lizenz_fur_das_app_" + SharedVariables.Resourcelang)
 
     End Sub
 End Class

@@ -1,0 +1,211 @@
+Imports AxisVM
+Imports AxisVMHost
+Imports Newtonsoft.Json.Linq
+Imports Xunit
+
+''' <summary>The rules and error paths the jobs rest on (Data/slab.json, see JobTests).</summary>
+Public Class RuleTests
+
+    ''' <summary>A mesh row is refused when its diameter or its spacing is not valid, and when it is in the list already; a
+    ''' valid one passes.</summary>
+    <Fact>
+    Public Sub MeshRows_AreValidated()
+        Dim seen As New List(Of String)
+        Using host = OpenHost(), user As New User()
+            user.On("frmMain", Sub(m)
+                                   Dim f = DirectCast(m, ABV.frmMain), g = Ctl(Of DataGridView)(m, "GridReinfParams")
+                                   ShowMeshes(m, "rbDifferentEach")
+                                   For Each row In {(12, 150), (0, 150), (12, 0), (12, 150)}
+                                       AddMesh(f, row.Item1, row.Item2)
+                                       Dim e As New DataGridViewCellCancelEventArgs(0, g.RowCount - 1)
+                                       f.GridReinfParams_RowValidating(g, e)
+                                       seen.Add(e.Cancel & " " & g.Rows(g.RowCount - 1).ErrorText)
+                                   Next
+                                   m.Close()
+                               End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+        End Using
+        Assert.Equal({"False ", "True Diameter and spacing are not valid.", "True Diameter and spacing are not valid.", "True This reinforcement is already in the list."}, seen)
+    End Sub
+
+    ''' <summary>Selecting no slab, or a slab without reinforcement parameters, gives its message and the form as it was.</summary>
+    <Fact>
+    Public Sub SelectionWithoutSlabOrParameters_IsRefused()
+        Using host = OpenHost(Sub(d) d.Domains(0).Extra.Remove("Reinforcement")), user As New User()
+            Dim shown = 0
+            user.On("frmMain", Sub(m)
+                                   shown += 1
+                                   If shown < 3 Then Ctl(Of Button)(m, "Button1").PerformClick() Else m.Close()
+                               End Sub)
+            user.On("SelectionDialog", Sub(d) If shown = 1 Then Tick(d) Else Tick(d, 0))
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Equal({"No slab is selected.", "A selected slab has no reinforcement parameters."}, user.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>Generating without meshes in the list gives its message and leaves the form usable.</summary>
+    <Fact>
+    Public Sub GenerateWithoutMeshes_Refused()
+        Dim enabled = ""
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     enabled = Ctl(Of Button)(m, "Button1").Enabled & " " & Ctl(Of Button)(m, "BtnSet").Enabled & " " & Ctl(Of Button)(m, "btnCancel").Enabled
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Equal("No reinforcement is defined in the list.", user.Messages.Last())
+            Assert.Empty(host.App.Model.Data.ActualReinforcement)
+        End Using
+        Assert.Equal("True True False", enabled)
+    End Sub
+
+    ''' <summary>
+    ''' Base reinforcement Ø10/200 (3.93 cm2/m) for all layers goes on the domain; zones only where it is not enough: x top in
+    ''' the middle (5 - 3.93 = 1.07 cm2/m: Ø10/200), 2 m stretched to 3 m along x; no zone elsewhere. Steel: 4 · 3.93e-4 · 16
+    ''' · 7850 + 3.93e-4 · 6 · 7850 = 216 kg.
+    ''' </summary>
+    <Fact>
+    Public Sub BaseReinforcement_ZonesOnlyWhereItIsNotEnough()
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     ShowMeshes(m, "rbSameforAll")
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     AddMesh(DirectCast(m, ABV.frmMain), 12, 150)
+                                     Ctl(Of RadioButton)(m, "rbBaseAdditional").Checked = True
+                                     Ctl(Of NumericUpDown)(m, "nudDAll").Value = 10
+                                     Ctl(Of NumericUpDown)(m, "nudSAll").Value = 200
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.StartsWith("Reinforcement generated." & vbLf & "Steel: 216 kg", user.Messages.Last())
+            Dim r = host.App.Model.Data.ActualReinforcement
+            Dim base = r.Single(Function(x) x.Domain = 1)
+            Assert.Equal("Ø10/200 cover 25 | Ø10/200 cover 30 | Ø10/200 cover 31 | Ø10/200 cover 36", String.Join(" | ", {base.XBottom, base.XTop, base.YBottom, base.YTop}.Select(Function(x) x.ToString())))
+            Assert.Equal({"Ø10/200 cover 30: 6"}, r.Where(Function(x) x.Polygon IsNot Nothing).Select(Function(x) x.XTop.ToString() & ": " & Area(x)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A column (nodal support at (2, 2)) with column zones 0.4 m wide: the grid gets the zone's edges, a section "S 0" along
+    ''' x through the column is added, and the nodes within 0.2 m of the column take its section's values: 9 cm2/m x top (at
+    ''' (1.8, 2)), more than the largest mesh gives, so that cell is drawn on the problem layer.
+    ''' </summary>
+    <Fact>
+    Public Sub Column_TakesItsSectionsValues()
+        Dim hot = JObject.Parse("{""X"": [1.75, 1.85], ""Y"": [1.95, 2.05], ""Astx"": 9e-4}")
+        Using host = OpenHost(Sub(d)
+                                  d.NodalSupports.Add(New NodalSupportData With {.Name = "Column", .Node = 13})
+                                  CType(d.Results("LinearStatic")(0)("As")("Zones"), JArray).Add(hot)
+                              End Sub), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     ShowMeshes(m, "rbDifferentEach")
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     AddMesh(DirectCast(m, ABV.frmMain), 12, 150)
+                                     Ctl(Of CheckBox)(m, "cbBs").Checked = True
+                                     Ctl(Of NumericUpDown)(m, "nudBs").Value = 0.4D
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Contains("Areas without enough reinforcement are drawn on the problem layers.", user.Messages)
+            Dim d = host.App.Model.Data
+            Assert.Equal({"S 0"}, d.Sections.Select(Function(x) x.Name))
+            Dim problem = d.Layers.Single(Function(l) l.Name = "x top").Shapes.Single()
+            Assert.Equal("1.8 1.8|1.8 2.2|2.2 2.2|2.2 1.8", String.Join("|", problem.Lines.Select(Function(l) l(0) & " " & l(1))))
+        End Using
+    End Sub
+
+    ''' <summary>A second run replaces the first one's reinforcement, draws its problem layers anew (the first run's outlines
+    ''' go, also on the last of them) and reports problems only when it has some.</summary>
+    <Fact>
+    Public Sub SecondRun_ReplacesTheFirst()
+        Dim shapes As New List(Of String), run = 0
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     ShowMeshes(m, "rbDifferentEach")
+                                     AddMesh(DirectCast(m, ABV.frmMain), 6, 500)
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     shapes.Add(String.Join(" ", host.App.Model.Data.Layers.Select(Function(l) l.Name & ":" & l.Shapes.Count)))
+                                     run = user.Messages.Count
+                                     Ctl(Of Button)(m, "btnClearAll").PerformClick()
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     AddMesh(DirectCast(m, ABV.frmMain), 12, 150)
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     shapes.Add(String.Join(" ", host.App.Model.Data.Layers.Select(Function(l) l.Name & ":" & l.Shapes.Count)))
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Contains("Areas without enough reinforcement are drawn on the problem layers.", user.Messages.Take(run))
+            Assert.DoesNotContain("Areas without enough reinforcement are drawn on the problem layers.", user.Messages.Skip(run))
+            Assert.Equal(6, host.App.Model.Data.ActualReinforcement.Count)
+        End Using
+        Assert.Equal({"x top:1 x bottom:1 y top:1 y bottom:1", "x top:0 x bottom:0 y top:0 y bottom:0"}, shapes)
+    End Sub
+
+    ''' <summary>A second slab (x 4 to 6) beside the first, on its edge line: with "adjacent slabs together" both make one
+    ''' grid and one x bottom zone of 6 x 4 m; each slab separately, two zones.</summary>
+    <Theory>
+    <InlineData("rbTogether", "24")>
+    <InlineData("rbSeparate", "16 8")>
+    Public Sub AdjacentSlabs_AreDesignedTogetherOrApart(choice As String, areas As String)
+        Using host = OpenHost(AddressOf SecondSlab), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            Dim shown = 0
+            user.On("frmMain", Sub(m)
+                                   shown += 1
+                                   If shown = 1 Then
+                                       Ctl(Of RadioButton)(m, choice).Checked = True
+                                       Ctl(Of Button)(m, "Button1").PerformClick()
+                                       Return
+                                   End If
+                                   Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                   ShowMeshes(m, "rbDifferentEach")
+                                   AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                   Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                   m.Close()
+                               End Sub)
+            user.On("SelectionDialog", Sub(d) Tick(d, 0, 1))
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Equal(areas, String.Join(" ", host.App.Model.Data.ActualReinforcement.Where(Function(r) r.XBottom IsNot Nothing).Select(Function(r) Area(r))))
+        End Using
+    End Sub
+
+    ''' <summary>Slab 2: nodes 26 to 35 at x = 5, 6, lines 5 to 7 round it with line 2 of slab 1, a member per line, 2 x 4 quads.</summary>
+    Private Sub SecondSlab(d As ModelData)
+        For j = 0 To 4
+            For i = 5 To 6
+                d.Nodes.Add(New NodeData With {.Name = "N" & (d.Nodes.Count + 1), .X = i, .Y = j})
+            Next
+        Next
+        Dim n = Function(i As Integer, j As Integer) If(i = 4, 5 + 5 * j, 26 + (i - 5) + 2 * j)
+        For Each l In {(n(4, 0), n(6, 0)), (n(6, 0), n(6, 4)), (n(6, 4), n(4, 4))}
+            d.Lines.Add(New LineData With {.Name = "L" & (d.Lines.Count + 1), .Node1 = l.Item1, .Node2 = l.Item2})
+            d.Members.Add(New MemberData With {.Name = "M" & (d.Members.Count + 1), .Lines = {d.Lines.Count}})
+        Next
+        Dim second = Newtonsoft.Json.JsonConvert.DeserializeObject(Of DomainData)(Newtonsoft.Json.JsonConvert.SerializeObject(d.Domains(0)))
+        second.Name = "Slab 2"
+        second.Lines = {2, 5, 6, 7}
+        d.Domains.Add(second)
+        For j = 0 To 3
+            For i = 4 To 5
+                d.Surfaces.Add(New SurfaceData With {.Name = "S" & (d.Surfaces.Count + 1), .Nodes = {n(i, j), n(i + 1, j), n(i + 1, j + 1), n(i, j + 1)}, .Domain = 2, .Material = 1, .Thickness = 0.2})
+            Next
+        Next
+    End Sub
+End Class
