@@ -142,12 +142,12 @@ public partial class frmMain : Form
 
     public void FillTreeView(TreeView Tree, AxisVMCustomParts Parts)
     {
-        AxisVMCustomPartFolder mainFolder = Parts.RootFolder;
+        AxisVMCustomPartFolder mainFolder = Parts.get_CustomPartFolders();
         Tree.Nodes.Add(key: "1", text: My.Resources.Resources.ResourceManager.GetString("txt_Details" + ResourceLanguage), imageIndex: 1);
         TreeNode tree = Tree.Nodes[0];
-        if (mainFolder.SubFolderCount > 0 | mainFolder.PartCount > 0)
+        if (mainFolder.get_SublevelCount() > 0 | mainFolder.get_PartItemsCount() > 0)
         {
-            AddSubfolder(mainFolder, mainFolder.SubFolderCount, tree);
+            AddSubfolder(mainFolder, mainFolder.get_SublevelCount(), tree);
         }
 
         foreach (TreeNode n in Tree.Nodes)
@@ -169,20 +169,20 @@ public partial class frmMain : Form
     //fügt Unterordner und Schalen zur Baumstruktur hinzu
     public void AddSubfolder(AxisVMCustomPartFolder Folder, int HowMany, TreeNode Tree)
     {
-        if (Folder.SubFolderCount > 0)
+        if (Folder.get_SublevelCount() > 0)
         {
             for (int i = 1, loopTo = HowMany; i <= loopTo; i++)
             {
-                Tree.Nodes.Add(key: "1", text: Folder.get_SubFolder(i).Name, imageIndex: 1);
+                Tree.Nodes.Add(key: "1", text: Folder.get_SubFolder(i).get_Name(), imageIndex: 1);
                 // Untergruppenordner vorhanden
-                if (Folder.get_SubFolder(i).SubFolderCount > 0 | Folder.get_SubFolder(i).PartCount > 0)
-                    AddSubfolder(Folder.get_SubFolder(i), Folder.get_SubFolder(i).SubFolderCount, Tree.Nodes[i - 1]);
+                if (Folder.get_SubFolder(i).get_SublevelCount() > 0 | Folder.get_SubFolder(i).get_PartItemsCount() > 0)
+                    AddSubfolder(Folder.get_SubFolder(i), Folder.get_SubFolder(i).get_SublevelCount(), Tree.Nodes[i - 1]);
             }
         }
 
         // Teile in Folder vorhanden
-        if (Folder.PartCount > 0)
-            AddPart(Folder, Folder.PartCount, Tree);
+        if (Folder.get_PartItemsCount() > 0)
+            AddPart(Folder, Folder.get_PartItemsCount(), Tree);
 
     }
 
@@ -208,6 +208,8 @@ public partial class frmMain : Form
         LengthId = 500;
         LengthIdS = new[] {500};
         Array contourLines = DomainID.ContourLines;
+        StartNodeID = new int[contourLines.Length + 1]; EndNodeID = new int[contourLines.Length + 1];
+        CoordNodesST = new RPoint3d[contourLines.Length + 1]; CoordNodesEN = new RPoint3d[contourLines.Length + 1];
 
         for (int i = 1; i != Information.UBound(contourLines, 1); i++)
         {

@@ -17,12 +17,12 @@ namespace DRAVOLIO
         {
             AccumulatedIndex = new int[depth + 1];
             Numberofitemsaccumulated = new int[depth + 1];
-            var Folder = Parts.RootFolder;
+            var Folder = Parts.get_CustomPartFolders();
 
             GliederungCurrent = 0;
 
-            if (Folder.SubFolderCount > 0 | Folder.PartCount > 0)
-                AddSubfoldersinAxisVM(Folder, (int)Folder.SubFolderCount);
+            if (Folder.get_SublevelCount() > 0 | Folder.get_PartItemsCount() > 0)
+                AddSubfoldersinAxisVM(Folder, (int)Folder.get_SublevelCount());
         }
 
         #endregion
@@ -30,31 +30,31 @@ namespace DRAVOLIO
 
         public void AddSubfoldersinAxisVM(AxisVM.AxisVMCustomPartFolder Folder, int HowMany)
         {
-            if ((int)Folder.SubFolderCount > 0)
+            if ((int)Folder.get_SublevelCount() > 0)
             {
                 GliederungCurrent = checked(GliederungCurrent + 1);
                 int I = 1;
                 while (I <= HowMany)
                 {
-                    TabellenachDetails.Cells[rownumber, 1].Value = Folder.get_SubFolder(I).Name;
+                    TabellenachDetails.Cells[rownumber, 1].Value = Folder.get_SubFolder(I).get_Name();
 
                     Formatüberschrift1(TabellenachDetails.Range[TabellenachDetails.Cells[rownumber, 1], TabellenachDetails.Cells[rownumber, 9]]);
 
                     TabellenachDetails.Cells[rownumber, 1].IndentLevel = (double)GliederungCurrent;
                     rownumber = checked(rownumber + 1);
 
-                    if ((int)Folder.get_SubFolder(I).SubFolderCount > 0 | (int)Folder.get_SubFolder(I).PartCount > 0)
-                        AddSubfoldersinAxisVM(Folder.get_SubFolder(I), (int)Folder.get_SubFolder(I).SubFolderCount);
+                    if ((int)Folder.get_SubFolder(I).get_SublevelCount() > 0 | (int)Folder.get_SubFolder(I).get_PartItemsCount() > 0)
+                        AddSubfoldersinAxisVM(Folder.get_SubFolder(I), (int)Folder.get_SubFolder(I).get_SublevelCount());
 
                     checked { ++I; }
                 }
                 GliederungCurrent = checked(GliederungCurrent - 1);
             }
 
-            if ((int)Folder.PartCount > 0)
-                AddPartInAxisVM(Folder, (int)Folder.PartCount);
+            if ((int)Folder.get_PartItemsCount() > 0)
+                AddPartInAxisVM(Folder, (int)Folder.get_PartItemsCount());
 
-            AccumulatedIndex[GliederungCurrent] = checked(AccumulatedIndex[GliederungCurrent] + (int)Folder.PartCount + (int)Folder.SubFolderCount);
+            AccumulatedIndex[GliederungCurrent] = checked(AccumulatedIndex[GliederungCurrent] + (int)Folder.get_PartItemsCount() + (int)Folder.get_SublevelCount());
 
             TabellenachDetails.Outline.SummaryRow = Excel.XlSummaryRow.xlSummaryAbove;
 
@@ -150,17 +150,17 @@ namespace DRAVOLIO
 
             LanguageinAxis = AxisSettings.ProgramLanguage;
 
-            if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_HU)
+            if (LanguageinAxis == AxisVM.ELanguage.lngHungarian)
                 cbSprache.SelectedIndex = 0;
-            else if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_PO)
+            else if (LanguageinAxis == AxisVM.ELanguage.lngPolish)
                 cbSprache.SelectedIndex = 2;
-            else if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_FR)
+            else if (LanguageinAxis == AxisVM.ELanguage.lngFrench)
                 cbSprache.SelectedIndex = 3;
-            else if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_IT)
+            else if (LanguageinAxis == AxisVM.ELanguage.lngItalian)
                 cbSprache.SelectedIndex = 4;
-            else if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_RU)
+            else if (LanguageinAxis == AxisVM.ELanguage.lngRussian)
                 cbSprache.SelectedIndex = 5;
-            else if (LanguageinAxis == AxisVM.ELanguage.I_LANGUAGE_SK)
+            else if (LanguageinAxis == AxisVM.ELanguage.lngSlovakian)
                 cbSprache.SelectedIndex = 6;
             else
                 cbSprache.SelectedIndex = 1;
@@ -182,11 +182,11 @@ namespace DRAVOLIO
             {
                 var UpdateResult = WelravikUpdater.RunUpdateCheck(new System.Collections.Generic.List<ModulInfo> { MeinUpdate },
                                           Conversions.ToInteger(AxisVMVersion),
-                                          KundenName, Dongle,
+                                          Lizenznehmer, Dongle,
                                           AxisVMPath + @"\Plugins\", true,
                                           System.Text.RegularExpressions.Regex.Replace(ResourceLanguage, @"[^a-zA-Z ]", string.Empty));
 
-                if (UpdateResult == EUpdaterResult.ERGEBNIS_ABBRUCH)
+                if (UpdateResult == EUpdaterResult.urUpdate)
                 {
                     Close();
                     return;
@@ -241,7 +241,7 @@ namespace DRAVOLIO
             Array.Sort(NameofMaterials);
 
             AxisParts = AxisModel.CustomParts;
-            NumberofParts = AxisParts.Count;
+            NumberofParts = AxisParts.get_PartCount();
             NameofParts = new string[NumberofParts + 1];
             for (helper = 1; helper <= NumberofParts; ++helper)
                 NameofParts[helper] = AxisParts.get_Name((int)helper);

@@ -46,7 +46,7 @@ namespace DRAVOLIO
 
                     // ItemType comes from a late-bound property, so it is compared with the VB
                     // object comparison rather than as an enum.
-                    if (Operators.ConditionalCompareObjectEqual(ItemType, AxisVM.EPartItemType.eDomainPart, false))
+                    if (Operators.ConditionalCompareObjectEqual(ItemType, AxisVM.EPartItemType.pitDomain, false))
                     {
                         // The shared attribute is reset for each domain. The values actually used
                         // are read into DomainSurfaceAttr.
@@ -149,13 +149,13 @@ namespace DRAVOLIO
                         // just written.
                         Formatüberschrift3(TabellenachDetails.Range[TabellenachDetails.Cells[rownumber, 1], TabellenachDetails.Cells[rownumber, 9]]);
                     }
-                    else if (Operators.ConditionalCompareObjectEqual(ItemType, AxisVM.EPartItemType.eLinePart, false))
+                    else if (Operators.ConditionalCompareObjectEqual(ItemType, AxisVM.EPartItemType.pitLine, false))
                     {
                         ReturnCode = 34514;
                         AxisVM.IAxisVMLine PartLine = (AxisVM.IAxisVMLine)((AxisVM.IAxisVMLines)AxisLines)[ItemId];
                         // Only beam, rib and truss lines are exported, and other line types are
                         // skipped without a row.
-                        if (PartLine.LineType == AxisVM.ELineType.eLTBeam | PartLine.LineType == AxisVM.ELineType.eLTRib | PartLine.LineType == AxisVM.ELineType.eLTTruss)
+                        if (PartLine.LineType == AxisVM.ELineType.ltBeam | PartLine.LineType == AxisVM.ELineType.ltRib | PartLine.LineType == AxisVM.ELineType.ltTruss)
                         {
                             ReturnCode = 34515;
                             if (PartLine.IsBeam != AxisVM.ELongBoolean.lbFalse)
@@ -184,22 +184,22 @@ namespace DRAVOLIO
                             AxisVM.IAxisVMMember PartMember = (AxisVM.IAxisVMMember)((AxisVM.IAxisVMMembers)AxisMembers)[PartLine.MemberID];
                             // If the member is none of these three types, iMaterial and iDim1 keep
                             // the values from the previous item, or 0 for the first one.
-                            if (PartMember.MemberType == AxisVM.ELineType.eLTBeam)
+                            if (PartMember.MemberType == AxisVM.ELineType.ltBeam)
                             {
                                 ReturnCode = 34521;
-                                Err = PartMember.GetBeamData(out iMaterial, out iDim1, out iDim2, ref Exc, ref Exc);
+                                Err = PartMember.GetBeamData(out iMaterial, out iDim1, out iDim2, out Exc, out Exc);
                                 ReturnCode = 34522;
                             }
-                            else if (PartMember.MemberType == AxisVM.ELineType.eLTTruss)
+                            else if (PartMember.MemberType == AxisVM.ELineType.ltTruss)
                             {
                                 ReturnCode = 34523;
                                 Err = PartMember.GetTrussData(out iMaterial, out iDim1, out TrussType, out TrussPreTension);
                                 ReturnCode = 34524;
                             }
-                            else if (PartMember.MemberType == AxisVM.ELineType.eLTRib)
+                            else if (PartMember.MemberType == AxisVM.ELineType.ltRib)
                             {
                                 ReturnCode = 34525;
-                                Err = PartMember.GetRibData(out iMaterial, out iDim1, out iDim2, ref Exc, ref Exc);
+                                Err = PartMember.GetRibData(out iMaterial, out iDim1, out iDim2, out Exc, out Exc);
                             }
 
                             FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], ((AxisVM.IAxisVMMaterial)((AxisVM.IAxisVMMaterials)AxisMaterials)[iMaterial]).Name, decimal.Zero, ((AxisVM.IAxisVMCrossSection)((AxisVM.IAxisVMCrossSections)AxisCrossSections)[iDim1]).Name);

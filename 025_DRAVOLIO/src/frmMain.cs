@@ -4,8 +4,8 @@ using System.Reflection;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using AxisVM;
-using AxisVMDotNetPlugInInterface;
-using Welravik.API.Exceptions;
+using AxisVMDotNetPluginInterface;
+using DEMOVERSION = Welravik.Apps.Core.fakemsgbox;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -172,7 +172,7 @@ namespace DRAVOLIO
         public static int SubVersion = Assembly.GetExecutingAssembly().GetName().Version.Minor;
         public static int Release = Assembly.GetExecutingAssembly().GetName().Version.Build;
         public static bool SelectedPartsOk = false;
-        public object ApExcel;
+        public dynamic ApExcel;
         private DEMOVERSION fakemsgboxx;
         public static bool DEMOVERSION = false;
         private bool _fgRunFromDLL;
@@ -238,9 +238,9 @@ namespace DRAVOLIO
         private object TabellenachMaterial;
         private object TabellenachQuerschnitt;
         private object TabellenachGeschosse;
-        private object TabellenachDetails;
+        private dynamic TabellenachDetails;
         private object TabellemitDaten;
-        private object Deckblatt;
+        private dynamic Deckblatt;
         private int helper;
         private bool EffLänge;
         private string AxisVMVersion;

@@ -3,6 +3,7 @@
 // 013 (v2/v2_3 plug-ins), 018 (v1 plug-ins) and 017 (add-ons: menu items and toolbar buttons).
 using System;
 using System.Collections.Generic;
+using System.Configuration;
 using System.Drawing;
 using System.IO;
 using System.Linq;
@@ -127,6 +128,7 @@ namespace AxisVMHost
             var enabled = open.Where(f => f.Enabled).ToList();
             var context = LoopContext.GetValue(MwfThread);
             (running, failure) = (true, null);
+            HoldSettings();
             int result = p.Run(p.File);
             running = false;
             // A modal loop that an exception left skips its end: the thread keeps the dialog's loop context (closing the
@@ -142,6 +144,16 @@ namespace AxisVMHost
             ShowModel();
             AskStates(Addons.Items.Cast<ToolStripItem>());
             return result;
+        }
+
+        /// <summary>Mono's settings store writes each user setting that was neither read nor set in this process (or that holds
+        /// its default) as an empty value when a plug-in saves its settings, and reads it back as "". So that a Save writes
+        /// what each setting holds, as it does in AxisVM, every setting of the loaded settings classes is set to its value.</summary>
+        static void HoldSettings()
+        {
+            foreach (var t in AppDomain.CurrentDomain.GetAssemblies().Where(a => !a.IsDynamic && !a.GlobalAssemblyCache).SelectMany(a => a.GetTypes()))
+                if (typeof(ApplicationSettingsBase).IsAssignableFrom(t) && t.GetProperty("Default", BindingFlags.Static | BindingFlags.Public)?.GetValue(null) is ApplicationSettingsBase s)
+                    foreach (SettingsProperty setting in s.Properties) s[setting.Name] = s[setting.Name];
         }
 
         /// <summary>An exception that an event handler left (Mono raises ThreadException for it; unhandled, Mono prints it and
