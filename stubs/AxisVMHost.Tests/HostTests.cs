@@ -17,6 +17,8 @@ namespace AxisVMHost.Tests
         readonly MainForm host = new MainForm(Program.Start());
         readonly string example = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "example.json");
 
+        // The plug-ins' settings store (Mono keeps it under XDG_DATA_HOME) as on a machine where they never ran.
+        static HostTests() => Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()));
         public HostTests() => host.Open(example);
         public void Dispose() => host.Dispose();
 
@@ -101,6 +103,13 @@ namespace AxisVMHost.Tests
             Assert.Equal(2, Seen("lines3d"));
             Assert.Equal(1, Seen("other lines3d"));
             Assert.Equal(example, Seen("new application"));
+        }
+
+        [Fact]
+        public void APluginsSettingsSaveKeepsTheSettingsThatItHasNotReadYet()
+        {
+            Assert.Equal(0, RunV23("settings"));
+            Assert.Equal("True", Seen("hints"));
         }
 
         // A mouse click on the control as the X server gives it: posted, so that the open dialog's message loop dispatches it.

@@ -62,6 +62,10 @@ Public Class V23Plugin
                 Dim other As New AxisVMLines3d
                 Seen("other lines3d", other.Add(r))
                 Seen("new application", New AxisVMApplication().Models(1).FileName)
+            Case "settings"
+                My.Settings.Runs += 1
+                My.Settings.Save()
+                Seen("hints", My.Settings.ShowHints)
             Case "fail"
                 Dim f As New Form With {.Name = "Failing"}
                 Dim b As New Button With {.Name = "Fail"}
@@ -188,3 +192,37 @@ Public Class AddOn
         Return 0
     End Function
 End Class
+
+Namespace My
+    ' The plug-in's saved options (user scope), as the settings designer writes them.
+    Friend NotInheritable Class MySettings
+        Inherits Configuration.ApplicationSettingsBase
+        Public Shared ReadOnly Property [Default] As MySettings = CType(Synchronized(New MySettings()), MySettings)
+        <Configuration.UserScopedSetting(), Configuration.DefaultSettingValue("True")>
+        Public Property ShowHints As String
+            Get
+                Return CType(Me("ShowHints"), String)
+            End Get
+            Set
+                Me("ShowHints") = Value
+            End Set
+        End Property
+        <Configuration.UserScopedSetting(), Configuration.DefaultSettingValue("0")>
+        Public Property Runs As Integer
+            Get
+                Return CType(Me("Runs"), Integer)
+            End Get
+            Set
+                Me("Runs") = Value
+            End Set
+        End Property
+    End Class
+
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings As MySettings
+            Get
+                Return MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
