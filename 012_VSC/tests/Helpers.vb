@@ -76,69 +76,11 @@ Friend Module Helpers
     End Function
 End Module
 
-''' <summary>Plays the user: a timer (it ticks inside every modal loop) hands each form that becomes visible and usable to
-''' the handler for its class name; message boxes are recorded and answered with the button Answer gives (Nothing: OK or
-''' Yes). Forms still open after the time limit are closed and listed.</summary>
-Friend NotInheritable Class User
-    Implements IDisposable
-    Private ReadOnly tm As New Timer With {.Interval = 50}
-    Private ReadOnly handlers As New Dictionary(Of String, Action(Of Form))
-    Private ReadOnly handled As New HashSet(Of Form)
-    Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
-    Public ReadOnly Messages As New List(Of String)
-    Public ReadOnly Errors As New List(Of Exception)
-    Public ReadOnly Stuck As New List(Of String)
-    Public Answer As Func(Of String, String) = Function(t) Nothing
-    Public Seen As Action(Of Form)
-
-    Public Sub New()
-        AddHandler tm.Tick, AddressOf OnTick
-        tm.Start()
-    End Sub
-
-    Public Sub [On](formClass As String, handler As Action(Of Form))
-        handlers(formClass) = handler
-    End Sub
-
-    Public Sub Done()
-        If Errors.Count > 0 Then Throw New Xunit.Sdk.XunitException(String.Join(vbLf, Errors.Select(Function(x) x.ToString())))
-        If Stuck.Count > 0 Then Throw New Xunit.Sdk.XunitException("Left open: " & String.Join(vbLf, Stuck))
-    End Sub
-
-    Private Sub OnTick(sender As Object, e As EventArgs)
-        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
-        If Seen IsNot Nothing Then open.ForEach(Seen)
-        handled.RemoveWhere(Function(x) Not open.Contains(x) OrElse Not x.Visible)
-        For Each f In open.Where(Function(x) x.Visible AndAlso x.Enabled AndAlso Not TypeOf x Is MainForm)
-            If clock.Elapsed.TotalSeconds > 60 Then
-                Stuck.Add(f.GetType().Name & " '" & f.Text & "' " & String.Join(" / ", Messages))
-                f.Close()
-                Continue For
-            End If
-            If Not handled.Add(f) Then Continue For
-            Dim name = f.GetType().Name
-            If name = "MessageBoxForm" Then
-                Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                Messages.Add(text)
-                Dim wanted = If(Answer(text), "")
-                Dim button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = wanted)
-                If button Is Nothing Then button = f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" OrElse b.Text = "Yes")
-                f.BeginInvoke(New Action(AddressOf button.PerformClick))
-            ElseIf handlers.ContainsKey(name) Then
-                Dim handler = handlers(name)
-                f.BeginInvoke(New Action(Sub()
-                                             Try
-                                                 handler(f)
-                                             Catch ex As Exception
-                                                 Errors.Add(ex)
-                                                 f.Close()
-                                             End Try
-                                         End Sub))
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        tm.Dispose()
+''' <summary>The part's defaults for the user (tests/User.vb): the host's window is left alone; a form whose handler
+''' failed is closed.</summary>
+Partial Friend NotInheritable Class User
+    Private Sub Init()
+        Skip = Function(f) TypeOf f Is MainForm
+        CloseOnError = True
     End Sub
 End Class

@@ -147,70 +147,13 @@ Friend Module Helpers
     End Function
 End Module
 
-''' <summary>Plays the user: a timer on the test thread (it ticks inside every modal loop) hands each form that
-''' becomes visible (and usable, with no modal dialog above it) to the handler for its class name; message boxes are
-''' recorded and answered with the button that Answer gives for their text (Nothing: OK or Yes). Forms still open after
-''' the time limit are closed and listed.</summary>
-Friend NotInheritable Class User
-    Implements IDisposable
-    Private ReadOnly tm As New Timer With {.Interval = 50}
-    Private ReadOnly handlers As New Dictionary(Of String, Action(Of Form))
-    Private ReadOnly seen As New HashSet(Of Form)
-    Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
-    Public ReadOnly Messages As New List(Of String)
-    Public ReadOnly Errors As New List(Of Exception)
-    Public Answer As Func(Of String, String) = Function(t) Nothing
-    Public ReadOnly Stuck As New List(Of String)
-
-    Public Sub New()
-        AddHandler tm.Tick, AddressOf OnTick
-        tm.Start()
+''' <summary>The part's defaults for the user (tests/User.vb): 40 s; the part's forms are disposed at the end.</summary>
+Partial Friend NotInheritable Class User
+    Private Sub Init()
+        Limit = 40
     End Sub
 
-    ''' <summary>Fails with what went wrong in a handler or was left open.</summary>
-    Public Sub Done()
-        If Errors.Count > 0 Then Throw New Xunit.Sdk.XunitException(String.Join(vbLf, Errors.Select(Function(x) x.ToString())))
-        If Stuck.Count > 0 Then Throw New Xunit.Sdk.XunitException("Left open: " & String.Join(vbLf, Stuck))
-    End Sub
-
-    Public Function [On](formClass As String, handler As Action(Of Form)) As User
-        handlers(formClass) = handler
-        Return Me
-    End Function
-
-    Private Sub OnTick(sender As Object, e As EventArgs)
-        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
-        seen.RemoveWhere(Function(x) Not open.Contains(x) OrElse Not x.Visible)
-        For Each f In open.Where(Function(x) x.Visible AndAlso x.Enabled)
-            If clock.Elapsed.TotalSeconds > 40 Then
-                Stuck.Add(f.GetType().Name & " '" & f.Text & "' " & String.Join(" / ", Messages))
-                f.Close()
-                Continue For
-            End If
-            If Not seen.Add(f) Then Continue For
-            Dim name = f.GetType().Name
-            If name = "MessageBoxForm" Then
-                Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                Messages.Add(text)
-                Dim wanted = If(Answer(text), "")
-                Dim button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = wanted)
-                If button Is Nothing Then button = f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" OrElse b.Text = "Yes")
-                f.BeginInvoke(New Action(AddressOf button.PerformClick))
-            ElseIf handlers.ContainsKey(name) Then
-                Dim handler = handlers(name)
-                f.BeginInvoke(New Action(Sub()
-                                             Try
-                                                 handler(f)
-                                             Catch ex As Exception
-                                                 Errors.Add(ex)
-                                             End Try
-                                         End Sub))
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        tm.Dispose()
+    Private Sub CleanUp()
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is frmBemessung OrElse TypeOf x Is WallList OrElse TypeOf x Is WallDefinition).ToList()
             f.Dispose()
         Next
