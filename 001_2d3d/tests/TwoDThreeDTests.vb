@@ -270,12 +270,20 @@ Public Class TwoDThreeDTests
     End Sub
 
     <Fact>
-    Public Sub InfoShowsTheProgramsNameAndVersion()
+    Public Sub InfoShowsTheProgramsNameVersionAndReleaseNotes()
         Start()
         C(Of Button)("btnInfo").PerformClick()
 
         Dim info = Application.OpenForms.OfType(Of Welravik.Apps.Core.AppInfoForm)().Single()
         Assert.Equal({"2D3", "0.0.0.0"}, {C(Of Label)("lblAppName", info).Text, C(Of Label)("lblVersion", info).Text})
+        Dim notes As String() = Nothing
+        AsUser(Sub() C(Of Button)("BtnReleases", info).PerformClick(), other:=Sub(f)
+                                                                                  If Not TypeOf f Is Welravik.Apps.Core.ReleaseNotesForm Then Return
+                                                                                  notes = C(Of ListBox)("ListBox1", f).Items.Cast(Of String)().ToArray()
+                                                                                  f.Close()
+                                                                              End Sub)
+        Assert.Equal({"Version 1.0: builds one 3D model from the 2D models of the storeys."}, notes)
+        info.Owner.Close()
         info.Close()
     End Sub
 

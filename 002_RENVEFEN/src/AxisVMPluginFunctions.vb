@@ -49,6 +49,8 @@ Public Class AxisVMPluginFunctions
         Dim frmRENVEFEN As New VirtualBeamsSectionSegments()
         Try
             frmRENVEFEN.Setup(iAxisVMApp)
+            ' A form that Setup closed (licence, update) is not shown.
+            If frmRENVEFEN.IsDisposed Then Return 0
             Debug.Print("initialized axisvm")
             ' Do Until tests its condition before the first pass, so the result is reset here. A
             ' leftover OK or Cancel would skip the dialog entirely.

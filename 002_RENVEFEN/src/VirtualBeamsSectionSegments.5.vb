@@ -75,12 +75,8 @@ Partial Public Class VirtualBeamsSectionSegments
                 ' named and reselected.
                 ProblemDomain_ID = AxisDomains.get_IndexOfUID(slab.UID) ' Index of the domain, used when a section segment cannot be placed automatically.
                 Dim polygon() As Integer = Nothing
-                ' Members are created on all lines before any contour line's MemberID is read.
-                ' This repeats for every slab.
-                AxisLines.SelectAll(AxisVM.ELongBoolean.lbTrue)
-                Dim arrAllLines As Array
-                AxisLines.GetSelectedItemIds(arrAllLines)
-                AxisMembers.Add(arrAllLines)
+                ' Members are created on the slab's contour lines before their MemberID is read.
+                AxisMembers.Add(slab.arrContourLines)
 
                 For j = LBound(slab.arrContourLines) To UBound(slab.arrContourLines)
                     Dim eachLine = New MyContourLine()

@@ -41,7 +41,7 @@ ErrorHandler:
         Call DoInErrorHandler()
     End Sub
     Private Sub GroupBoxVBSelectionChanged(sender As Object, e As EventArgs) Handles RDB_VB_selection1.CheckedChanged
-        My.Settings.RDB_VB_setVB = RDB_VB_selection1.Checked
+        My.Settings.RDB_VB_selection1 = RDB_VB_selection1.Checked
         My.Settings.Save()
 
         On Error GoTo ErrorHandler

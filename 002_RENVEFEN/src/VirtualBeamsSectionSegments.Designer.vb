@@ -279,7 +279,6 @@ Partial Class VirtualBeamsSectionSegments
         'RDB_VB_setVBgroupesVertical
         '
         Me.RDB_VB_setVBgroupesVertical.AutoSize = True
-        Me.RDB_VB_setVBgroupesVertical.Checked = True
         Me.RDB_VB_setVBgroupesVertical.Font = New System.Drawing.Font("Roboto", 9.0!)
         Me.RDB_VB_setVBgroupesVertical.Location = New System.Drawing.Point(8, 22)
         Me.RDB_VB_setVBgroupesVertical.Margin = New System.Windows.Forms.Padding(4)

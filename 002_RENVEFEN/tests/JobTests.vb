@@ -22,6 +22,7 @@ Public Class JobTests
             Assert.Contains("msgboxL1", user.Shown)
             Assert.Empty(host.App.Model.Data.Sections)
             Assert.Equal(AxisVM.ELongBoolean.lbTrue, host.App.Visible)
+            Assert.True(host.Enabled)
         End Using
     End Sub
 
@@ -74,6 +75,9 @@ Public Class JobTests
             Assert.All(host.App.Model.Data.Sections, Sub(s) Assert.Equal(AxisVM.ESectionDisplayMode.sdmResultant, s.Section.DisplayMode))
             ' "Save the model now?" answered Yes: the model file holds them.
             Assert.Equal(4, ModelData.Load(host.App.Model.FileName).Sections.Count)
+            ' Only the slab's four contour lines become members; no line is left selected.
+            Assert.Equal(4, host.App.Model.Data.Members.Count)
+            Assert.DoesNotContain(host.App.Model.Data.Lines, Function(l) l.Selected)
         End Using
     End Sub
 

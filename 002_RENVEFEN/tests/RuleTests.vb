@@ -93,4 +93,20 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>Each option is saved on change and restored at the next start: the wall selection does not overwrite the
+    ''' grouping.</summary>
+    <Fact>
+    Public Sub J2_OptionsAreRestoredAtTheNextStart()
+        Using host = OpenHost(), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageVirtualBeams")
+                                 Check(f, "RDB_VB_setVBseparately")
+                                 Check(f, "RDB_VB_selection2")
+                             End Sub)
+            Using f = Prepared(host)
+                Assert.True(Ctl(Of RadioButton)(f, "RDB_VB_setVBseparately").Checked AndAlso Ctl(Of RadioButton)(f, "RDB_VB_selection2").Checked)
+            End Using
+        End Using
+    End Sub
+
 End Class

@@ -303,9 +303,7 @@ Public Class ErsatzkraftAddOn
         ' GARBAGE COLLECTION OF AxisVM COM OBJECT
         System.GC.Collect()
         System.GC.WaitForPendingFinalizers()
-        ' This returns 0, while AxisVMPluginFunctions.IsMenuItemEnabled returns 1. The GC calls
-        ' above run on every query.
-        Return 0
+        Return 1
     End Function
 
 
@@ -314,8 +312,7 @@ Public Class ErsatzkraftAddOn
         ' GARBAGE COLLECTION OF AxisVM COM OBJECT
         System.GC.Collect()
         System.GC.WaitForPendingFinalizers()
-        ' This returns 0, while AxisVMPluginFunctions.IsMenuItemVisible returns 1.
-        Return 0
+        Return 1
     End Function
 
 

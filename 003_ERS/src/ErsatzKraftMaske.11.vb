@@ -297,6 +297,12 @@ Err_Handler: MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Desc
             Dim PointsCounter As Long = 0
             Dim xi As Double
             xi = 1
+            ' For SIA the entered agd is used as is; otherwise it is multiplied by the importance
+            ' factor, as in CalculateFds. Empty text leaves Agd unchanged.
+            If tbagd.Text <> "" Then
+                Agd = tbagd.Text
+                If Norm <> "SIA" Then Agd = Agd * Gammasel
+            End If
 1:          SAEGDUPunktY = 0.0
 2:          StepDouble = 0.001
             ' n is a form field, not a local, so it must be reset before every redraw or sampling
@@ -319,7 +325,7 @@ Err_Handler: MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Desc
 16:
                     End If
                 Else
-                    ' Here Agd already holds agd times Gammasel (see tbagd_TextChanged). At a range
+                    ' Here Agd already holds agd times Gammasel (set above). At a range
                     ' boundary the earlier branch wins, and both neighbouring formulas give the
                     ' same value there.
                     If StepDouble >= 0 And StepDouble <= Tbsel Then

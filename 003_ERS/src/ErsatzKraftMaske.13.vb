@@ -63,13 +63,13 @@ Partial Public Class ErsatzKraftMaske
                 Application.DoEvents()
 1009:           If cc.Count <> 0 Then
 1010:               For Each ctrl In cc
-1011:                   If BGKlasse = 1 Then
+1011:                   If BWKlasse = 0 Then
 1012:                       ctrl.DropdownListEntries(1).Select()
 1013:
-                        ElseIf BGKlasse = 2 Then
+                        ElseIf BWKlasse = 1 Then
 1014:                       ctrl.DropdownListEntries(2).Select()
 1015:
-                        ElseIf BGKlasse = 3 Then
+                        ElseIf BWKlasse = 2 Then
 1016:                       ctrl.DropdownListEntries(3).Select()
 1017:
                         End If
@@ -122,7 +122,7 @@ Partial Public Class ErsatzKraftMaske
 1035:               For Each ctrl In cc
 1036:                   Do Until i = AnzahlGeschosse
 1037:                       If Convert.ToDouble(tbEinspannH.Value) = AxisGeschosse.get_LevelZ(AnzahlGeschosse - i) Then
-1038:                           AnzahlUnterGeschosseGesamt = 1
+1038:                           AnzahlUnterGeschosseGesamt = i
                                 ' Without a matching level, this control keeps its template text.
                                 ctrl.Range.Text = AnzahlUnterGeschosseGesamt
                                 SlectionFound = True
@@ -211,9 +211,9 @@ Partial Public Class ErsatzKraftMaske
                 Dim DickeFiltered() As Double = {}
                 Dim AxisMaterial As AxisVM.AxisVMMaterials
                 ' The call that selects all walls returns their count, and this section runs only
-                ' for more than one wall. The selection is cleared and the view refreshed right
+                ' for at least one wall. The selection is cleared and the view refreshed right
                 ' away, so the model is not left with everything selected.
-                If AxisDomains.SelectAllWalls(ELongBoolean.lbTrue) > 1 Then
+                If AxisDomains.SelectAllWalls(ELongBoolean.lbTrue) > 0 Then
                     AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
                     AxisModel.Refresh()
                     Dim stvwId As Array
@@ -360,8 +360,8 @@ Partial Public Class ErsatzKraftMaske
                 AxisMaterial = AxisModel.Materials
                 AxisMembers = AxisModel.Members
                 Dim AxisCrosssection As AxisVM.AxisVMCrossSections = AxisModel.CrossSections
-                ' Like the wall section, this runs only for more than one column, and the
-                ' selection is cleared again right after the ids are read.
+                ' This runs only for more than one column, and the selection is cleared again
+                ' right after the ids are read.
                 If AxisMembers.SelectAllColumns(ELongBoolean.lbTrue) > 1 Then
                     AxisMembers.SelectAllColumns(ELongBoolean.lbFalse)
                     AxisModel.Refresh()

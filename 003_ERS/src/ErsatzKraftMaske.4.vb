@@ -125,17 +125,6 @@ ErrHandler:
 
     Private Sub tbagd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbagd.TextChanged
         On Error GoTo ErrHandler
-        If tbagd.Text <> "" Then
-            If Norm = "SIA" Then
-                ' For SIA the entered value is used as is; otherwise it is multiplied by the
-                ' importance factor. Agd is recomputed only here, so a later change of Gammasel
-                ' does not reach it until tbagd changes. Empty text leaves Agd unchanged.
-                Agd = tbagd.Text
-            Else
-                Agd = tbagd.Text * Gammasel
-            End If
-        End If
-
         If cbTPlateau.Checked Then
             tbTx_Benutzer.Text = FormatNumber(Tbsel + (Tcsel / 2), 3)
             tbTy_Benutzer.Text = FormatNumber(Tbsel + (Tcsel / 2), 3)

@@ -280,7 +280,8 @@ Partial Public Class ErsatzKraftMaske
             Timer1.Stop()
             pB1.Value = 100
             Dim x As New LastenMaske With {
-            .ResEnd = ResourceEnding
+            .ResEnd = ResourceEnding,
+            .DesignCode = Norm
             }
             Text = My.Resources.ResourceManager.GetString(STR_PRG_ID & ResourceEnding)
             Dim ValuesParam(3) As String

@@ -491,6 +491,7 @@ Fehler1:
         If DemoVersion = True Then
             If AnzahlGeschosse > 4 Then
                 AnzahlGeschosse = 4
+                FakeMsgBoxx.ResEnd = ResourceEnding
                 Call FakeMsgBoxx.ShowDialog()
             End If
         End If
@@ -533,6 +534,7 @@ Fehler1:
         If DemoVersion = True Then
             If AnzahlGeschosseErdbeben > 4 Then
                 AnzahlGeschosseErdbeben = 4
+                FakeMsgBoxx.ResEnd = ResourceEnding
                 Call FakeMsgBoxx.ShowDialog()
             End If
         End If

@@ -9,6 +9,7 @@ Public Class LastenMaske
     ''' Nothing and the heading text comes out empty.
     ''' </summary>
     Public ResEnd As String
+    Public DesignCode As String
 
     Private Sub LastenMaske_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -31,15 +32,6 @@ Public Class LastenMaske
                 ' previous file.
                 Using sw As StreamWriter = New StreamWriter(file & "\Ersatzkräfte.txt")
                     line = vbTab & My.Resources.ResourceManager.GetString("Ersatzkraft" & ResEnd)
-
-                    Dim currentCode As AxisVM.ENationalDesignCode = AxisVMVariables.AxisSettings.NationalDesignCode
-                    Dim DesignCode As String
-                    ' Only code 7 is labelled SIA; every other design code is written as EU1.
-                    If currentCode = 7 Then ' SIA
-                        DesignCode = "SIA"
-                    Else
-                        DesignCode = "EU1"
-                    End If
 
                     If DesignCode = "SIA" Then
                         line = line & " (" & My.Resources.ResourceManager.GetString("SIA_261") & ") "

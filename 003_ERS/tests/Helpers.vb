@@ -49,9 +49,9 @@ Friend Module Helpers
         Return d.Loads.Where(Function(l) l.LoadCase = index).Select(Function(l) l.Type & " " & l.Id & ": " & String.Join(" ", l.Values.Select(Function(v) v.ToString("0.####", Globalization.CultureInfo.InvariantCulture)))).ToList()
     End Function
 
-    ''' <summary>Runs the part from the menu with the worked example's inputs (load case G, user period t) and what
-    ''' prepare sets; returns the table of storey forces the part shows, which is closed after atTable.</summary>
-    Public Function Compute(host As MainForm, user As User, Optional t As String = "0.3", Optional prepare As Action(Of Form) = Nothing, Optional atTable As Action(Of Form) = Nothing) As List(Of String)
+    ''' <summary>Runs the part from the menu (or from item) with the worked example's inputs (load case G, user period t)
+    ''' and what prepare sets; returns the table of storey forces the part shows, which is closed after atTable.</summary>
+    Public Function Compute(host As MainForm, user As User, Optional t As String = "0.3", Optional prepare As Action(Of Form) = Nothing, Optional atTable As Action(Of Form) = Nothing, Optional item As ToolStripItem = Nothing) As List(Of String)
         Dim table As New List(Of String)
         user.On("ErsatzKraftMaske", Sub(f)
                                         Check(Ctl(Of TreeView)(f, "tvSLastfaelle"), "G")
@@ -65,7 +65,7 @@ Friend Module Helpers
                                    If atTable IsNot Nothing Then atTable(f)
                                    If f.Visible Then Ctl(Of Button)(f, "btnSchliessen").PerformClick()
                                End Sub)
-        Assert.Equal(0, host.Run(MenuEntry(host)))
+        Assert.Equal(0, host.Run(If(item, MenuEntry(host))))
         user.Done()
         Return table
     End Function

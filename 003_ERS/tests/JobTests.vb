@@ -46,6 +46,23 @@ Public Class JobTests
         Assert.StartsWith("Demoversion", demoText)
     End Sub
 
+    ''' <summary>A model of 5 storeys: the demo keeps 4 and says so in the model's language.</summary>
+    <Fact>
+    Public Sub J1_DemoNoticeOfTheModelStoreysCap()
+        Dim notices As New List(Of String)
+        Using host = OpenHost(Sub(d) d.Storeys.InsertRange(0, {New StoreyData With {.Name = "4. OG", .Z = 12}, New StoreyData With {.Name = "3. OG", .Z = 9}})),
+              user As New User()
+            user.On("fakemsgbox", Sub(f)
+                                      notices.Add(Ctl(Of RichTextBox)(f, "RichTextBox1").Text)
+                                      f.Close()
+                                  End Sub)
+            user.On("ErsatzKraftMaske", Sub(f) Ctl(Of Button)(f, "btnAbbrechen").PerformClick())
+            host.Run(MenuEntry(host))
+            user.Done()
+        End Using
+        Assert.StartsWith("Demoversion", notices.Single())
+    End Sub
+
     <Fact>
     Public Sub J2_SpectrumOfTheChosenCodeAndClasses()
         Dim seen As New List(Of Object)
@@ -54,10 +71,11 @@ Public Class JobTests
                                             Dim chart = Ctl(Of DataVisualization.Charting.Chart)(f, "Chart1")
                                             ' The chart's Y axis ends 10 % above the highest point of the spectrum.
                                             seen.Add(Math.Round(chart.ChartAreas(0).AxisY.Maximum / 1.1, 4))
+                                            ' agd first: the code and the importance class chosen after it still count.
+                                            Ctl(Of TextBox)(f, "tbagd").Text = "1.6"
                                             Ctl(Of ComboBox)(f, "cbNorm").SelectedIndex = 1
                                             Ctl(Of ListBox)(f, "lbBGKlasse").SelectedIndex = 2
-                                            Ctl(Of ListBox)(f, "lbBWKlasse").SelectedIndex = 1
-                                            Ctl(Of TextBox)(f, "tbagd").Text = "1.6"
+                                            Ctl(Of ListBox)(f, "lbBWKlasse").SelectedIndex = 2
                                             seen.AddRange({Ctl(Of ListBox)(f, "lbBWKlasse").Items.Count, Ctl(Of TextBox)(f, "tbS").Text, Ctl(Of TextBox)(f, "tbTb").Text,
                                                            Ctl(Of TextBox)(f, "tbTc").Text, Ctl(Of TextBox)(f, "tbTd").Text, Ctl(Of TextBox)(f, "tbGamma").Text})
                                             seen.Add(Math.Round(chart.ChartAreas(0).AxisY.Maximum / 1.1, 4))
@@ -68,8 +86,8 @@ Public Class JobTests
             host.Run(MenuEntry(host))
             user.Done()
         End Using
-        ' SIA plateau 2.5 γ ag S / q = 0.125; EC type 1, class C, importance II: ag S 2.5 / q = 0.16 · 1.15 · 1.25.
-        Assert.Equal(New Object() {0.125, 4, "1.15", "0.2", "0.6", "2", "1", 0.23, -1}, seen)
+        ' SIA plateau 2.5 γ ag S / q = 0.125; EC type 1, class C, importance III: ag S 2.5 / q = 1.2 · 0.16 · 1.15 · 1.25.
+        Assert.Equal(New Object() {0.125, 4, "1.15", "0.2", "0.6", "2", "1.2", 0.276, -1}, seen)
     End Sub
 
     <Fact>
@@ -162,7 +180,8 @@ Public Class JobTests
                                           dialog.SelectedPath = folder
                                           f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
                                       End Sub)
-                Compute(host, user, atTable:=Sub(f)
+                ' EC type 2 chosen on this SIA model: the header names it.
+                Compute(host, user, prepare:=Sub(f) Ctl(Of ComboBox)(f, "cbNorm").SelectedIndex = 2, atTable:=Sub(f)
                                                  Try
                                                      Ctl(Of Button)(f, "btnSavetoTXT").PerformClick()
                                                  Catch ex As ComponentModel.Win32Exception
@@ -171,8 +190,8 @@ Public Class JobTests
                                              End Sub)
             End Using
             Dim lines = File.ReadAllLines(Path.Combine(folder, "Ersatzkräfte.txt"), Text.Encoding.UTF8)
-            Assert.Equal({vbTab & "Ersatzkraftverfahren (SIA 261) ", "", vbTab & "x-Richtung | y-Richtung", vbTab & "-----------------------",
-                          "Fd(2) = 18.75 kN  | 18.75 kN", "Fd(1) = 18.75 kN  | 18.75 kN", vbTab & "Parameter", vbTab & "-----------------------",
+            Assert.Equal({vbTab & "Ersatzkraftverfahren (EC 8 Spektrum Typ 2) ", "", vbTab & "x-Richtung | y-Richtung", vbTab & "-----------------------",
+                          "Fd(2) = 12.50 kN  | 12.50 kN", "Fd(1) = 12.50 kN  | 12.50 kN", vbTab & "Parameter", vbTab & "-----------------------",
                           vbTab & "Geschoss 2 = 6m", vbTab & "Geschoss 1 = 3m"}, lines.Take(10))
             Assert.Contains(vbTab & "Tx = 0.30", lines)
         Finally
@@ -184,18 +203,26 @@ Public Class JobTests
     Public Sub J7_WordReportFromTheTemplate()
         Dim report = Path.Combine(Path.GetTempPath(), "tempDOC.txt")
         File.Delete(report)
-        Using host = OpenHost(), user As New User()
-            Assert.Empty(Compute(host, user, prepare:=Sub(f) Ctl(Of RadioButton)(f, "rbBericht").Checked = True))
+        ' One wall (y = 0, z 3 to 6) beside the slabs; importance class II (γf 1.2 for SIA).
+        Using host = OpenHost(Sub(d)
+                                  d.Lines.AddRange({New LineData With {.Node1 = 2, .Node2 = 6}, New LineData With {.Node1 = 5, .Node2 = 1}})
+                                  d.Domains.Add(New DomainData With {.Lines = {1, 9, 5, 10}, .Extra = New Dictionary(Of String, JToken) From {{"Thickness", 0.2}, {"Material", 1}}})
+                              End Sub), user As New User()
+            Assert.Empty(Compute(host, user, prepare:=Sub(f)
+                                                          Ctl(Of RadioButton)(f, "rbBericht").Checked = True
+                                                          Ctl(Of ListBox)(f, "lbBWKlasse").SelectedIndex = 1
+                                                      End Sub))
             Assert.Equal({"Die Ersatzkräfte wurden berechnet und als Flächenlasten auf die Decken aufgebracht." & vbCrLf & vbCrLf &
                           "Lastfälle: ERSX, ERSY. Kombinationen: ERSX+, ERSX-, ERSY+, ERSY-."}, user.Messages)
             Assert.Equal({"G", "ERSX", "ERSY"}, host.App.Model.Data.LoadCases.Select(Function(c) c.Name))
         End Using
         Dim text = File.ReadAllText(report)
-        For Each part In {"Verfahren: Ersatzkraftverfahren   Norm: SIA 261", "Anzahl Geschosse: 2   Geschosshöhe: 3.00 m   Gebäudehöhe: 6.00 m",
-                          "Länge: 5.00m   Breite: 4.00m", "Einspannhorizont: Einspannung im Geschoss EG", "Decken: Stahlbetondecken 20cm",
-                          "Erdbebenzone: Z2   agd: 1.0   γf: 1   Baugrundklasse: A   q: 2.0", "S: 1.00   TB: 0.15   TC: 0.40   TD: 2.00",
-                          "Grundschwingzeit (Benutzerdefiniert): Tx = 0.30   Ty = 0.30", "Summe der Lasten: 300   Fd,x = 38   Fd,y = 38",
-                          "Eigenlasten | G | Ständig | 1.00", "C30/37", "1 | Geschoss 01 | 3 | 200.00 | 18.75 | 18.75", "2 | Geschoss 02 | 6 | 100.00 | 18.75 | 18.75",
+        ' No storey lies below the base (EG, the lowest).
+        For Each part In {"Verfahren: Ersatzkraftverfahren   Norm: SIA 261", "Bauwerksklasse: II", "Anzahl Geschosse: 2   Geschosshöhe: 3.00 m   Gebäudehöhe: 6.00 m",
+                          "Anzahl Untergeschosse: 0   Länge: 5.00m   Breite: 4.00m", "Einspannhorizont: Einspannung im Geschoss EG", "Stahlbetonwände 20cm", "Decken: Stahlbetondecken 20cm",
+                          "Erdbebenzone: Z2   agd: 1.0   γf: 1.2   Baugrundklasse: A   q: 2.0", "S: 1.00   TB: 0.15   TC: 0.40   TD: 2.00",
+                          "Grundschwingzeit (Benutzerdefiniert): Tx = 0.30   Ty = 0.30", "Summe der Lasten: 300   Fd,x = 45   Fd,y = 45",
+                          "Eigenlasten | G | Ständig | 1.00", "C30/37", "1 | Geschoss 01 | 3 | 200.00 | 22.50 | 22.50", "2 | Geschoss 02 | 6 | 100.00 | 22.50 | 22.50",
                           "Torsion: Es sind keine Erdbebengeschosse definiert"}
             Assert.Contains(part, text)
         Next

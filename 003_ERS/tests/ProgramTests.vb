@@ -12,20 +12,13 @@ Public Class ProgramTests
             host.PluginsMenu.ShowDropDown()
             Dim entries = host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Where(Function(i) i.Text = "Ersatzkraftverfahren").ToList()
             host.PluginsMenu.HideDropDown()
-            ' The v2_3 plug-in's entry is on; the add-on's menu entry and button report 0 (hidden, off).
+            ' The v2_3 plug-in's entry is on; the add-on's menu entry reports 0 (hidden, off), its toolbar button 1.
             Assert.Equal({"True True", "False False"}, entries.Select(Function(i) i.Enabled & " " & i.Available))
             Dim button = host.Addons.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Ersatzkraftverfahren")
-            Assert.Equal({False, False}, {button.Enabled, button.Available})
+            Assert.Equal({True, True}, {button.Enabled, button.Available})
             Assert.Equal(New Size(22, 22), button.Image.Size)
-            ' Run through loader 017 anyway, the add-on opens the same dialog.
-            Dim opened = False
-            user.On("ErsatzKraftMaske", Sub(f)
-                                            opened = True
-                                            Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
-                                        End Sub)
-            Assert.Equal(0, host.Run(button))
-            user.Done()
-            Assert.True(opened)
+            ' The button runs the calculation through loader 017 (the worked example of J5).
+            Assert.Equal({"Fd(2)|18.75 kN|18.75 kN", "Fd(1)|18.75 kN|18.75 kN"}, Compute(host, user, item:=button))
         End Using
     End Sub
 

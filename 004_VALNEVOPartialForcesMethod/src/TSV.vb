@@ -250,8 +250,8 @@ hError:
         If _AxisModel.results.get_ResultCaseCount(EAnalysisType.atNonLinearStatic) > 0 Then                                               'Check if there are nonlinear results
             node = New TreeNode(My.Resources.ResourceManager.GetString("nonlinear" & ResourceEnding))            'add node to trvLoad
             trvLoad.Nodes.Add(node)                                                 'with the name nonlinear (Analysis B)
-            ReDim Preserve intActiveCases(1)                                                        'nonlinear = 1
-            intActiveCases(1) = EAnalysisType.atNonLinearStatic                                                          'write nonlinear = 1 into intActive
+            ReDim Preserve intActiveCases(trvLoad.Nodes.Count - 1)                                  'at the position of its node
+            intActiveCases(trvLoad.Nodes.Count - 1) = EAnalysisType.atNonLinearStatic                                    'write nonlinear = 1 into intActive
         End If
 
         '=========Adds loadcases (A) and Loadcombinations (B) to trvLoad treeview=============================================================================

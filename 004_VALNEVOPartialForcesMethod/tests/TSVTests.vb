@@ -191,6 +191,18 @@ Public Class TSVTests
     End Sub
 
     <Fact>
+    Public Sub ShowsAModelWithOnlyNonlinearResults()
+        ' tests/nonlinear.json: B1 with the load case "Dead" of tsv.json as nonlinear results only.
+        host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "nonlinear.json"))
+        Dim tree As String() = Nothing
+        Assert.Equal({"0.2457", "0.834", "1.112", "1.112", "0.834", "0.2457"}, TabledExploit(Sub(f)
+                                                                                                Dim t = C(Of TreeView)(f, "trvLoad")
+                                                                                                tree = {t.Nodes.Count.ToString(), t.Nodes(0).Text, t.Nodes(0).Nodes(0).Text, t.SelectedNode.Text}
+                                                                                            End Sub))
+        Assert.Equal({"1", "Nonlinear", "Load cases", "Dead"}, tree)
+    End Sub
+
+    <Fact>
     Public Sub SplitsACustomSectionOfThreePlatesIntoFlangesAndWeb()
         Assert.Equal({"0.2457", "0.834", "1.112"}, TabledExploit(Sub(f) CType(Tool(f, "tsElements"), ToolStripComboBox).SelectedIndex = 2))
     End Sub

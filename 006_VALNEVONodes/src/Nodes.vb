@@ -408,6 +408,7 @@ Vector3.Z * Vector1.Y * Vector2.X
 
     Public Sub AfterSelectNodes()
         Dim out As Boolean = False
+        UserResult = eUserResult.eurOK
         ' The empty-text test rejects a blank tolerance even where IsNumeric alone might not.
         If Not IsNumeric(tbxTol.Text) Or tbxTol.Text = "" Then
             MsgBox(My.Resources.ResourceManager.GetString("ErrorTol_" & ResourceEnding))
@@ -469,7 +470,6 @@ Vector3.Z * Vector1.Y * Vector2.X
         Next i
 
         If Not out Then MsgBox(My.Resources.ResourceManager.GetString("AllInPlane_" & ResourceEnding))
-        UserResult = eUserResult.eurOK
 
     End Sub
 
@@ -480,6 +480,7 @@ Vector3.Z * Vector1.Y * Vector2.X
 
     Private Sub SetToPlane(arrRefNodes As Array)
 
+        UserResult = eUserResult.eurOK
         prbLoading.Value = 0
         prbLoading.Visible = True
 
@@ -528,7 +529,6 @@ Vector3.Z * Vector1.Y * Vector2.X
         prbLoading.Value = prbLoading.Maximum
         MsgBox(My.Resources.ResourceManager.GetString("Done_" & ResourceEnding))
         prbLoading.Visible = False
-        UserResult = eUserResult.eurOK
     End Sub
     Private Sub Nodes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' COM references are released only on eurOK. The other results mean the host reopens this

@@ -143,7 +143,7 @@ Public Class NodesTests
 
     <Fact>
     Public Sub ChecksThatTheSelectedNodesLieInOnePlane()
-        For Each sel In {({0, 1, 2}), ({0, 1, 2, 3}), ({4, 5, 6, 7})}
+        For Each sel In {({0, 1, 2, 3}), ({4, 5, 6, 7}), ({0, 1, 2})}
             OnNodes(Sub(f) C(Of Button)(f, "btnSelectNodes").PerformClick())
             Pick(sel)
             Answer(If(sel(0) = 4, DialogResult.No, DialogResult.OK))
@@ -151,9 +151,9 @@ Public Class NodesTests
         OnNodes(Sub(f) f.Close())
 
         Assert.Equal(0, Click())
-        Assert.Equal({"[Select at least 4 nodes]", "Please select at least 4 nodes.",
-                      "[Select at least 4 nodes]", "All selected nodes lie in one plane.",
-                      "[Select at least 4 nodes]", "Not all selected nodes lie in one plane. Move them onto a plane through 3 nodes?"}, shown)
+        Assert.Equal({"[Select at least 4 nodes]", "All selected nodes lie in one plane.",
+                      "[Select at least 4 nodes]", "Not all selected nodes lie in one plane. Move them onto a plane through 3 nodes?",
+                      "[Select at least 4 nodes]", "Please select at least 4 nodes."}, shown)
         Assert.Equal({2.0, 1.0, 0.1}, Node(8))
     End Sub
 
@@ -166,12 +166,19 @@ Public Class NodesTests
         Answer(DialogResult.Retry)
         Pick(0, 1, 3)
         Answer(DialogResult.OK)
+        OnNodes(Sub(f) C(Of Button)(f, "btnSelectNodes").PerformClick())
+        Pick(4, 5, 6, 7)
+        Answer(DialogResult.Yes)
+        Pick(0, 4, 5)
+        Answer(DialogResult.OK)
         OnNodes(Sub(f) f.Close())
 
         Assert.Equal(0, Click())
         Assert.Equal({"[Select at least 4 nodes]", "Not all selected nodes lie in one plane. Move them onto a plane through 3 nodes?",
                       "[Select 3 nodes that define the plane]", "Please select exactly 3 nodes that define the plane.",
-                      "[Select 3 nodes that define the plane]", "Done."}, shown)
+                      "[Select 3 nodes that define the plane]", "Done.", "[Select at least 4 nodes]",
+                      "Not all selected nodes lie in one plane. Move them onto a plane through 3 nodes?",
+                      "[Select 3 nodes that define the plane]", "The 3 nodes lie on one line and do not define a plane."}, shown)
         Assert.Equal({3.0, 4.0, 0.0}, Node(9))
         Assert.Equal({0.0, 1.0, 0.0}, Node(4))
         Assert.Equal({2.0, 1.0, 0.1}, Node(8))

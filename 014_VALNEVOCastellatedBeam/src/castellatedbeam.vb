@@ -2091,7 +2091,7 @@ ErrorHandler:
         AxisVMVersion = fAxApp.Version.Substring(0, 2)
         AxisVMVersion = fAxApp.Version.Substring(0, 2)
 
-        ' Dongle and Lizenznehmer are only set in test(); until then they hold 0 and Nothing.
+        test()
         If Welravik.Apps.VALNEVO.Info.CyvoTroInfo.ClosetoUpdate(AxisVMVersion, Lizenznehmer, Dongle, fAxApp.FullExePath, ResourceEnding) Then
             Me.Close()
         End If
@@ -2535,6 +2535,7 @@ ErrorHandler:
                     ' Examples: "WPE 300 (b)" becomes "WPE 300" and then "IPE 300"; "WE  300 B
                     ' (c)" becomes "WE  300 B" and then "HE  300 B". The fixed lengths 7 and 9
                     ' fit the table names, whose sizes all have three digits.
+                    ' A custom HE name loses its last two words: "HEA 260 CB (a)" becomes "HEA 260".
                     If CrossSection.Name.Substring(0, 3) = "WPE" Then
                         CrossSectionName = Replace(CrossSection.Name.Remove(7), "WPE", "IPE")
 
@@ -2542,7 +2543,7 @@ ErrorHandler:
                         CrossSectionName = Replace(CrossSection.Name.Remove(9), "WE", "HE")
 
                     ElseIf CrossSection.Name.Substring(0, 2) = "HE" And CrossSection.Name.Length > 9 Then
-                        CrossSectionName = CrossSection.Name.Remove(9)
+                        CrossSectionName = CrossSection.Name.Remove(CrossSection.Name.LastIndexOf(" ", CrossSection.Name.Length - 5))
                     ElseIf CrossSection.Name.Substring(0, 3) = "IPE" And CrossSection.Name.Length > 7 Then
                         CrossSectionName = CrossSection.Name.Remove(7)
 

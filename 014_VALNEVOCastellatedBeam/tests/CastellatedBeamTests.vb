@@ -236,10 +236,9 @@ Public Class CastellatedBeamTests
         Assert.Equal(0, Click())
         Assert.Equal({"[Node 1, Node 2, Node 3, Node 4, Node 5, Line 1, Line 2, Line 3]",
                       "The selected castellated beams are rolled sections again."}, shown)
-        Assert.Equal("IPE 300", Section(4).Name)
-        Assert.Equal(4, D().CrossSections.Count)
+        Assert.Equal({"IPE 300", "HEA 260"}, D().CrossSections.Skip(3).Select(Function(s) s.Name))
         Assert.Equal(4, D().Nodes.Count)
-        Assert.Equal({"1-2 ltBeam 4/4", "3-4 ltRib 4/4"}, D().Lines.Select(Function(l) $"{l.Node1}-{l.Node2} {l.LineType} {l.StartCrossSectionId}/{l.EndCrossSectionId}"))
+        Assert.Equal({"1-2 ltBeam 4/4", "3-4 ltRib 5/5"}, D().Lines.Select(Function(l) $"{l.Node1}-{l.Node2} {l.LineType} {l.StartCrossSectionId}/{l.EndCrossSectionId}"))
     End Sub
 
     <Fact>
@@ -247,6 +246,7 @@ Public Class CastellatedBeamTests
         Open("beams.json")
         D().ProgramLanguage = ELanguage.lngGerman
         Dim texts As New List(Of String), info As String = Nothing
+        Dim server = GetType(Program).GetField("updateServer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), before As Integer = server.Logs.Length
         OnBeam(Sub(f)
                    texts.Add(f.Text)
                    C(Of ComboBox)(f, "cbSprache").SelectedItem = "FR"
@@ -268,5 +268,8 @@ Public Class CastellatedBeamTests
         Assert.Equal(0, Click())
         Assert.Equal({"Wabenträger", "Poutres alvéolaires|personnalisé", "Poutres alvéolaires|Angle de coupe: phi [°]"}, texts)
         Assert.Equal("CyvoTro", info)
+        ' The usage log of the start carries the hashed dongle number that the catalogue gives (Str: " 1000").
+        Assert.True(Threading.SpinWait.SpinUntil(Function() server.Logs.Length > before, 10000))
+        Assert.Contains(String.Concat(Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(" " & StandIns.Catalog.Dongle)).Select(Function(b) b.ToString("x2"))), CStr(server.Logs(before)))
     End Sub
 End Class

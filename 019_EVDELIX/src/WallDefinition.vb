@@ -861,7 +861,7 @@ errorTag:
 
     ''' <summary>
     ''' Selected walls are added to the group of the selected node, or to that node's parent.
-    ''' Domains already in that group are skipped, and domains above the clamping storey only
+    ''' Domains already in that group are skipped, and domains below the clamping storey only
     ''' trigger a message.
     ''' </summary>
     Sub AfterSelectionDomain()

@@ -72,8 +72,8 @@ Public Class WallList
             searchText = "<WANDFUNDATION>"
             point = _RichTextBox2.Find(searchText)
             If (point > -1) Then
-                _RichTextBox2.Select(point, _RichTextBox2.Rtf.Length - point)
-                _RichTextBox2.SelectedRtf = String.Empty
+                _RichTextBox2.Select(point, _RichTextBox2.Text.Length - point)
+                _RichTextBox2.SelectedText = String.Empty
             End If
             SearchAndReplace(_RichTextBox2, "<WFMELDUNG>", My.Resources.ResourceManager.GetString("txtFundationLeer" & ResourceEnding))
         Else

@@ -77,11 +77,12 @@ Public Class JobTests
                                           seen.Add(String.Join(",", host.App.Model.Data.Domains.Select(Function(d) d.Selected)))
                                           w.Close()
                                       End Sub)
-            user.On("SelectionDialog", Sub(d) Tick(DirectCast(d, SelectionDialog), 3))
+            user.On("SelectionDialog", Sub(d) Tick(DirectCast(d, SelectionDialog), 3, 5))
             RunDialog(Prepared(host))
             user.Done()
-            ' The hinged wall is added only after the question.
-            Assert.Equal({"Dieser Bereich ist gelenkig angeschlossen und trägt keine Erdbebenlast. Trotzdem hinzufügen?"}, user.Messages.Skip(1))
+            ' The hinged wall is added only after the question; the basement wall below the clamping level is refused.
+            Assert.Equal({"Dieser Bereich ist gelenkig angeschlossen und trägt keine Erdbebenlast. Trotzdem hinzufügen?",
+                          "Dieser Bereich liegt unter dem Einspannhorizont."}, user.Messages.Skip(1))
         End Using
         Assert.Equal(New Object() {"Wand 1: EG - Bereich 1 #1 | 1.OG - Bereich 2 #2 | 2.OG - Bereich 3 #3", "Wand 2: EG - Bereich 4 #4",
                                    "Wand 1: EG - Bereich 2 #2 | 1.OG - Bereich 1 #1", "Wand 2: EG - Bereich 4 #4",
@@ -259,18 +260,19 @@ Public Class JobTests
                                    "Vd: 3,200 2,330 1,400", False, "True ⇡ ⇡ Diagramme ausblenden", True}, seen)
     End Sub
 
-    ''' <summary>The report is built in the list's rich text box; printing needs a printer and cannot run here. (Mono also
-    ''' fails at the pictures of the storey tables, its DataGridView giving its columns no width, and at cutting a report
-    ''' without foundation wall, its RichTextBox failing to replace a selection that reaches the end.)</summary>
-    <Fact>
-    Public Sub J11_Report()
+    ''' <summary>The report is built in the list's rich text box, with or without foundation wall; printing needs a printer
+    ''' and cannot run here. (Mono also fails at the pictures of the storey tables, its DataGridView giving its columns no width.)</summary>
+    <Theory>
+    <InlineData(True, "M oben = 10,586.81 kNm   M unten = 2,117.36 kNm   V = 4,234.73 kN")>
+    <InlineData(False, "Das Wandfundament wurde nicht bemessen.")>
+    Public Sub J11_Report(foundation As Boolean, wall As String)
         Dim text = ""
         Using host = OpenHost(), user As New User()
             user.On("SelectionDialog", Sub(d) Tick(DirectCast(d, SelectionDialog), 5))
             user.On("DialogForm", Sub(d) d.Controls.OfType(Of Button)().First(Function(x) x.Text = "OK").PerformClick())
             Design(host, user, True, Sub(b)
                                          Seismic(b)
-                                         Ctl(Of RadioButton)(b, "rb_vonAxis").PerformClick()
+                                         Ctl(Of RadioButton)(b, If(foundation, "rb_vonAxis", "rb_Ausschalten")).PerformClick()
                                          Ctl(Of Button)(b, "btnGo").PerformClick()
                                          Dim list = b.Owner
                                          list.BeginInvoke(New Action(Sub()
@@ -289,8 +291,9 @@ Public Class JobTests
         Assert.Equal("Bemessung von Erdbebenwänden nach SIA 262", lines(0))
         For Each expected In {"Wand 1 - nicht erfüllt", "Wand 1: Kapazitätsbemessung", "Bereiche: 1, 2, 3 ", "Nd = 1,500 kN   Md = 3,000 kNm   Vd = 400 kN",
                               "MRd = 8,576.91 kNm: Entspricht der Norm.", "VRd,s = 3,404.95 kN   VRd,c = 3,781.66 kN: Der Querkraftwiderstand reicht aus.",
-                              "Mrd < M+d,el", "M oben = 10,586.81 kNm   M unten = 2,117.36 kNm   V = 4,234.73 kN"}
+                              "Mrd < M+d,el", wall}
             Assert.Contains(expected, lines)
         Next
+        Assert.Equal(foundation, text.Contains("M oben"))
     End Sub
 End Class

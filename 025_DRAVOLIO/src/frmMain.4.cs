@@ -19,7 +19,10 @@ namespace DRAVOLIO
         private void frmMain_Shown(object sender, EventArgs e)
         {
             if (DEMOVERSION)
+            {
+                fakemsgboxx.ResEnd = ResourceLanguage;
                 fakemsgboxx.ShowDialog(this);
+            }
         }
 
         // Writes the take-off into a new Excel workbook: a cover sheet and, broken down by details, the details sheet.

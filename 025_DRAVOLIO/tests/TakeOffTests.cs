@@ -26,6 +26,7 @@ namespace DRAVOLIO.Tests
         public void Dispose() => host.Dispose();
 
         static T C<T>(Form f, string name) where T : Control => (T)f.Controls.Find(name, true).Single();
+        string demoText;
 
         // Clicks the plug-in in the host's menu; once the form is up and the demo notice closed, the user does `act`
         // (on a posted call, so that dialogs it opens get the timer's ticks) and closes the form. Message boxes (the
@@ -40,7 +41,7 @@ namespace DRAVOLIO.Tests
                 var box = open.FirstOrDefault(f => f.GetType().Name == "MessageBoxForm");
                 if (box != null) { box.DialogResult = DialogResult.OK; return; }
                 var demo = open.FirstOrDefault(f => f.Name == "fakemsgbox");
-                if (demo != null) { demoSeen = true; demo.Close(); return; }
+                if (demo != null) { demoSeen = true; demoText = C<RichTextBox>(demo, "RichTextBox1").Text; demo.Close(); return; }
                 var other = open.FirstOrDefault(f => f.GetType().Name == "Partstreeview" && f.Visible);
                 if (other != null) { dialog(other); return; }
                 var form = open.FirstOrDefault(f => f.Name == "frmMain");
@@ -118,6 +119,7 @@ namespace DRAVOLIO.Tests
                 C<Button>(f, "btnCancel").PerformClick();
                 Assert.False(f.Visible);
             });
+            Assert.StartsWith("Version de démonstration :", demoText);
             var details = Sheet("Dettagli");
             Assert.Equal("Dettagli,,Numero di elementi,Lunghezza totale,Superficie,Aperture,Sguanci,Volume,Peso", details[2]);
             Assert.Equal(",Pareti | D = 200 mm | C30/37,2,9.00,27.00,-,-,5.400,\"13,500.0\"", details[5]);
