@@ -51,6 +51,8 @@ Partial Public Class frmMain
             ' group.
             If ((clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value) > 0) And ((AxLoadCases.get_LoadCaseType(clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value)) = ELoadCaseType.lctStandard))) Then
                 dgLoads.Rows(j).Cells("clLoadCase").Value = clImportLC.Items(clImportLC.Items.IndexOf(dgLoads.Rows(j).Cells("clImport").Value))
+                ' Locked as the case's combo locks them (the grid raises no event for it here under Mono).
+                dgLoads.Rows(j).Cells("clLoadgroup").ReadOnly = True : dgLoads.Rows(j).Cells("clNewName").ReadOnly = True
                 dgLoads.UpdateCellValue(dgLoads.Columns("clLoadCase").Index, j)
 
                 ' Entering and leaving edit mode on the current cell sends the code-set value

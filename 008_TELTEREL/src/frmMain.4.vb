@@ -9,8 +9,8 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Turns each line load into constant loads that each keep one sign. A line whose end values
     ''' share a sign becomes one line with their mean. A line whose sign changes is cut at the zero
-    ''' point into two lines. Only Fz is carried over. The input list is emptied, and the output
-    ''' keeps input order.
+    ''' point into two lines. The lines keep their member, geometry (z too) and Fx, Fy and Mx, which are
+    ''' interpolated at the zero point. The input list is emptied, and the output keeps input order.
     ''' </summary>
     Public Function SplitLinesPosNeg(ByVal LLines As List(Of LineLoadParameterXML)) As List(Of LineLoadParameterXML)
         Dim SplitLinesList As New List(Of LineLoadParameterXML)
@@ -33,10 +33,10 @@ Partial Public Class frmMain
                 NewLLine.LoadCaseName = LLines.Item(i).LoadCaseName
                 NewLLine.LoadGroupName = LLines.Item(i).LoadGroupName
 
-                NewLLine.LineGeo.P1.x = LLines.Item(i).LineGeo.P1.x
-                NewLLine.LineGeo.P2.x = LLines.Item(i).LineGeo.P2.x
-                NewLLine.LineGeo.P1.y = LLines.Item(i).LineGeo.P1.y
-                NewLLine.LineGeo.P2.y = LLines.Item(i).LineGeo.P2.y
+                NewLLine.MemberID = LLines.Item(i).MemberID
+                NewLLine.LineGeo = LLines.Item(i).LineGeo
+                NewLLine.Load = LLines.Item(i).Load
+                NewLLine.Load2 = LLines.Item(i).Load2
 
                 Node1.x = NewLLine.LineGeo.P1.x
                 Node1.y = NewLLine.LineGeo.P1.y
@@ -76,14 +76,20 @@ Partial Public Class frmMain
                 If Abs(LLines.Item(i).LineGeo.P2.y - LLines.Item(i).LineGeo.P1.y) > dtol Then
                     SplitPointY = LLines.Item(i).LineGeo.P1.y - ((LLines.Item(i).LineGeo.P2.y - LLines.Item(i).LineGeo.P1.y) / (LLines.Item(i).Load2.Fz - LLines.Item(i).Load.Fz) * LLines.Item(i).Load.Fz)
                 End If
+                ' The fraction along the line at the zero point, for z and the other components there.
+                Dim t As Double = LLines.Item(i).Load.Fz / (LLines.Item(i).Load.Fz - LLines.Item(i).Load2.Fz)
 
                 NewLLine.ExportType = LLines.Item(i).ExportType
                 NewLLine.LoadCaseName = LLines.Item(i).LoadCaseName
                 NewLLine.LoadGroupName = LLines.Item(i).LoadGroupName
-                NewLLine.LineGeo.P1.x = LLines.Item(i).LineGeo.P1.x
-                NewLLine.LineGeo.P1.y = LLines.Item(i).LineGeo.P1.y
+                NewLLine.MemberID = LLines.Item(i).MemberID
+                NewLLine.LineGeo.LineType = LLines.Item(i).LineGeo.LineType
+                NewLLine.LineGeo.P1 = LLines.Item(i).LineGeo.P1
                 NewLLine.LineGeo.P2.x = SplitPointX
                 NewLLine.LineGeo.P2.y = SplitPointY
+                NewLLine.LineGeo.P2.z = LLines.Item(i).LineGeo.P1.z + (LLines.Item(i).LineGeo.P2.z - LLines.Item(i).LineGeo.P1.z) * t
+                NewLLine.Load = LLines.Item(i).Load
+                NewLLine.Load2 = LLines.Item(i).Load * (1 - t) + LLines.Item(i).Load2 * t
 
                 Node1.x = NewLLine.LineGeo.P1.x
                 Node1.y = NewLLine.LineGeo.P1.y
@@ -109,10 +115,12 @@ Partial Public Class frmMain
                 NewLLine.ExportType = LLines.Item(i).ExportType
                 NewLLine.LoadCaseName = LLines.Item(i).LoadCaseName
                 NewLLine.LoadGroupName = LLines.Item(i).LoadGroupName
-                NewLLine.LineGeo.P1.x = SplitPointX
-                NewLLine.LineGeo.P1.y = SplitPointY
-                NewLLine.LineGeo.P2.x = LLines.Item(i).LineGeo.P2.x
-                NewLLine.LineGeo.P2.y = LLines.Item(i).LineGeo.P2.y
+                NewLLine.MemberID = LLines.Item(i).MemberID
+                NewLLine.LineGeo.LineType = LLines.Item(i).LineGeo.LineType
+                NewLLine.LineGeo.P1 = SplitLinesList.Last().LineGeo.P2
+                NewLLine.LineGeo.P2 = LLines.Item(i).LineGeo.P2
+                NewLLine.Load = LLines.Item(i).Load * (1 - t) + LLines.Item(i).Load2 * t
+                NewLLine.Load2 = LLines.Item(i).Load2
 
                 Node1.x = NewLLine.LineGeo.P1.x
                 Node1.y = NewLLine.LineGeo.P1.y

@@ -102,8 +102,9 @@ Partial Public Class frmMain
         ' imported names are expected to be unique.
         LoadCaseOrg = LoadCasesOrganization.Find(Function(myObject) myObject.ImportedLoadCase = dgLoads("clImport", dgLoads.CurrentCell.RowIndex).Value)
 
+        ' The edited value is the one the cell gets: Mono raises this event before it stores the value.
         If dgLoads.Columns(dgLoads.CurrentCell.ColumnIndex).Name = "clNewName" Then
-            LoadCaseOrg.NewName = dgLoads.CurrentCell.Value
+            LoadCaseOrg.NewName = dgLoads.CurrentCell.EditedFormattedValue
             ' Each confirmed new name is added to the autocomplete list used by the clNewName
             ' editor.
             ImportLoadCaseName.Add(LoadCaseOrg.NewName)
@@ -111,17 +112,17 @@ Partial Public Class frmMain
             Dim combobox As DataGridViewComboBoxColumn = DirectCast(dgLoads.Columns("clLoadCase"), DataGridViewComboBoxColumn)
             ' Index 0 and indices 1..Count are stored as they are; only an index beyond the
             ' model's case count becomes -1, meaning no link to a model case.
-            If combobox.Items.IndexOf(dgLoads.CurrentCell.Value) > AxLoadCases.Count Then
+            If combobox.Items.IndexOf(dgLoads.CurrentCell.EditedFormattedValue) > AxLoadCases.Count Then
                 LoadCaseOrg.LoadCaseinModel = -1
             Else
-                LoadCaseOrg.LoadCaseinModel = combobox.Items.IndexOf(dgLoads.CurrentCell.Value)
+                LoadCaseOrg.LoadCaseinModel = combobox.Items.IndexOf(dgLoads.CurrentCell.EditedFormattedValue)
             End If
         ElseIf dgLoads.Columns(dgLoads.CurrentCell.ColumnIndex).Name = "clLoadgroup" Then
             Dim combobox As DataGridViewComboBoxColumn = DirectCast(dgLoads.Columns("clLoadgroup"), DataGridViewComboBoxColumn)
-            If combobox.Items.IndexOf(dgLoads.CurrentCell.Value) > AxLoadGroups.Count Then
+            If combobox.Items.IndexOf(dgLoads.CurrentCell.EditedFormattedValue) > AxLoadGroups.Count Then
                 LoadCaseOrg.LoadGroupinModel = -1
             Else
-                LoadCaseOrg.LoadGroupinModel = combobox.Items.IndexOf(dgLoads.CurrentCell.Value)
+                LoadCaseOrg.LoadGroupinModel = combobox.Items.IndexOf(dgLoads.CurrentCell.EditedFormattedValue)
             End If
         End If
     End Sub
@@ -164,6 +165,7 @@ Partial Public Class frmMain
         Dim LoadCaseOrg As LoadCaseOrganization
         LoadCaseOrg = LoadCasesOrganization.Find(Function(myObject) myObject.ImportedLoadCase = dgLoads("clImport", dgLoads.CurrentCell.RowIndex).Value)
         If dgLoads.Columns(dgLoads.CurrentCell.ColumnIndex).Name = "clLoadCase" Then
+            LoadCaseOrg.LoadCaseinModel = cbb.SelectedIndex
             ' Items past AxLoadCases.Count are not model cases. Choosing one clears both links,
             ' empties and locks the group and name cells, and greys them out.
             If cbb.SelectedIndex > AxLoadCases.Count Then
@@ -188,8 +190,6 @@ Partial Public Class frmMain
 
                 LoadCaseOrg.LoadGroupinModel = 0
 
-                ' Returning here skips the assignment of LoadCaseinModel below, so picking item 0
-                ' changes only the group link and unlocks the group and new-name cells.
                 Return
             Else
                 Dim comboboxLG As DataGridViewComboBoxColumn = DirectCast(dgLoads.Columns("clLoadgroup"), DataGridViewComboBoxColumn)
@@ -207,7 +207,6 @@ Partial Public Class frmMain
                 dgLoads.Rows(dgLoads.CurrentCell.RowIndex).Cells("clLoadgroup").Style.BackColor = Color.LightGray
                 dgLoads.Rows(dgLoads.CurrentCell.RowIndex).Cells("clNewName").Style.BackColor = Color.LightGray
             End If
-            LoadCaseOrg.LoadCaseinModel = cbb.SelectedIndex
         End If
         If dgLoads.Columns(dgLoads.CurrentCell.ColumnIndex).Name = "clLoadgroup" Then
 

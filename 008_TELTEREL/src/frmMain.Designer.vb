@@ -1076,7 +1076,6 @@ Partial Class frmMain
         Me.clLoadgroup.HeaderText = "Lastfallgruppe"
         Me.clLoadgroup.MinimumWidth = 6
         Me.clLoadgroup.Name = "clLoadgroup"
-        Me.clLoadgroup.ReadOnly = True
         Me.clLoadgroup.Width = 125
         '
         'clNewName
@@ -1087,7 +1086,6 @@ Partial Class frmMain
         Me.clNewName.HeaderText = "Neuer Lastfall Name"
         Me.clNewName.MinimumWidth = 6
         Me.clNewName.Name = "clNewName"
-        Me.clNewName.ReadOnly = True
         '
         'gbDateiImport
         '

@@ -9,7 +9,7 @@ Imports Xunit
 Public Class ImportTests
 
     ''' <summary>Picks node 1 (10, 0, 0) as insertion point, opens the transfer file, lets act choose the distribution, imports.</summary>
-    Shared Function Import(host As MainForm, act As Action(Of Form)) As String()
+    Shared Function Import(host As MainForm, act As Action(Of Form), Optional file As String = Nothing) As String()
         Dim user As New User, rows As String() = Nothing
         user.On("frmMain", Sub(f)
                                Ctl(Of TabControl)(f, "tcMain").SelectedIndex = 1
@@ -20,7 +20,7 @@ Public Class ImportTests
                                Ctl(Of TabControl)(f, "tcMain").SelectedIndex = 1
                                Ctl(Of Button)(f, "Button1").PerformClick()
                            End Sub)
-        user.Choose(IO.Path.Combine(Bin, "Data", "transfer.telterel"))
+        user.Choose(If(file, IO.Path.Combine(Bin, "Data", "transfer.telterel")))
         user.On("frmMain", Sub(f)
                                rows = Ctl(Of DataGridView)(f, "dgLoads").Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))).ToArray()
                                act(f)
@@ -55,20 +55,51 @@ Public Class ImportTests
         End Using
     End Sub
 
-    ' Constant distribution over the whole length: lines of one case, group and member that touch and run on are merged into
-    ' one line with their mean load (sum of mean x length over the length); "positive / negative" first cuts a line where
-    ' its load changes sign and merges only lines of the same sign.
+    ' Constant distribution, of the transfer file raised to z = 4 with Fx 1..5 on Q's wall: over the whole length, lines of
+    ' one case, group and member that touch and run on are merged into one line with their mean load (sum of mean x length
+    ' over the length); "positive / negative" first cuts a line where its Fz changes sign (Fx and z taken at the cut) and
+    ' merges only lines of the same sign; by mesh size each line keeps its own mean Fz (and its Fx).
     <Theory>
-    <InlineData("rbTotal", "G -39 -39|Q 2 2")>
-    <InlineData("rbPosNeg", "G -39 -39|Q -1 -1|Q 3 3")>
+    <InlineData("rbTotal", "G -39 -39 0 0|Q 2 2 3 3")>
+    <InlineData("rbPosNeg", "G -39 -39 0 0|Q -1 -1 1.5 1.5|Q 3 3 3.5 3.5")>
+    <InlineData("rbMeshSize rbPosNeg", "G -36 -36 0 0|G -42 -42 0 0|Q -1 -1 1 2|Q 3 3 2 5")>
     Public Sub MergesTheWallLoadsToConstantOnes(mode As String, lines As String)
+        Dim file = Temp("raised.telterel")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(IO.Path.Combine(Bin, "Data", "transfer.telterel")).Replace("""z"": 0", """z"": 4").Replace("""Fz"": -2 }", """Fx"": 1, ""Fz"": -2 }").Replace("""Fz"": 6 }", """Fx"": 5, ""Fz"": 6 }"))
         Using host = OpenHost("target.json")
             Import(host, Sub(f)
                              Ctl(Of RadioButton)(f, "rbDurchschnitt").Checked = True
-                             Ctl(Of RadioButton)(f, mode).Checked = True
+                             For Each m In mode.Split(" "c)
+                                 Ctl(Of RadioButton)(f, m).Checked = True
+                             Next
+                         End Sub, file)
+            Dim d = host.App.Model.Data
+            Assert.Equal(lines.Split("|"c), d.Loads.Where(Function(l) l.Type = "LoadPanelPolyLine").Select(Function(l) d.LoadCases(l.LoadCase - 1).Name & " " & String.Join(" ", {l.Values(4), l.Values(5), l.Values(0), l.Values(1)}.Select(AddressOf N))))
+        End Using
+    End Sub
+
+    ' The load-case grid as a user sets it: Q a new case "Q new" in the group Permanent, Column SW into the existing case G,
+    ' G "Do not import" (the last choice left without leaving its cell).
+    <Fact>
+    Public Sub ImportsEachLoadCaseAsChosenInTheGrid()
+        Using host = OpenHost("target.json")
+            Import(host, Sub(f)
+                             Dim g = Ctl(Of DataGridView)(f, "dgLoads")
+                             Dim pick = Sub(row As Integer, col As String, item As Integer)
+                                            g.CurrentCell = g(col, row)
+                                            CType(g.EditingControl, ComboBox).SelectedIndex = item
+                                        End Sub
+                             pick(1, "clLoadgroup", 1)
+                             g.CurrentCell = g("clNewName", 1)
+                             g.BeginEdit(True)
+                             g.EditingControl.Text = "Q new"
+                             pick(2, "clLoadCase", 1)
+                             pick(0, "clLoadCase", 2)
                          End Sub)
             Dim d = host.App.Model.Data
-            Assert.Equal(lines.Split("|"c), d.Loads.Where(Function(l) l.Type = "LoadPanelPolyLine").Select(Function(l) d.LoadCases(l.LoadCase - 1).Name & " " & N(l.Values(4)) & " " & N(l.Values(5))))
+            Assert.Equal({"G 1", "Q new 1"}, d.LoadCases.Select(Function(c) c.Name & " " & c.Group))
+            Assert.Equal({"Q new LoadPanelPolyLine 1: 0 0 0 0 -2 6 0 0 0 0 1", "Q new LoadPanelConcentrated 1: 0 0 -10 0 0 0 14 3 0", "Q new LoadPanelConcentrated 1: 0 2 -40 0 0 0 10 3 0",
+                          "G LoadPanelConcentrated 1: 0 0 -6.62175 0 0 0 14 3 0", "Q new NodalForce 5: 0 0 -5 0 0 3"}, Loads(host))
         End Using
     End Sub
 End Class
