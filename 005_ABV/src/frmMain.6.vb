@@ -162,8 +162,8 @@ Partial Public Class frmMain
         End If
         ' Pages just added are relocalized so their captions follow Resourcelang.
         ChangeControlLanguage(tcBaseReinf, Resourcelang)
-        ' Columns are touched only once the grid's handle exists. In each mode only one family of
-        ' columns can be visible, matching the tab pages chosen above.
+        ' Columns are touched only once the grid's handle exists; its creation calls this again. In
+        ' each mode only one family of columns can be visible, matching the tab pages chosen above.
         If dgvReinfConstr.IsHandleCreated Then
             If rbSameforAll.Checked Then
                 dgvReinfConstr.Columns("clReinfConstrAll").Visible = True

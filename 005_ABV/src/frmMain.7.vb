@@ -6,9 +6,9 @@ Partial Public Class frmMain
 
     Private Sub ChangeControlLanguage(ctrl As Control, lang As String)
         If ctrl.GetType = GetType(NumericUpDown) Then Exit Sub
-        ' Unit labels, text boxes and the two selector combo boxes keep their text; every other
-        ' control takes "<Name>_Text_<lang>" from the resources.
-        If Not ctrl.Name.Contains("lblUnit") And ctrl.Name <> "cbSprache" And ctrl.Name <> "cbComponent" And Not TypeOf ctrl Is TextBox Then ctrl.Text = My.Resources.Resources.ResourceManager.GetString(ctrl.Name & "_Text_" & lang)
+        ' Unit labels, text boxes and combo boxes keep their text; every other control takes
+        ' "<Name>_Text_<lang>" from the resources.
+        If Not ctrl.Name.Contains("lblUnit") And Not TypeOf ctrl Is ComboBox And Not TypeOf ctrl Is TextBox Then ctrl.Text = My.Resources.Resources.ResourceManager.GetString(ctrl.Name & "_Text_" & lang)
         ' ResourceManager.GetString returns Nothing for a missing key, so a control without a
         ' "_ToolTip_" entry loses its tooltip.
         ToolTip1.SetToolTip(ctrl, My.Resources.Resources.ResourceManager.GetString(ctrl.Name & "_ToolTip_" & lang))
@@ -28,10 +28,10 @@ Partial Public Class frmMain
 
         If ctrl.GetType = GetType(ComboBox) Then
             Dim combobox = CType(ctrl, ComboBox)
-            ' Only the number of items survives a language switch. Clearing the list drops the
-            ' current selection.
+            ' The number of items and the selected index survive a language switch.
             If combobox.Name <> "cbSprache" And ctrl.Name <> "cbComponent" Then
                 Dim items As Integer = combobox.Items.Count
+                Dim index As Integer = combobox.SelectedIndex
                 combobox.Items.Clear()
                 Dim s As String
 
@@ -45,6 +45,7 @@ Partial Public Class frmMain
                     End If
                     combobox.Items.Add(My.Resources.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
                 Next
+                combobox.SelectedIndex = index
             End If
         End If
 
@@ -67,6 +68,7 @@ Partial Public Class frmMain
                 Dim combobox = CType(ctrl, ComboBox)
                 If combobox.Name <> "cbSprache" And ctrl.Name <> "cbComponent" Then
                     Dim items As Integer = combobox.Items.Count
+                    Dim index As Integer = combobox.SelectedIndex
                     combobox.Items.Clear()
                     Dim s As String
 
@@ -78,6 +80,7 @@ Partial Public Class frmMain
                         End If
                         combobox.Items.Add(My.Resources.Resources.ResourceManager.GetString(combobox.Name & "_Items" & s & lang))
                     Next
+                    combobox.SelectedIndex = index
                 End If
             End If
         Next
@@ -164,6 +167,10 @@ Partial Public Class frmMain
             dgvReinfConstr.Rows(rid).Cells("clReinfConstrXbottom").Value = dgvReinfConstr.Rows(rid).Cells("clReinfConstrBottom").Value
             dgvReinfConstr.Rows(rid).Cells("clReinfConstrYbottom").Value = dgvReinfConstr.Rows(rid).Cells("clReinfConstrBottom").Value
         End If
+    End Sub
+
+    Private Sub dgvReinfConstr_HandleCreated(sender As Object, e As EventArgs) Handles dgvReinfConstr.HandleCreated
+        ChangeReinfDefinition()
     End Sub
 
     Private Sub dgvReinfConstr_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgvReinfConstr.CellValueChanged

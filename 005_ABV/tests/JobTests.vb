@@ -130,6 +130,30 @@ Public Class JobTests
         Assert.Equal({"tpBaseAllLayers", "3.93 5", "Ø s As All (1.07 cm2/m)"}, seen)
     End Sub
 
+    ''' <summary>Constraints typed under "All" on their tab (bars at least 1 m long and 2 wide, not the 3 m and 4 of the
+    ''' settings) are what Generate uses: in J4's run the 1 m of Ø10/200 beside the x top zone now stays, the zone 2 x 2 m.</summary>
+    <Fact>
+    Public Sub J3_TypeTheConstraints()
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     AddMesh(DirectCast(m, ABV.frmMain), 12, 150)
+                                     Ctl(Of TabControl)(m, "tcMain").SelectedIndex = 2
+                                     Application.DoEvents()
+                                     Ctl(Of DataGridView)(m, "dgvReinfConstr")("clReinfConstrAll", 0).Value = 1
+                                     Ctl(Of DataGridView)(m, "dgvReinfConstr")("clReinfConstrAll", 1).Value = 2
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Dim x = host.App.Model.Data.ActualReinforcement.Where(Function(r) r.XTop IsNot Nothing)
+            Assert.Equal("Ø10/200 cover 30: 12 Ø12/150 cover 30: 4", String.Join(" ", x.GroupBy(Function(r) r.XTop.ToString()).OrderBy(Function(g) g.Key).Select(Function(g) g.Key & ": " & g.Sum(Function(r) Area(r)))))
+        End Using
+    End Sub
+
     ''' <summary>Cancel during a run (after the question whether to delete the model's reinforcement, answered Yes), while the
     ''' grid is being made: the run stops with its message and the model is undone to before the run, the deleted
     ''' reinforcement back.</summary>
@@ -212,23 +236,24 @@ Public Class JobTests
         Assert.Equal({"12/150", "2 7"}, seen)
     End Sub
 
-    ''' <summary>Another language: the form's texts follow it; the values typed in stay.</summary>
+    ''' <summary>Another language: the form's texts follow it; the values typed in and the rebar type chosen stay.</summary>
     <Fact>
     Public Sub J9_SwitchTheLanguage()
         Dim seen As New List(Of String)
         Using host = OpenHost(), user As New User()
             user.On("frmMain", Sub(m)
                                    Ctl(Of TextBox)(m, "tbGrid").Text = "1.5"
+                                   Ctl(Of ComboBox)(m, "CbxRebarType").SelectedIndex = 2
                                    Ctl(Of ComboBox)(m, "cbSprache").SelectedItem = "DE"
-                                   seen.Add(m.Text & "|" & Ctl(Of Button)(m, "Button1").Text & "|" & Ctl(Of TextBox)(m, "tbGrid").Text)
+                                   seen.Add(m.Text & "|" & Ctl(Of Button)(m, "Button1").Text & "|" & Ctl(Of TextBox)(m, "tbGrid").Text & "|" & Ctl(Of ComboBox)(m, "CbxRebarType").Text)
                                    Ctl(Of ComboBox)(m, "cbSprache").SelectedItem = "CZ"
-                                   seen.Add(m.Text & "|" & Ctl(Of Button)(m, "BtnSet").Text)
+                                   seen.Add(m.Text & "|" & Ctl(Of Button)(m, "BtnSet").Text & "|" & Ctl(Of ComboBox)(m, "CbxRebarType").Text)
                                    m.Close()
                                End Sub)
             RunDialog(Prepared(host, user))
             user.Done()
         End Using
-        Assert.Equal({"ABV - Bewehrungszonen|Platten wählen|1.5", "ABV - zóny výztuže|Vytvořit výztuž"}, seen)
+        Assert.Equal({"ABV - Bewehrungszonen|Platten wählen|1.5|Glatter Stahl", "ABV - zóny výztuže|Vytvořit výztuž|Hladká ocel"}, seen)
     End Sub
 
     <Fact>

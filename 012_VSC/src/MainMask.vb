@@ -223,7 +223,6 @@ Public Class MainMask
 
         If AxResults.get_ResultCaseCount(AnalysisType) <= 0 Then
             If Not RunCalculation() Then
-                FinalizeApp()
                 GoTo EndSub
             End If
         End If
@@ -386,7 +385,10 @@ Public Class MainMask
         End While
 
         ' *** Run calculation ***
-        If Not (RunCalculation()) Then FinalizeApp()
+        If Not (RunCalculation()) Then
+            FinalizeApp()
+            GoTo EndSub
+        End If
 
         ' *** Store hollowcore surfaces for reset button ***
         Dim DomainsList As List(Of Integer) = (From s In Surfaces Select s.OriginalDomainUID).ToList.Distinct.ToList
@@ -877,9 +879,7 @@ EndSub:
                         If ForceInfoMax.ContourPointCount = 4 Then .Add(ForceInfoMax.sfvContourLineMidPoint4.sfvVSz)
                     End If
                 End With
-                ' Signed maximum, not the maximum absolute value. For -150 and 80 the result is
-                ' 80.
-                HCSurface.Ved = list.Max
+                HCSurface.Ved = list.Max(Function(v) Math.Abs(v))
             Else
                 MsgBox(Translation.GetText("CantReadResult", ResourceEnding), MsgBoxStyle.Exclamation)
             End If

@@ -58,7 +58,8 @@ Public Class RuleTests
         End Using
     End Sub
 
-    ''' <summary>Without current results the analysis runs first; when it fails, the check stops after its message.</summary>
+    ''' <summary>Without current results the analysis runs first; when it fails, the check stops after its message (once),
+    ''' the user's model as it was.</summary>
     <Fact>
     Public Sub WithoutResultsTheAnalysisRunsFirst_AndAFailedOneStopsTheCheck()
         Dim messages As String() = Nothing
@@ -66,10 +67,19 @@ Public Class RuleTests
             Assert.Equal({"Done."}, messages)
             Assert.Equal("S1:1/1 S2:1/1 S3:3/0 S4:1/1 S5:3/0 S6:3/0 S7:2/2", Surfaces(host))
         End Using
-        Using host = Check(Sub(d) d.Results.Remove("LinearStatic"), messages, fe:=False)
-            Assert.Equal({"The linear analysis failed." & vbCrLf & "Please correct the model." & vbCrLf & "The model file holds no linear static results.", "Done." & vbCrLf & "The hollow-core zones are on the layers: "}, messages)
+        Using host = Check(Sub(d) d.Results.Remove("LinearStatic"), messages)
+            Assert.Equal({"The linear analysis failed." & vbCrLf & "Please correct the model." & vbCrLf & "The model file holds no linear static results."}, messages)
             Assert.Equal("S1:1/1 S2:1/1 S3:1/1 S4:1/1 S5:1/1 S6:1/1 S7:2/2", Surfaces(host))
             Assert.Equal(2, host.App.Model.Data.Materials.Count)
+        End Using
+    End Sub
+
+    ''' <summary>The design shear of a surface is its largest magnitude: S6 at -150 kN/m stays concrete.</summary>
+    <Fact>
+    Public Sub TheLargestMagnitudeIsCompared()
+        Dim messages As String() = Nothing
+        Using host = Check(Sub(d) d.Results("LinearStatic")(0)("vSz")("6") = -150, messages)
+            Assert.Equal("S1:1/1 S2:1/1 S3:3/0 S4:1/1 S5:3/0 S6:1/1 S7:2/2", Surfaces(host))
         End Using
     End Sub
 
