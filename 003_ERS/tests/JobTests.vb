@@ -201,8 +201,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub J7_WordReportFromTheTemplate()
-        Dim report = Path.Combine(Path.GetTempPath(), "tempDOC.txt")
+        Dim report = Path.Combine(Path.GetTempPath(), "tempDOC.txt"), spectrum = Path.Combine(Path.GetTempPath(), "spektrum.jpeg")
         File.Delete(report)
+        File.Delete(spectrum)
         ' One wall (y = 0, z 3 to 6) beside the slabs; importance class II (γf 1.2 for SIA).
         Using host = OpenHost(Sub(d)
                                   d.Lines.AddRange({New LineData With {.Node1 = 2, .Node2 = 6}, New LineData With {.Node1 = 5, .Node2 = 1}})
@@ -227,6 +228,7 @@ Public Class JobTests
             Assert.Contains(part, text)
         Next
         Assert.Contains("Spektrum: [picture " & Path.GetTempPath(), text)
+        Assert.True(File.Exists(spectrum))
     End Sub
 
     <Fact>

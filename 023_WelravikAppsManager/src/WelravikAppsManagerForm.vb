@@ -179,7 +179,7 @@ Public Class WelravikAppsManagerForm
                 ' throws partway.
                 AxisVMNeedsRestart = True
                 Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
-                Dim files As IEnumerable(Of String) = Directory.GetFiles(PluginPath, "*", SearchOption.AllDirectories).Where(Function(fl) fl.Contains(AppName)).Select(Function(fl) fl)
+                Dim files As IEnumerable(Of String) = Directory.GetFiles(PluginPath, "*", SearchOption.AllDirectories).Where(Function(fl) Path.GetFileName(fl).Contains(AppName)).Select(Function(fl) fl)
 
                 For Each fl As String In files
 

@@ -27,7 +27,8 @@ Public Class ManagerTests
     Shared catalogue As UpdateServer.UpdateServer
     ' The plug-in from its file, loaded before any host loads it from bytes (after that, Mono's LoadFrom returns the bytes' copy).
     Shared ReadOnly PluginFile As Assembly = Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Plugins", "WelravikAppsManager", "WelravikAppsManager.dll"))
-    ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "axisvm-" & Guid.NewGuid().ToString("N"))
+    ' Under a folder whose name holds an app's name (ERS), as a program under .../USERS/... is.
+    ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "USERS-axisvm-" & Guid.NewGuid().ToString("N"))
     ReadOnly plugins As String = Path.Combine(dir, "Plugins")
     ReadOnly host As MainForm
     ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))

@@ -38,11 +38,12 @@ namespace AxisVMHost.Tests
         public void OpensAModelFileAndShowsItsElements()
         {
             Assert.Equal(example, host.App.Model.FileName);
-            Assert.Equal(new[] { "Nodes (4)", "Lines (4)", "Domains (1)", "Load cases (2)", "Loads (2)", "Materials (2)", "Cross sections (1)", "Results" },
+            Assert.Equal(new[] { "Nodes (4)", "Lines (4)", "Domains (1)", "Load cases (2)", "Loads (2)", "Materials (2)", "Cross sections (1)", "Nodal supports (2)", "Results" },
                 host.Tabs.TabPages.Cast<TabPage>().Select(p => p.Text));
             Assert.Equal("3: N3 (6, 4, 3)", Shown("Nodes")[2]);
             Assert.Equal("1: B1 node 1 - node 2", Shown("Lines")[0]);
-            Assert.Contains("NodalDisplacements", host.Tabs.TabPages[7].Controls[0].Text);
+            Assert.Equal("2: S2 at node 2", Shown("Nodal supports")[1]);
+            Assert.Contains("NodalDisplacements", host.Tabs.TabPages[8].Controls[0].Text);
         }
 
         [Fact]
@@ -71,7 +72,7 @@ namespace AxisVMHost.Tests
         [Fact]
         public void ModalSelectionSetsTheModelsSelectionToTheTickedElements()
         {
-            host.App.Model.Data.Nodes[0].Selected = true;
+            host.App.Model.Data.Nodes[0].Selected = host.App.Model.Data.NodalSupports[0].Selected = true;
             var user = new Timer { Interval = 100 };
             user.Tick += (s, e) =>
             {
@@ -89,6 +90,7 @@ namespace AxisVMHost.Tests
             RunV23("select");
 
             Assert.Equal(new[] { false, true, false, true }, host.App.Model.Data.Nodes.Select(n => n.Selected));
+            Assert.False(host.App.Model.Data.NodalSupports[0].Selected);
             var ids = (Array)Seen("selected");
             Assert.Equal(1, ids.GetLowerBound(0));
             Assert.Equal(new object[] { 2, 4 }, Enumerable.Range(1, ids.Length).Select(i => ids.GetValue(i)));
@@ -152,6 +154,26 @@ namespace AxisVMHost.Tests
             Assert.True(host.Visible && host.Enabled);
             Assert.Equal(new Form[] { host }, System.Windows.Forms.Application.OpenForms.Cast<Form>());
             Assert.Equal(0, RunV23("read"));
+        }
+
+        [Fact]
+        public void APluginWhoseModalDialogEndsHiddenLeavesTheHostUsable()
+        {
+            host.Show();
+            var user = new Timer { Interval = 100 };
+            user.Tick += (s, e) =>
+            {
+                if (System.Windows.Forms.Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Name == "Hiding" && f.Visible) is Form hiding)
+                {
+                    user.Stop();
+                    Click(hiding.Controls.Find("Hide", true)[0]);
+                }
+            };
+            user.Start();
+
+            Assert.Equal(0, RunV23("hide"));
+
+            Assert.True(host.Enabled);
         }
 
         [Fact]

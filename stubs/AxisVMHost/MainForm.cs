@@ -138,9 +138,11 @@ namespace AxisVMHost
             {
                 LoopContext.SetValue(MwfThread, context);
                 cut.ForEach(f => f.Dispose());
-                foreach (var f in enabled.Where(f => !f.IsDisposed)) { f.Enabled = true; EnableWindow.Invoke(null, new object[] { f.Handle, true }); }
-                if (failure != null) ShowFailure(item.Text.Trim(), failure);
             }
+            // Mono enables the windows that a ShowDialog disabled again when it raises the dialog's FormClosed, which it does not
+            // for a dialog that ends hidden (Hide, no DialogResult): those stay disabled too.
+            foreach (var f in enabled.Where(f => !f.IsDisposed && !f.Enabled)) { f.Enabled = true; EnableWindow.Invoke(null, new object[] { f.Handle, true }); }
+            if (failure != null) ShowFailure(item.Text.Trim(), failure);
             ShowModel();
             AskStates(Addons.Items.Cast<ToolStripItem>());
             return result;

@@ -1,8 +1,11 @@
 // Stand-in for AxisVM's model file: the model as plain data, read from and written to JSON (whatever the file's
 // extension). Results of an analysis cannot be computed here: they are input data of the file ("Results").
 // Fields a class does not declare are kept in Extra and written back, so parts can add their own data.
+using System.Collections;
 using System.Collections.Generic;
 using System.IO;
+using System.Linq;
+using System.Text.RegularExpressions;
 using AxisVM;
 using Newtonsoft.Json;
 using Newtonsoft.Json.Converters;
@@ -34,11 +37,17 @@ namespace AxisVMHost
         }
         public void Save(string file, bool withResults) => File.WriteAllText(file, ToJson(withResults));
 
-        /// <summary>The element lists by name, as the host shows them and the selection dialog offers them.</summary>
+        /// <summary>The element lists by name, as the host shows them and selects them all: these 7, then each other list of
+        /// elements that holds any (its name spaced: "LoadPanels" is "Load panels"), but the windows and the section catalogue.</summary>
         public IEnumerable<(string Name, IList<ItemData> Items)> Lists() => new (string, IList<ItemData>)[] {
             ("Nodes", Nodes.ConvertAll(x => (ItemData)x)), ("Lines", Lines.ConvertAll(x => (ItemData)x)),
             ("Domains", Domains.ConvertAll(x => (ItemData)x)), ("Load cases", LoadCases.ConvertAll(x => (ItemData)x)),
-            ("Loads", Loads.ConvertAll(x => (ItemData)x)), ("Materials", Materials), ("Cross sections", CrossSections) };
+            ("Loads", Loads.ConvertAll(x => (ItemData)x)), ("Materials", Materials), ("Cross sections", CrossSections) }.Concat(
+            from f in typeof(ModelData).GetFields() orderby f.Name
+            where f.FieldType.IsGenericType && f.FieldType.GetGenericTypeDefinition() == typeof(List<>) && typeof(ItemData).IsAssignableFrom(f.FieldType.GetGenericArguments()[0])
+                && !new[] { "Nodes", "Lines", "Domains", "LoadCases", "Loads", "Materials", "CrossSections", "Windows", "CrossSectionCatalog" }.Contains(f.Name)
+            let items = ((IEnumerable)f.GetValue(this)).Cast<ItemData>().ToList() where items.Count > 0
+            select (Regex.Replace(f.Name, "(?<=.)[A-Z]", m => " " + m.Value.ToLower()), (IList<ItemData>)items));
     }
 
     public partial class ItemData

@@ -19,6 +19,7 @@ namespace AxisVMHost
         {
             string model = null, run = null;
             string[] runArgs = new string[0];
+            var started = Directory.GetCurrentDirectory();
             for (int i = 0; i < args.Length; i++)
                 if (args[i] == "--model" && i + 1 < args.Length) model = Path.GetFullPath(args[++i]);
                 else if (args[i] == "--run" && i + 1 < args.Length) { run = Path.GetFullPath(args[i + 1]); runArgs = args.Skip(i + 2).ToArray(); break; }
@@ -30,7 +31,10 @@ namespace AxisVMHost
             if (run != null)
             {
                 var main = Assembly.LoadFrom(run).EntryPoint;
+                // The program runs in the directory it was started from, so that its relative file arguments are found.
+                Directory.SetCurrentDirectory(started);
                 code = main.Invoke(null, main.GetParameters().Length == 0 ? null : new object[] { runArgs }) is int c ? c : 0;
+                Directory.SetCurrentDirectory(Path.GetDirectoryName(ExePath));
                 // A program that made AxisVM visible and let it go leaves it open (as AxisVM stays open after such a program).
                 if (form.Visible) System.Windows.Forms.Application.Run(form);
             }

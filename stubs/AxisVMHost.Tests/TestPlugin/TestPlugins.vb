@@ -72,6 +72,13 @@ Public Class V23Plugin
                 AddHandler b.Click, Sub() Throw New InvalidOperationException("Button failed")
                 f.Controls.Add(b)
                 f.ShowDialog()
+            Case "hide"
+                ' As 014 does on No: the modal dialog ends by hiding itself.
+                Dim f As New Form With {.Name = "Hiding"}
+                Dim b As New Button With {.Name = "Hide"}
+                AddHandler b.Click, Sub() f.Hide()
+                f.Controls.Add(b)
+                f.ShowDialog()
             Case Else
                 Seen("nodes", AxModel.Nodes.Count)
                 Seen("version", CInt(fAxApp.Version.Substring(0, 2)))
