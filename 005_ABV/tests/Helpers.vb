@@ -118,6 +118,11 @@ Friend Module Helpers
         Return Math.Abs(Enumerable.Range(0, p.Count).Sum(Function(i) p(i)(0) * p((i + 1) Mod p.Count)(1) - p((i + 1) Mod p.Count)(0) * p(i)(1))) / 2
     End Function
 
+    ''' <summary>One layer's zones: each rebar with the area it covers, in name order ("Ø10/200 cover 30: 8 ...").</summary>
+    Public Function Layer(r As IEnumerable(Of ActualReinforcementData), pick As Func(Of ActualReinforcementData, RebarData)) As String
+        Return String.Join(" ", r.Where(Function(x) pick(x) IsNot Nothing).GroupBy(Function(x) pick(x).ToString()).OrderBy(Function(g) g.Key).Select(Function(g) g.Key & ": " & g.Sum(Function(x) Area(x))))
+    End Function
+
     ''' <summary>The mesh list shown, with the columns of the layout that the radio button (re)chooses.</summary>
     Public Sub ShowMeshes(m As Form, layout As String)
         Ctl(Of TabControl)(m, "tcMain").SelectedIndex = 1

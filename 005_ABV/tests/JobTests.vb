@@ -95,11 +95,10 @@ Public Class JobTests
             user.Done()
             Assert.Equal("Reinforcement generated." & vbLf & "Steel: 220 kg" & vbLf & "Concrete: 3.2 m3" & vbLf & "Ratio: 68.74 kg/m3", user.Messages.Last())
             Dim r = host.App.Model.Data.ActualReinforcement
-            Dim layer = Function(pick As Func(Of ActualReinforcementData, RebarData)) String.Join(" ", r.Where(Function(x) pick(x) IsNot Nothing).GroupBy(Function(x) pick(x).ToString()).OrderBy(Function(g) g.Key).Select(Function(g) g.Key & ": " & g.Sum(Function(x) Area(x))))
-            Assert.Equal("Ø10/200 cover 30: 8 Ø12/150 cover 30: 8", layer(Function(x) x.XTop))
-            Assert.Equal("Ø10/200 cover 25: 16", layer(Function(x) x.XBottom))
-            Assert.Equal("Ø10/200 cover 36: 16", layer(Function(x) x.YTop))
-            Assert.Equal("Ø10/200 cover 31: 16", layer(Function(x) x.YBottom))
+            Assert.Equal("Ø10/200 cover 30: 8 Ø12/150 cover 30: 8", Layer(r, Function(x) x.XTop))
+            Assert.Equal("Ø10/200 cover 25: 16", Layer(r, Function(x) x.XBottom))
+            Assert.Equal("Ø10/200 cover 36: 16", Layer(r, Function(x) x.YTop))
+            Assert.Equal("Ø10/200 cover 31: 16", Layer(r, Function(x) x.YBottom))
             ' The problem layers (nothing drawn on them); a dimension per outline edge (line and 4 ticks) with its length.
             Assert.Equal({"x top: 0", "x bottom: 0", "y top: 0", "y bottom: 0", "Dimensions x top: 60", "Dimensions x bottom: 20", "Dimensions y top: 20", "Dimensions y bottom: 20"},
                          host.App.Model.Data.Layers.Select(Function(l) l.Name & ": " & l.Shapes.Count))
@@ -149,8 +148,7 @@ Public Class JobTests
                                  End Sub)
             RunDialog(Prepared(host, user))
             user.Done()
-            Dim x = host.App.Model.Data.ActualReinforcement.Where(Function(r) r.XTop IsNot Nothing)
-            Assert.Equal("Ø10/200 cover 30: 12 Ø12/150 cover 30: 4", String.Join(" ", x.GroupBy(Function(r) r.XTop.ToString()).OrderBy(Function(g) g.Key).Select(Function(g) g.Key & ": " & g.Sum(Function(r) Area(r)))))
+            Assert.Equal("Ø10/200 cover 30: 12 Ø12/150 cover 30: 4", Layer(host.App.Model.Data.ActualReinforcement, Function(r) r.XTop))
         End Using
     End Sub
 
