@@ -11,47 +11,12 @@ Imports Xunit
 ' of three plates, 3 m), B4 (two plates, no web); load case "Dead" (My up to 200 kNm, Vz 100 kN at the ends, N -200 kN in C1) and "Shear"
 ' (My 150 kNm with Vz 360 kN at x = 1.5 m). The user (a timer ticking in the modal loops) drives the forms.
 Public Class TSVTests
-    Implements IDisposable
-
-    ReadOnly host As New MainForm(Program.Start())
-    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
-    ReadOnly shown As New List(Of String)
-    WithEvents user As New Timer With {.Interval = 50}
-    Dim ticks As Integer
+    Inherits PluginSteps
 
     Public Sub New()
+        MyBase.New(" Teilschnittgrössenverfahren")
         host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tsv.json"))
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        user.Stop()
-        host.Dispose()
-    End Sub
-
-    Function Click() As Integer
-        user.Start()
-        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = " Teilschnittgrössenverfahren"))
-        user.Stop()
-        Assert.Empty(steps)
-        Return r
-    End Function
-
-    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
-        ticks += 1
-        If ticks > 1200 Then Environment.FailFast("004 test: the user's steps hung at step " & steps.Count)
-        If steps.Count = 0 Then Exit Sub
-        Dim f As Form = steps.Peek().Item1.Invoke()
-        If f Is Nothing Then Exit Sub
-        steps.Dequeue().Item2.Invoke(f)
-    End Sub
-
-    Shared Function Open(which As Func(Of Form, Boolean)) As Form
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso which(f))
-    End Function
-
-    Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
 
     Shared Function Tool(f As Form, name As String) As ToolStripItem
         Return C(Of ToolStrip)(f, "tsTSV").Items(name)

@@ -10,48 +10,17 @@ Imports Xunit
 ' wall A (4 m x 2.5 m, 2000 kg, bottom line 1), wall B (3 m x 3 m, 1800 kg, bottom lines 5 and 6), slab (meshless),
 ' g = 9.81; loads: self-weight of B, a nodal force, self-weight of A (last). The user (a timer) drives the dialogs.
 Public Class MasonryTests
-    Implements IDisposable
-
-    ReadOnly host As New MainForm(Program.Start())
-    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
-    ReadOnly shown As New List(Of String)
-    WithEvents user As New Timer With {.Interval = 50}
-    Dim ticks As Integer
+    Inherits PluginSteps
 
     Public Sub New()
+        MyBase.New("    Nicht tragende Mauerwerkswände")
         host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "walls.json"))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        user.Stop()
-        host.Dispose()
-    End Sub
-
-    Function Click() As Integer
-        user.Start()
-        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "    Nicht tragende Mauerwerkswände"))
-        user.Stop()
-        Assert.Empty(steps)
-        Return r
-    End Function
-
-    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
-        ticks += 1
-        If ticks > 1200 Then Environment.FailFast("011 test: the user's steps hung at step " & steps.Count)
-        If steps.Count = 0 Then Exit Sub
-        Dim f As Form = steps.Peek().Item1.Invoke()
-        If f Is Nothing Then Exit Sub
-        steps.Dequeue().Item2.Invoke(f)
     End Sub
 
     Sub Enqueue(which As Func(Of Form, Boolean), act As Action(Of Form))
         steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(
-            Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso which(f)), act))
+            Function() Open(which), act))
     End Sub
-
-    Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
 
     Sub OnWalls(act As Action(Of Form))
         Enqueue(Function(f) f.Name = "NonLoadBearingWallForm", act)

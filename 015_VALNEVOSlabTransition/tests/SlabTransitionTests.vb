@@ -11,63 +11,16 @@ Imports Xunit
 ' (slabs as their "About" says). The user (a timer ticking in the modal loops) drives the form, the message boxes and the
 ' selection dialog. Numbers are written in the invariant culture, so the section is named "250x1,250".
 Public Class SlabTransitionTests
-    Implements IDisposable
-
-    ReadOnly host As New MainForm(Program.Start())
-    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
-    ReadOnly shown As New List(Of String)
-    WithEvents user As New Timer With {.Interval = 50}
-    Dim ticks As Integer, posted As Boolean, failure As Exception
+    Inherits PluginSteps
 
     Public Sub New()
+        MyBase.New("    Deckenabsatz")
         CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
         host.Open(Model("step.json"))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        user.Stop()
-        host.Dispose()
-    End Sub
-
     Shared Function Model(name As String) As String
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
-    End Function
-
-    Function Click() As Integer
-        user.Start()
-        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "    Deckenabsatz"))
-        user.Stop()
-        If failure IsNot Nothing Then Throw failure
-        Assert.Empty(steps)
-        Return r
-    End Function
-
-    ' The user's next step acts once its window is up and usable. The action is posted, so that this tick returns and
-    ' the timer goes on ticking in a modal loop the action opens (Mono's timer does not tick inside its own handler).
-    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
-        ticks += 1
-        If ticks > 1200 Then Environment.FailFast("015 test: the user's steps hung at step " & steps.Count)
-        If posted OrElse steps.Count = 0 Then Exit Sub
-        Dim f As Form = steps.Peek().Item1.Invoke()
-        If f Is Nothing Then Exit Sub
-        Dim act As Action(Of Form) = steps.Dequeue().Item2
-        posted = True
-        f.BeginInvoke(Sub()
-                          posted = False
-                          Try
-                              act(f)
-                          Catch ex As Exception
-                              failure = ex
-                          End Try
-                      End Sub)
-    End Sub
-
-    Shared Function Open(which As Func(Of Form, Boolean)) As Form
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Enabled AndAlso which(f))
-    End Function
-
-    Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
     Sub OnForm(act As Action(Of Form))

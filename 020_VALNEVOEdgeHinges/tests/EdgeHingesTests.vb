@@ -11,52 +11,15 @@ Imports Xunit
 ' two lines 5 and 6, top 8), with edge connections (line/domain) 2/1, 3/2, 5/3 and 8/3.
 ' The user (a timer ticking in the modal loops) drives the form, the message boxes and the selection dialog.
 Public Class EdgeHingesTests
-    Implements IDisposable
-
-    ReadOnly host As New MainForm(Program.Start())
-    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
-    ReadOnly shown As New List(Of String)
-    WithEvents user As New Timer With {.Interval = 50}
-    Dim ticks As Integer
+    Inherits PluginSteps
 
     Public Sub New()
+        MyBase.New("    Kantengelenke")
         host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "walls.json"))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        user.Stop()
-        host.Dispose()
-    End Sub
-
-    Function Click() As Integer
-        user.Start()
-        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "    Kantengelenke"))
-        user.Stop()
-        Assert.Empty(steps)
-        Return r
-    End Function
-
-    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
-        ticks += 1
-        If ticks > 1200 Then Environment.FailFast("020 test: the user's steps hung at step " & steps.Count & " after " & String.Join(" / ", shown))
-        If steps.Count = 0 Then Exit Sub
-        Dim f As Form = steps.Peek().Item1.Invoke()
-        If f Is Nothing Then Exit Sub
-        steps.Dequeue().Item2.Invoke(f)
-    End Sub
-
-    Shared Function Open(which As Func(Of Form, Boolean)) As Form
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso which(f))
-    End Function
-
-    Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
-    ' The user's actions on the form run from its message loop, not inside the timer's tick: Mono's timer does not tick
-    ' again while its own tick handler waits in a message box's loop.
     Sub OnEdge(act As Action(Of Form))
-        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "Edge"), Sub(f) f.BeginInvoke(act, f)))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "Edge"), act))
     End Sub
 
     ' A message box (Mono's MessageBoxForm): its text is kept, the answer closes it.

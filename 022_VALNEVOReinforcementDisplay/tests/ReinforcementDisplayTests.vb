@@ -9,49 +9,18 @@ Imports Xunit
 ' window; tests/slab-two-windows.json: two stacked windows of unequal height, the lower one active).
 ' The user (a timer ticking in the dialog's modal loop) clicks the dialog's buttons.
 Public Class ReinforcementDisplayTests
-    Implements IDisposable
+    Inherits PluginSteps
 
-    ReadOnly host As New MainForm(Program.Start())
-    ReadOnly steps As New Queue(Of Tuple(Of Func(Of Form), Action(Of Form)))
-    WithEvents user As New Timer With {.Interval = 50}
-    Dim ticks As Integer
+    Public Sub New()
+        MyBase.New("    Bewehrungsdarstellung")
+    End Sub
 
-    Sub Open(model As String)
+    Overloads Sub Open(model As String)
         host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, model))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        user.Stop()
-        host.Dispose()
-    End Sub
-
-    Function Click() As Integer
-        user.Start()
-        Dim r As Integer = host.Run(host.PluginsMenu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "    Bewehrungsdarstellung"))
-        user.Stop()
-        Assert.Empty(steps)
-        Return r
-    End Function
-
-    Private Sub user_Tick(sender As Object, e As EventArgs) Handles user.Tick
-        ticks += 1
-        If ticks > 1200 Then Environment.FailFast("022 test: the user's steps hung at step " & steps.Count)
-        If steps.Count = 0 Then Exit Sub
-        Dim f As Form = steps.Peek().Item1.Invoke()
-        If f Is Nothing Then Exit Sub
-        steps.Dequeue().Item2.Invoke(f)
-    End Sub
-
-    Shared Function Shown(which As Func(Of Form, Boolean)) As Form
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso which(f))
-    End Function
-
-    Shared Function C(Of T As Control)(f As Form, name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     Sub OnDialog(act As Action(Of Form))
-        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Shown(Function(f) f.Name = "MainMsgBox"), act))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "MainMsgBox"), act))
     End Sub
 
     ' The user clicks these buttons one after the other, then closes the dialog.
@@ -166,10 +135,10 @@ Public Class ReinforcementDisplayTests
                      texts.Add(f.Text & "|" & C(Of RadioButton)(f, "rbTop").Text)
                      C(Of Button)(f, "btnInfo").PerformClick()
                  End Sub)
-        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Shown(Function(f) f.Name = "AppInfoForm"),
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "AppInfoForm"),
             Sub(f)
                 info = C(Of Label)(f, "lblAppName").Text
-                Shown(Function(b) b.Name = "frmBackground").Close()
+                Open(Function(b) b.Name = "frmBackground").Close()
             End Sub))
         OnDialog(Sub(f) f.Close())
 
