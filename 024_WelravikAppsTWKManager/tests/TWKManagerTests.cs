@@ -68,23 +68,29 @@ namespace WelravikAppsTWKManager.Tests
         /// <summary>Runs the program; when a window named <paramref name="click"/> shows, notes the names and clicks it.</summary>
         int Run(string args, string click = null)
         {
-            var psi = new ProcessStartInfo("mono", "\"" + Exe + "\" " + args) { UseShellExecute = false };
-            psi.EnvironmentVariables["DISPLAY"] = machine.Display;
-            using (var p = Process.Start(psi))
+            for (int attempt = 1; ; attempt++)
             {
-                var time = Stopwatch.StartNew();
-                while (click != null && !p.HasExited && time.Elapsed.TotalSeconds < 30)
+                var psi = new ProcessStartInfo("mono", "\"" + Exe + "\" " + args) { UseShellExecute = false, RedirectStandardError = true };
+                psi.EnvironmentVariables["DISPLAY"] = machine.Display;
+                using (var p = Process.Start(psi))
                 {
-                    Thread.Sleep(500);
-                    var windows = Windows();
-                    if (!windows.ContainsKey(click)) continue;
-                    shown.AddRange(windows.Keys);
-                    X("xdotool", "mousemove --window " + windows[click] + " 5 5 click 1");
-                    break;
+                    var errors = p.StandardError.ReadToEndAsync();
+                    var time = Stopwatch.StartNew();
+                    while (click != null && !p.HasExited && time.Elapsed.TotalSeconds < 30)
+                    {
+                        Thread.Sleep(500);
+                        var windows = Windows();
+                        if (!windows.ContainsKey(click)) continue;
+                        shown.AddRange(windows.Keys);
+                        X("xdotool", "mousemove --window " + windows[click] + " 5 5 click 1");
+                        break;
+                    }
+                    if (!p.WaitForExit(30000)) p.Kill();
+                    // Under a heavy load the display now and then refuses the program's connection: it is started again.
+                    if (attempt < 3 && p.HasExited && errors.Result.Contains("Could not open display")) continue;
+                    Assert.True(p.HasExited && (click == null || shown.Contains(click)), "no " + click + " or no end");
+                    return p.ExitCode;
                 }
-                if (!p.WaitForExit(30000)) p.Kill();
-                Assert.True(p.HasExited && (click == null || shown.Contains(click)), "no " + click + " or no end");
-                return p.ExitCode;
             }
         }
 
