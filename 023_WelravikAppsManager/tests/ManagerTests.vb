@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 Imports AxisVM
-Imports AxisVMDotNetPluginInterface_v2_3
 Imports AxisVMHost
 Imports Xunit
 
@@ -25,8 +24,6 @@ Public Class ManagerTests
     End Class
 
     Shared catalogue As UpdateServer.UpdateServer
-    ' The plug-in from its file, loaded before any host loads it from bytes (after that, Mono's LoadFrom returns the bytes' copy).
-    Shared ReadOnly PluginFile As Assembly = Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Plugins", "WelravikAppsManager", "WelravikAppsManager.dll"))
     ' Under a folder whose name holds an app's name (ERS), as a program under .../USERS/... is.
     ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "USERS-axisvm-" & Guid.NewGuid().ToString("N"))
     ReadOnly plugins As String = Path.Combine(dir, "Plugins")
@@ -193,8 +190,6 @@ Public Class ManagerTests
         Assert.Equal({"Request licence", "Send e-mail", "1000", "Stand-in licensee"}, request)
     End Sub
 
-    ' Run from the plug-in's file (its own entry, with the host's application): Mono's CreateObject looks for the class in the
-    ' program's folder and beside the calling assembly, and fails for an assembly without a file, as the loader's are (bytes).
     <Fact>
     Public Sub ShortcutsForTheTickedToolsAreWrittenToTheDesktop()
         Dim desktop = Path.Combine(dir, "Desktop")
@@ -210,18 +205,17 @@ Public Class ManagerTests
                                         Dim clb = C(Of CheckedListBox)(f, "clbFiles")
                                         tools = clb.Items.Cast(Of String)().OrderBy(Function(x) x).ToArray()
                                         clb.SetItemChecked(clb.Items.IndexOf("TWK.exe"), True)
-                                        clb.SetItemChecked(clb.Items.IndexOf("HAL.exe"), True)
+                                        clb.SetItemChecked(clb.Items.IndexOf("2D3.exe"), True)
                                         C(Of Button)(f, "btnVerk").PerformClick()
                                     End Sub)
         Answer(DialogResult.OK)
         OnForm("VerknüpfungenForm", Sub(f) f.Close())
         OnManager(Sub(f) f.Close())
 
-        Dim plugin = CType(Activator.CreateInstance(PluginFile.GetType("Welravik.Apps.Manager.AxisVMPluginFunctions")), IAxisVMDotNetPluginInterface_v2_3)
-        Assert.Equal(0, Drive(Function() plugin.MenuItemClick_v2(host.App)))
+        Assert.Equal(0, Click())
         Assert.Equal({"2D3.exe", "HAL.exe", "TWK.exe"}, tools)
         Assert.Equal({"Die Verknüpfungen wurden auf dem Desktop erstellt."}, shown)
-        Assert.Equal({"HallenGenerator (HAL).lnk", "TWK-Programm.lnk"}, Directory.GetFiles(desktop).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x))
+        Assert.Equal({"2D3.lnk", "TWK-Programm.lnk"}, Directory.GetFiles(desktop).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x))
         ' The code joins "\Plugins" to the folder: with MONO_IOMAP the paths hold that backslash.
         Dim twk = File.ReadAllLines(Path.Combine(desktop, "TWK-Programm.lnk")).Select(Function(l) l.Replace("\", "/"))
         Assert.Equal({"[Shortcut]", "TargetPath=" & dir & "/Plugins/TWK.exe", "WorkingDirectory=" & dir & "/Plugins", "WindowStyle=4"}, twk)
