@@ -234,13 +234,33 @@ namespace AxisVM {
         public IAxisVMSpringParamEvents_EventProvider(object pContainer) {
             m_wkConnectionPointContainer = new WeakReference((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)pContainer, false);
         }
+        ~IAxisVMSpringParamEvents_EventProvider() {
+            ReleaseSinks();
+        }
         /// <summary>
-        /// This only suppresses finalization. Advised sinks stay connected until they are removed
-        /// through the remove_ accessors.
+        /// Unadvises every listed sink, releases the connection point and suppresses finalization.
         /// </summary>
         public void Dispose() {
+            ReleaseSinks();
             GC.SuppressFinalize(this);
-        }  
+        }
+        private void ReleaseSinks() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ( m_ConnectionPoint != null ) {
+                    for ( int index = 0;index < m_aEventSinkHelpers.Count;index++ )
+                        m_ConnectionPoint.Unadvise(((IAxisVMSpringParamEvents_SinkHelper)m_aEventSinkHelpers[index]).m_dwCookie);
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
     /// <summary>
     /// The type is hidden from type library browsers, and with ClassInterfaceType.None COM sees
