@@ -12,7 +12,7 @@ namespace DRAVOLIO
 		/// Converts every numeric cell of the range in place into the units and decimal places
 		/// chosen on the form. The header text in row 3 of the same column decides whether a cell
 		/// is a length, an area, a volume or a weight. Cells whose header matches none of these are
-		/// still rewritten as text, using whatever result the previous matched cell left behind.
+		/// left as they are.
 		/// </summary>
 		public bool FormatCellValue(Microsoft.Office.Interop.Excel.Range target)
 		{
@@ -28,6 +28,7 @@ namespace DRAVOLIO
 			foreach (Microsoft.Office.Interop.Excel.Range aPcell in target.Cells)
 			{
 				intLoopCnt = 1;
+				strformatter = null;
 				strFormat = "#,##0" + System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator;
 				// On the details sheet, columns 2 and 3 are never touched. The sheet name is
 				// compared with the localized resource text, so it only matches when the sheet was
@@ -233,8 +234,11 @@ namespace DRAVOLIO
 
 						}
 	
-						(aPcell as dynamic).NumberFormat = "@";
-						(aPcell as dynamic).Value = strformatter;
+						if (strformatter != null)
+						{
+							(aPcell as dynamic).NumberFormat = "@";
+							(aPcell as dynamic).Value = strformatter;
+						}
 					}
 					else
 					{
