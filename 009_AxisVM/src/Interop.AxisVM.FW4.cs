@@ -481,9 +481,33 @@ namespace AxisVM {
         public IAxisVMSpringParamsEvents_EventProvider(object pContainer) {
             m_wkConnectionPointContainer = new WeakReference((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)pContainer, false);
         }
+        ~IAxisVMSpringParamsEvents_EventProvider() {
+            ReleaseSinks();
+        }
+        /// <summary>
+        /// Unadvises every listed sink, releases the connection point and suppresses finalization.
+        /// </summary>
         public void Dispose() {
+            ReleaseSinks();
             GC.SuppressFinalize(this);
-        }  
+        }
+        private void ReleaseSinks() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ( m_ConnectionPoint != null ) {
+                    for ( int index = 0;index < m_aEventSinkHelpers.Count;index++ )
+                        m_ConnectionPoint.Unadvise(((IAxisVMSpringParamsEvents_SinkHelper)m_aEventSinkHelpers[index]).m_dwCookie);
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
     [global::System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [global::System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
@@ -647,9 +671,33 @@ namespace AxisVM {
         public IAxisVMWindSubStructure_EventProvider(object pContainer) {
             m_wkConnectionPointContainer = new WeakReference((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)pContainer, false);
         }
+        ~IAxisVMWindSubStructure_EventProvider() {
+            ReleaseSinks();
+        }
+        /// <summary>
+        /// Unadvises every listed sink, releases the connection point and suppresses finalization.
+        /// </summary>
         public void Dispose() {
+            ReleaseSinks();
             GC.SuppressFinalize(this);
-        }  
+        }
+        private void ReleaseSinks() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ( m_ConnectionPoint != null ) {
+                    for ( int index = 0;index < m_aEventSinkHelpers.Count;index++ )
+                        m_ConnectionPoint.Unadvise(((IAxisVMWindSubStructure_SinkHelper)m_aEventSinkHelpers[index]).m_dwCookie);
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
     /// <summary>
     /// Sink for IAxisVMWindLoad. Only the four methods forward to handlers, and each returns 0 when
