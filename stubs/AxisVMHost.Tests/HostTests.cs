@@ -1,4 +1,4 @@
-// Tests of the AxisVM stand-in host: each job of issue 3 through the host's own window, loaders and stand-ins, with
+// Tests of the AxisVM stand-in host: each of its jobs through the host's own window, loaders and stand-ins, with
 // the plug-ins of TestPlugin/ (one per loader) that report through the domain's data.
 using System;
 using System.IO;

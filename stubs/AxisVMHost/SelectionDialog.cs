@@ -19,11 +19,11 @@ namespace AxisVMHost
         static IEnumerable<(string, IList<ItemData>)> Offered(ModelData d, string types)
         {
             var codes = (types ?? "").Select(c => (int)c).ToList();
-            if (codes.Contains(1)) yield return ("Node", d.Nodes.ConvertAll(x => (ItemData)x));
-            if (codes.Any(c => c >= 3 && c <= 6)) yield return ("Line", d.Lines.ConvertAll(x => (ItemData)x));
-            if (codes.Any(c => c >= 17 && c <= 20)) yield return ("Domain", d.Domains.ConvertAll(x => (ItemData)x));
-            if (codes.Contains(23)) yield return ("Nodal support", d.NodalSupports.ConvertAll(x => (ItemData)x));
-            if (codes.Contains(24)) yield return ("Line support", d.LineSupports.ConvertAll(x => (ItemData)x));
+            if (codes.Contains((int)AxisVM.ESelectionType.seltNode)) yield return ("Node", d.Nodes.ConvertAll(x => (ItemData)x));
+            if (codes.Any(c => c >= (int)AxisVM.ESelectionType.seltAllLines && c <= (int)AxisVM.ESelectionType.seltRib)) yield return ("Line", d.Lines.ConvertAll(x => (ItemData)x));
+            if (codes.Any(c => c >= (int)AxisVM.ESelectionType.seltAllDomains && c <= (int)AxisVM.ESelectionType.seltDomainShell)) yield return ("Domain", d.Domains.ConvertAll(x => (ItemData)x));
+            if (codes.Contains((int)AxisVM.ESelectionType.seltNodalSupport)) yield return ("Nodal support", d.NodalSupports.ConvertAll(x => (ItemData)x));
+            if (codes.Contains((int)AxisVM.ESelectionType.seltLineSupport)) yield return ("Line support", d.LineSupports.ConvertAll(x => (ItemData)x));
         }
 
         SelectionDialog(Model model, string message, bool deleteCurrent, string types)
