@@ -37,7 +37,7 @@ namespace AxisVM {
             // the container.
             System.Guid g = new System.Guid(new byte[] { 213, 34, 148, 176, 125, 209, 237, 74, 142, 122, 60, 86, 19, 185, 90, 13 });
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(m_wkConnectionPointContainer.Target)).FindConnectionPoint(ref g, out pCP);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         

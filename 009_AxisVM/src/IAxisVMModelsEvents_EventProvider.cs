@@ -27,7 +27,7 @@ namespace AxisVM
             // The cast fails right here if the argument is not an IConnectionPointContainer, not
             // later on the first add. The weak reference, created without resurrection tracking,
             // does not keep the container alive, so this provider never extends its lifetime.
-            this.m_wkConnectionPointContainer = new WeakReference((System.Object)(((IConnectionPointContainer)RCWConnectionPointContainer)), false);
+            this.m_wkConnectionPointContainer = new WeakReference((IConnectionPointContainer)RCWConnectionPointContainer, false);
         }
 
         /// <summary>
@@ -44,7 +44,7 @@ namespace AxisVM
             ((IConnectionPointContainer)(this.m_wkConnectionPointContainer.Target)).FindConnectionPoint(ref guid, out pCP);
             // Set only after FindConnectionPoint returns, so a failed lookup leaves
             // m_ConnectionPoint null and the next add tries Init again.
-            this.m_ConnectionPoint = ((IConnectionPoint)(pCP));
+            this.m_ConnectionPoint = pCP;
             // A fresh list is made on every Init, so nothing from an earlier, released connection
             // is carried over.
             this.m_aEventSinkHelpers = new ArrayList();
@@ -85,7 +85,7 @@ namespace AxisVM
                 // Only this event's delegate field is set on the helper. Removal finds the helper
                 // by testing this field, and the other fields stay null.
                 sinkHelper.m_AfterMessageDisplayDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -121,7 +121,7 @@ namespace AxisVM
                 sinkHelper.m_dwCookie = cookie;
                 // This field is what remove_BeforeMessageDisplay compares against.
                 sinkHelper.m_BeforeMessageDisplayDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -156,7 +156,7 @@ namespace AxisVM
                 // The helper carries only the Cleared delegate, so other remove methods never
                 // match it.
                 sinkHelper.m_ClearedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -189,7 +189,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_DirectObjectDrawTaskChangedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -222,7 +222,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_DisplayedErrorsDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -254,7 +254,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_ErrorDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -286,7 +286,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_DeletedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -318,7 +318,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_FileChangedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -351,7 +351,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_MainProgressDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -383,7 +383,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_ModelChangedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -415,7 +415,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_ModelClosedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -447,7 +447,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_ModelLoadedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -480,7 +480,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_ModelSavedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -512,7 +512,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_NewModelDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -545,7 +545,7 @@ namespace AxisVM
                 this.m_ConnectionPoint.Advise(sinkHelper, out cookie);
                 sinkHelper.m_dwCookie = cookie;
                 sinkHelper.m_SelectionProcessingChangedDelegate = obj;
-                ((ArrayList)(this.m_aEventSinkHelpers)).Add(sinkHelper);
+                this.m_aEventSinkHelpers.Add(sinkHelper);
             }
             finally
             {
@@ -577,7 +577,7 @@ namespace AxisVM
         /// </summary>
         public void remove_AfterMessageDisplay(IAxisVMModelsEvents_AfterMessageDisplayEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -588,28 +588,28 @@ namespace AxisVM
                 // connection, so the call does nothing.
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    // num1 is the count before removal, and it counts helpers for every event
+                    // helperCount is the count before removal, and it counts helpers for every event
                     // kind, not just this one.
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             // The null test skips helpers registered for other events.
                             // Delegate.Equals matches the same target and method, so an equivalent
                             // new delegate built from the same method also matches.
                             if ((sinkHelper.m_AfterMessageDisplayDelegate != null) && ((sinkHelper.m_AfterMessageDisplayDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 // The helper leaves the list before Unadvise, so the list no
                                 // longer holds it even if Unadvise throws.
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                // num1 was the count before RemoveAt, so num1 <= 1 means the list
+                                // helperCount was the count before RemoveAt, so helperCount <= 1 means the list
                                 // is now empty. Example: with 3 helpers, removing one leaves 2 and
                                 // the connection stays. With 1 helper, it is released.
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     // Drops this wrapper's reference to the COM connection point.
                                     // The field is cleared next so nothing touches the released
@@ -620,13 +620,13 @@ namespace AxisVM
                                     // sees null and calls Init, which builds a new list.
                                     this.m_aEventSinkHelpers = null;
                                 }
-                                // RemoveAt shifted the later items and num1 is now stale, so the
+                                // RemoveAt shifted the later items and helperCount is now stale, so the
                                 // loop must stop here. Only the first match is removed.
                                 break;
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -646,7 +646,7 @@ namespace AxisVM
         /// </summary>
         public void remove_BeforeMessageDisplay(IAxisVMModelsEvents_BeforeMessageDisplayEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -657,20 +657,20 @@ namespace AxisVM
                 {
                     // This count covers all event kinds. The connection survives while any other
                     // handler is still registered.
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_BeforeMessageDisplayDelegate != null) && ((sinkHelper.m_BeforeMessageDisplayDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
                                 // Compares against the pre-removal count, so the release happens
                                 // only when this was the last helper in the list.
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -682,7 +682,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -701,7 +701,7 @@ namespace AxisVM
         /// </summary>
         public void remove_Cleared(IAxisVMModelsEvents_ClearedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -710,18 +710,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ClearedDelegate != null) && ((sinkHelper.m_ClearedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -731,7 +731,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -751,7 +751,7 @@ namespace AxisVM
         /// </summary>
         public void remove_DirectObjectDrawTaskChanged(IAxisVMModelsEvents_DirectObjectDrawTaskChangedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -760,18 +760,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_DirectObjectDrawTaskChangedDelegate != null) && ((sinkHelper.m_DirectObjectDrawTaskChangedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -781,7 +781,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -801,7 +801,7 @@ namespace AxisVM
         /// </summary>
         public void remove_DisplayedErrors(IAxisVMModelsEvents_DisplayedErrorsEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -810,18 +810,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_DisplayedErrorsDelegate != null) && ((sinkHelper.m_DisplayedErrorsDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -831,7 +831,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -850,7 +850,7 @@ namespace AxisVM
         /// </summary>
         public void remove_Error(IAxisVMModelsEvents_ErrorEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -859,20 +859,20 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ErrorDelegate != null) && ((sinkHelper.m_ErrorDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
                                 // Releasing here when other event kinds still have helpers would
                                 // cut them off, so only an emptied list triggers it.
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -882,7 +882,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -901,7 +901,7 @@ namespace AxisVM
         /// </summary>
         public void remove_Deleted(IAxisVMModelsEvents_DeletedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -910,18 +910,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_DeletedDelegate != null) && ((sinkHelper.m_DeletedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -931,7 +931,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -951,7 +951,7 @@ namespace AxisVM
         /// </summary>
         public void remove_FileChanged(IAxisVMModelsEvents_FileChangedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -960,18 +960,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_FileChangedDelegate != null) && ((sinkHelper.m_FileChangedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -981,7 +981,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1000,7 +1000,7 @@ namespace AxisVM
         /// </summary>
         public void remove_MainProgress(IAxisVMModelsEvents_MainProgressEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1009,18 +1009,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_MainProgressDelegate != null) && ((sinkHelper.m_MainProgressDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1030,7 +1030,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1050,7 +1050,7 @@ namespace AxisVM
         /// </summary>
         public void remove_ModelChanged(IAxisVMModelsEvents_ModelChangedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1059,18 +1059,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ModelChangedDelegate != null) && ((sinkHelper.m_ModelChangedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1080,7 +1080,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1099,7 +1099,7 @@ namespace AxisVM
         /// </summary>
         public void remove_ModelClosed(IAxisVMModelsEvents_ModelClosedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1108,18 +1108,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ModelClosedDelegate != null) && ((sinkHelper.m_ModelClosedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1129,7 +1129,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1148,7 +1148,7 @@ namespace AxisVM
         /// </summary>
         public void remove_ModelLoaded(IAxisVMModelsEvents_ModelLoadedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1157,18 +1157,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ModelLoadedDelegate != null) && ((sinkHelper.m_ModelLoadedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1178,7 +1178,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1197,7 +1197,7 @@ namespace AxisVM
         /// </summary>
         public void remove_ModelSaved(IAxisVMModelsEvents_ModelSavedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1206,18 +1206,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_ModelSavedDelegate != null) && ((sinkHelper.m_ModelSavedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1227,7 +1227,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1247,7 +1247,7 @@ namespace AxisVM
         /// </summary>
         public void remove_NewModel(IAxisVMModelsEvents_NewModelEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1256,18 +1256,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_NewModelDelegate != null) && ((sinkHelper.m_NewModelDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1277,7 +1277,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }
@@ -1297,7 +1297,7 @@ namespace AxisVM
         /// </summary>
         public void remove_SelectionProcessingChanged(IAxisVMModelsEvents_SelectionProcessingChangedEventHandler obj)
         {
-            int num1 = 0;
+            int helperCount = 0;
             int index = 0;
             IAxisVMModelsEvents_SinkHelper sinkHelper = null;
             bool lockTaken = false;
@@ -1306,18 +1306,18 @@ namespace AxisVM
                 System.Threading.Monitor.Enter(this, ref lockTaken);
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num1 = ((ArrayList)(this.m_aEventSinkHelpers)).Count;
+                    helperCount = this.m_aEventSinkHelpers.Count;
                     index = 0;
-                    if (0 < num1)
+                    if (0 < helperCount)
                     {
                         do
                         {
-                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(((ArrayList)(this.m_aEventSinkHelpers))[index]);
+                            sinkHelper = (IAxisVMModelsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]);
                             if ((sinkHelper.m_SelectionProcessingChangedDelegate != null) && ((sinkHelper.m_SelectionProcessingChangedDelegate.Equals(obj) != false) != false))
                             {
-                                ((ArrayList)(this.m_aEventSinkHelpers)).RemoveAt(index);
+                                this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                                if (num1 <= 1)
+                                if (helperCount <= 1)
                                 {
                                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                     this.m_ConnectionPoint = null;
@@ -1327,7 +1327,7 @@ namespace AxisVM
                             }
                             index = (index + 1);
                         }
-                        while (index < num1);
+                        while (index < helperCount);
                     }
                 }
             }

@@ -15,7 +15,7 @@ namespace AxisVM {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPoint = null;
             System.Guid iid = new System.Guid(new byte[] { 0x69, 0xd6, 0xc7, 0xe6, 0xde, 0xd1, 0xdf, 0x45, 0xa9, 0x25, 0x7a, 0x49, 0xf4, 0xe, 0xe1, 0xe8 });
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)m_wkConnectionPointContainer.Target).FindConnectionPoint(ref iid, out connectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public void add_Error(IAxisVMRCBeamDesignMembersEvents_ErrorEventHandler handler) {

@@ -15,7 +15,7 @@ namespace AxisVM {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPoint = null;
             System.Guid iid = new System.Guid(new byte[] { 0x2e, 0x4, 0x8d, 0xc, 0x36, 0x42, 0xf8, 0x4d, 0x8a, 0x73, 0xaf, 0x4d, 0x5b, 0xba, 0x72, 0xf });
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)m_wkConnectionPointContainer.Target).FindConnectionPoint(ref iid, out connectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public void add_Error(IAxisVMRCBeamDesignResultsEvents_ErrorEventHandler handler) {

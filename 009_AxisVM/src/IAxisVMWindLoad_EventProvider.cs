@@ -24,7 +24,7 @@ namespace AxisVM {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint connectionPoint = null;
             System.Guid iid = new System.Guid(new byte[] { 0x2d, 0xdd, 0x9a, 0x61, 0x2b, 0x69, 0x30, 0x41, 0x99, 0xf0, 0xd2, 0x85, 0xe2, 0x74, 0x7b, 0xd1 });
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)m_wkConnectionPointContainer.Target).FindConnectionPoint(ref iid, out connectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public void add_Add(IAxisVMWindLoad_AddEventHandler handler) {
