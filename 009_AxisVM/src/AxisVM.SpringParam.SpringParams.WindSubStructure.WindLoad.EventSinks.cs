@@ -26,7 +26,7 @@ namespace AxisVM {
             // FindConnectionPoint throws COMException. In both cases the fields stay null.
             System.Guid g1 = new System.Guid(new byte[] {172, 228, 176, 18, 249, 123, 180, 66, 131, 144, 48, 13, 203, 213, 66, 225});
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)this.m_wkConnectionPointContainer.Target).FindConnectionPoint(ref g1, out tmp);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)tmp;
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         /// <summary>
@@ -313,7 +313,7 @@ namespace AxisVM {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = null;
             System.Guid g1 = new System.Guid(new byte[] {12, 84, 132, 188, 20, 86, 109, 70, 180, 245, 90, 24, 169, 111, 50, 190});
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)this.m_wkConnectionPointContainer.Target).FindConnectionPoint(ref g1, out tmp);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)tmp;
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public void add_Cleared(IAxisVMSpringParamsEvents_ClearedEventHandler value) {
@@ -560,7 +560,7 @@ namespace AxisVM {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = null;
             System.Guid g1 = new System.Guid(new byte[] {223, 181, 53, 81, 212, 193, 156, 67, 166, 161, 188, 195, 208, 151, 42, 235});
             ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)this.m_wkConnectionPointContainer.Target).FindConnectionPoint(ref g1, out tmp);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)tmp;
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public void add_SetPanels(IAxisVMWindSubStructure_SetPanelsEventHandler value) {

@@ -49,7 +49,7 @@ namespace AxisVM
 			// has to match a source interface of the COM object or the lookup fails.
 			System.Guid tmpGuid = new System.Guid(new byte[] { 31, 215, 73, 148, 24, 149, 167, 70, 179, 153, 232, 189, 173, 66, 14, 108 });
 			((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(m_wkConnectionPointContainer.Target)).FindConnectionPoint(ref tmpGuid, out tmp);
-			m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmp);
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		public event IAxisVMCrossSectionTablesEvents_ErrorEventHandler Error
@@ -135,11 +135,11 @@ namespace AxisVM
 				}
 			}
 		}
-		public IAxisVMCrossSectionTablesEvents_EventProvider(object connectionPointContainer_Renamed)
+		public IAxisVMCrossSectionTablesEvents_EventProvider(object connectionPointContainer)
 		{
 			// The cast throws here if the object is not a connection point container. Passing
 			// false makes this a short weak reference.
-			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer_Renamed)), false);
+			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer)), false);
 		}
 		public void Dispose()
 		{
@@ -182,7 +182,7 @@ namespace AxisVM
 			System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = default;
 			System.Guid tmpGuid = new System.Guid(new byte[] { 220, 145, 159, 14, 123, 195, 7, 76, 159, 193, 78, 208, 66, 106, 247, 43 });
 			((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(m_wkConnectionPointContainer.Target)).FindConnectionPoint(ref tmpGuid, out tmp);
-			m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmp);
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		/// <summary>
@@ -253,9 +253,9 @@ namespace AxisVM
 				}
 			}
 		}
-		public IAxisVMCrossSectionTableEvents_EventProvider(object connectionPointContainer_Renamed)
+		public IAxisVMCrossSectionTableEvents_EventProvider(object connectionPointContainer)
 		{
-			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer_Renamed)), false);
+			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer)), false);
 		}
 		public void Dispose()
 		{
@@ -297,7 +297,7 @@ namespace AxisVM
 			System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = default;
 			System.Guid tmpGuid = new System.Guid(new byte[] { 64, 109, 181, 242, 245, 203, 122, 64, 154, 11, 0, 20, 135, 124, 90, 238 });
 			((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(m_wkConnectionPointContainer.Target)).FindConnectionPoint(ref tmpGuid, out tmp);
-			m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmp);
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		/// <summary>
@@ -368,9 +368,9 @@ namespace AxisVM
 				}
 			}
 		}
-		public IAxisVMCrossSectionEditorEvents_EventProvider(object connectionPointContainer_Renamed)
+		public IAxisVMCrossSectionEditorEvents_EventProvider(object connectionPointContainer)
 		{
-			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer_Renamed)), false);
+			m_wkConnectionPointContainer = new System.WeakReference(((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(connectionPointContainer)), false);
 		}
 		public void Dispose()
 		{

@@ -26,7 +26,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0xEBAA5E4A,0xA80E,0x478B,0xBE,0x24,0x3D,0x3F,0xCB,0x5C,0xCC,0xB5);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
@@ -158,7 +158,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0x0B6BFC9D,0xB069,0x42E4,0x96,0x01,0xC7,0x69,0x4A,0x74,0xD2,0x24);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
@@ -256,7 +256,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0xDF22B26B,0xD088,0x4EFE,0x9B,0x46,0x08,0x30,0xA9,0x4B,0x22,0xC3);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
@@ -354,7 +354,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0x92224A42,0x518C,0x495E,0xBA,0x4B,0x4,0x2D,0x5E,0xEE,0x2D,0xF1);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
@@ -452,7 +452,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0x1641DA34,0x2D0E,0x4CD6,0x9E,0x6C,0x59,0x32,0x1B,0x19,0x2C,0xD2);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
@@ -581,7 +581,7 @@ namespace AxisVM
           Guid tmpGuid = new System.Guid(0xB417916C,0x6EF4,0x44FC,0xA4,0x5B,0x49,0x3A,0x01,0xC2,0x4E,0x7E);
           IConnectionPointContainer cpc = (IConnectionPointContainer)m_wkConnectionPointContainer.Target;
             cpc.FindConnectionPoint(ref tmpGuid, out connectionPoint);
-            m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new ArrayList();
           }
 
