@@ -12,9 +12,9 @@ Partial Public Class frmBemessung
         On Error GoTo L0
 
         If Not ClassAxisVMVariables.bolWithoutModel Then
-            ClassAxisVMVariables.AxisApp.MainFormWindowState = 0
-            ClassAxisVMVariables.AxisWindows.set_Display(1, CType(0, EDisplay))
-            ClassAxisVMVariables.AxisDomains.SelectAllWalls(0)
+            ClassAxisVMVariables.AxisApp.MainFormWindowState = EWindowState.wsMaximized
+            ClassAxisVMVariables.AxisWindows.set_Display(1, EDisplay.dWireframe)
+            ClassAxisVMVariables.AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
             Dim DomainIDs As New ArrayList
             Dim item As DomainInfos
             ' Tag holds a 1-based wall number, while WallDomainArrays is zero-based.
@@ -31,13 +31,13 @@ Partial Public Class frmBemessung
             ' Refresh, view and fit must come before the capture so the bitmap shows this wall's
             ' selection.
             ClassAxisVMVariables.AxisModel.Refresh()
-            ClassAxisVMVariables.AxisWindows.set_View(1, CType(3, EView))
+            ClassAxisVMVariables.AxisWindows.set_View(1, EView.vPerspective)
             ClassAxisVMVariables.AxisModel.FitInView()
 
             ' GetTempFileName already creates an empty file, so the Exists check below passes even
             ' if saving fails.
             Dim BitMapFileName As String = System.IO.Path.GetTempFileName()
-            ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, CType(0, EWindowColourMode), BitMapFileName)
+            ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, EWindowColourMode.wcmColour, BitMapFileName)
             If System.IO.File.Exists(BitMapFileName) Then
                 ' GDI+ keeps the source file locked while a Bitmap loaded from it exists, so a
                 ' copy is kept and the original is disposed.
@@ -57,7 +57,7 @@ L0:
 
     Private Sub WallParam_GotFocus(sender As Object, e As System.EventArgs) Handles Me.GotFocus
         On Error GoTo L0
-        ClassAxisVMVariables.AxisDomains.SelectAllWalls(0)
+        ClassAxisVMVariables.AxisDomains.SelectAllWalls(ELongBoolean.lbFalse)
         Dim item As DomainInfos
         For Each item In ClassAxisVMVariables.WallDomainArrays(Me.Tag - 1)
             ClassAxisVMVariables.AxisDomains.set_Selected(item.DomainID, ELongBoolean.lbTrue)

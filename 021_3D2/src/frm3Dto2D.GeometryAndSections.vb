@@ -106,8 +106,7 @@ Err_Handler:
         Dim x = Node2Coord.x - Node1Coord.x
         Dim y = Node2Coord.y - Node1Coord.y
         Dim z = Node2Coord.z - Node1Coord.z
-        Dim Lenght As Double = Sqrt(x * x + y * y + z * z)
-        Return Lenght
+        Return Sqrt(x * x + y * y + z * z)
     End Function
     ''' <summary>
     ''' Example: (0,0,0) to (3,4,0) gives (0.6, 0.8, 0). Coincident points give NaN in every
@@ -410,10 +409,9 @@ Err_Handler:
 
         Dim directions As New List(Of EDirection)
         For i = 0 To NodesIDs.Count - 1
-            Dim NodeId As Integer = (i)
             Dim aNode As myNode = Nothing
 
-            If ListofNodes.TryGetValue(AxNodes.get_UID(NodesIDs(NodeId)), aNode) = False Or IsNothing(aNode) Then
+            If ListofNodes.TryGetValue(AxNodes.get_UID(NodesIDs(i)), aNode) = False Or IsNothing(aNode) Then
                 'NodeIds (3D)
                 Throw New System.Exception("Node not found !")
             End If

@@ -24,39 +24,39 @@ Partial Public Class frm3Dto2D
     ''' line list is scanned.
     ''' </summary>
     Private Function MemberUIDofLineUID(ByVal aLineUID As Integer) As Integer
-        Dim SelectedMemberList As Integer
+        Dim SelectedMemberUID As Integer
         Dim MemberUIDs As IEnumerable(Of KeyValuePair(Of Integer, List(Of Integer)))
         MemberUIDs = LineUIDsOfMembers.Where(Function(LineUIDs) (LineUIDs.Value.IndexOf(aLineUID) >= 0))
 
         Select Case MemberUIDs.Count
             Case 0
-                SelectedMemberList = 0
+                SelectedMemberUID = 0
             Case 1
                 For Each Member In MemberUIDs
-                    SelectedMemberList = Member.Key
+                    SelectedMemberUID = Member.Key
                 Next
             Case Is > 1
                 Throw New Exception("Several AxisVM members found !")
         End Select
-        Return SelectedMemberList
+        Return SelectedMemberUID
     End Function
     ''' <summary>
     ''' Returns 0 when no domain owns the surface and throws when more than one does.
     ''' </summary>
     Private Function DomainUIDofSurfaceUID(ByVal aSurfaceUID As Integer) As Integer
-        Dim SelectedDomainList As Integer
+        Dim SelectedDomainUID As Integer
         Dim DomainUIDs As IEnumerable(Of KeyValuePair(Of Integer, List(Of Integer)))
         DomainUIDs = SurfaceUIDsOfDomains.Where(Function(SurfaceUIDs) (SurfaceUIDs.Value.IndexOf(aSurfaceUID) >= 0))
 
         Select Case DomainUIDs.Count
             Case 1
                 For Each Domain In DomainUIDs
-                    SelectedDomainList = Domain.Key
+                    SelectedDomainUID = Domain.Key
                 Next
             Case Is > 1
                 Throw New Exception("Several AxisVM domains found !")
         End Select
-        Return SelectedDomainList
+        Return SelectedDomainUID
     End Function
 
     ''' <summary>
@@ -115,11 +115,11 @@ Partial Public Class frm3Dto2D
         Dim NoOfNodes As Integer = AxNodes.Count
         ' Runs over node indexes 1..Count; the UID is read from each index and turned back into an
         ' index for the connection queries.
-        For NodeUID = 1 To NoOfNodes
+        For NodeIndex = 1 To NoOfNodes
             node = New myNode()
-            node.NodeUID = AxNodes.get_UID(NodeUID)
+            node.NodeUID = AxNodes.get_UID(NodeIndex)
 
-            AxNodes.GetNodeCoord(NodeUID, Coord)
+            AxNodes.GetNodeCoord(NodeIndex, Coord)
             node.NodeX = Coord.x
             node.NodeY = Coord.y
             node.NodeZ = Coord.z
@@ -161,7 +161,7 @@ Partial Public Class frm3Dto2D
                     AxLine = Nothing
                 Next
                 ' Example: node 25 of 200 gives 12.5, which CInt rounds to even, so 12.
-                Dim ProgBarPerc As Integer = CInt(NodeUID / AxNodes.Count * 100)
+                Dim ProgBarPerc As Integer = CInt(NodeIndex / AxNodes.Count * 100)
                 If IsNothing(e) Then
                     UpdateProgessBar(ProgBarPerc)
                     ProgressBar1.PerformStep()
@@ -189,8 +189,7 @@ Partial Public Class frm3Dto2D
 
     End Sub
     Private Sub bwReadInfo_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles bwReadInfo.ProgressChanged
-        Dim ProgressBarPercentage As Integer = e.ProgressPercentage
-        UpdateProgessBar(ProgressBarPercentage)
+        UpdateProgessBar(e.ProgressPercentage)
     End Sub
 
     ''' <summary>
@@ -315,7 +314,7 @@ Partial Public Class frm3Dto2D
             Jsons = openFileDialog.FileNames
             ' Only a selection of exactly two files is compared; any other count does nothing.
             If Jsons.Count = 2 Then
-                Dim kk = Path.GetFileName(Jsons(0)) + " & " + Path.GetFileName(Jsons(1))
+                Dim ComparedFiles = Path.GetFileName(Jsons(0)) + " & " + Path.GetFileName(Jsons(1))
 
                 Dim jsonString1 As String = File.ReadAllText(Jsons(0))
                 Dim jsonString2 As String = File.ReadAllText(Jsons(1))
@@ -332,9 +331,9 @@ Partial Public Class frm3Dto2D
 
                 'Print the comparison result
                 If areEqual Then
-                    MsgBox(String.Format("{0} are equal !", kk))
+                    MsgBox(String.Format("{0} are equal !", ComparedFiles))
                 Else
-                    MsgBox(String.Format("{0} are NOT equal !", kk))
+                    MsgBox(String.Format("{0} are NOT equal !", ComparedFiles))
                 End If
             End If
         End If

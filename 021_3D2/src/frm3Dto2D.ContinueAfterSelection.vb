@@ -189,16 +189,16 @@ Partial Public Class frm3Dto2D
             ' label, then " 5 7". FormatNumber follows the current culture.
             SavedModelName = tbDirectory.Text & " " & OriginalModelName & " - Z = " & FormatNumber(thisDomainGroup.Level, 2) & (My.Resources.ResourceManager.GetString("str_Domains" & ResourceEnding)) & constructedString
 
-            Dim BolDidntSave As Boolean = False
+            Dim BolSaved As Boolean = False
 
 17:
             If cbAutomaticNames.Checked Then
 
                 ' The code treats a True result as a successful save. On False, the dialog loop
                 ' below takes over.
-                BolDidntSave = AxModel.SaveToFile(SavedModelName & ".axs", ELongBoolean.lbTrue)
+                BolSaved = AxModel.SaveToFile(SavedModelName & ".axs", ELongBoolean.lbTrue)
 
-                If Not BolDidntSave Then
+                If Not BolSaved Then
                     MsgBox(My.Resources.ResourceManager.GetString("str_Error_saving_model" & ResourceEnding))
                 End If
 
@@ -207,7 +207,7 @@ Partial Public Class frm3Dto2D
 18:
             ' Repeats until a save succeeds. Cancelling the dialog only reopens it, so no group
             ' can be skipped here.
-            Do While Not BolDidntSave
+            Do While Not BolSaved
                 Dim DialogOFN As New SaveFileDialog()
                 Dim Result As DialogResult = DialogResult.Cancel
                 DialogOFN.DefaultExt = ".axs"
@@ -219,10 +219,10 @@ Partial Public Class frm3Dto2D
                 Do While Result <> DialogResult.OK
                     Result = DialogOFN.ShowDialog()
                     If Result = DialogResult.OK Then
-                        BolDidntSave = AxModel.SaveToFile(DialogOFN.FileName, AxisVM.ELongBoolean.lbTrue)
+                        BolSaved = AxModel.SaveToFile(DialogOFN.FileName, AxisVM.ELongBoolean.lbTrue)
                     End If
                 Loop
-                If Not BolDidntSave Then
+                If Not BolSaved Then
                     MsgBox(My.Resources.ResourceManager.GetString("str_Error_saving_model" & ResourceEnding))
                 End If
 
@@ -258,7 +258,7 @@ Partial Public Class frm3Dto2D
 22:
             UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Cleaning_up_model" & ResourceEnding))
             ' Saves after the domains are deleted and before the nodes are cleaned.
-            BolDidntSave = AxModel.SaveToFile(AxModel.FileName, ELongBoolean.lbTrue)
+            BolSaved = AxModel.SaveToFile(AxModel.FileName, ELongBoolean.lbTrue)
             AxApp.MainFormTab = EMainFormTab.mftElements
             AxModel.BeginUpdate()
 

@@ -31,18 +31,18 @@ Partial Public Class frm3Dto2D
         ' loads in those cases. Any other UID raises KeyNotFoundException and ends in Fehler.
         For Each lCaseUID In ExistingLoadCases
             If cbNewLoadCases.Checked = True Then
-                Dim lroup As Integer
+                Dim lGroup As Integer
 
                 lCaseIndex = AxLoadCases.get_IndexOfUID(lCaseUID)
 
                 If AxLoadCases.get_GroupID(lCaseIndex) > 0 Then
-                    lroup = AxLoadCases.get_GroupID(lCaseIndex)
+                    lGroup = AxLoadCases.get_GroupID(lCaseIndex)
                     ' Cases in a group other than permanent, prestress or fatigue are copied
                     ' without a group, as permanent cases. The German note above gives the reason:
                     ' conflicts with temperature and self-weight groups.
-                    If AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtPermanent _
-                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtPrestress _
-                    And AxLoadGroups(lroup).LoadGroupType <> ELoadGroupType.lgtFatigue Then
+                    If AxLoadGroups(lGroup).LoadGroupType <> ELoadGroupType.lgtPermanent _
+                    And AxLoadGroups(lGroup).LoadGroupType <> ELoadGroupType.lgtPrestress _
+                    And AxLoadGroups(lGroup).LoadGroupType <> ELoadGroupType.lgtFatigue Then
                         lNewLCIndex = AxLoadCases.Add("3D2_" & AxLoadCases.get_Name(lCaseIndex), ELoadCaseType.lctStandard)
                     Else
                         ' Ground acceleration cases keep their group but become permanent cases.

@@ -12,11 +12,11 @@ Partial Public Class frmBemessung
         Dim blSelection As Boolean
         Dim WallParameter As RSurfaceAttr
         Dim szWalls As Array
-        Dim dWallZPar As Array, dWindPar() As Double, dWallXPar() As Double, dWallYPar() As Double
+        Dim WallContourLines As Array, dWallZPar() As Double, dWallXPar() As Double, dWallYPar() As Double
         Dim i, k As Integer
         Dim varKnot As RPoint3d
         Dim KnotFromWall As RPoint3d
-        Dim StartKnot As Integer, sectemp As RSection, blsecEx As Boolean
+        Dim SectionID As Integer, sectemp As RSection, blsecEx As Boolean
         Dim sectionItem As RSection
         Dim SectionLists As List(Of Long)
         Dim SheetKnots() As RPoint3d
@@ -27,7 +27,7 @@ Partial Public Class frmBemessung
         ' Handles Click, not CheckedChanged, so clicking the already checked button runs the
         ' selection again.
         If rb_vonAxis.Checked = True Then
-            ClassAxisVMVariables.AxisApp.Visible = 0
+            ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbFalse
             ClassAxisVMVariables.AxisModel.FitInView()
 
             ChangeFromUser = False
@@ -60,7 +60,7 @@ Partial Public Class frmBemessung
 2:          Me.Hide()
             ClassAxisVMVariables.AxisApp.BringToFront()
             'Wand auf Axis auswählen
-3:          Do Until ClassAxisVMVariables.AxisModel.SelectionProcessing = 0
+3:          Do Until ClassAxisVMVariables.AxisModel.SelectionProcessing = ELongBoolean.lbFalse
 5:              Application.DoEvents()
 6:
             Loop
@@ -100,12 +100,12 @@ Partial Public Class frmBemessung
                 Me.TopMost = False
 
                 If cbAxisZeigen.Checked = True Then
-                    ClassAxisVMVariables.AxisApp.Visible = 1
+                    ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbTrue
                     ClassAxisVMVariables.AxisApp.BringToFront()
                     Me.BringToFront()
 
                 Else
-                    ClassAxisVMVariables.AxisApp.Visible = 0
+                    ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbFalse
 
                 End If
 
@@ -117,27 +117,27 @@ Partial Public Class frmBemessung
 
 
                 'Richtung ermitteln
-11:             dWallZPar = ClassAxisVMVariables.AxisDomains.Item(intFundamentWallIndex).ContourLines
+11:             WallContourLines = ClassAxisVMVariables.AxisDomains.Item(intFundamentWallIndex).ContourLines
                 ' The loop below writes one entry per contour line starting at index 0, so these
                 ' sizes must match the count returned by ContourLines.
-                ReDim dWallXPar(UBound(dWallZPar, 1) - 1)
-                ReDim dWallYPar(UBound(dWallZPar, 1) - 1)
-                ReDim dWindPar(UBound(dWallZPar, 1) - 1)
+                ReDim dWallXPar(UBound(WallContourLines, 1) - 1)
+                ReDim dWallYPar(UBound(WallContourLines, 1) - 1)
+                ReDim dWallZPar(UBound(WallContourLines, 1) - 1)
 
                 SheetKnots = Nothing
-                SectionLists = FindLowestLines(dWallZPar, SheetKnots)
+                SectionLists = FindLowestLines(WallContourLines, SheetKnots)
                 ' Both end points are lifted by 0.15 in z, so the section runs that far above the
                 ' points returned.
                 SheetKnots(0).z = SheetKnots(0).z + 0.15
                 SheetKnots(1).z = SheetKnots(1).z + 0.15
 
-12:             For Each AxisLineID As Integer In dWallZPar
+12:             For Each AxisLineID As Integer In WallContourLines
                     ' Only the start node of each contour line is taken, so each corner of a
                     ' closed contour is counted once.
                     ClassAxisVMVariables.AxisNodes.GetNodeCoord(ClassAxisVMVariables.AxisLines(AxisLineID).StartNode, varKnot)
                     dWallXPar(i) = varKnot.x
                     dWallYPar(i) = varKnot.y
-                    dWindPar(i) = varKnot.z
+                    dWallZPar(i) = varKnot.z
                     i = i + 1
                 Next
 
@@ -155,18 +155,18 @@ Partial Public Class frmBemessung
 
                 End If
 
-14:             tb_hUG.Text = FormatNumber(dWindPar.Max - dWindPar.Min, 2)
+14:             tb_hUG.Text = FormatNumber(dWallZPar.Max - dWallZPar.Min, 2)
 
-                sectemp.SectionType = 1
+                sectemp.SectionType = ESectionType.stSegment
 
-15:             sectemp.DisplayMode = 3
-                sectemp.InAllResultBlocks = 1
-                sectemp.ForAllResultComponents = 1
+15:             sectemp.DisplayMode = ESectionDisplayMode.sdmResultant
+                sectemp.InAllResultBlocks = ELongBoolean.lbTrue
+                sectemp.ForAllResultComponents = ELongBoolean.lbTrue
 
                 sectemp.Name = My.Resources.ResourceManager.GetString("txtWand" & ResourceEnding) & " " & Me.Tag & " - " & ClassAxisVMVariables.AxisDomains.Item(intFundamentWallIndex).StoreyId
-                sectemp.DiagInPlane = 1
+                sectemp.DiagInPlane = ELongBoolean.lbTrue
 
-                sectemp.Visible = 1
+                sectemp.Visible = ELongBoolean.lbTrue
 
                 KnotFromWall = SheetKnots(1)
                 sectemp.P = KnotFromWall
@@ -174,15 +174,15 @@ Partial Public Class frmBemessung
                 KnotFromWall = SheetKnots(0)
                 sectemp.SegmentEndP = KnotFromWall
 
-                Dim n111 As RPoint3d
+                Dim SectionNormal As RPoint3d
 
 
 
-                n111.x = 0
-                n111.y = 0
-                n111.z = 1
+                SectionNormal.x = 0
+                SectionNormal.y = 0
+                SectionNormal.z = 1
 
-                sectemp.N = n111
+                sectemp.N = SectionNormal
 
                 sectemp.L = 1
 18:             sectemp.R = 1
@@ -191,7 +191,7 @@ Partial Public Class frmBemessung
 
                 ' AxisVM must be visible while the section is written; it is hidden again once the
                 ' forces are read.
-                ClassAxisVMVariables.AxisApp.Visible = 1
+                ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbTrue
 
                 ClassAxisVMVariables.AxisModel.BeginUpdate()
                 blsecEx = False
@@ -202,7 +202,7 @@ Partial Public Class frmBemessung
                     If sectionItem.Name = sectemp.Name Then
                         ClassAxisVMVariables.AxisSections.SetItem(k, sectemp)
                         blsecEx = True
-20:                     StartKnot = k
+20:                     SectionID = k
                         Exit For
                     End If
                 Next k
@@ -211,19 +211,19 @@ Partial Public Class frmBemessung
                 If blsecEx = False Then
                     ' The index returned by Add becomes the section id used for reading the
                     ' forces.
-                    StartKnot = ClassAxisVMVariables.AxisSections.Add(sectemp)
+                    SectionID = ClassAxisVMVariables.AxisSections.Add(sectemp)
                 End If
 
 
                 ClassAxisVMVariables.AxisModel.EndUpdate()
 
-                lblSecIDF1.Text = CStr(StartKnot)
+                lblSecIDF1.Text = CStr(SectionID)
                 ClassAxisVMVariables.AxisModel.Refresh()
 
                 ' Add fails if this wall index is already a key; control then jumps to the error
                 ' handler, which closes the form.
-                DomainLoadsAllLoadCases.Add(intFundamentWallIndex, GetDomainLoadsforLoadCasesandCombinations(StartKnot))
-                ClassAxisVMVariables.AxisApp.Visible = 0
+                DomainLoadsAllLoadCases.Add(intFundamentWallIndex, GetDomainLoadsforLoadCasesandCombinations(SectionID))
+                ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbFalse
 
 
 
@@ -328,20 +328,20 @@ Partial Public Class frmBemessung
 
 
                     Else
-                        tb_nrF.Text = CStr(4)
-                        tb_drF.Text = CStr(10)
-                        tb_dwF.Text = CStr(10)
-                        tb_srF.Text = CStr(250)
-                        tb_swF.Text = CStr(250)
+                        tb_nrF.Text = "4"
+                        tb_drF.Text = "10"
+                        tb_dwF.Text = "10"
+                        tb_srF.Text = "250"
+                        tb_swF.Text = "250"
                     End If
                     asdict = Nothing
                 Else
                     ' This is the same default layout, used when the EVDELIX mode is off.
-                    tb_nrF.Text = CStr(4)
-                    tb_drF.Text = CStr(10)
-                    tb_dwF.Text = CStr(10)
-                    tb_srF.Text = CStr(250)
-                    tb_swF.Text = CStr(250)
+                    tb_nrF.Text = "4"
+                    tb_drF.Text = "10"
+                    tb_dwF.Text = "10"
+                    tb_srF.Text = "250"
+                    tb_swF.Text = "250"
                 End If
 
             Else
@@ -382,9 +382,9 @@ out:
 
     Private Sub cbAxisZeigen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAxisZeigen.CheckedChanged
         If cbAxisZeigen.Checked = True Then
-            ClassAxisVMVariables.AxisApp.Visible = 1
+            ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbTrue
         Else
-            ClassAxisVMVariables.AxisApp.Visible = 0
+            ClassAxisVMVariables.AxisApp.Visible = ELongBoolean.lbFalse
         End If
 
         ClassAxisVMVariables.ShowAxis = cbAxisZeigen.Checked

@@ -58,9 +58,8 @@ Partial Public Class frmBemessung
         Else
             If Not ctrl.Controls Is Nothing Then
                 For Each childCtrl In ctrl.Controls
-                    Dim ch = CheckControl(childCtrl)
-                    If ch Then
-                        Return ch
+                    If CheckControl(childCtrl) Then
+                        Return True
                     End If
                 Next
             End If

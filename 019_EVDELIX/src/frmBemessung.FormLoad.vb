@@ -377,33 +377,33 @@ Partial Public Class frmBemessung
                         ' domain, shown relative to Einspannhorizont. A level of 3.00 with a
                         ' height of 2.80 and Einspannhorizont 0 gives 5.80.
                         Z_Elastisch(Wl.StoreyID) = AxisStoreys.get_LevelZ(Wl.StoreyID) + (z.Max - z.Min)
-                        Dim tstt As Integer = dgElastisch.Rows.Count
+                        Dim NewRowIndex As Integer = dgElastisch.Rows.Count
                         dgElastisch.Rows.Add()
-                        dgElastisch.Rows(tstt).Cells(clZ.Index).Value = FormatNumber(Z_Elastisch(Wl.StoreyID) - Einspannhorizont, 2)
-                        dgElastisch.Rows(tstt).Cells(clMd.Index).Value = M_pl(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clNd.Index).Value = N_d(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clVd.Index).Value = V_pl(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clAnzRand.Index).Value = n_r(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clDRand.Index).Value = D_R(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clSRand.Index).Value = S_R(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clDinnen.Index).Value = D_Inn(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clSInnen.Index).Value = S_Inn(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clZ.Index).Value = FormatNumber(Z_Elastisch(Wl.StoreyID) - Einspannhorizont, 2)
+                        dgElastisch.Rows(NewRowIndex).Cells(clMd.Index).Value = M_pl(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clNd.Index).Value = N_d(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clVd.Index).Value = V_pl(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clAnzRand.Index).Value = n_r(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clDRand.Index).Value = D_R(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clSRand.Index).Value = S_R(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clDinnen.Index).Value = D_Inn(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clSInnen.Index).Value = S_Inn(Wl.StoreyID)
                         ' Thickness is read again from the domain stored in WallSectionsList for
                         ' this storey, for the two width columns.
                         DomainAttribute = Nothing
                         AxisDomains.Item(WallSectionsList(Wl.StoreyID).DomainINDEX).GetSurfaceAttr(DomainAttribute)
-                        dgElastisch.Rows(tstt).Cells(clWRand.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
-                        dgElastisch.Rows(tstt).Cells(clWInnen.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
+                        dgElastisch.Rows(NewRowIndex).Cells(clWRand.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
+                        dgElastisch.Rows(NewRowIndex).Cells(clWInnen.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
                         ' These are fixed starting values for the remaining reinforcement columns
                         ' in every new row.
-                        dgElastisch.Rows(tstt).Cells(clSQBew.Index).Value = 200
-                        dgElastisch.Rows(tstt).Cells(clDQBew.Index).Value = 10
-                        dgElastisch.Rows(tstt).Cells(clDIag.Index).Value = 40
-                        dgElastisch.Rows(tstt).Cells(clSBBew.Index).Value = 30
-                        dgElastisch.Rows(tstt).Cells(clDBBew.Index).Value = 8
-                        dgElastisch.Rows(tstt).Cells(clSecID1.Index).Value = Sec_n_r(Wl.StoreyID)
-                        dgElastisch.Rows(tstt).Cells(clID.Index).Value = Wl.DomainID
-                        dgElastisch.Rows(tstt).Cells(clGeschoss.Index).Value = str(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clSQBew.Index).Value = 200
+                        dgElastisch.Rows(NewRowIndex).Cells(clDQBew.Index).Value = 10
+                        dgElastisch.Rows(NewRowIndex).Cells(clDIag.Index).Value = 40
+                        dgElastisch.Rows(NewRowIndex).Cells(clSBBew.Index).Value = 30
+                        dgElastisch.Rows(NewRowIndex).Cells(clDBBew.Index).Value = 8
+                        dgElastisch.Rows(NewRowIndex).Cells(clSecID1.Index).Value = Sec_n_r(Wl.StoreyID)
+                        dgElastisch.Rows(NewRowIndex).Cells(clID.Index).Value = Wl.DomainID
+                        dgElastisch.Rows(NewRowIndex).Cells(clGeschoss.Index).Value = str(Wl.StoreyID)
                     Else 'bolkap
                         ' With bolEVDELIX set, the ground floor fills the single input boxes. Every
                         ' other storey goes into dgElastisch as in the other branch.
@@ -465,29 +465,29 @@ Partial Public Class frmBemessung
 
                             Z_Elastisch(Wl.StoreyID) = AxisStoreys.get_LevelZ(Wl.StoreyID) + (z.Max - z.Min)
 
-                            Dim tstt As Integer = dgElastisch.Rows.Count
+                            Dim NewRowIndex As Integer = dgElastisch.Rows.Count
                             dgElastisch.Rows.Add()
-                            dgElastisch.Rows(tstt).Cells(clZ.Index).Value = Z_Elastisch(Wl.StoreyID) - Einspannhorizont
-                            dgElastisch.Rows(tstt).Cells(clMd.Index).Value = M_pl(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clNd.Index).Value = N_d(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clVd.Index).Value = V_pl(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clAnzRand.Index).Value = n_r(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clDRand.Index).Value = D_R(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clSRand.Index).Value = S_R(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clDinnen.Index).Value = D_Inn(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clSInnen.Index).Value = S_Inn(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clZ.Index).Value = Z_Elastisch(Wl.StoreyID) - Einspannhorizont
+                            dgElastisch.Rows(NewRowIndex).Cells(clMd.Index).Value = M_pl(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clNd.Index).Value = N_d(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clVd.Index).Value = V_pl(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clAnzRand.Index).Value = n_r(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clDRand.Index).Value = D_R(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clSRand.Index).Value = S_R(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clDinnen.Index).Value = D_Inn(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clSInnen.Index).Value = S_Inn(Wl.StoreyID)
                             DomainAttribute = Nothing
                             AxisDomains.Item(WallSectionsList(Wl.StoreyID).DomainINDEX).GetSurfaceAttr(DomainAttribute)
-                            dgElastisch.Rows(tstt).Cells(clWRand.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
-                            dgElastisch.Rows(tstt).Cells(clWInnen.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
-                            dgElastisch.Rows(tstt).Cells(clSQBew.Index).Value = 200
-                            dgElastisch.Rows(tstt).Cells(clDQBew.Index).Value = 10
-                            dgElastisch.Rows(tstt).Cells(clDIag.Index).Value = 40
-                            dgElastisch.Rows(tstt).Cells(clSBBew.Index).Value = 30
-                            dgElastisch.Rows(tstt).Cells(clDBBew.Index).Value = 8
-                            dgElastisch.Rows(tstt).Cells(clSecID1.Index).Value = Sec_n_r(Wl.StoreyID)
-                            dgElastisch.Rows(tstt).Cells(clID.Index).Value = Wl.DomainID
-                            dgElastisch.Rows(tstt).Cells(clGeschoss.Index).Value = str(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clWRand.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
+                            dgElastisch.Rows(NewRowIndex).Cells(clWInnen.Index).Value = FormatNumber(DomainAttribute.Thickness, 2)
+                            dgElastisch.Rows(NewRowIndex).Cells(clSQBew.Index).Value = 200
+                            dgElastisch.Rows(NewRowIndex).Cells(clDQBew.Index).Value = 10
+                            dgElastisch.Rows(NewRowIndex).Cells(clDIag.Index).Value = 40
+                            dgElastisch.Rows(NewRowIndex).Cells(clSBBew.Index).Value = 30
+                            dgElastisch.Rows(NewRowIndex).Cells(clDBBew.Index).Value = 8
+                            dgElastisch.Rows(NewRowIndex).Cells(clSecID1.Index).Value = Sec_n_r(Wl.StoreyID)
+                            dgElastisch.Rows(NewRowIndex).Cells(clID.Index).Value = Wl.DomainID
+                            dgElastisch.Rows(NewRowIndex).Cells(clGeschoss.Index).Value = str(Wl.StoreyID)
 
                         End If
                     End If

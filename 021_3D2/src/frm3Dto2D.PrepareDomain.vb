@@ -188,7 +188,7 @@ Partial Public Class frm3Dto2D
                                 Dim mstartp1 As RPoint3d
                                 Dim mstartp2 As RPoint3d
                                 Dim mnlt As ELineNonLinearity
-                                Dim nodulus As Double
+                                Dim mresistance As Double
                                 Dim mrotm As RMatrix3x3
                                 Dim crotmz As Double
 
@@ -209,7 +209,7 @@ Partial Public Class frm3Dto2D
 56:
                                 ElseIf (mm.MemberType = ELineType.ltTruss) Then
 
-57:                                 mm.GetTrussData(mcol, msid, mnlt, nodulus)
+57:                                 mm.GetTrussData(mcol, msid, mnlt, mresistance)
 58:
                                 End If
 
