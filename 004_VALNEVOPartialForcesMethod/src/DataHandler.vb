@@ -72,12 +72,12 @@ Public Class DataHandler
 
     Public dblExploit As Double()
     Public Function LoadElement(index As Integer, drawForces As Boolean, drawTSV As Boolean, bshowTable As Boolean) As Double
-        Dim lngMemberID As Long
+        Dim lngPointCount As Long
         ' -1 is the constructor's value and means SetLoadCase has not been called yet, so there
         ' are no results to read.
         If _analysisType = -1 Then Return 0
-        Dim lngStartPointId As Long, lngEndPointId As Long, lngCrossSectionId As Long
-        Dim avmMembers As IAxisVMMembers = CType(_AxisModel.members, IAxisVMMembers)
+        Dim lngMaterialId As Long, lngStartCrossSectionId As Long, lngEndCrossSectionId As Long
+        Dim avmMembers As IAxisVMMembers = _AxisModel.members
         Dim avmMember As AxisVM.AxisVMMember
         Dim avmCrossSection As AxisVM.AxisVMCrossSection = New AxisVM.AxisVMCrossSection
 
@@ -87,30 +87,30 @@ Public Class DataHandler
             avmMember = avmMembers(avmMembers.get_IndexOfUID(_tsElementsMemberUIDs.Item(index)))
 
             If avmMember.MemberType = ELineType.ltBeam Then
-                avmMember.GetBeamData(lngStartPointId, lngEndPointId, lngCrossSectionId, Nothing, Nothing)
+                avmMember.GetBeamData(lngMaterialId, lngStartCrossSectionId, lngEndCrossSectionId, Nothing, Nothing)
             ElseIf avmMember.MemberType = ELineType.ltRib Then
-                avmMember.GetRibData(lngStartPointId, lngEndPointId, lngCrossSectionId, Nothing, Nothing)
+                avmMember.GetRibData(lngMaterialId, lngStartCrossSectionId, lngEndCrossSectionId, Nothing, Nothing)
             ElseIf avmMember.MemberType = ELineType.ltTruss Then
                 Dim nonlinearity As AxisVM.ELineNonLinearity
                 Dim EACR As Double
-                avmMember.GetTrussData(lngStartPointId, lngEndPointId, nonlinearity, EACR)
-                ' Trusses give no separate cross-section id, so it is set equal to lngEndPointId
+                avmMember.GetTrussData(lngMaterialId, lngStartCrossSectionId, nonlinearity, EACR)
+                ' Trusses give no separate cross-section id, so it is set equal to lngStartCrossSectionId
                 ' and the comparison below takes the LoadCrossSection path.
-                lngCrossSectionId = lngEndPointId
+                lngEndCrossSectionId = lngStartCrossSectionId
             Else
                 ' Returns -1 for members that are not beams, ribs or trusses. Nothing is cached,
                 ' so a later call tries again.
                 Return -1
             End If
-            avmCrossSection = _AxisModel.crossSections(lngEndPointId)
+            avmCrossSection = _AxisModel.crossSections(lngStartCrossSectionId)
             ' When the two ids differ, the section is only flagged with SetNotHVH, and the method
             ' later returns -1 without charting.
-            If lngEndPointId <> lngCrossSectionId Then
+            If lngStartCrossSectionId <> lngEndCrossSectionId Then
                 lstCrossSection(index) = New CrossSection(_AxisModel)
                 lstCrossSection.Item(index).SetNotHVH()
             Else
                 lstCrossSection(index) = New CrossSection(_AxisModel)
-                lstCrossSection.Item(index).LoadCrossSection(avmCrossSection, CType(_AxisModel.materials, IAxisVMMaterials).Item(lngStartPointId))
+                lstCrossSection.Item(index).LoadCrossSection(avmCrossSection, _AxisModel.materials.Item(lngMaterialId))
             End If
         End If
         _CrossSection = lstCrossSection(index)
@@ -135,9 +135,9 @@ Public Class DataHandler
             arrForces(4).Name = "Tx"
             arrForces(5).Name = "Vy"
             arrForces(6).Name = "Vz"
-            ' lngMemberID receives the number of sampled positions. It is local and starts at 0,
+            ' lngPointCount receives the number of sampled positions. It is local and starts at 0,
             ' which the counting in LoadForces depends on.
-            LoadForces(_AxisModel.members.get_IndexOfUID(_tsElementsMemberUIDs.Item(index)), lngMemberID, arrForces, True)
+            LoadForces(_AxisModel.members.get_IndexOfUID(_tsElementsMemberUIDs.Item(index)), lngPointCount, arrForces, True)
             If drawForces Then
                 If _TSV.chrForces.Series.Count > 0 Then
                     ' When called off the UI thread, chart changes go through Invoke, because
@@ -188,7 +188,7 @@ Public Class DataHandler
         tsvD = New TSVExploit(_AxisModel, _CrossSection, Me)
 
         Dim dblScale As Double()
-        dblMaxExploit = tsvD.SetupExploit(lngMemberID)
+        dblMaxExploit = tsvD.SetupExploit(lngPointCount)
         ' Kept so ShowTable can list the member maximum next to the value at the chosen position.
         dblMaximumExploit = dblMaxExploit
 
@@ -209,7 +209,7 @@ Public Class DataHandler
                 _TSV.chrExploit.Series.Add("Exploit")
                 _TSV.chrExploit.SuppressExceptions = True
             End If
-            For intJ As Integer = 0 To lngMemberID - 1
+            For intJ As Integer = 0 To lngPointCount - 1
                 If _TSV.InvokeRequired Then
                     _TSV.Invoke(Sub(j) _TSV.chrExploit.Series("Exploit").Points.AddXY(Math.Round(dblMemberX(j), 3), Math.Round(dblExploit(j), 3)), intJ)
                 Else
@@ -280,9 +280,9 @@ Public Class DataHandler
             ' 2.5 → 2, and 8 points give 3.5 → 4.
             DrawHandler(dblMemberX(CInt((dblMemberX.Length - 1) / 2)))
 
-            ' lngMemberID holds the point count here, so the table opens at the middle sample.
+            ' lngPointCount holds the point count here, so the table opens at the middle sample.
             ' CLng also rounds halves to even, so 5 → 2 and 7 → 4.
-            If bshowTable Then ShowTable(CLng(lngMemberID / 2), dblMemberX(CInt(lngMemberID / 2)))
+            If bshowTable Then ShowTable(CLng(lngPointCount / 2), dblMemberX(CInt(lngPointCount / 2)))
             If _TSV.InvokeRequired Then
                 _TSV.Invoke(Sub() _TSV.gbxPosOnBeam.Visible = True)
             Else
@@ -468,12 +468,12 @@ Public Class DataHandler
         Dim lngResult As Long
         Dim tblLineForces As AxisVM.RLineForceValues
         Dim pointX As Double
-        Dim lineID As String = ""
+        Dim strCombination As String = ""
         Dim memberLength As Double = 0
-        Dim memberID As Double = 0
-        Dim dblLength As Integer
+        Dim dblPosInMember As Double = 0
+        Dim intSectionCount As Integer
         Dim arrLines As Array
-        Dim lineID1 As Integer
+        Dim intSection As Integer
 
         If _loadID = 0 Then
             _TSV.trvLoad.Nodes.Add(My.Resources.ResourceManager.GetString("ErrorLoadCaseNotFound_" & _AxisModel.language))
@@ -486,8 +486,8 @@ Public Class DataHandler
 
 
             For Each lineNum As Integer In arrLines
-                dblLength = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
-                For lineID1 = 1 To dblLength
+                intSectionCount = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
+                For intSection = 1 To intSectionCount
                     lngPositionsInMember = lngPositionsInMember + 1
                 Next
             Next
@@ -504,22 +504,22 @@ Public Class DataHandler
             lngPositionsInMember = 0
 
             For Each lineNum As Integer In arrLines
-                dblLength = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
-                For lineID1 = 1 To dblLength
+                intSectionCount = _AxisModel.lines.get_SectionCount(lineNum, _analysisType)
+                For intSection = 1 To intSectionCount
                     If _loadType = 0 Then
                         ' The analysis type and load are set before each query so the result comes
                         ' from the chosen load. A load type of 0 reads a load case; any other
                         ' value reads a combination.
                         _AxisModel.SetAnalysisTypeAndLoadCaseID(_analysisType, _loadID)
-                        lngResult = _AxisModel.LineForceByLoadCaseId(lineNum, lineID1, tblLineForces, pointX, lineID)
+                        lngResult = _AxisModel.LineForceByLoadCaseId(lineNum, intSection, tblLineForces, pointX, strCombination)
                     Else
                         _AxisModel.SetAnalysisTypeAndLoadCombinationID(_analysisType, _loadID)
-                        lngResult = _AxisModel.LineForceByLoadCombinationId(lineNum, lineID1, tblLineForces, pointX, lineID)
+                        lngResult = _AxisModel.LineForceByLoadCombinationId(lineNum, intSection, tblLineForces, pointX, strCombination)
                     End If
                     ' The position along the whole member is the summed length of the preceding
                     ' lines plus the offset within the current line. For example, lines of 3 and 4
                     ' with pointX 1.5 on the second line give 4.5.
-                    memberID = memberLength + pointX
+                    dblPosInMember = memberLength + pointX
                     _momentY(lngPositionsInMember) = tblLineForces.lfvMy
                     _momentYDerivative(lngPositionsInMember) = 0
                     _momentZ(lngPositionsInMember) = tblLineForces.lfvMz
@@ -527,15 +527,15 @@ Public Class DataHandler
                     _torsionMoment(lngPositionsInMember) = tblLineForces.lfvTx
                     _shearY(lngPositionsInMember) = tblLineForces.lfvVy
                     _shearZ(lngPositionsInMember) = tblLineForces.lfvVz
-                    dblMemberX(lngPositionsInMember) = Math.Round(memberID, 2)
+                    dblMemberX(lngPositionsInMember) = Math.Round(dblPosInMember, 2)
                     If booChart Then
-                        arrForces(0).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvMy)
-                        arrForces(1).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvMyD)
-                        arrForces(2).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvMz)
-                        arrForces(3).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvNx)
-                        arrForces(4).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvTx)
-                        arrForces(5).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvVy)
-                        arrForces(6).Points.AddXY(Math.Round(memberID, 2), tblLineForces.lfvVz)
+                        arrForces(0).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvMy)
+                        arrForces(1).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvMyD)
+                        arrForces(2).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvMz)
+                        arrForces(3).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvNx)
+                        arrForces(4).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvTx)
+                        arrForces(5).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvVy)
+                        arrForces(6).Points.AddXY(Math.Round(dblPosInMember, 2), tblLineForces.lfvVz)
                     End If
                     lngPositionsInMember = lngPositionsInMember + 1
                 Next
@@ -618,9 +618,9 @@ Public Class DataHandler
     Public Sub LoadBeamsProcess(ByRef e As DoWorkEventArgs)
         Dim lngMemberCount As Long = _AxisModel.members.Count()
         Dim ok As Boolean
-        Dim lngStartpointID As Long
-        Dim lngEndPointID As Long
-        Dim lngCrossSectionID As Long
+        Dim lngMaterialID As Long
+        Dim lngStartCrossSectionID As Long
+        Dim lngEndCrossSectionID As Long
         Dim eElementType As ELineType
         Dim eNonLinearity As ELineNonLinearity
         Dim dblTrussEACR As Double
@@ -660,17 +660,17 @@ Public Class DataHandler
                 End If
                 If ok Then
                     If eElementType = ELineType.ltBeam Then
-                        avmMember.GetBeamData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
+                        avmMember.GetBeamData(lngMaterialID, lngStartCrossSectionID, lngEndCrossSectionID, Nothing, Nothing)
                     ElseIf eElementType = ELineType.ltRib Then
-                        avmMember.GetRibData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
+                        avmMember.GetRibData(lngMaterialID, lngStartCrossSectionID, lngEndCrossSectionID, Nothing, Nothing)
                     ElseIf eElementType = ELineType.ltTruss Then
-                        avmMember.GetTrussData(lngStartpointID, lngEndPointID, eNonLinearity, dblTrussEACR)
-                        lngCrossSectionID = lngEndPointID
+                        avmMember.GetTrussData(lngMaterialID, lngStartCrossSectionID, eNonLinearity, dblTrussEACR)
+                        lngEndCrossSectionID = lngStartCrossSectionID
                     Else
                         ok = False
                     End If
-                    If lngStartpointID > 0 Then
-                        If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.mtSteel Then
+                    If lngMaterialID > 0 Then
+                        If _AxisModel.materials.Item(lngMaterialID).MaterialType <> EMaterialType.mtSteel Then
                             ok = False
                             ' boolReported marks a non-steel member, and such a member is never
                             ' listed, even with selectAll.
@@ -679,7 +679,7 @@ Public Class DataHandler
                     End If
                     ' Only members whose two ids match pass; trusses always match because they
                     ' were made equal above.
-                    If lngCrossSectionID = lngEndPointID And ok Then
+                    If lngEndCrossSectionID = lngStartCrossSectionID And ok Then
                         ok = False
                         ' An empty material, cross-section or storey list places no restriction on
                         ' that property.
@@ -687,7 +687,7 @@ Public Class DataHandler
                             ok = True
                         End If
                         For Each mat In _filter.sFilter.lstMaterial
-                            If mat = lngStartpointID Then
+                            If mat = lngMaterialID Then
                                 ok = True
                                 Exit For
                             End If
@@ -698,7 +698,7 @@ Public Class DataHandler
                                 ok = True
                             End If
                             For Each cs In _filter.sFilter.lstCrossSection
-                                If cs = lngEndPointID Then
+                                If cs = lngStartCrossSectionID Then
                                     ok = True
                                     Exit For
                                 End If
@@ -736,16 +736,16 @@ Public Class DataHandler
                 End If
             Else
                 If eElementType = ELineType.ltBeam Then
-                    avmMember.GetBeamData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
+                    avmMember.GetBeamData(lngMaterialID, lngStartCrossSectionID, lngEndCrossSectionID, Nothing, Nothing)
                 ElseIf eElementType = ELineType.ltRib Then
-                    avmMember.GetRibData(lngStartpointID, lngEndPointID, lngCrossSectionID, Nothing, Nothing)
+                    avmMember.GetRibData(lngMaterialID, lngStartCrossSectionID, lngEndCrossSectionID, Nothing, Nothing)
                 ElseIf eElementType = ELineType.ltTruss Then
-                    avmMember.GetTrussData(lngStartpointID, lngEndPointID, eNonLinearity, dblTrussEACR)
-                    lngCrossSectionID = lngEndPointID
+                    avmMember.GetTrussData(lngMaterialID, lngStartCrossSectionID, eNonLinearity, dblTrussEACR)
+                    lngEndCrossSectionID = lngStartCrossSectionID
                 Else
                     ok = False
                 End If
-                If _AxisModel.materials.Item(lngStartpointID).MaterialType <> EMaterialType.mtSteel Then
+                If _AxisModel.materials.Item(lngMaterialID).MaterialType <> EMaterialType.mtSteel Then
                     ok = False
                     boolReported = True
                 End If

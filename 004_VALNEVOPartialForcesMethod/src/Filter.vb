@@ -476,10 +476,10 @@ Public Class Filter
     Private Function LoadSection(ByVal lngNode As Long) As Point()()
         Dim pnts() As Point
         Dim pnntss()() As Point
-        ' Despite their names, sup ends as the minimum Coord2 and slo as the minimum Coord1,
+        ' dblMinCoord2 ends as the minimum Coord2 and dblMinCoord1 as the minimum Coord1,
         ' measured over the first point of each line. These minima become the drawing origin.
-        Dim sup As Double = 100.0E+99
-        Dim slo As Double = 100.0E+99
+        Dim dblMinCoord2 As Double = 100.0E+99
+        Dim dblMinCoord1 As Double = 100.0E+99
         Dim i As Long
         i = lngNode
 
@@ -496,11 +496,11 @@ Public Class Filter
         For j As Long = 1 To avmPolygonList.Count
             For k As Long = 1 To avmPolygonList.Item(j).LineCount
                 avmPolygonList.Item(j).get_Line(k).GetPoint(AxisVM.ELine2dPointIndex.piStart, lPointFrom)
-                If sup > lPointFrom.Coord2 Then
-                    sup = lPointFrom.Coord2
+                If dblMinCoord2 > lPointFrom.Coord2 Then
+                    dblMinCoord2 = lPointFrom.Coord2
                 End If
-                If slo > lPointFrom.Coord1 Then
-                    slo = lPointFrom.Coord1
+                If dblMinCoord1 > lPointFrom.Coord1 Then
+                    dblMinCoord1 = lPointFrom.Coord1
                 End If
             Next
         Next
@@ -515,10 +515,10 @@ Public Class Filter
                 ' Both axes share the scale Math.Max(width, height), which keeps the aspect ratio.
                 ' For a 200 x 400 section in the 192 px box with a 5 px margin, an offset of 200
                 ' maps to 200/400*182 + 5 = 96.
-                pnts(k - 1).X = (lPointFrom.Coord1 - slo) / Math.Max(dblWidth, dblHeight) * (pcbCrossSection.Width - 2 * intPictureMargin) + intPictureMargin
+                pnts(k - 1).X = (lPointFrom.Coord1 - dblMinCoord1) / Math.Max(dblWidth, dblHeight) * (pcbCrossSection.Width - 2 * intPictureMargin) + intPictureMargin
                 ' Y is flipped because screen Y grows downward. The lowest point, offset 0, lands
                 ' at 185 - 5 = 180.
-                pnts(k - 1).Y = pcbCrossSection.Height - ((lPointFrom.Coord2 - sup) / Math.Max(dblWidth, dblHeight) * (pcbCrossSection.Height - 2 * intPictureMargin) + intPictureMargin)
+                pnts(k - 1).Y = pcbCrossSection.Height - ((lPointFrom.Coord2 - dblMinCoord2) / Math.Max(dblWidth, dblHeight) * (pcbCrossSection.Height - 2 * intPictureMargin) + intPictureMargin)
             Next
             pnntss(j - 1) = pnts
         Next

@@ -298,10 +298,10 @@ hError:
                         trvLoad.SelectedNode = trvLoad.Nodes(0).Nodes(0).Nodes(0)
                         trvLoad.SelectedNode.NodeFont = New Font(trvLoad.Font, FontStyle.Bold)
                         trvLoad.Focus()
-                        Dim lngLC As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(0))
-                        Dim lngLCom As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(2))
-                        Dim lngType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(1))
-                        _DataHandler.SetLoadCase(lngLC, lngLCom, lngType)
+                        Dim lngAnalysisType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(0))
+                        Dim lngLoadId As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(2))
+                        Dim lngLoadType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(1))
+                        _DataHandler.SetLoadCase(lngAnalysisType, lngLoadId, lngLoadType)
                     End If
                 End If
             End If
@@ -412,21 +412,19 @@ hError:
         Dim polygonMainScaled As Point() = Nothing
         Dim polygonPlastScaled As Point() = Nothing
         Dim bitm As Bitmap
-        Dim tSection As CrossSection = _CrossSection
 
-        tSection.CreatePolygon(polygonMain, polygonElast, polygonPlast)
-        If tSection.ScalePolygon(polygonMain, polygonElast, polygonPlast, polygonMainScaled, polygonElastScaled, polygonPlastScaled, picCrossSection) = True Then
+        _CrossSection.CreatePolygon(polygonMain, polygonElast, polygonPlast)
+        If _CrossSection.ScalePolygon(polygonMain, polygonElast, polygonPlast, polygonMainScaled, polygonElastScaled, polygonPlastScaled, picCrossSection) = True Then
             picCrossSection.WaitOnLoad = False
             ' 32bpp ARGB leaves undrawn pixels transparent.
             bitm = New Bitmap(picCrossSection.Width, picCrossSection.Height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
             Using g As Graphics = Graphics.FromImage(bitm)
-                tSection.DrawCrossSection(polygonPlastScaled, g)
-                tSection.DrawCrossSection(polygonMainScaled, g)
-                tSection.DrawCrossSection(polygonElastScaled, g)
+                _CrossSection.DrawCrossSection(polygonPlastScaled, g)
+                _CrossSection.DrawCrossSection(polygonMainScaled, g)
+                _CrossSection.DrawCrossSection(polygonElastScaled, g)
             End Using
             picCrossSection.Image = bitm
         End If
-        tSection = Nothing
 
     End Sub
 
@@ -1034,10 +1032,10 @@ hError:
     Private Sub trvLoad_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvLoad.AfterSelect
         trvLoad.SelectedNode.NodeFont = New Font(trvLoad.Font, FontStyle.Bold)
         trvLoad.Focus()
-        Dim lngLC As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(0))
-        Dim lngLCom As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(2))
-        Dim lngType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(1))
-        _DataHandler.SetLoadCase(lngLC, lngLCom, lngType)
+        Dim lngAnalysisType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(0))
+        Dim lngLoadId As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(2))
+        Dim lngLoadType As Long = CLng(trvLoad.SelectedNode.ToolTipText.Split(",")(1))
+        _DataHandler.SetLoadCase(lngAnalysisType, lngLoadId, lngLoadType)
 
         If tsElements.Items.Count > 0 Then
 
