@@ -58,18 +58,18 @@ Public Class AxisVMPluginFunctions
 
     Public Function GetTranslatedMenuItemText(PrgLang As ELanguage) As String Implements IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
         Select Case PrgLang
-            Case CType(2, ELanguage)     ' German
+            Case ELanguage.lngGerman     ' German
                 Return "Knoten"
-            Case CType(10, ELanguage)    ' French
+            Case ELanguage.lngFrench    ' French
                 Return "Noeud"
-            Case CType(5, ELanguage)     ' Italian
+            Case ELanguage.lngItalian     ' Italian
                 Return "Nodi"
-            Case CType(1, ELanguage)     ' Hungarian
+            Case ELanguage.lngHungarian     ' Hungarian
                 Return "Csomópontok"
             ' Languages 3 and 4 have empty branches, so they leave the Select and get the
             ' English text below.
-            Case CType(3, ELanguage)
-            Case CType(4, ELanguage)
+            Case ELanguage.lngRomanian
+            Case ELanguage.lngSpanish
         End Select
         Return "Nodes"
     End Function
@@ -110,7 +110,7 @@ Public Class AxisVMPluginFunctions
 
             Select Case f.UserResult
                 Case eUserResult.eurSelectDomains
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection("", 1, ChrW(17))
+                    f.AxisModel.StartModalSelection("", ELongBoolean.lbTrue, ChrW(17))
                     ' Setting the After state tells the reopened dialog that the selection has
                     ' run, so it can read the selected items instead of asking again.
                     f.UserResult = eUserResult.eurAfterSelectDomains
@@ -118,11 +118,11 @@ Public Class AxisVMPluginFunctions
                     Debug.Print("in select nodes")
                     ' The prompt's resource key is the base name, "_" and ResourceEnding, so the
                     ' text follows the form's language.
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("SelectMoreNodes_" & f.ResourceEnding), 1, ChrW(1))
+                    f.AxisModel.StartModalSelection(My.Resources.ResourceManager.GetString("SelectMoreNodes_" & f.ResourceEnding), ELongBoolean.lbTrue, ChrW(1))
                     f.UserResult = eUserResult.eurAfterSelectNodes
                 Case eUserResult.eurSelectPlane
                     Debug.Print("in select plane")
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection(My.Resources.ResourceManager.GetString("Select3Nodes_" & f.ResourceEnding), 1, ChrW(1))
+                    f.AxisModel.StartModalSelection(My.Resources.ResourceManager.GetString("Select3Nodes_" & f.ResourceEnding), ELongBoolean.lbTrue, ChrW(1))
                     f.UserResult = eUserResult.eurAfterSelectPlane
             End Select
         End While

@@ -18,7 +18,7 @@ Partial Public Class Nodes
     Dim lstRNodes As List(Of rNode)
     Dim lstLine As List(Of AxisVMLine)
     Dim bw As New System.ComponentModel.BackgroundWorker
-    Dim ArrNodestoMode As Array = Nothing
+    Dim ArrNodesToMove As Array = Nothing
 
     Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
 
@@ -55,13 +55,13 @@ Partial Public Class Nodes
 
         ' Setting SelectedItem raises SelectedIndexChanged, which sets ResourceEnding and relabels
         ' the form. This must happen before SaveUndo reads ResourceEnding.
-        If tmpLanguage = CType(2, ELanguage) Then
+        If tmpLanguage = ELanguage.lngGerman Then
             cbSprache.SelectedItem = "DE"
-        ElseIf tmpLanguage = CType(10, ELanguage) Then
+        ElseIf tmpLanguage = ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf tmpLanguage = CType(5, ELanguage) Then
+        ElseIf tmpLanguage = ELanguage.lngItalian Then
             cbSprache.SelectedItem = "IT"
-        ElseIf tmpLanguage = CType(1, ELanguage) Then
+        ElseIf tmpLanguage = ELanguage.lngHungarian Then
             cbSprache.SelectedItem = "HU"
         Else
             cbSprache.SelectedItem = "EN"
@@ -346,12 +346,11 @@ Partial Public Class Nodes
     ''' </summary>
     Private Function CrossProductAbs(ByVal v1 As rNode, ByVal v2 As rNode) As Double
 
-        Dim ret As Double = 0, p As rNode = Nothing
-        p.x = CDbl(v1.y * v2.z - v1.z * v2.y)
-        p.y = CDbl(v1.z * v2.x - v1.x * v2.z)
-        p.z = CDbl(v1.x * v2.y - v1.y * v2.x)
-        ret = CDbl(Math.Sqrt(p.x * p.x + p.y * p.y + p.z * p.z))
-        Return ret
+        Dim p As rNode = Nothing
+        p.x = v1.y * v2.z - v1.z * v2.y
+        p.y = v1.z * v2.x - v1.x * v2.z
+        p.z = v1.x * v2.y - v1.y * v2.x
+        Return Math.Sqrt(p.x * p.x + p.y * p.y + p.z * p.z)
 
     End Function
     Private Function CrossProduct(ByVal n1 As rNode, ByVal n2 As rNode, ByVal n3 As rNode) As rNode
@@ -370,9 +369,9 @@ Partial Public Class Nodes
     Private Function CrossProduct(ByVal v1 As rNode, ByVal v2 As rNode) As rNode
 
         Dim p As rNode
-        p.x = CDbl(v1.y * v2.z - v1.z * v2.y)
-        p.y = CDbl(v1.z * v2.x - v1.x * v2.z)
-        p.z = CDbl(v1.x * v2.y - v1.y * v2.x)
+        p.x = v1.y * v2.z - v1.z * v2.y
+        p.y = v1.z * v2.x - v1.x * v2.z
+        p.z = v1.x * v2.y - v1.y * v2.x
         CrossProduct = p
 
     End Function
@@ -459,7 +458,7 @@ Vector3.Z * Vector1.Y * Vector2.X
                 If msgret = MsgBoxResult.Yes Then
                     ' The whole selection is kept for SetToPlane. The form then closes so the host
                     ' can let the user pick the three plane nodes.
-                    ArrNodestoMode = arrRefNodes
+                    ArrNodesToMove = arrRefNodes
                     Debug.Print("answered yes to set plane")
                     UserResult = eUserResult.eurSelectPlane
                     Me.Close()
@@ -501,14 +500,14 @@ Vector3.Z * Vector1.Y * Vector2.X
         u.y = u.y / CrossProductAbs(n1, n2, n3)
         u.z = u.z / CrossProductAbs(n1, n2, n3)
         Dim i As Integer = 1
-        ' ArrNodestoMode was stored by AfterSelectNodes before the form closed. This only works
+        ' ArrNodesToMove was stored by AfterSelectNodes before the form closed. This only works
         ' when the same form instance is shown again.
-        For Each nd As Long In ArrNodestoMode
+        For Each nd As Long In ArrNodesToMove
             ' ProgressBar.Value throws above Maximum, so a ratio over 1 is clamped.
-            If CInt(i / UBound(ArrNodestoMode) * 100) > prbLoading.Maximum Then
+            If CInt(i / UBound(ArrNodesToMove) * 100) > prbLoading.Maximum Then
                 prbLoading.Value = prbLoading.Maximum
             Else
-                prbLoading.Value = CInt(i / UBound(ArrNodestoMode) * 100)
+                prbLoading.Value = CInt(i / UBound(ArrNodesToMove) * 100)
             End If
             AxisNodes.GetNode(CInt(nd), nt)
             tempn = New rNode
