@@ -15,7 +15,7 @@ Public Class NonLoadBearingWallForm
     End Sub
 
     Public Sub PluginStartUP()
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         fAxApp.BringToFront()
 
         AxisModel = fAxApp.Models(1)
@@ -96,8 +96,8 @@ error_handler:  'Error
         'Recht machen
         Dim ContourLines As Array
         ContourLines = Array.CreateInstance(GetType(Long), 0)
-        Dim nTopPoint1 As New RNode
-        Dim nTopPoint2 As New RNode
+        Dim nStartPoint As New RNode
+        Dim nEndPoint As New RNode
 
         ' The load case list is filled in order from index 1, so the zero-based selection plus one
         ' is the case id; with no cases the index stays -1 and the id becomes 0.
@@ -134,35 +134,35 @@ error_handler:  'Error
             Dim zMax As Double = -1.0E+50
             Dim zMin As Double = 1.0E+50
 
-            Dim ListofTopContourLines As New List(Of Long)
+            Dim ListofHorizontalContourLines As New List(Of Long)
             ContourLines = CurrentDomain.ContourLines
 
             For Each contourLine As Long In ContourLines
-                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nTopPoint1)
-                AxisNodes.GetNode(AxisLines.Item(contourLine).EndNode, nTopPoint2)
+                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nStartPoint)
+                AxisNodes.GetNode(AxisLines.Item(contourLine).EndNode, nEndPoint)
                 ' Edges whose end heights differ by less than 0.0001 count as horizontal; only
                 ' their start height feeds zMin and zMax.
-                If Math.Abs(nTopPoint1.z - nTopPoint2.z) < 0.0001 Then
-                    ListofTopContourLines.Add(contourLine)
+                If Math.Abs(nStartPoint.z - nEndPoint.z) < 0.0001 Then
+                    ListofHorizontalContourLines.Add(contourLine)
 
-                    If zMax < nTopPoint1.z Then zMax = nTopPoint1.z
-                    If zMin > nTopPoint1.z Then zMin = nTopPoint1.z
+                    If zMax < nStartPoint.z Then zMax = nStartPoint.z
+                    If zMin > nStartPoint.z Then zMin = nStartPoint.z
                 End If
             Next
 
-            Dim ListofEndContourLines As New List(Of Long)
-            For Each contourLine As Long In ListofTopContourLines
-                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nTopPoint1)
+            Dim ListofBottomContourLines As New List(Of Long)
+            For Each contourLine As Long In ListofHorizontalContourLines
+                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nStartPoint)
                 ' Keeps the horizontal edges at the lowest height, so the load is spread over the
                 ' wall's bottom edge only.
-                If Math.Abs(nTopPoint1.z - zMin) < 0.0001 Then
-                    ListofEndContourLines.Add(contourLine)
+                If Math.Abs(nStartPoint.z - zMin) < 0.0001 Then
+                    ListofBottomContourLines.Add(contourLine)
                 End If
             Next
 
             'Gesamtlinie ermitteln
             Dim L As Double = 0
-            For Each contourLine As Long In ListofEndContourLines
+            For Each contourLine As Long In ListofBottomContourLines
                 L += AxisLines.Item(contourLine).Length
             Next
             Dim hw As Double = 10
@@ -176,7 +176,7 @@ error_handler:  'Error
             ' adds no load.
             wAreaDist = weight * iGravity / L / 1000
 
-            For Each contourLine As Long In ListofEndContourLines
+            For Each contourLine As Long In ListofBottomContourLines
 
                 Dim AxisLineLoad As RLoadDomainPolyLine
                 AxisLineLoad.LoadCaseId = LoadCaseiD
@@ -196,25 +196,25 @@ error_handler:  'Error
                 AxisLineLoad.Nz = 1
 
                 'Hinzufügen der Linienlast zum Model
-                Dim nTopLoadPoint As New RNode
-                Dim nBottomLoadPoint As New RNode
+                Dim nStartLoadPoint As New RNode
+                Dim nEndLoadPoint As New RNode
                 ' The load polyline copies the bottom edge's start and end nodes, so it covers
                 ' exactly that edge.
-                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nTopLoadPoint)
-                Dim pTopLoadPoint As RPoint3d
-                pTopLoadPoint.x = nTopLoadPoint.x
-                pTopLoadPoint.y = nTopLoadPoint.y
-                pTopLoadPoint.z = nTopLoadPoint.z
-                AxisNodes.GetNode(AxisLines.Item(contourLine).EndNode, nBottomLoadPoint)
-                Dim pBottomLoadPoint As RPoint3d
-                pBottomLoadPoint.x = nBottomLoadPoint.x
-                pBottomLoadPoint.y = nBottomLoadPoint.y
-                pBottomLoadPoint.z = nBottomLoadPoint.z
+                AxisNodes.GetNode(AxisLines.Item(contourLine).StartNode, nStartLoadPoint)
+                Dim pStartLoadPoint As RPoint3d
+                pStartLoadPoint.x = nStartLoadPoint.x
+                pStartLoadPoint.y = nStartLoadPoint.y
+                pStartLoadPoint.z = nStartLoadPoint.z
+                AxisNodes.GetNode(AxisLines.Item(contourLine).EndNode, nEndLoadPoint)
+                Dim pEndLoadPoint As RPoint3d
+                pEndLoadPoint.x = nEndLoadPoint.x
+                pEndLoadPoint.y = nEndLoadPoint.y
+                pEndLoadPoint.z = nEndLoadPoint.z
 
                 Dim loadLine As RLine3d
                 loadLine.LineType = ELine3dType.ltStraightLine3d
-                loadLine.P1 = pTopLoadPoint
-                loadLine.P2 = pBottomLoadPoint
+                loadLine.P1 = pStartLoadPoint
+                loadLine.P2 = pEndLoadPoint
 
                 Dim pLines As New AxisVMLines3d
                 Dim linelineindex As Integer = pLines.Add(loadLine)
@@ -260,9 +260,9 @@ error_handler:  'Error
     ''' </summary>
     Public Sub DoInErrorHandler()
 
-        fAxApp.Visible = 1
-        fAxApp.CloseOnLastReleased = 0
-        fAxApp.AskCloseOnLastReleased = 0
+        fAxApp.Visible = ELongBoolean.lbTrue
+        fAxApp.CloseOnLastReleased = ELongBoolean.lbFalse
+        fAxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
         fAxApp = Nothing
     End Sub
 
