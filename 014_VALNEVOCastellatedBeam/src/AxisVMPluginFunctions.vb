@@ -71,10 +71,10 @@ Public Class AxisVMPluginFunctions
             f.ShowDialog()
             Select Case f.UserResult
                 Case EUserResult.eurSelectLinetoWAB
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltBeam) & ChrW(ESelectionType.seltRib))
+                    f.AxisModel.StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltBeam) & ChrW(ESelectionType.seltRib))
                     f.UserResult = EUserResult.eurAfterSelectLinetoWAB
                 Case EUserResult.eurSelectWABtoLine
-                    CType(f.AxisModel, IAxisVMModel).StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltNode) & ChrW(ESelectionType.seltBeam) & ChrW(ESelectionType.seltRib))
+                    f.AxisModel.StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltNode) & ChrW(ESelectionType.seltBeam) & ChrW(ESelectionType.seltRib))
                     f.UserResult = EUserResult.eurAfterSelectWABtoLine
             End Select
         Loop

@@ -207,17 +207,17 @@ Public Class castellatedbeam
         If answer = vbNo Then
 
 
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
 
             Exit Sub
         End If
 
-        AxisMembers.SelectAll(1)
+        AxisMembers.SelectAll(ELongBoolean.lbTrue)
         AxisMembers.DeleteMeshFromSelectedItems() ' cancella TUTTE le aree con mesh
-        AxisMembers.SelectAll(0)
+        AxisMembers.SelectAll(ELongBoolean.lbFalse)
         AxisModel.Refresh()
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -245,7 +245,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
     vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
     MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
     End Sub
 
@@ -311,7 +311,7 @@ ErrorHandler:
     Public Function ToDoBeforeExit()
         ' Restores the AxisVM window and hides the progress controls. Several exit paths call
         ' this more than once, which only repeats the same settings.
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         btnSTOP.Visible = False
         computation_info.Visible = False
         ProgressBar1.Visible = False
@@ -398,7 +398,7 @@ ErrorHandler:
 
 
         If Me.RDBAxisInvisible.Checked = True Then
-            fAxApp.Visible = 0
+            fAxApp.Visible = ELongBoolean.lbFalse
         End If
 
         btnSTOP.Visible = True
@@ -513,23 +513,23 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()
     End Function
 
     '=================================================================
     ' =============== ALL ARRAY ELEMENTS ARE EQUAL ========-=============
     '================================================================
-    Public Function allElementsFalse(ByVal arr) As Boolean
+    Public Function allElementsEqual(ByVal arr) As Boolean
         ' True when every element equals the first one, whatever that value is. An array with
         ' a single element gives True.
         Dim i As Long
 
-        allElementsFalse = True
+        allElementsEqual = True
         For i = LBound(arr, 1) + 1 To UBound(arr, 1) Step 1
 
             If arr(LBound(arr, 1)) <> arr(i) Then
-                allElementsFalse = False
+                allElementsEqual = False
                 Exit Function
 
             End If
@@ -598,7 +598,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()
     End Sub
 
@@ -647,7 +647,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()
     End Sub
 
@@ -1063,10 +1063,10 @@ ErrorHandler:
 
 
         If RDBAxisInvisible.Checked = True Then
-            fAxApp.Visible = 0
+            fAxApp.Visible = ELongBoolean.lbFalse
         End If
 
-        AxisModel.Display = CType(2, EDisplay)
+        AxisModel.Display = EDisplay.dRendered
 
         Dim InitS As String
         Dim id As Long
@@ -1441,7 +1441,7 @@ ErrorHandler:
 
 ErrorHandler:     'Fehler
         MsgBox("Fehler " & Err.Description & vbCrLf & Err.Erl & InitS)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
 
     End Sub
@@ -1578,7 +1578,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
          vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
          MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
     End Sub
 
@@ -1746,7 +1746,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
     End Sub
 
@@ -1989,7 +1989,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
     End Sub
 
@@ -2038,10 +2038,10 @@ ErrorHandler:
             Loop
         End If
 
-        fAxApp.Visible = 1
-        fAxApp.CloseOnLastReleased = 1
-        fAxApp.AskCloseOnLastReleased = 0
-        fAxApp.ApplicationClose = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
+        fAxApp.CloseOnLastReleased = ELongBoolean.lbTrue
+        fAxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
+        fAxApp.ApplicationClose = EApplicationClose.acEnableNoWarning
         AxisModels = fAxApp.Models
         ' Models is indexed from 1 here.
         AxisModel = AxisModels(1)
@@ -2072,12 +2072,12 @@ ErrorHandler:
 
         AppSprache = AxisSettings.ProgramLanguage
         'Language Adjustment
-        If AppSprache = 2 Then
+        If AppSprache = ELanguage.lngGerman Then
             ' Setting SelectedItem raises SelectedIndexChanged, which runs ChangeLanguage.
             cbSprache.SelectedItem = "DE"
-        ElseIf AppSprache = 10 Then
+        ElseIf AppSprache = ELanguage.lngFrench Then
             cbSprache.SelectedItem = "FR"
-        ElseIf AppSprache = 5 Then
+        ElseIf AppSprache = ELanguage.lngItalian Then
             cbSprache.SelectedItem = "IT"
         Else
             cbSprache.SelectedItem = "EN"
@@ -2229,7 +2229,7 @@ ErrorHandler:
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
     End Sub
 
@@ -2283,7 +2283,7 @@ ErrorHandler:
                 MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
                 MsbStyle = vbInformation + vbSystemModal
                 answer = MsgBox(msg, MsbStyle, MsbTitle)
-                fAxApp.Visible = 1
+                fAxApp.Visible = ELongBoolean.lbTrue
                 Exit Sub
 
             ElseIf RemovedZerosArray > 0 Then
@@ -2393,7 +2393,7 @@ ErrorHandler:
             Dim err_save_file As Boolean
             file_name = AxisModel.FileName
             ' Saves over the model's current file name.
-            err_save_file = AxisModel.SaveToFile(file_name, CType(0, ELongBoolean))
+            err_save_file = AxisModel.SaveToFile(file_name, ELongBoolean.lbFalse)
 
         End If
 
@@ -2401,7 +2401,7 @@ ErrorHandler:
         Me.Cursor = Cursors.Default
         If to_exit Then
 
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
             fAxApp.BringToFront()
             Me.Show()
             Me.Focus()
@@ -2449,7 +2449,7 @@ ErrorHandler:
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
 
     End Sub
@@ -2469,9 +2469,9 @@ ErrorHandler:
 
         AxisModel.SaveUndo(My.Resources.ResourceManager.GetString("title" & ResourceEnding))
         If RDBAxisVisible.Checked = True Then
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
         Else
-            fAxApp.Visible = 0
+            fAxApp.Visible = ELongBoolean.lbFalse
         End If
         Me.Show()
         Me.Focus()
@@ -2549,7 +2549,7 @@ ErrorHandler:
 
                     End If
 
-                    LSectionType = CType(0, ECrossSectionShape)
+                    LSectionType = ECrossSectionShape.cssAll
                     lSectionIndex = AxisCrossSections.IndexOf(CrossSectionName)
                     If lSectionIndex < 0 Then
                         lSectionIndex = AxisCrossSections.AddFromCatalog(LSectionType, CrossSectionName)
@@ -2593,9 +2593,9 @@ ErrorHandler:
             End If
 
             Dim number_of_rempved_nodes As Integer = AxisNodes.RemoveSelectedIntermedNodes()
-            AxisNodes.SelectAll(0)
+            AxisNodes.SelectAll(ELongBoolean.lbFalse)
             ToDoBeforeExit()
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
             MsgBox(My.Resources.ResourceManager.GetString("setBackOK" & ResourceEnding), MsgBoxStyle.OkCancel, 3)
 
         End If
@@ -2615,7 +2615,7 @@ ErrorHandler:
         If UserResult = EUserResult.eurOK Or UserResult = EUserResult.eurNothing Then
 
 
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
             AxisCrossSections = Nothing
             AxisMaterials = Nothing
             AxisLines = Nothing
@@ -2637,7 +2637,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
 
     End Sub
@@ -2713,7 +2713,7 @@ ErrorHandler:
         ' This only sets the flag. Loops see it after their next DoEvents, and the undo offer
         ' comes from the loop that stops.
         Cancel_Clicked = True
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         progress_info.Visible = False
         btnSTOP.Visible = False
         computation_info.Visible = False
@@ -2729,7 +2729,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
 
     End Sub
@@ -2745,7 +2745,7 @@ ErrorHandler:
         Dim file_name As String
         Dim err_save_file As ELongBoolean
         file_name = AxisModel.FileName
-        err_save_file = AxisModel.SaveToFile(file_name, CType(0, ELongBoolean))
+        err_save_file = AxisModel.SaveToFile(file_name, ELongBoolean.lbFalse)
 
         Exit Sub
 
@@ -2754,7 +2754,7 @@ ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & _
         vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & _
         MethodBase.GetCurrentMethod.Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()  'end application
     End Sub
 
