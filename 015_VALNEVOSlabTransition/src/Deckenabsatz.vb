@@ -318,8 +318,8 @@ error_handler:
         AxisNodes.GetNode(dblStartNode, stStartNode)
         dblEndNode = AxisLines.Item(lngCL).EndNode
         AxisNodes.GetNode(dblEndNode, stEndNode)
-        Dim NewnodeX As Long = AxisNodes.IndexOf(stStartNode.x, stStartNode.y, dblDistance, dblTol, 1)
-        Dim NewnodeY As Long = AxisNodes.IndexOf(stEndNode.x, stEndNode.y, dblDistance, dblTol, 1)
+        Dim NewnodeStart As Long = AxisNodes.IndexOf(stStartNode.x, stStartNode.y, dblDistance, dblTol, 1)
+        Dim NewnodeEnd As Long = AxisNodes.IndexOf(stEndNode.x, stEndNode.y, dblDistance, dblTol, 1)
 
         Dim lstLines As New List(Of AxisVM.AxisVMLine)
         Dim lstLineIDs As New List(Of Long)
@@ -328,18 +328,18 @@ error_handler:
             lstLineIDs.Add(Line)
         Next
 
-        Dim dblMaster As Long = GetLineByNodes(NewnodeX, dblStartNode, lstLines, lstLineIDs)
-        Dim dblSlave As Long = GetLineByNodes(NewnodeY, dblEndNode, lstLines, lstLineIDs)
+        Dim lngMasterStartLink As Long = GetLineByNodes(NewnodeStart, dblStartNode, lstLines, lstLineIDs)
+        Dim lngMasterEndLink As Long = GetLineByNodes(NewnodeEnd, dblEndNode, lstLines, lstLineIDs)
 
-        Dim dblSlaveLine As Long = GetLineByNodes(NewnodeX, NewnodeY, lstLines, lstLineIDs)
+        Dim dblSlaveLine As Long = GetLineByNodes(NewnodeStart, NewnodeEnd, lstLines, lstLineIDs)
 
         Dim stControlCenterline As AxisVM.RLineGeomData
 
         Dim stLLElement As New AxisVM.RLLLinkElementRec
-        tbxInformation.AppendText("Cl: " & lngCL & ", la: " & dblMaster & ", lb: " & dblSlave & ", sl: " & dblSlaveLine & vbCrLf)
+        tbxInformation.AppendText("Cl: " & lngCL & ", la: " & lngMasterStartLink & ", lb: " & lngMasterEndLink & ", sl: " & dblSlaveLine & vbCrLf)
         stLLElement.MasterLine = lngCL
-        stLLElement.MasterStartLink = dblMaster
-        stLLElement.MasterEndLink = dblSlave
+        stLLElement.MasterStartLink = lngMasterStartLink
+        stLLElement.MasterEndLink = lngMasterEndLink
         stLLElement.Position = 1
         stLLElement.PositionType = AxisVM.EBeamRibDistributionType.brdtLength
         stLLElement.SlaveLine = dblSlaveLine
@@ -733,7 +733,7 @@ error_handler:
             Dim iReturn As Long = AxisNodes.Add(stNodeS.x, stNodeS.y, stNodeS.z)
             AxisModel.EndUpdate()
             AxisNodes.GetNode(iReturn, stOriginalNodePosition)
-            Dim Unused As Boolean = False
+            Dim NodeUsed As Boolean = False
             Dim stNodeS1, stNodeE1 As Long
             Dim bFound As Boolean = False
             For j As Long = 0 To lstNewStuff.Count - 1
@@ -747,7 +747,7 @@ error_handler:
                 ' so a later node on the same edge splits the right piece.
                 iResult = lstNewStuff(j).SplitByNode(iReturn, stNodeS1, stNodeE1)
                 If iResult > 0 Then
-                    Unused = True
+                    NodeUsed = True
                     lstNewStuff.RemoveAt(j)
                     lstNewStuff.Add(AxisLines.Item(stNodeS1))
                     lstNewStuff.Add(AxisLines.Item(stNodeE1))
@@ -758,7 +758,7 @@ error_handler:
 
             ' A node created here that split no line is deleted again, so only nodes lying on a
             ' selected contour end up in the returned pairs.
-            If Not Unused And _bActualState Then
+            If Not NodeUsed And _bActualState Then
                 AxisNodes.Delete(iReturn)
             Else
                 tbxInformation.AppendText("New Node: " & iReturn & vbCrLf)
