@@ -73,7 +73,7 @@ Public Class AxisVMPluginFunctions
         Do While Not f.IsDisposed
             f.ShowDialog()
             If f.UserResult <> EUserResult.eurSelect Then Exit Do
-            CType(f.AxisModel, IAxisVMModel).StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltAllDomains))
+            f.AxisModel.StartModalSelection("", ELongBoolean.lbTrue, ChrW(ESelectionType.seltAllDomains))
             f.UserResult = EUserResult.eurOk
         Loop
     End Sub

@@ -95,7 +95,7 @@ Public Class Edge
         lblTolerance2.Text = Resman.GetString("Tolerance" & ResourceEnding) & " [m]"
         Resman = Nothing
     End Sub
-    Private Sub Effizienz_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Edge_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UIHelper.ApplyTheme(Me)
         UserResult = EUserResult.eurOk
     End Sub
