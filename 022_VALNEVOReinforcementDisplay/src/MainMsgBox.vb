@@ -419,19 +419,19 @@ err_:
             Dim L_l As AxisVM.RShowLabels
             Dim L_sw As AxisVM.RShowSwitches
             axWindows.Item(i).GetDisplayOptions(L_s, L_l, L_sw)
-            If CbxReinfDomains.Checked = True Then L_s.ShowGraphicSymbols.ReinfDomain = 1
-            If CbxReinfDomains.Checked = False Then L_s.ShowGraphicSymbols.ReinfDomain = 0
-            If CbxReinfParams.Checked = True Then L_s.ShowGraphicSymbols.ReinfParams = 1
-            If CbxReinfParams.Checked = False Then L_s.ShowGraphicSymbols.ReinfParams = 0
+            If CbxReinfDomains.Checked = True Then L_s.ShowGraphicSymbols.ReinfDomain = ELongBoolean.lbTrue
+            If CbxReinfDomains.Checked = False Then L_s.ShowGraphicSymbols.ReinfDomain = ELongBoolean.lbFalse
+            If CbxReinfParams.Checked = True Then L_s.ShowGraphicSymbols.ReinfParams = ELongBoolean.lbTrue
+            If CbxReinfParams.Checked = False Then L_s.ShowGraphicSymbols.ReinfParams = ELongBoolean.lbFalse
             axWindows.Item(i).SetDisplayOptions(L_s, L_l, L_sw)
         Next
     End Sub
 
-    Private Sub CbxReinfContours_CheckedChanged(sender As Object, e As EventArgs) Handles CbxReinfDomains.CheckedChanged
+    Private Sub CbxReinfDomains_CheckedChanged(sender As Object, e As EventArgs) Handles CbxReinfDomains.CheckedChanged
         If AppIsLoaded Then DisplayReinfDomain_Params()
     End Sub
 
-    Private Sub CbxReinfValues_CheckedChanged(sender As Object, e As EventArgs) Handles CbxReinfParams.CheckedChanged
+    Private Sub CbxReinfParams_CheckedChanged(sender As Object, e As EventArgs) Handles CbxReinfParams.CheckedChanged
         If AppIsLoaded Then DisplayReinfDomain_Params()
     End Sub
 
