@@ -13,7 +13,6 @@ Partial Public Class VirtualBeamsSectionSegments
         Dim myOffsetLength As Double
         Dim offset As Double ' variables to store values
 
-        Dim lWindowIndex As Integer
         Dim oldView As AxisVM.EView
         Dim ExtDispParams As New AxisVM.RExtendedDisplayParameters_V153
         Dim lStaticParametersID As Long
@@ -142,14 +141,13 @@ Partial Public Class VirtualBeamsSectionSegments
                     myUnitDirectionVector.y = Math.Round(myOffsetVector.y / myOffsetLength, 3)
 
                     'Set section segment details 
-                    myNewSection.SectionType = 1
+                    myNewSection.SectionType = AxisVM.ESectionType.stSegment
                     ' The same RSection object is reused for every edge and slab, so each field is
                     ' set again here before Add.
                     myNewSection.Name = myID
-                    myNewSection.Visible = 1
+                    myNewSection.Visible = AxisVM.ELongBoolean.lbTrue
                     myNewSection.InAllResultBlocks = AxisVM.ELongBoolean.lbTrue
                     myNewSection.ForAllResultComponents = AxisVM.ELongBoolean.lbTrue
-                    Dim SegmentAdd As Integer
 
 
                     'first segment 
@@ -189,7 +187,7 @@ Partial Public Class VirtualBeamsSectionSegments
                     segmentCenter.z = myNewSectionSegmentPoint.z
 
                     Dim segmentOnCorrectSide As Boolean = isInside(arrPolygon, arrPolygon.Length, segmentCenter)
-                    If segmentOnCorrectSide Then SegmentAdd = AxisSections.Add(myNewSection)
+                    If segmentOnCorrectSide Then AxisSections.Add(myNewSection)
 
                     'Check every newly set section segment, i.e. if it is on the right side of the slab.
                     'If it is on wrong side just set a segment on the other side of the edge.
@@ -206,7 +204,7 @@ Partial Public Class VirtualBeamsSectionSegments
                         myNewSectionSegmentEndPoint.y = Math.Round(memberEachLine.ENode.y + (myUnitDirectionVector.y * offset), 3)
                         myNewSectionSegmentEndPoint.z = memberEachLine.ENode.z
                         myNewSection.SegmentEndP = myNewSectionSegmentEndPoint
-                        SegmentAdd = AxisSections.Add(myNewSection)
+                        AxisSections.Add(myNewSection)
 
                         'Check if section segment is in a domain. Check position of segment by calculating the center of the segment.
                         segmentCenter.x = (myNewSectionSegmentPoint.x + myNewSectionSegmentEndPoint.x) / 2
@@ -224,9 +222,9 @@ Partial Public Class VirtualBeamsSectionSegments
             Dim ActiveWindow As Integer = AxisWindows.ActiveWindowIndex
             ' Reads the current display settings of the active window and writes them back with
             ' only the section plane contour switched on.
-            lWindowIndex = AxisWindows.GetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
+            AxisWindows.GetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
             ExtDispParams.SectPlaneContour = True
-            lWindowIndex = AxisWindows.SetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
+            AxisWindows.SetStaticDisplayParameters_V153(ActiveWindow, ExtDispParams, lStaticParametersID, oArray)
 
             'Refresh Model, necessary
             AxisModel.Refresh()
@@ -252,8 +250,7 @@ Partial Public Class VirtualBeamsSectionSegments
             answer = MsgBox(msg, MsbStyle, MsbTitle)
             ' Yes saves over the model's current file name.
             If answer = MsgBoxResult.Yes Then
-                Dim filename As String = AxisModel.FileName
-                Dim save As AxisVM.ELongBoolean = AxisModel.SaveToFile(filename, AxisVM.ELongBoolean.lbTrue)
+                AxisModel.SaveToFile(AxisModel.FileName, AxisVM.ELongBoolean.lbTrue)
             End If
             Me.Focus()
             Me.BringToFront()

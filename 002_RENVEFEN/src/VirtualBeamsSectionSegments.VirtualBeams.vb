@@ -15,8 +15,8 @@ Partial Public Class VirtualBeamsSectionSegments
         error_information = "Error in function : SetVirtualBeams()"
 
 1:          If Not RDB_VB_selection1.Checked Then
-2:              Dim activeLines As Integer = NumberOfAxisOpened()
-3:              If activeLines > 1 Then
+2:              Dim axisInstances As Integer = NumberOfAxisOpened()
+3:              If axisInstances > 1 Then
 4:                  msg = My.Resources.ResourceManager.GetString("taskManager" & ResourceEnding)
 5:                  MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
 6:                  MsbStyle = MsgBoxStyle.SystemModal + MsgBoxStyle.Question + MsgBoxStyle.YesNo   ' Sets the style of the message box
@@ -30,12 +30,12 @@ Partial Public Class VirtualBeamsSectionSegments
 
 12:         If CbxDeleteAllVB.Checked Then
 13:             fAxApp.Visible = ELongBoolean.lbFalse
-14:             Dim vbCleared As Integer = AxisVirtualBeams.Clear()
+14:             AxisVirtualBeams.Clear()
 15:             fAxApp.Visible = ELongBoolean.lbTrue
 16:
         End If
 
-17:         Dim Aktion As AxisVM.RVirtualBeamParams = setReferenceForVB()
+17:         Dim beamParams As AxisVM.RVirtualBeamParams = setReferenceForVB()
 
         'Bedingungen Startpunkte festlegen
 18:         If RDB_VB_selection1.Checked Then
@@ -48,10 +48,10 @@ Partial Public Class VirtualBeamsSectionSegments
         ' before the array is indexed.
         Dim ProblemDomainIDs As Array = Nothing
 
-22:         Dim selWallID As Integer = AxisDomains.GetSelectedWallIds(ProblemDomainIDs)
+22:         Dim selectedWallCount As Integer = AxisDomains.GetSelectedWallIds(ProblemDomainIDs)
 
         ' Is there any Wall selected ???
-23:         If selWallID = 0 Then
+23:         If selectedWallCount = 0 Then
             msg = My.Resources.ResourceManager.GetString("ErrorNoWallsSelected" & ResourceEnding)
 24:
 25:             MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
@@ -389,7 +389,7 @@ Partial Public Class VirtualBeamsSectionSegments
 158:                            While s_loop_index1 < wallList(index).Line1.Count
                                 If Not wallList(index).Line2 Is Nothing Then
 160:                                    While s_loop_index2 < wallList(index).Line2.Count
-161:                                        If vectorsSameDirection(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
+161:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
                                             ' Only walls whose normal points the same way as the
                                             ' group normal are joined. Walls facing elsewhere
                                             ' stay in wallList and later start their own group.
@@ -454,7 +454,7 @@ Partial Public Class VirtualBeamsSectionSegments
 177:                            While s_loop_index1 < wallList(index).Line1.Count
 178:                                If Not wallList(index).Line2 Is Nothing Then
                                     While s_loop_index2 < wallList(index).Line2.Count
-179:                                        If vectorsSameDirection(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
+179:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
                                             For LinesA = 0 To wallGroup.LineA.Count - 1
 180:                                                If wallGroup.LineA(LinesA) = wallList(index).Line1(s_loop_index1) Or wallGroup.LineA(LinesA) = wallList(index).Line2(s_loop_index2) Then
 181:                                                    If wallGroup.LineA(LinesA) = wallList(index).Line1(s_loop_index1) Then
@@ -500,7 +500,7 @@ Partial Public Class VirtualBeamsSectionSegments
 195:                                For wg_j = 0 To wallGroup.LineB.Count - 1
 196:                                    For wl_s = 0 To (wallList(index).Line1.Count - 1)
 197:                                        For wl_e = 0 To (wallList(index).Line2.Count - 1)
-198:                                            If vectorsSameDirection(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
+198:                                            If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
 199:                                                If wallGroup.LineA(wg_i) = wallList(index).Line1(wl_s) Or wallGroup.LineA(wg_i) = wallList(index).Line2(wl_e) Or wallGroup.LineB(wg_j) = wallList(index).Line1(wl_s) Or wallGroup.LineB(wg_j) = wallList(index).Line2(wl_e) Then
 
 200:                                                    If wallGroup.LineA(wg_i) = wallList(index).Line1(wl_s) Or wallGroup.LineA(wg_i) = wallList(index).Line2(wl_e) Then
@@ -582,7 +582,7 @@ Partial Public Class VirtualBeamsSectionSegments
 233:                            For wg_i = 0 To wallGroup.LineA.Count - 1
 234:                                For wg_j = 0 To wallGroup.LineB.Count - 1
 235:                                    For wl_s = 0 To (wallList(index).Line1.Count - 1)
-236:                                        If vectorsSameDirection(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
+236:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
 237:                                            If wallGroup.LineA(wg_i) = wallList(index).Line1(wl_s) Or wallGroup.LineB(wg_j) = wallList(index).Line1(wl_s) Then
 
 238:                                                wallGroup.Wall.Add(wallList(index))
@@ -621,7 +621,7 @@ Partial Public Class VirtualBeamsSectionSegments
 256:                            For wg_i = 0 To wallGroup.LineA.Count - 1
 257:                                For wg_j = 0 To wallGroup.LineB.Count - 1
 258:                                    For wl_e = 0 To (wallList(index).Line2.Count - 1)
-259:                                        If vectorsSameDirection(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
+259:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
 260:                                            If wallGroup.LineB(wg_j) = wallList(index).Line2(wl_e) Or wallGroup.LineB(wg_j) = wallList(index).Line2(wl_e) Then
 
 261:                                                wallGroup.Wall.Add(wallList(index))
@@ -927,7 +927,7 @@ Partial Public Class VirtualBeamsSectionSegments
             ' prefix plus 1, and the loop below counts upwards from there.
             VBNameName_Counter = 1
 303:            Me.Name = prefix & VBNameName_Counter.ToString(digits)
-304:            Aktion.Name = Me.Name
+304:            beamParams.Name = Me.Name
 
             ' 0 means no matching reference has been found yet; valid reference IDs start at
             ' 1.
@@ -980,10 +980,10 @@ Partial Public Class VirtualBeamsSectionSegments
                 refIdVB = AxisReferences.Add(ref_sel)
             End If
 
-305:            Aktion.LocZVid = refIdVB
+305:            beamParams.LocZVid = refIdVB
 
 306:            If RDB_overwriteVB.Checked Then
-307:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, Aktion)
+307:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, beamParams)
                 ' Codes below -114 are reported as an invalid domain index. -114 itself is
                 ' handled by the retry loop below.
                 If vb_error < -114 Then
@@ -996,7 +996,7 @@ Partial Public Class VirtualBeamsSectionSegments
                 addedVBCounter = addedVBCounter + 1
 308:
             Else
-309:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, Aktion)
+309:                vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, beamParams)
                 If vb_error < -114 Then
                     'Domain index is invalid
                     MsgBox("Domain index is invalid. Virtual beam could not be set." & vbCrLf & "Concerned wall group: group containing wall ID" & groups(indexGroup).Wall(0).ID)
@@ -1013,20 +1013,20 @@ Partial Public Class VirtualBeamsSectionSegments
                 While vb_error = -114
 311:                    VBNameName_Counter = VBNameName_Counter + 1
 312:                    Me.Name = prefix & VBNameName_Counter.ToString(digits)
-313:                    Aktion.Name = Me.Name
+313:                    beamParams.Name = Me.Name
 
 314:                    If RDB_overwriteVB.Checked Then
-315:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, Aktion)
+315:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmNoDuplication, beamParams)
                         addedVBCounter = addedVBCounter + 1
 316:
                     Else
-317:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, Aktion)
+317:                        vb_error = AxisVirtualBeams.AddNewVirtualBeam(intervalVB, EVBDomainsDuplicateMode.ddmDuplication, beamParams)
                         addedVBCounter = addedVBCounter + 1
 318:
                     End If
 319:
                 End While
-320:                AxisVirtualBeams.SetVirtualBeamParams(vb_error, Aktion)
+320:                AxisVirtualBeams.SetVirtualBeamParams(vb_error, beamParams)
             End If
 321:
         Next
@@ -1055,7 +1055,7 @@ Partial Public Class VirtualBeamsSectionSegments
 372:        answer = MsgBox(msg, MsbStyle, MsbTitle)
 373:        If answer = MsgBoxResult.Yes Then
 374:            Dim modelName = AxisModel.FileName
-375:            Dim retSavetoFile = AxisModel.SaveToFile(modelName, ELongBoolean.lbTrue)
+375:            AxisModel.SaveToFile(modelName, ELongBoolean.lbTrue)
 376:
         End If
 

@@ -7,23 +7,23 @@ Imports System.Threading.Thread
 Partial Public Class VirtualBeamsSectionSegments
     Inherits System.Windows.Forms.Form
 
-    Public Function vectorsSameDirection(vector1 As RPoint3d, vector2 As RPoint3d) As Boolean
+    Public Function vectorsParallel(vector1 As RPoint3d, vector2 As RPoint3d) As Boolean
 
         On Error GoTo ErrorHandler
 
-        Dim bExistEdge As Boolean = False
+        Dim isParallel As Boolean = False
         ' Vectors count as parallel when they are equal or exactly opposite, per component, within
         ' tolerance. (1,0,0) matches (-1,0,0), but (2,0,0) does not match (1,0,0) because nothing
         ' is normalised.
         If (Math.Abs(vector1.x - vector2.x) < tolerance) And (Math.Abs(vector1.y - vector2.y) < tolerance) And (Math.Abs(vector1.z - vector2.z) < tolerance) Then
-            bExistEdge = True
+            isParallel = True
 
         ElseIf ((Math.Abs(vector1.x + vector2.x) < tolerance) And (Math.Abs(vector1.y + vector2.y) < tolerance) And (Math.Abs(vector1.z + vector2.z) < tolerance)) Then
-            bExistEdge = True
+            isParallel = True
 
         End If
 
-        vectorsSameDirection = bExistEdge
+        vectorsParallel = isParallel
         Exit Function
 
 
@@ -41,7 +41,7 @@ ErrorHandler:
             )
         End If
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
     End Function
 
@@ -87,7 +87,7 @@ ErrorHandler:
              System.Reflection.MethodBase.GetCurrentMethod().Name)
         End If
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
     End Function
     Public Function lineIsVertical(ByVal AxisLine As AxisVMLine) As Boolean
@@ -96,8 +96,8 @@ ErrorHandler:
 
         Dim StartN As RNode
         Dim EndN As RNode
-        Dim tmpX As Integer = AxisNodes.GetNode(AxisLine.StartNode, StartN)
-        Dim tmpY As Integer = AxisNodes.GetNode(AxisLine.EndNode, EndN)
+        AxisNodes.GetNode(AxisLine.StartNode, StartN)
+        AxisNodes.GetNode(AxisLine.EndNode, EndN)
         ' Vertical means start and end share X and Y within tolerance. Z is not compared, so a
         ' zero-length line also counts as vertical.
         If Math.Abs(StartN.x - EndN.x) < tolerance _
@@ -120,7 +120,7 @@ ErrorHandler:
             )
         End If
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
     End Function
 
@@ -161,7 +161,7 @@ ErrorHandler:
         ' "All walls" mode selects every wall first, so that GetSelectedWallIds returns all of
         ' them.
         If RDB_SEGWalls_selection1.Checked Then
-            AxisDomains.SelectAllWalls(1)
+            AxisDomains.SelectAllWalls(ELongBoolean.lbTrue)
             AxisModel.Refresh()
         End If
 
@@ -226,7 +226,7 @@ ErrorHandler:
             ' And binds tighter than Or, so this reads (selected And selection2) Or Not
             ' selection2. In "all walls" mode every wall passes; in "selection" mode only the
             ' selected walls do.
-            If AxisDomains.get_Selected(Walldomains(i)) = 1 And RDB_SEGWalls_selection2.Checked Or RDB_SEGWalls_selection2.Checked = False Then
+            If AxisDomains.get_Selected(Walldomains(i)) = ELongBoolean.lbTrue And RDB_SEGWalls_selection2.Checked Or RDB_SEGWalls_selection2.Checked = False Then
 
 
                 Dim DomainLineIds As System.Array = AxisDomain.ContourLines
@@ -244,7 +244,7 @@ ErrorHandler:
                 If Not (dbHeight < dblTol) Then
 
                     ReferenceSection = New RSection
-                    ReferenceSection.SectionType = 1
+                    ReferenceSection.SectionType = ESectionType.stSegment
                     If rbtID.Checked Then
                         ' IDs are padded to four digits, for example 7 becomes "0007"; longer IDs
                         ' keep all their digits.
@@ -256,7 +256,7 @@ ErrorHandler:
 
                     'scheife
                     If cbRaster.Checked Then
-                        ReferenceSection.Visible = 1
+                        ReferenceSection.Visible = ELongBoolean.lbTrue
                         oldPoints = sectionPoints
 
                         ' For horizontal segments across the width, both ends take the higher z so
@@ -348,11 +348,11 @@ ErrorHandler:
                         result.LoadCaseId = 1
                         result.ResultType = 0
 
-                        ReferenceSection.Visible = 1
-                        ReferenceSection.InAllResultBlocks = 1
-                        ReferenceSection.ForAllResultComponents = 1
-                        ReferenceSection.DisplayMode = 2
-                        ReferenceSection.DiagInPlane = 1
+                        ReferenceSection.Visible = ELongBoolean.lbTrue
+                        ReferenceSection.InAllResultBlocks = ELongBoolean.lbTrue
+                        ReferenceSection.ForAllResultComponents = ELongBoolean.lbTrue
+                        ReferenceSection.DisplayMode = ESectionDisplayMode.sdmDiagramRes
+                        ReferenceSection.DiagInPlane = ELongBoolean.lbTrue
 
                         ' The same ReferenceSection is reused. Between Add calls only the name and
                         ' end points change; every other setting carries over.
@@ -403,7 +403,7 @@ ErrorHandler:
                                 ReferenceSection.Name = textname & domainName & addOn
                             End If
                         End While
-                        ReferenceSection.Visible = 1
+                        ReferenceSection.Visible = ELongBoolean.lbTrue
 
                         oldPoints = sectionPoints
 
@@ -441,10 +441,10 @@ ErrorHandler:
                         result.ResultType = 0
 
 
-                        ReferenceSection.InAllResultBlocks = 1
-                        ReferenceSection.ForAllResultComponents = 1
-                        ReferenceSection.DisplayMode = 2
-                        ReferenceSection.DiagInPlane = 1
+                        ReferenceSection.InAllResultBlocks = ELongBoolean.lbTrue
+                        ReferenceSection.ForAllResultComponents = ELongBoolean.lbTrue
+                        ReferenceSection.DisplayMode = ESectionDisplayMode.sdmDiagramRes
+                        ReferenceSection.DiagInPlane = ELongBoolean.lbTrue
 
 
                         AxisSections.Add(ReferenceSection)
@@ -483,7 +483,7 @@ ErrorHandler:
                        domainName & vbNewLine &
                        ReferenceSection.Name
            )
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         ClosedbyCode = False
         Me.Close()
 
@@ -569,15 +569,13 @@ ErrorHandler:
                    System.Reflection.MethodBase.GetCurrentMethod().Name & vbNewLine &
                     error_information
         )
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         ClosedbyCode = False
         Me.Close()
 
     End Sub
     Private Sub bw_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         On Error GoTo ErrorHandler
-
-        Dim worker As BackgroundWorker = CType(sender, BackgroundWorker)
 
         ' A cancel that arrives before the work starts leaves the model unchanged.
         If bw.CancellationPending Then
@@ -607,7 +605,7 @@ ErrorHandler:
         )
         DoInErrorHandler()
 
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
 
     End Sub
     Private Sub bw_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs)

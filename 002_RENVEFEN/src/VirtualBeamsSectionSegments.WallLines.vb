@@ -65,7 +65,7 @@ Partial Public Class VirtualBeamsSectionSegments
 301:    booRunningSection = False
 302:    BtnSet.Visible = True
 303:    pbProgress.Visible = False
-304:    fAxApp.Visible = 1
+304:    fAxApp.Visible = ELongBoolean.lbTrue
 305:    BtnSet.Visible = True
 306:    lblTime.Visible = False
 
@@ -83,7 +83,7 @@ Partial Public Class VirtualBeamsSectionSegments
 315:        answer = MsgBox(msg, MsbStyle, MsbTitle)
         Else
 316:
-317:        fAxApp.Visible = 1
+317:        fAxApp.Visible = ELongBoolean.lbTrue
 318:        AxisModel.Refresh()
 319:        BtnSet.Text = My.Resources.ResourceManager.GetString("SetSection" & ResourceEnding)
 320:        msg = My.Resources.ResourceManager.GetString("msgboxdone" & ResourceEnding)
@@ -107,7 +107,7 @@ ErrH:
         ' Any error in this handler ends in an error message and the dialog closing, with
         ' ClosedbyCode left False.
         DoInErrorHandler()
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         ClosedbyCode = False
         Me.Close()
     End Sub
@@ -160,7 +160,7 @@ ErrH:
 ErrH:
         DoInErrorHandler()
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name)
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
     End Function
 
     ''' <summary>
@@ -264,7 +264,7 @@ ErrH:
 ErrH:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name)
         DoInErrorHandler()
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
     End Function
 
     ''' <summary>
@@ -399,6 +399,6 @@ ErrH:
 ErrH:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name)
         DoInErrorHandler()
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
     End Function
 End Class

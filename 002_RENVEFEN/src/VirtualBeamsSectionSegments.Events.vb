@@ -117,7 +117,7 @@ ErrorHandler:
         activatedTab = TabControlVBorSEG.SelectedTab
         activatedTabWallSlab = TabControlWallSlab.SelectedTab
         DisableMask()
-        fAxApp.Visible = 0
+        fAxApp.Visible = ELongBoolean.lbFalse
 
         Me.WindowState = FormWindowState.Normal
         Me.BringToFront()
@@ -141,7 +141,7 @@ ErrorHandler:
         AxisModel.BeginUpdate()
         AxisModel.EndUpdate()
         Me.WindowState = FormWindowState.Normal
-        fAxApp.Visible = 1
+        fAxApp.Visible = ELongBoolean.lbTrue
         EnableMask()
 
     End Sub
@@ -149,9 +149,8 @@ ErrorHandler:
         On Error GoTo ErrorHandler
 
         ' Save Model
-1:      Dim s = AxisModel.FileName
         ' Saves over the file name the model currently has.
-        Dim x = AxisModel.SaveToFile(s, 1)
+1:      AxisModel.SaveToFile(AxisModel.FileName, ELongBoolean.lbTrue)
 
 2:      Exit Sub
 
@@ -284,7 +283,7 @@ ErrorHandler:
             My.Settings.Save()
             ' AxisVM must be made visible before fAxApp is cleared, or it would stay hidden with
             ' no reference left to restore it.
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
 
 
             Debug.Print("sectionsegment_formclosing inside if")
@@ -460,7 +459,7 @@ ErrorHandler:
         ' The tolerance is 0.01 in the model's length unit.
         Dim eps = 10 ^ -2
 
-        Dim XX As RSection = New RSection
+        Dim section As RSection = New RSection
         Dim domain As AxisVMDomain
         Dim contourarray As Array = Nothing
         Dim line As AxisVMLine
@@ -483,11 +482,11 @@ ErrorHandler:
                 vnumberofvisibleSections = AxisWindows.GetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs)
                 For i = 1 To vnumberofvisibleSections
 
-                    AxisSections.GetItem(i, XX)
+                    AxisSections.GetItem(i, section)
 
                     ' A section is kept when its point lies within eps of the slab level. With a
                     ' slab at 3.00, a section at 3.005 is kept and one at 3.02 is dropped.
-                    If Abs(XX.P.Z - zi) < eps Then
+                    If Abs(section.P.Z - zi) < eps Then
                         ' The first match creates the array and each later match grows it by one
                         ' slot. If two selected slabs share a level, matching sections are added
                         ' once per slab.
@@ -521,10 +520,10 @@ ErrorHandler:
         '2 Force refresh:
         AxisModel.Refresh()
         Dim visiblesectionIDs2 As Array = Nothing
-        Dim vnumberofvisibleSections2 As Integer = AxisWindows.GetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs2)
-        Dim numberofvisiblesections As Integer = AxisWindows.SetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs2)
+        AxisWindows.GetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs2)
+        AxisWindows.SetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs2)
         '3 deselect slabs
-        AxisDomains.SelectAllSlabs(0)
+        AxisDomains.SelectAllSlabs(ELongBoolean.lbFalse)
         AxisModel.Refresh()
         AxisModel.BeginUpdate()
         AxisModel.EndUpdate()
