@@ -105,22 +105,22 @@ Public Class AxisVMPluginFunctions
     Public Function GetTranslatedMenuItemText(ByVal PrgLang As AxisVM.ELanguage) As String Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.GetTranslatedMenuItemText
 
         Select Case PrgLang
-            Case 2
+            Case AxisVM.ELanguage.lngGerman
 
                 ' Translate menu item text to German
                 GetTranslatedMenuItemText = "Ersatzkraftverfahren"
 
-            Case 10
+            Case AxisVM.ELanguage.lngFrench
 
                 ' Translate menu item text to French
                 GetTranslatedMenuItemText = "Forces de remplacement"
 
-            Case 5
+            Case AxisVM.ELanguage.lngItalian
 
                 ' Translate menu item text to Italian
                 GetTranslatedMenuItemText = "Forze equivalenti"
 
-            Case 13
+            Case AxisVM.ELanguage.lngCzech
 
                 ' Translate menu item text to Czech
                 GetTranslatedMenuItemText = "Ekvivalentní síly"

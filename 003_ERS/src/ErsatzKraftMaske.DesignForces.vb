@@ -100,7 +100,7 @@ Errorhandler:
     ''' Returns an Int64 array. An element CType cannot convert jumps to the handler, which closes
     ''' the form.
     ''' </summary>
-    Private Function ConvertToInt32(ByVal MyArray As Array)
+    Private Function ConvertToInt64(ByVal MyArray As Array)
         On Error GoTo Errorhandler
         ''' <summary>
         '''     Convert any variable to Int64

@@ -10,7 +10,7 @@ Partial Public Class ErsatzKraftMaske
 
     Private Sub VibrationAnalysis()
         Dim combiIndex As Long
-        Dim lastcasecount As Long
+        Dim caseId As Long
 1:
         ' Any runtime error jumps to errexit, which reports the error and closes the form. The
         ' numbered labels are what Err.Erl reports there, so keep them when editing.
@@ -37,19 +37,19 @@ Partial Public Class ErsatzKraftMaske
             ' changes i during the loop changes which entries are read.
             Do While i <= AxisResults.get_ResultCaseCount(EAnalysisType.atLinearVibration)
 8:
-                lastcasecount = AxisResults.get_LoadCaseId(EAnalysisType.atLinearVibration, i, combiIndex)
+                caseId = AxisResults.get_LoadCaseId(EAnalysisType.atLinearVibration, i, combiIndex)
                 ' On -100003 the entry is looked up through LoadCombinationId and named from the
                 ' combination list instead of the load case list.
-                If lastcasecount = -100003 Then
-                    lastcasecount = AxisResults.get_LoadCombinationId(EAnalysisType.atLinearVibration, i)
+                If caseId = -100003 Then
+                    caseId = AxisResults.get_LoadCombinationId(EAnalysisType.atLinearVibration, i)
                     combiIndex = 1
                     ' A non-positive combination id is skipped silently, unlike a non-positive
                     ' load case id below.
-                    If lastcasecount > 0 Then cbFall.Items.Add(AxisLoadCombinations.get_Name(lastcasecount))
+                    If caseId > 0 Then cbFall.Items.Add(AxisLoadCombinations.get_Name(caseId))
                 Else
-                    If lastcasecount > 0 Then
+                    If caseId > 0 Then
 10:
-                        cbFall.Items.Add(AxisLoadCases.get_Name(lastcasecount))
+                        cbFall.Items.Add(AxisLoadCases.get_Name(caseId))
                     Else
                         ' Names already added by earlier passes stay in cbFall when this branch
                         ' exits.
@@ -68,7 +68,7 @@ Partial Public Class ErsatzKraftMaske
                     End If
                 End If
 
-                lastcasecount = -5
+                caseId = -5
 
 15:
                 i = i + 1

@@ -196,7 +196,7 @@ Partial Public Class ErsatzKraftMaske
 640:                LineElementId = AxisLoads.get_ElementId(j)
 650:                AxisDomain = AxisDomains.Item(LineElementId)
 660:                AxisLinesInvolved = AxisDomain.ContourLines
-670:                I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+670:                I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
 680:                If I1 < AnzahlGeschosseErdbeben Then
                         ' The storey comes from all contour lines of the domain, and the domain
                         ' Weight is added whole.
@@ -235,7 +235,7 @@ Partial Public Class ErsatzKraftMaske
 790:                LineElementId = AxisLoads.get_ElementId(j)
 800:                AxisMember = AxisMembers.Item(LineElementId)
 810:                P = AxisMember.GetLines(AxisLinesInvolved)
-820:                I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+820:                I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
 830:                If I1 < AnzahlGeschosseErdbeben Then
                         ' The storey comes from all lines of the member, and the member Weight is
                         ' added whole.
@@ -367,7 +367,7 @@ Partial Public Class ErsatzKraftMaske
 1390:                   If P > 1 Then
                             ' With more than one line, CheckElementStorey decides over all of
                             ' them. With one line, only that line's storey is used.
-                            I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+                            I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
                         Else
                             AxisLine = AxisLines(AxisLinesInvolved(1))
                             I1 = CheckElementStoreyFromLine(AxisLine)
@@ -398,7 +398,7 @@ Partial Public Class ErsatzKraftMaske
 1500:                   AxisMember = AxisMembers(LineElementId)
 1510:                   P = AxisMember.GetLines(AxisLinesInvolved)
 1520:                   If P > 1 Then
-                            I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+                            I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
                         Else
                             AxisLine = AxisLines(AxisLinesInvolved(1))
                             I1 = CheckElementStoreyFromLine(AxisLine)
@@ -465,7 +465,7 @@ Partial Public Class ErsatzKraftMaske
 1820:                   LineElementId = LoadDomainConcentrated.DomainId
 1830:                   AxisDomain = AxisDomains.Item(LineElementId)
 1840:                   AxisLinesInvolved = AxisDomain.ContourLines
-1850:                   I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+1850:                   I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
 1860:                   If I1 < AnzahlGeschosseErdbeben Then
                             If rbLastfaelle.Checked = True Then
 1870:                           Fall(I1) -= LoadDomainConcentrated.Fz
@@ -488,7 +488,7 @@ Partial Public Class ErsatzKraftMaske
 1950:                   LineElementId = LoadDomainConstant.DomainId
 1960:                   AxisDomain = AxisDomains.Item(LineElementId)
 1970:                   AxisLinesInvolved = AxisDomain.ContourLines
-1980:                   I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+1980:                   I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
 1990:                   If I1 < AnzahlGeschosseErdbeben Then
                             If rbLastfaelle.Checked = True Then
 2000:                           Fall(I1) -= LoadDomainConstant.qz * (AxisDomains.Item(LineElementId).Area)
@@ -615,7 +615,7 @@ Partial Public Class ErsatzKraftMaske
 2610:                   LineElementId = LoadDomainLinear.DomainId
 2620:                   AxisDomain = AxisDomains.Item(LineElementId)
 2630:                   AxisLinesInvolved = AxisDomain.ContourLines
-2640:                   I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+2640:                   I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
 2650:                   If I1 < AnzahlGeschosseErdbeben Then
                             If rbLastfaelle.Checked = True Then
 2660:                           Fall(I1) -= (LoadDomainLinear.P3 * (AxisDomains.Item(LineElementId).Area))
@@ -759,7 +759,7 @@ Partial Public Class ErsatzKraftMaske
                         Dim LoadPolyAssoc As RLoadDomainPolyAssoc = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadDomainPolyAssoc))
 3400:                   P = AxisLoads.GetLines(j, AxisLinesInvolved)
 3430:                   If P > 1 Then
-                            I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+                            I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
                         Else
                             AxisLine = AxisLines(AxisLinesInvolved(1))
                             I1 = CheckElementStoreyFromLine(AxisLine)
@@ -963,7 +963,7 @@ Partial Public Class ErsatzKraftMaske
 4490:                   AxisMember = AxisMembers(LineElementId)
 4500:                   P = AxisMember.GetLines(AxisLinesInvolved)
                         If P > 1 Then
-                            I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+                            I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
                         Else
                             AxisLine = AxisLines(AxisLinesInvolved(1))
                             I1 = CheckElementStoreyFromLine(AxisLine)
@@ -990,7 +990,7 @@ Partial Public Class ErsatzKraftMaske
 4620:                   AxisMember = AxisMembers(LineElementId)
 4630:                   P = AxisMember.GetLines(AxisLinesInvolved)
                         If P > 1 Then
-4640:                       I1 = CheckElementStorey(ConvertToInt32(AxisLinesInvolved))
+4640:                       I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))
                         Else
                             AxisLine = AxisLines(AxisLinesInvolved(1))
                             I1 = CheckElementStoreyFromLine(AxisLine)

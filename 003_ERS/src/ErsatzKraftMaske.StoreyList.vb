@@ -66,7 +66,7 @@ On Error GoTo ErrorHandler
         '10.
         While Not (n > NNodes)
             '11.
-            AxisVMVariables.AxisNodes.set_Selected(n, 0)
+            AxisVMVariables.AxisNodes.set_Selected(n, ELongBoolean.lbFalse)
             ' Model node Z is absolute and is checked before tbEinspannH is subtracted for
             ' storage.
             Dim bres As Boolean = CheckAddNode(m_SelectedNodes(n).z)
@@ -89,7 +89,7 @@ On Error GoTo ErrorHandler
         '33.
         Chart2Update()
         '34.
-        AxisVMVariables.AxisNodes.SelectAll(0)
+        AxisVMVariables.AxisNodes.SelectAll(ELongBoolean.lbFalse)
 
         Exit Sub
 ErrorHandler:

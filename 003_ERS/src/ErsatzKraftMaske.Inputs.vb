@@ -261,9 +261,9 @@ Err_Handler:
             rbDecken2.Enabled = False
             ' The AxisVM window stays hidden while GetStoreysParameters runs and is shown again
             ' before the dialog closes.
-            fAxApp.Visible = 0
+            fAxApp.Visible = ELongBoolean.lbFalse
             GetStoreysParameters()
-            fAxApp.Visible = 1
+            fAxApp.Visible = ELongBoolean.lbTrue
             Me.Close()
 
         Else

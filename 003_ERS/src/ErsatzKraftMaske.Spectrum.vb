@@ -344,7 +344,7 @@ ErrHandler:
         If Not (Schwingung) And TabControl2.SelectedTab Is TabPageSchwin Then
             Dim dlres As Microsoft.VisualBasic.MsgBoxResult
             'If vorher kein modales Schwingungsformular war Dailog zeigen ob Schwingung berechnet werden soll
-            dlres = (MsgBox(My.Resources.ResourceManager.GetString("KeineSchwingung" & ResourceEnding), 4))
+            dlres = (MsgBox(My.Resources.ResourceManager.GetString("KeineSchwingung" & ResourceEnding), MsgBoxStyle.YesNo))
             If dlres = MsgBoxResult.Yes Then
                 ' The form is hidden while the vibration dialog is open and shown again after it
                 ' returns.

@@ -18,7 +18,7 @@ Partial Public Class ErsatzKraftMaske
         Application.DoEvents()
         If Cancel_Clicked Then CANCELHANDLER()
 
-        AxisVMVariables.AxisLoadCases.Add("ERSX", CType(0, AxisVM.ELoadCaseType))
+        AxisVMVariables.AxisLoadCases.Add("ERSX", AxisVM.ELoadCaseType.lctStandard)
         ' The new case is taken to sit at index Count. That value is later used as the LoadCaseId
         ' for every X load.
         Dim nLastFallNrX As Long = AxisVMVariables.AxisLoadCases.Count
@@ -26,7 +26,7 @@ Partial Public Class ErsatzKraftMaske
         Application.DoEvents()
         If Cancel_Clicked Then CANCELHANDLER()
 
-        AxisVMVariables.AxisLoadCases.Add("ERSY", CType(0, AxisVM.ELoadCaseType))
+        AxisVMVariables.AxisLoadCases.Add("ERSY", AxisVM.ELoadCaseType.lctStandard)
         Dim nLastFallNrY As Long = AxisVMVariables.AxisLoadCases.Count
 
         '==================Kombinationen anlegen und Listen vorbereiten==========================================
@@ -104,11 +104,10 @@ Partial Public Class ErsatzKraftMaske
                 LoadArryinYinv.SetValue(LoadinYinv(i), i)
                 i2arry.SetValue(i2(i), i)
             Next i
-            Dim Result As Long
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSX+", CType(5, AxisVM.ECombinationType), LoadArryinX, i1arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSX-", CType(5, AxisVM.ECombinationType), LoadArryinXinv, i1arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSY+", CType(5, AxisVM.ECombinationType), LoadArryinY, i2arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSY-", CType(5, AxisVM.ECombinationType), LoadArryinYinv, i2arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSX+", AxisVM.ECombinationType.ctULSSeismic, LoadArryinX, i1arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSX-", AxisVM.ECombinationType.ctULSSeismic, LoadArryinXinv, i1arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSY+", AxisVM.ECombinationType.ctULSSeismic, LoadArryinY, i2arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSY-", AxisVM.ECombinationType.ctULSSeismic, LoadArryinYinv, i2arry)
             '==========================================Lastfälle und Ersatzkraftfälle zusammen berücksichtigen============================================================
         ElseIf rbLastkombi.Checked = True Then
             '==================Werte in Listen eintragen==========================================
@@ -152,11 +151,10 @@ Partial Public Class ErsatzKraftMaske
                 LoadArryinYinv.SetValue(LoadinYinv(i), i)
                 i2arry.SetValue(i2(i), i)
             Next i
-            Dim Result As Long
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSX+", CType(5, AxisVM.ECombinationType), LoadArryinX, i1arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSX-", CType(5, AxisVM.ECombinationType), LoadArryinXinv, i1arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSY+", CType(5, AxisVM.ECombinationType), LoadArryinY, i2arry)
-            Result = AxisVMVariables.AxisLoadCombinations.Add("ERSY-", CType(5, AxisVM.ECombinationType), LoadArryinYinv, i2arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSX+", AxisVM.ECombinationType.ctULSSeismic, LoadArryinX, i1arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSX-", AxisVM.ECombinationType.ctULSSeismic, LoadArryinXinv, i1arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSY+", AxisVM.ECombinationType.ctULSSeismic, LoadArryinY, i2arry)
+            AxisVMVariables.AxisLoadCombinations.Add("ERSY-", AxisVM.ECombinationType.ctULSSeismic, LoadArryinYinv, i2arry)
         End If
 
         '===========================================Lasten aufbringen=============================================
@@ -219,7 +217,7 @@ Partial Public Class ErsatzKraftMaske
                 Application.DoEvents()
                 If Cancel_Clicked Then CANCELHANDLER()
 
-                DomainLoad.DistributionType = CType(0, AxisVM.ESurfaceDomainDistributionType)
+                DomainLoad.DistributionType = AxisVM.ESurfaceDomainDistributionType.sddtSurface
                 DomainLoad.DomainId = LenIdArry(n)
 
                 DomainLoad.LoadCaseId = nLastFallNrX                     'Ersatzkräfte Geschoß und Richtung definieren
@@ -258,7 +256,7 @@ Partial Public Class ErsatzKraftMaske
                 If Cancel_Clicked Then CANCELHANDLER()
 
                 ' Deselecting each slab after loading keeps it out of the next storey's selection.
-                AxisVMVariables.AxisDomains.set_Selected(LenIdArry(n), 0)
+                AxisVMVariables.AxisDomains.set_Selected(LenIdArry(n), AxisVM.ELongBoolean.lbFalse)
             Next
             Application.DoEvents()
             If Cancel_Clicked Then CANCELHANDLER()

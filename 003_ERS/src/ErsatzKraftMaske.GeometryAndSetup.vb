@@ -419,13 +419,13 @@ Fehler1:
         AxisSettings = AxisModel.Settings
 
         AppSprache = AxisSettings.ProgramLanguage
-        If AppSprache = 2 Then
+        If AppSprache = ELanguage.lngGerman Then
             ResourceEnding = "_DE"
-        ElseIf AppSprache = 5 Then
+        ElseIf AppSprache = ELanguage.lngItalian Then
             ResourceEnding = "_IT"
-        ElseIf AppSprache = 10 Then
+        ElseIf AppSprache = ELanguage.lngFrench Then
             ResourceEnding = "_FR"
-        ElseIf AppSprache = 13 Then
+        ElseIf AppSprache = ELanguage.lngCzech Then
             ResourceEnding = "_CZ"
         Else
             ResourceEnding = "_EN"
@@ -497,7 +497,7 @@ Fehler1:
         End If
 
         ' Any code other than 7 falls back to EU1 at index 1.
-        If AxisSettings.NationalDesignCode = 7 Then
+        If AxisSettings.NationalDesignCode = ENationalDesignCode.ndcSwiss_SIA26x Then
             Norm = "SIA"
             cbNorm.SelectedIndex = 0
         Else
@@ -556,13 +556,13 @@ Fehler1:
 
         ' This maps codes 2, 10, 5, 13 and everything else to indices 0 to 4, which is not the
         ' order of the ResourceEnding chain above. Change both together.
-        If AppSprache = 2 Then
+        If AppSprache = ELanguage.lngGerman Then
             Me.cbSprache.SelectedIndex = 0
-        ElseIf AppSprache = 10 Then
+        ElseIf AppSprache = ELanguage.lngFrench Then
             Me.cbSprache.SelectedIndex = 1
-        ElseIf AppSprache = 5 Then
+        ElseIf AppSprache = ELanguage.lngItalian Then
             Me.cbSprache.SelectedIndex = 2
-        ElseIf AppSprache = 13 Then
+        ElseIf AppSprache = ELanguage.lngCzech Then
             Me.cbSprache.SelectedIndex = 3
         Else
             Me.cbSprache.SelectedIndex = 4
