@@ -10,24 +10,24 @@ namespace AddonPluginFinder
     public class AddonPluginFinderClass
     {
         private const string   STR_LogFileName    = "_ERROR.LOG";
-        private       string   asmPath            = "";
+        private       string   logFolder          = "";
         private       string   logFileName        = "";
         
         public AddonPluginFinderClass()
         {
             FileInfo fi   = new FileInfo(Assembly.GetExecutingAssembly().Location);
-            asmPath       = System.IO.Path.GetTempPath();
+            logFolder     = System.IO.Path.GetTempPath();
 
             // A trailing separator is needed because the file name is joined by plain
             // concatenation.
-            if (! asmPath.EndsWith("\\"))
+            if (! logFolder.EndsWith("\\"))
             {
-                asmPath +=  "\\";
+                logFolder +=  "\\";
             }
 
             // For an executing assembly named Foo.dll, this gives the temp folder plus
             // "Foo.dll_ERROR.LOG".
-            logFileName = asmPath + fi.Name + STR_LogFileName;
+            logFileName = logFolder + fi.Name + STR_LogFileName;
         }
 
         public List<Type> TryLoadingAddonPlugin(string FileName, Type TypeOfInterfaceToFind)

@@ -30,7 +30,7 @@ namespace AxisVMDotNetAddonPluginServer_v1_0_FW4
      
       const string STR_LogFileName = "_ERROR.LOG";
 
-      string asmPath = "";
+      string logFolder = "";
       string serverDllPath = "";
       string currentAddonPluginPath = "";
       string logFileName = "";
@@ -44,10 +44,10 @@ namespace AxisVMDotNetAddonPluginServer_v1_0_FW4
 
          // The log is written to the temp folder rather than next to the server DLL. The log name
          // is the DLL file name plus "_ERROR.LOG".
-         asmPath = Path.GetTempPath();
-         if (!asmPath.EndsWith(@"\")) asmPath += @"\";
+         logFolder = Path.GetTempPath();
+         if (!logFolder.EndsWith(@"\")) logFolder += @"\";
 
-         logFileName = asmPath + fiServerDllOnDisk.Name + STR_LogFileName;
+         logFileName = logFolder + fiServerDllOnDisk.Name + STR_LogFileName;
 
          // DirectoryName is null for a root path. The trailing backslash lets file names be
          // appended directly.

@@ -139,11 +139,11 @@ namespace AxisVMDotNetPluginServer
 						// types are read.
 						AppDomain appDomain = AppDomain.CreateDomain(STR_DomainPluginLoader);
 						//the try loading method is defined in the AddonPluginFinder.FW4.dll, the interface type is specified in the call.
-						AddonPluginFinder.AddonPluginFinderClass plugin = (AddonPluginFinder.AddonPluginFinderClass)appDomain.CreateInstanceFromAndUnwrap(
+						AddonPluginFinder.AddonPluginFinderClass pluginFinder = (AddonPluginFinder.AddonPluginFinderClass)appDomain.CreateInstanceFromAndUnwrap(
 							STR_PluginFinderdll, typeof(AddonPluginFinder.AddonPluginFinderClass).ToString());
 						// Only the returned types reach this domain; instances are created below,
 						// after the loader domain is gone.
-						List<Type> plugintypes = plugin.TryLoadingAddonPlugin(pluginFile, typeof(AxisVMDotNetPluginInterface.IAxisVMDotNetPluginInterface));
+						List<Type> plugintypes = pluginFinder.TryLoadingAddonPlugin(pluginFile, typeof(AxisVMDotNetPluginInterface.IAxisVMDotNetPluginInterface));
 						//Unload the appdomain to release the plugin assembly
 						AppDomain.Unload(appDomain); 
 
@@ -307,8 +307,8 @@ namespace AxisVMDotNetPluginServer
 					{
 						// Values are read in the same order as the keys of dictPlugins, so index N
 						// here names the same plugin as GetPluginFileName(N).
-						List<string> keys = new List<string>(dictMenuItemTexts.Values);
-						return keys[PluginIndex];
+						List<string> menuTexts = new List<string>(dictMenuItemTexts.Values);
+						return menuTexts[PluginIndex];
 					}
 					else
 						return "";
