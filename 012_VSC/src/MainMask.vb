@@ -166,15 +166,15 @@ Public Class MainMask
         ' Written as ASCII, so any non-ASCII character in the JSON becomes '?' and does not
         ' survive the round trip.
         Dim r As Integer = AxModel.SetAPIGlobalData(Key, System.Text.Encoding.ASCII.GetBytes(Value))
-        If r = -100019 Then
+        If r = EModelError.meCannotSaveGlobalData Then
             MessageBox.Show("Cannot save global data")
-        ElseIf r = -100022 Then
+        ElseIf r = EModelError.meInvalidOrEmptyGlobalData Then
             MessageBox.Show("Invalid or empty global data")
-        ElseIf r = -100024 Then
+        ElseIf r = EModelError.meDataNameAlreadyExists Then
             MessageBox.Show("Data name already exists")
-        ElseIf r = -100021 Then
+        ElseIf r = EModelError.meInvalidDataName Then
             MessageBox.Show("Invalid data name")
-        ElseIf r = -101 Then
+        ElseIf r = EGeneralError.errDatabaseNotReady Then
             MessageBox.Show("Database not ready")
         End If
     End Sub
@@ -184,15 +184,15 @@ Public Class MainMask
         Dim r As EModelError = AxModel.GetAPIGlobalData(Key, data)
         ' Every error returns "". Only -100023 returns without a message, and callers treat it as
         ' no saved data.
-        If r = -100020 Then
+        If r = EModelError.meCannotReadGlobalData Then
             MessageBox.Show("Cannot read global data")
             Return ""
-        ElseIf r = -100023 Then
+        ElseIf r = EModelError.meGlobalDataNotFound Then
             Return ""
-        ElseIf r = -100021 Then
+        ElseIf r = EModelError.meInvalidDataName Then
             MessageBox.Show("Data name is invalid")
             Return ""
-        ElseIf r = -101 Then
+        ElseIf r = EGeneralError.errDatabaseNotReady Then
             MessageBox.Show("Database not ready")
             Return ""
         End If
@@ -203,7 +203,7 @@ Public Class MainMask
 
     End Function
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
+    Private Sub btnStart_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
 
         ' *** Define AxisVM related variables ***
         Dim actwindow As AxisVMWindow = AxModel.Windows.ActiveWindow
@@ -216,9 +216,9 @@ Public Class MainMask
         End If
 
         ' Display type 0 maps to analysis type 0. Every other display type reads analysis type 1.
-        If ExtDispParams.DisplayAnalysisType = CType(0, EDisplayAnalysisType) Then     'Check if static calculation has been done 
-            AnalysisType = CType(0, EAnalysisType)
-        Else : AnalysisType = CType(1, EAnalysisType)
+        If ExtDispParams.DisplayAnalysisType = EDisplayAnalysisType.datLinear Then     'Check if static calculation has been done 
+            AnalysisType = EAnalysisType.atLinearStatic
+        Else : AnalysisType = EAnalysisType.atNonLinearStatic
         End If
 
         If AxResults.get_ResultCaseCount(AnalysisType) <= 0 Then
@@ -228,7 +228,7 @@ Public Class MainMask
         End If
 
         ' Check vibration analysis
-        If AxResults.get_ResultCaseCount(CType(2, EAnalysisType)) > 0 Then
+        If AxResults.get_ResultCaseCount(EAnalysisType.atLinearVibration) > 0 Then
             hasVibration = True
             AxResults.GetVibrationParameters(1, vibParams)
             ' Load cases are numbered first, then combinations. With 5 load cases, number 7 is
@@ -244,7 +244,7 @@ Public Class MainMask
         End If
 
         ' FinalizeApp makes AxisVM visible again.
-        AxApp.Visible = CType(0, ELongBoolean)                                            'Hide AxisVM and show progress bar
+        AxApp.Visible = ELongBoolean.lbFalse                                            'Hide AxisVM and show progress bar
         ProgressBar1.Visible = True
         ProgressBar1.Refresh()
         Application.DoEvents()
@@ -258,7 +258,7 @@ Public Class MainMask
         ModelName = AxModel.FileName
         ' Later RunCalculation calls save to AxModel.FileName. All edits are discarded when
         ' ModelName is reloaded.
-        AxModel.SaveToFile(Path.GetTempPath & "vcs.axs", 1)
+        AxModel.SaveToFile(Path.GetTempPath & "vcs.axs", ELongBoolean.lbTrue)
 
         ' Must exist before ResetSlab, which reads SavedSlabs.
         If savedDataVSC Is Nothing Then savedDataVSC = New SavedData
@@ -294,7 +294,7 @@ Public Class MainMask
                 Dim Material0 = AxMaterials.Item(S0Attr.MaterialId)
                 ' Only material type 2 is processed. Other slabs show a message and are skipped,
                 ' but the run continues.
-                If Material0.MaterialType = CType(2, EMaterialType) Then
+                If Material0.MaterialType = EMaterialType.mtConcrete Then
 
                     ' ** Save original domain/material data in savedData **
                     If savedDataVSC.SavedSlabs.Find(Function(x) x.SlabUID = Domain0.UID) Is Nothing Then savedDataVSC.SavedSlabs.Add(New SlabInfo(Domain0.UID, Material0.UID))
@@ -303,7 +303,7 @@ Public Class MainMask
                     If MaterialCorrespondences.Find(Function(x) x.OriginalMaterialUID = Material0.UID) Is Nothing Then MaterialCorrespondences.Add(New MaterialCorrespondence(Material0.UID))
 
                     ' A slab without a mesh ends the whole run and reloads the user's file.
-                    If Domain0.MeshExists = 0 Then
+                    If Domain0.MeshExists = ELongBoolean.lbFalse Then
                         MsgBox(Translation.GetText("DomainNoMesh", ResourceEnding), MsgBoxStyle.OkOnly)
                         FinalizeApp()
                         GoTo EndSub
@@ -452,7 +452,7 @@ EndSub:
 
         ' *** Calculation done  ***
         ProgressBar1.Visible = False
-        AxApp.Visible = CType(1, ELongBoolean)
+        AxApp.Visible = ELongBoolean.lbTrue
         Cursor = Cursors.Default
         ' Stored after the reload. Anything stored before LoadFromFile would be lost.
         Dim jsonstring As String = JsonConvert.SerializeObject(savedDataVSC)
@@ -535,10 +535,10 @@ EndSub:
                         ' material.
                         If hollowCoreSurface.DomainId = 0 Then
                             hollowCoreSurface.DomainId = slabid
-                            Dim saav As RSurfaceAttr
-                            hollowCoreSurface.GetSurfaceAttr(saav)
-                            saav.MaterialId = originalmaterialindex
-                            hollowCoreSurface.SetSurfaceAttr(saav)
+                            Dim surfaceAttr As RSurfaceAttr
+                            hollowCoreSurface.GetSurfaceAttr(surfaceAttr)
+                            surfaceAttr.MaterialId = originalmaterialindex
+                            hollowCoreSurface.SetSurfaceAttr(surfaceAttr)
                         End If
                     End If
                 Next
@@ -577,8 +577,8 @@ EndSub:
         Dim errornumber As Integer
 
         ' Saves to the current FileName before analysing.
-        If AxModel.NeedsSaving <> 0 Then
-            AxModel.SaveToFile(AxModel.FileName, CType(1, ELongBoolean))
+        If AxModel.NeedsSaving <> ELongBoolean.lbFalse Then
+            AxModel.SaveToFile(AxModel.FileName, ELongBoolean.lbTrue)
         End If
 
         ' The vibration analysis runs before the linear analysis on every call.
@@ -586,7 +586,7 @@ EndSub:
             RunVibration()
         End If
 
-        errornumber = AxCalculation.LinearAnalysis2(CType(3, ECalculationUserInteraction), CType(1, ELongBoolean), errortext)                  'Run Calculation
+        errornumber = AxCalculation.LinearAnalysis2(ECalculationUserInteraction.cuiNoUserInteractionWithAutoCorrectNoShow, ELongBoolean.lbTrue, errortext)                  'Run Calculation
 
         ' Zero is treated as failure. Any other value counts as success.
         If errornumber = 0 Then                                                                       'Check calculation success 
@@ -610,9 +610,9 @@ EndSub:
         End If
 
         vibParams.LoadCase = vibLcc
-        Dim errornumber As Integer = AxCalculation.Vibration2(vibParams, CType(3, ECalculationUserInteraction), CType(1, ELongBoolean), errortext)
+        Dim errornumber As Integer = AxCalculation.Vibration2(vibParams, ECalculationUserInteraction.cuiNoUserInteractionWithAutoCorrectNoShow, ELongBoolean.lbTrue, errortext)
         ' Hidden again so AxisVM stays hidden during the iteration.
-        AxApp.Visible = CType(0, ELongBoolean)
+        AxApp.Visible = ELongBoolean.lbFalse
         If errornumber = 0 Then
             MsgBox(Translation.GetText("VibrationError", ResourceEnding) & vbNewLine & errortext)
             Return False
@@ -647,7 +647,7 @@ EndSub:
             If rbHF.Checked Then
 
                 ' Create layer
-                Layerindex = layer.AddLayer(layername, 2, CType(1, ELayerPenStyle), 1.0)
+                Layerindex = layer.AddLayer(layername, 2, ELayerPenStyle.lpsDash, 1.0)
                 ' Added before AddLayer is checked.
                 LayerNameList.Add(layername)
 
@@ -657,9 +657,7 @@ EndSub:
                     Return Nothing
                 Else
 
-                    Dim c2 As MaterialCorrespondence = c
-
-                    Dim allcorrespondingSurfaces As List(Of SurfaceInfo) = Surfaces.FindAll(Function(x) x.MaterialUID = c2.HollowCoreMaterialUID)
+                    Dim allcorrespondingSurfaces As List(Of SurfaceInfo) = Surfaces.FindAll(Function(x) x.MaterialUID = c.HollowCoreMaterialUID)
 
                     For Each Surface In allcorrespondingSurfaces
                         ProgressBar1.Refresh()
@@ -680,7 +678,7 @@ EndSub:
                         For index = 0 To nodelist.Count - 2
                             Dim line As RLine3d = New RLine3d                                        ' *** draw lines ***
                             line = New RLine3d
-                            line.LineType = CType(0, ELine3dType)
+                            line.LineType = ELine3dType.ltStraightLine3d
                             line.P1 = nodelist.Item(index)
                             line.P2 = nodelist.Item(index + 1)
                             ' Raised by 0.001 in z so the outline lies just above the surface
@@ -691,7 +689,7 @@ EndSub:
                         Next
                         Dim linelast As RLine3d = New RLine3d
                         linelast = New RLine3d
-                        linelast.LineType = CType(0, ELine3dType)
+                        linelast.LineType = ELine3dType.ltStraightLine3d
                         linelast.P1 = nodelist.Item(nodelist.Count - 1)
                         linelast.P2 = nodelist.Item(0)
                         linelast.P1.z += 1 / 1000
@@ -701,10 +699,10 @@ EndSub:
                         ' Same colour value as the FillColour of the new material.
                         shapeAttr.Colour = CLng("&hDB665C")
                         shapeAttr.LayerIndex = Layerindex
-                        shapeAttr.PenStyle = CType(0, ELayerPenStyle)
+                        shapeAttr.PenStyle = ELayerPenStyle.lpsSolid
                         shapeAttr.PenWidth = 1.0
                         Dim shapeid As Integer
-                        shapeid = layer.AddShape(CType(2, ELayerShapeType), lines3d, shapeAttr)
+                        shapeid = layer.AddShape(ELayerShapeType.lst3DPolygonFilled, lines3d, shapeAttr)
                         If shapeid <= 0 Then
                             MsgBox("error adding shape " & CStr(shapeid))
                         Else
@@ -801,24 +799,24 @@ EndSub:
             Dim SurfaceIndex = AxSurfaces.get_IndexOfUID(HCSurface.AxisVMSurfaceUID)
             Dim r As Integer = AxForces.SurfaceForcesByLoadCaseId(SurfaceIndex, ForceInfo)
 
-            If ExtDispParams.ResultsType = CType(0, EResultType) Then                ' *** When extendedDispParams are : specified loadcase ***
+            If ExtDispParams.ResultsType = EResultType.rtLoadCase Then                ' *** When extendedDispParams are : specified loadcase ***
 
                 AxForces.LoadCaseId = SelLoadCaseCombEnvID
                 r = AxForces.SurfaceForcesByLoadCaseId(SurfaceIndex, ForceInfo)
 
-            ElseIf ExtDispParams.ResultsType = CType(1, EResultType) Then                      ' *** When : specified loadcombination ***
+            ElseIf ExtDispParams.ResultsType = EResultType.rtLoadCombination Then                      ' *** When : specified loadcombination ***
 
                 AxForces.LoadCombinationId = SelLoadCaseCombEnvID
                 r = AxForces.SurfaceForcesByLoadCombinationId(SurfaceIndex, ForceInfo)
 
-            ElseIf ExtDispParams.ResultsType = CType(2, EResultType) Then                   ' *** When : specified envelope ***
+            ElseIf ExtDispParams.ResultsType = EResultType.rtEnvelope Then                   ' *** When : specified envelope ***
 
-                AxForces.SurfaceForceComponent = CType(8, ESurfaceForce)                              ' *** envelope min. => max. of abs. value ***
+                AxForces.SurfaceForceComponent = ESurfaceForce.sfvSz                              ' *** envelope min. => max. of abs. value ***
                 AxForces.EnvelopeUID = AxModel.Envelopes.get_EnvelopeUID(SelLoadCaseCombEnvID)
 
                 ' Type 2 reads type 1 into ForceInfo and type 0 into ForceInfoMax. Both sets go
                 ' into the maximum.
-                If ExtDispParams.MinMaxType = CType(2, EMinMaxType) Then       'Read min and max values
+                If ExtDispParams.MinMaxType = EMinMaxType.mtMinMax Then       'Read min and max values
                     min_max = True
                 Else
                     AxForces.MinMaxType = ExtDispParams.MinMaxType
@@ -826,18 +824,18 @@ EndSub:
                 End If
 
                 If min_max Then
-                    AxForces.MinMaxType = CType(1, EMinMaxType)
+                    AxForces.MinMaxType = EMinMaxType.mtMax
                     r = AxForces.EnvelopeSurfaceForces(SurfaceIndex, ForceInfo)
-                    AxForces.MinMaxType = CType(0, EMinMaxType)
+                    AxForces.MinMaxType = EMinMaxType.mtMin
                     r = AxForces.EnvelopeSurfaceForces(SurfaceIndex, ForceInfoMax)
                 End If
 
-            ElseIf ExtDispParams.ResultsType = CType(3, EResultType) Then                  ' *** If critical ***
+            ElseIf ExtDispParams.ResultsType = EResultType.rtCritical Then                  ' *** If critical ***
 
-                AxForces.SurfaceForceComponent = CType(8, ESurfaceForce)
+                AxForces.SurfaceForceComponent = ESurfaceForce.sfvSz
 
                 AxForces.MinMaxType = ExtDispParams.MinMaxType                                         ' *** forces only in the critical section  ***
-                If ExtDispParams.MinMaxType = CType(2, EMinMaxType) Then
+                If ExtDispParams.MinMaxType = EMinMaxType.mtMinMax Then
                     min_max = True
                 Else
                     AxForces.MinMaxType = ExtDispParams.MinMaxType
@@ -845,9 +843,9 @@ EndSub:
                 End If
 
                 If min_max Then
-                    AxForces.MinMaxType = CType(1, EMinMaxType)
+                    AxForces.MinMaxType = EMinMaxType.mtMax
                     r = AxForces.CriticalSurfaceForces(SurfaceIndex, ForceInfo)
-                    AxForces.MinMaxType = CType(0, EMinMaxType)
+                    AxForces.MinMaxType = EMinMaxType.mtMin
                     r = AxForces.CriticalSurfaceForces(SurfaceIndex, ForceInfoMax)
                 End If
 
@@ -903,13 +901,11 @@ EndSub:
 
             Dim shearreducedsurfaces As List(Of SurfaceInfo) = Surfaces.FindAll(Function(m) Not m.IsHollowCore(VedLimit) And m.MaterialUID = c.HollowCoreMaterialUID)
 
-            ' originalmaterialindex holds the hollow-core index and replacingmaterialindex the
-            ' original one, as assigned here.
-            Dim originalmaterialindex = AxMaterials.get_IndexOfUID(c.HollowCoreMaterialUID)
-            Dim replacingmaterialindex = AxMaterials.get_IndexOfUID(c.OriginalMaterialUID)
+            Dim hollowcorematerialindex = AxMaterials.get_IndexOfUID(c.HollowCoreMaterialUID)
+            Dim originalmaterialindex = AxMaterials.get_IndexOfUID(c.OriginalMaterialUID)
 
             ' FindAll never returns Nothing, so only the index checks decide this.
-            If (originalmaterialindex > 0 And excessSurfaces IsNot Nothing) Or (replacingmaterialindex > 0 And shearreducedsurfaces IsNot Nothing) Then
+            If (hollowcorematerialindex > 0 And excessSurfaces IsNot Nothing) Or (originalmaterialindex > 0 And shearreducedsurfaces IsNot Nothing) Then
 
                 '' *** Over sheared zone has hollow core material, iterates over all surfaces with that material and updates where necessary ***
                 For Each t In Surfaces
@@ -921,7 +917,7 @@ EndSub:
                         Dim HCsurface As AxisVMSurface = AxSurfaces.Item(HCsurfaceindex)
                         Dim HCsurfaceAttribute As New RSurfaceAttr
                         HCsurface.GetSurfaceAttr(HCsurfaceAttribute)
-                        HCsurfaceAttribute.MaterialId = originalmaterialindex                        'Change material
+                        HCsurfaceAttribute.MaterialId = hollowcorematerialindex                      'Change material
                         HCsurface.SetSurfaceAttr(HCsurfaceAttribute)                                  'Set material id to the surface
                         ' Kept in step with the model, so the next pass and setFinalMaterial see
                         ' the current material.
@@ -936,7 +932,7 @@ EndSub:
                         Dim originalsurface As AxisVMSurface = AxSurfaces.Item(originalsurfaceindex)
                         Dim SurfaceAttribute As New RSurfaceAttr
                         originalsurface.GetSurfaceAttr(SurfaceAttribute)
-                        SurfaceAttribute.MaterialId = replacingmaterialindex                      'Change material
+                        SurfaceAttribute.MaterialId = originalmaterialindex                       'Change material
                         originalsurface.SetSurfaceAttr(SurfaceAttribute)                         'Set Parameter of surface
                         t.MaterialUID = c.OriginalMaterialUID
                         Dim domainindex As Integer = AxDomains.get_IndexOfUID(t.OriginalDomainUID)
@@ -961,7 +957,7 @@ EndSub:
         AppInfo.ShowInfo(Me, Translation.GetText("AppName", ResourceEnding), System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString, My.Resources.ReleaseNotes, AxApp.FullExePath, False)
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnReset.Click
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
         ProgressBar1.Visible = True
         ProgressBar1.Refresh()
         Application.DoEvents()
