@@ -72,8 +72,7 @@ ErrorHandler:
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MyUnhandledExceptionHandler
         UIHelper.ApplyTheme(Me)
 
-        Dim nb As New BindingList(Of Storeys) With {.AllowNew = True, .AllowEdit = True}
-        Blist = nb
+        Blist = New BindingList(Of Storeys) With {.AllowNew = True, .AllowEdit = True}
         DataGridView1.DataSource = Blist
         StartAxisVM()
         TestLizenz()
@@ -213,22 +212,22 @@ ErrorHandler:
     End Sub
 
     Private Sub BtnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        Dim objCustomer As New Storeys
+        Dim newStorey As New Storeys
         ' StoreyID is one-based while the name uses the count before adding, so the first row is
         ' "… 0" with ID 1.
-        objCustomer.StoreyID = Blist.Count + 1
-        objCustomer.StoreyName = My.Resources.ResourceManager.GetString("str_geschoss" + ResourceEnding) & " " & Blist.Count
+        newStorey.StoreyID = Blist.Count + 1
+        newStorey.StoreyName = My.Resources.ResourceManager.GetString("str_geschoss" + ResourceEnding) & " " & Blist.Count
 
         ' The new level adds the standard height to the last row's level, e.g. 3 and "3" give 6.
         ' The first row always starts at 0.
-        If Blist.Count = 0 Then objCustomer.StoreyZ = 0 Else objCustomer.StoreyZ = Blist(Blist.Count - 1).StoreyZ + tbStandardHöhe.Text
-        objCustomer.StoreyModel = ""
-        objCustomer.StoreyModelShort = ""
+        If Blist.Count = 0 Then newStorey.StoreyZ = 0 Else newStorey.StoreyZ = Blist(Blist.Count - 1).StoreyZ + tbStandardHöhe.Text
+        newStorey.StoreyModel = ""
+        newStorey.StoreyModelShort = ""
         ' New rows stay blocked until a model file is chosen for this one, which sets AllowNew
         ' again.
         Blist.AllowNew = False
 
-        Blist.Add(objCustomer)
+        Blist.Add(newStorey)
         DataGridView1.CurrentCell = DataGridView1(0, DataGridView1.RowCount - 1)
         DataGridView1.BeginEdit(True)
         DataGridView1.EndEdit()
@@ -327,7 +326,7 @@ failed:
             For i = 0 To Blist.Count - 1
                 ProgressBar1.PerformStep()
                 lblprogress.Text = My.Resources.ResourceManager.GetString("str_checking_model" + ResourceEnding) + " " + Blist(i).StoreyName
-                Dim Letzte_Geschoss As Boolean = False
+                Dim ImportStorey As Boolean = False
                 Dim ModelInfos As ModelChecks = CheckModel(Blist(i).StoreyModel)
                 ' Standard material and section ids are reset for every storey so the first
                 ' support needing one adds it to the model just loaded for that storey.
@@ -343,13 +342,13 @@ failed:
                         Dim result As DialogResult = MsgBox(My.Resources.ResourceManager.GetString("str_das_modell" & ResourceEnding) + " " + IO.Path.GetFileName(Blist(i).StoreyModel + " " + My.Resources.ResourceManager.GetString("str_enthalt_knoten_in_mehreren_hohen_soll" & ResourceEnding)), vbYesNo)
 
                         If result = DialogResult.Yes Then
-                            Letzte_Geschoss = True
+                            ImportStorey = True
                         Else
-                            Letzte_Geschoss = False
+                            ImportStorey = False
 
                         End If
                     Else
-                        Letzte_Geschoss = True
+                        ImportStorey = True
                     End If
 
                     ' Offset moves the model's lowest node to the storey level, e.g. StoreyZ 6
@@ -357,10 +356,10 @@ failed:
                     Blist(i).ZOffset = Blist(i).StoreyZ - ModelInfos.LevelZ
 
                 Else
-                    Letzte_Geschoss = False
+                    ImportStorey = False
                 End If
 
-                If Letzte_Geschoss Then
+                If ImportStorey Then
                     ' The first row has no storey below it, so its supports are imported
                     ' unchanged; from the second row on, supports become walls and columns.
                     If i > 0 Then
@@ -399,8 +398,8 @@ failed:
                     lblprogress.Text = My.Resources.ResourceManager.GetString("str_importing_model" + ResourceEnding) + " " + Blist(i).StoreyName
 
                     If answ Then
-                        Dim temp As Integer = AxModel.ImportAXS(Blist(i).StoreyModel, ImportParam)
-                        If Not temp > 0 Then
+                        Dim ImportResult As Integer = AxModel.ImportAXS(Blist(i).StoreyModel, ImportParam)
+                        If Not ImportResult > 0 Then
                             MsgBox(My.Resources.ResourceManager.GetString("str_error_importing_model" + ResourceEnding) + " " + Blist(i).StoreyModel)
                         End If
                     Else
@@ -466,11 +465,11 @@ failed:
             Next
             max = level.Max
             min = level.Min
-            Dim test As Double = Math.Abs(max - min)
+            Dim spread As Double = Math.Abs(max - min)
 
             ' Spread within Dtol still counts as one level, e.g. nodes at 2.995 and 3.004 differ
             ' by 0.009.
-            If test > Dtol Then
+            If spread > Dtol Then
                 CheckModel.IsOneLevel = False
             Else
                 CheckModel.IsOneLevel = True
@@ -707,9 +706,9 @@ failed:
 
             Dim IntKnoten1 As Integer, Number As Integer, IntKnoten2 As Integer
             Dim Stiffness As RNodalSupportStiffParams
-            Dim Hasp As Integer, Line As RLineGeomData
+            Dim ColumnLineId As Integer, LineGeom As RLineGeomData
             Dim newLine As AxisVM.AxisVMLine
-            Dim zweiteKnoten As RPoint3d
+            Dim Eccentricity As RPoint3d
             Dim releases As RReleases
             Dim TrMatrix As RMatrix3x3
             Dim ref As RReference
@@ -777,15 +776,15 @@ failed:
                     End If
 
 
-                    Hasp = AxLines.IndexOf(NS.NodeId, IntKnoten2)
-                    If Hasp <= 0 Then
-                        Hasp = AxLines.Add(NS.NodeId, IntKnoten2, 0, Line)
+                    ColumnLineId = AxLines.IndexOf(NS.NodeId, IntKnoten2)
+                    If ColumnLineId <= 0 Then
+                        ColumnLineId = AxLines.Add(NS.NodeId, IntKnoten2, 0, LineGeom)
                     End If
 
-                    If Hasp > 0 Then
-                        newLine = AxLines.Item(Hasp)
+                    If ColumnLineId > 0 Then
+                        newLine = AxLines.Item(ColumnLineId)
                         ' The same cross-section is given for both ends, so the column is uniform.
-                        newLine.DefineAsBeam(Stiffness.Bottom.CalcParams.MaterialId, Stiffness.Bottom.CrossSectionID, Stiffness.Bottom.CrossSectionID, zweiteKnoten, zweiteKnoten)
+                        newLine.DefineAsBeam(Stiffness.Bottom.CalcParams.MaterialId, Stiffness.Bottom.CrossSectionID, Stiffness.Bottom.CrossSectionID, Eccentricity, Eccentricity)
 
                         ' The column line runs from the support node (start) down to the new lower
                         ' node (end), so the start gets the Top release flags and the end gets the
@@ -877,22 +876,22 @@ failed:
         If Not e Is Nothing Then
             If e.ColumnIndex = DataGridView1.Columns("clChooseModel").Index Then
 
-                Dim evt As New System.Windows.Forms.OpenFileDialog With {.CheckFileExists = True, .Filter = "AxisVM Model Files (*.axs)|*.axs", .InitialDirectory = My.Settings.StandardFolder, .Multiselect = False}
+                Dim openDialog As New System.Windows.Forms.OpenFileDialog With {.CheckFileExists = True, .Filter = "AxisVM Model Files (*.axs)|*.axs", .InitialDirectory = My.Settings.StandardFolder, .Multiselect = False}
 
                 Try
 
-                    evt.ShowDialog()
+                    openDialog.ShowDialog()
 
 
                 Finally
                     ' FileName stays empty when the dialog is cancelled, so the row is left
                     ' unchanged.
-                    If evt.FileName <> "" Then
-                        DataGridView1.Item("StoreyModelColumn", DataGridView1.CurrentRow.Index).Value = evt.FileName
-                        DataGridView1.Item("StoreyModelShortColumn", DataGridView1.CurrentRow.Index).Value = IO.Path.GetFileNameWithoutExtension(evt.FileName)
+                    If openDialog.FileName <> "" Then
+                        DataGridView1.Item("StoreyModelColumn", DataGridView1.CurrentRow.Index).Value = openDialog.FileName
+                        DataGridView1.Item("StoreyModelShortColumn", DataGridView1.CurrentRow.Index).Value = IO.Path.GetFileNameWithoutExtension(openDialog.FileName)
 
-                        My.Settings.StandardFolder = IO.Path.GetDirectoryName(evt.FileName)
-                        evt.Dispose()
+                        My.Settings.StandardFolder = IO.Path.GetDirectoryName(openDialog.FileName)
+                        openDialog.Dispose()
                         Blist.AllowNew = True
                     End If
                 End Try
@@ -904,8 +903,8 @@ failed:
     End Sub
 
     Private Sub BtnSettings_Click(sender As Object, e As EventArgs) Handles btnSettings.Click
-        Dim midform As New frmSettings
-        midform.ShowDialog()
+        Dim settingsForm As New frmSettings
+        settingsForm.ShowDialog()
 
     End Sub
 
@@ -1011,7 +1010,7 @@ failed:
     ''' <summary>
     ''' Indices must match the item order in the designer: DE, FR, EN, CZ, SK, PL.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbSprache.SelectedIndexChanged
+    Private Sub cbSprache_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbSprache.SelectedIndexChanged
         If cbSprache.SelectedIndex = 0 Then
             ResourceEnding = "_DE"
         ElseIf cbSprache.SelectedIndex = 1 Then

@@ -272,7 +272,7 @@ Public Class frmSettings
 
         Dim TipArray As String() = sTip.Split("\"c)
         Dim lTipMax As Integer = 0
-        Dim iDevider As Integer = 0
+        Dim iTipHeight As Integer = 0
         Dim TextFont As New Font("Segoe UI", 8)
 
         Dim LineHeight(UBound(TipArray)) As Double
@@ -286,9 +286,9 @@ Public Class frmSettings
         lTipMax = 3 + lTipMax
         ' Must use the same font, split character and +2 line spacing as ToolTip1_Draw. Otherwise
         ' the drawn text no longer fits the size reserved here.
-        iDevider = CInt(LineHeight.Sum + 6)
+        iTipHeight = CInt(LineHeight.Sum + 6)
 
-        e.ToolTipSize = New Size(lTipMax, iDevider)
+        e.ToolTipSize = New Size(lTipMax, iTipHeight)
     End Sub
 
     Private Sub BtnCrossSectionLibrary_Click(sender As Object, e As EventArgs) Handles btnCrossSectionLibrary.Click
@@ -397,7 +397,7 @@ Public Class frmSettings
         cbWGU.Enabled = cbStdWall.Checked
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles cbStdCol.CheckedChanged
+    Private Sub CbStdCol_CheckedChanged(sender As Object, e As EventArgs) Handles cbStdCol.CheckedChanged
         ' Mirrors cbStdCol in the same way as CbStdWall_CheckedChanged does for walls.
         lblColumnCrossSection.Enabled = cbStdCol.Checked
         tbColumnCrossSectionName.Enabled = cbStdCol.Checked
@@ -422,7 +422,7 @@ Public Class frmSettings
 
     End Sub
 
-    Private Sub CbCGOx_CheckedChanged(sender As Object, e As EventArgs) Handles cbCGOy.CheckedChanged
+    Private Sub CbCGOy_CheckedChanged(sender As Object, e As EventArgs) Handles cbCGOy.CheckedChanged
 
     End Sub
 End Class
