@@ -68,7 +68,7 @@ Public Class WelravikAppsManagerForm
 
         ' Only the first two characters are parsed. For example "19.x" gives 19, and a non-numeric
         ' prefix makes CInt throw.
-        Dim revitRelease As Integer = CInt(axapp.Version.Substring(0, 2))
+        Dim axisVMRelease As Integer = CInt(axapp.Version.Substring(0, 2))
         ' For example "X:\Prog\AxisVM.exe" gives "X:\Prog\Plugins\", with the trailing backslash
         ' kept.
         Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
@@ -82,7 +82,7 @@ Public Class WelravikAppsManagerForm
                 AxisLang = "EN"
         End Select
         Dim FehlerBeiAbfrage As Boolean
-        Dim listModulInfo As List(Of ModulInfo) = WelravikUpdater.GetAllInformationAboutInstalledApps(revitRelease, PluginPath, FehlerBeiAbfrage)
+        Dim listModulInfo As List(Of ModulInfo) = WelravikUpdater.GetAllInformationAboutInstalledApps(axisVMRelease, PluginPath, FehlerBeiAbfrage)
         ' Only apps added to AppsWithDongles reach the grid. With a dongle, these are licensed
         ' apps plus VALNEVO marked as unlicensed. Without one, every app except TWK is marked
         ' Academic/Evaluation.
@@ -120,7 +120,7 @@ Public Class WelravikAppsManagerForm
         End If
         Dim serial As String = lsNames(2)
         Dim version As Integer = lsNames(1)
-        Dim revitRelease As Integer = CInt(axapp.Version.Substring(0, 2))
+        Dim axisVMRelease As Integer = CInt(axapp.Version.Substring(0, 2))
         Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
         Dim AxisLang As String
         Select Case axapp.Models(1).Settings.ProgramLanguage
@@ -131,27 +131,27 @@ Public Class WelravikAppsManagerForm
             Case Else
                 AxisLang = "EN"
         End Select
-        WelravikUpdater.RunUpdateCheck(Nothing, revitRelease, serial, version, PluginPath, False, AxisLang)
+        WelravikUpdater.RunUpdateCheck(Nothing, axisVMRelease, serial, version, PluginPath, False, AxisLang)
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnVerknüpfungen.Click
+    Private Sub btnVerknüpfungen_Click(sender As Object, e As EventArgs) Handles btnVerknüpfungen.Click
         Dim verk = New VerknüpfungenForm() With {
                .fAxApp = axapp
                 }
         verk.ShowDialog(True, axapp)
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnAppsOverview.Click
+    Private Sub btnAppsOverview_Click(sender As Object, e As EventArgs) Handles btnAppsOverview.Click
         tcMain.SelectedTab = TabPage1
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnHelpFunctions.Click
+    Private Sub btnHelpFunctions_Click(sender As Object, e As EventArgs) Handles btnHelpFunctions.Click
         tcMain.SelectedTab = TabPage2
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnLicenseRequest.Click
+    Private Sub btnLicenseRequest_Click(sender As Object, e As EventArgs) Handles btnLicenseRequest.Click
         Dim licenseform As frmLizenzAnfordern = New frmLizenzAnfordern With {
    .licenseFor = lizenznehmer, .Dongle = CStr(DongleNummer), .AppLanguage = AppLanguage
    }

@@ -7,7 +7,7 @@ Public Class frmLizenzAnfordern
     ''' </summary>
     Public AppLanguage As String
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnSendEmail.Click
+    Private Sub btnSendEmail_Click(sender As Object, e As EventArgs) Handles btnSendEmail.Click
 
         Try
 

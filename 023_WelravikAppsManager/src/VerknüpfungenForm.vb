@@ -50,8 +50,7 @@ ErrorHandler:
         Dim Path As String = ""
         Path = System.IO.Path.GetDirectoryName(fAxApp.FullExePath)
         Path = Path + "\Plugins\Welravik Manual.pdf"
-        Dim objProcess As System.Diagnostics.Process = _
-            System.Diagnostics.Process.Start(Path)
+        System.Diagnostics.Process.Start(Path)
         Exit Sub
 ErrorHandler:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err().Description & vbCrLf & "Error Line: " & Err().Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name)
@@ -63,11 +62,11 @@ ErrorHandler:
     ''' <summary>
     ''' Filled in Load and read by the button click, which only finds names that were listed here.
     ''' </summary>
-    Private AppssInfo As List(Of AppInfoShortCut)
+    Private AppsInfo As List(Of AppInfoShortCut)
 
     Private Sub CyvoTro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'Methode, um die Sprache festzulegen
-        Dim AxisApp As AxisVMCatalog = fAxApp.Catalog
+        Dim AxisCatalog As AxisVMCatalog = fAxApp.Catalog
         Dim fullExepath As String = fAxApp.FullExePath
         Dim iModel As Integer = 1 'erstes Model
 
@@ -92,21 +91,21 @@ ErrorHandler:
 
         Dim DirInfo As New DirectoryInfo(Folder & "\Plugins")
 
-        AppssInfo = New List(Of AppInfoShortCut)
+        AppsInfo = New List(Of AppInfoShortCut)
         For Each fi As FileInfo In DirInfo.GetFiles
             If fi.Extension = ".exe" Then
                 ' Only these three tools are offered, and every other file in Plugins is skipped.
                 If fi.Name = "TWK.exe" Or fi.Name = "HAL.exe" Or fi.Name = "2D3.exe" Then
                     Dim App As New AppInfoShortCut With {
                         .AppFileName = fi.Name,
-                        .AppFullDirectory = fi.FullName
+                        .AppFullPath = fi.FullName
                     }
-                    AppssInfo.Add(App)
+                    AppsInfo.Add(App)
                 End If
             End If
         Next
 
-        For Each App In AppssInfo
+        For Each App In AppsInfo
             clbFiles.Items.Add(App.AppFileName)
         Next
 
@@ -117,26 +116,26 @@ ErrorHandler:
         For Each file In clbFiles.CheckedItems
             ' The list holds only file names, so the full path is looked up again by name. Names
             ' in one folder are unique, so Find returns the single match.
-            Dim AppsSel = AppssInfo.Find(Function(apps As AppInfoShortCut) apps.AppFileName = file.ToString())
+            Dim AppsSel = AppsInfo.Find(Function(apps As AppInfoShortCut) apps.AppFileName = file.ToString())
             If Not AppsSel Is Nothing Then
-                Dim Shortcut As Object
-                Shortcut = CreateObject("WScript.Shell")
-                Shortcut = CreateObject("WScript.Shell")
-                Dim DesktopPath As Object = Shortcut.SpecialFolders("Desktop")
+                Dim WshShell As Object
+                WshShell = CreateObject("WScript.Shell")
+                WshShell = CreateObject("WScript.Shell")
+                Dim DesktopPath As Object = WshShell.SpecialFolders("Desktop")
                 Dim ShortCP As Object
                 If AppsSel.AppFileName = "TWK.exe" Then
                     ' The TWK shortcut name comes from the language resources, while the other two
                     ' use fixed names.
-                    ShortCP = Shortcut.CreateShortcut((DesktopPath & "\" & My.Resources.ResourceManager.GetString("TWKName_" & AppLanguage) & ".lnk"))
+                    ShortCP = WshShell.CreateShortcut((DesktopPath & "\" & My.Resources.ResourceManager.GetString("TWKName_" & AppLanguage) & ".lnk"))
                 ElseIf AppsSel.AppFileName = "HAL.exe" Then
-                    ShortCP = Shortcut.CreateShortcut((DesktopPath & "\HallenGenerator (HAL).lnk"))
+                    ShortCP = WshShell.CreateShortcut((DesktopPath & "\HallenGenerator (HAL).lnk"))
                 ElseIf AppsSel.AppFileName = "2D3.exe" Then
-                    ShortCP = Shortcut.CreateShortcut((DesktopPath & "\2D3.lnk"))
+                    ShortCP = WshShell.CreateShortcut((DesktopPath & "\2D3.lnk"))
                 End If
 
-                ShortCP.TargetPath = Shortcut.ExpandEnvironmentStrings(AppsSel.AppFullDirectory)
+                ShortCP.TargetPath = WshShell.ExpandEnvironmentStrings(AppsSel.AppFullPath)
                 ' The tool starts in its own folder, the Plugins folder.
-                ShortCP.WorkingDirectory = Shortcut.ExpandEnvironmentStrings(System.IO.Path.GetDirectoryName(AppsSel.AppFullDirectory))
+                ShortCP.WorkingDirectory = WshShell.ExpandEnvironmentStrings(System.IO.Path.GetDirectoryName(AppsSel.AppFullPath))
                 ShortCP.WindowStyle = 4
                 ShortCP.Save()
             End If
@@ -152,6 +151,6 @@ End Class
 ''' </summary>
 Friend Class AppInfoShortCut
     Public Property AppFileName As String
-    Public Property AppFullDirectory As String
+    Public Property AppFullPath As String
     Public Property Verb As String
 End Class
