@@ -19,7 +19,7 @@ namespace Welravik.Apps.TWKManager
 
             // A quote toggles quoting, so a space is a separator only while an even number of
             // quotes has been seen before it.
-            for (int index = 0, loopTo = sb.Length - 1; index <= loopTo; index++)
+            for (int index = 0; index <= sb.Length - 1; index++)
             {
                 if (sb[index].Equals('"'))
                     inQuote = !inQuote;
@@ -30,7 +30,7 @@ namespace Welravik.Apps.TWKManager
             // Runs of spaces produce empty pieces, which are dropped.
             string[] list = sb.ToString().Split(new char[] { '\n' }, System.StringSplitOptions.RemoveEmptyEntries);
 
-            for (int argc = 0, loopTo1 = list.Length - 1; argc <= loopTo1; argc++)
+            for (int argc = 0; argc <= list.Length - 1; argc++)
                 list[argc] = ClearQuotes(list[argc]);
 
             return list;

@@ -16,7 +16,7 @@ namespace Welravik.Apps.TWKManager
         {
             // Parsed here rather than taken from Main parameters, so quoting follows CreateArgs.
             // args[1] is the action code.
-            string fullCommand = System.Environment.CommandLine.ToString();
+            string fullCommand = System.Environment.CommandLine;
             string[] args = CommandLineHelper.CreateArgs(fullCommand);
             // Stays -1 when there is no action code or the code is not 0 to 5. That leads to the
             // error box and exit code -1.
@@ -26,7 +26,7 @@ namespace Welravik.Apps.TWKManager
             {
                 if (Conversions.ToDouble(args[1]) == 0d)
                 {
-                    string catalog = args[2].ToString();
+                    string catalog = args[2];
                     result = System.Convert.ToInt32(WelravikUpdater.CheckOnStart(catalog));
                 }
                 else if (Conversions.ToDouble(args[1]) == 1d)
@@ -35,7 +35,7 @@ namespace Welravik.Apps.TWKManager
                     var vMinor = Conversions.ToInteger(args[3]);
                     var vBuild = Conversions.ToInteger(args[4]);
                     var lockID = Conversions.ToInteger(args[5]);
-                    string catalog = args[6].ToString();
+                    string catalog = args[6];
                     var silent = Conversions.ToInteger(args[7]);
 
                     ModulInfo mi = new ModulInfo()
@@ -83,9 +83,9 @@ namespace Welravik.Apps.TWKManager
                 }
                 else if (Conversions.ToDouble(args[1]) == 4d)
                 {
-                    string appUserModelID = args[2].ToString();
-                    string fullFileName = args[3].ToString();
-                    string version = args[4].ToString();
+                    string appUserModelID = args[2];
+                    string fullFileName = args[3];
+                    string version = args[4];
                     // Only the directory of the given file is passed on. The dialog returns 0
                     // regardless of what it shows.
                     AppInfo.ShowInfo(null, "TWK", appUserModelID, version, Path.GetDirectoryName(fullFileName), false);
