@@ -26,29 +26,23 @@ namespace DRAVOLIO
                     i = 1;
                     FormatString = "#,##0" + System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator;
                     object isNumeric = Versioned.IsNumeric(RuntimeHelpers.GetObjectValue(NewLateBinding.LateGet(item, null, "text", new object[0], null, null, null)));
-                    object typeSheet = ActiveExcelSheet;
-                    string typeMember = "Cells";
                     object[] typeArgs = new object[2] { NewLateBinding.LateGet(item, null, "row", new object[0], null, null, null), 4 };
                     var typeCopyBack = new bool[2] { true, false };
-                    object typeCell = NewLateBinding.LateGet(typeSheet, null, typeMember, typeArgs, null, null, typeCopyBack);
+                    object typeCell = NewLateBinding.LateGet(ActiveExcelSheet, null, "Cells", typeArgs, null, null, typeCopyBack);
                     if (typeCopyBack[0])
                         NewLateBinding.LateSetComplex(item, null, "row", new object[1] { typeArgs[0] }, null, null, true, false);
                     if (Conversions.ToBoolean(Operators.AndObject(isNumeric, Operators.CompareObjectNotEqual(NewLateBinding.LateGet(typeCell, null, "value", new object[0], null, null, null), "", false))))
                     {
                         selectedvalue = Conversions.ToDecimal(NewLateBinding.LateGet(item, null, "value", new object[0], null, null, null));
-                        object lengthSheet = ActiveExcelSheet;
-                        string lengthMember = "Cells";
                         object[] lengthArgs = new object[2] { NewLateBinding.LateGet(item, null, "row", new object[0], null, null, null), 13 };
                         var lengthCopyBack = new bool[2] { true, false };
-                        object lengthResult = NewLateBinding.LateGet(lengthSheet, null, lengthMember, lengthArgs, null, null, lengthCopyBack);
+                        object lengthResult = NewLateBinding.LateGet(ActiveExcelSheet, null, "Cells", lengthArgs, null, null, lengthCopyBack);
                         if (lengthCopyBack[0])
                             NewLateBinding.LateSetComplex(item, null, "row", new object[1] { lengthArgs[0] }, null, null, true, false);
                         lengthCell = RuntimeHelpers.GetObjectValue(lengthResult);
-                        object descriptionSheet = ActiveExcelSheet;
-                        string descriptionMember = "Cells";
                         object[] descriptionArgs = new object[2] { NewLateBinding.LateGet(item, null, "row", new object[0], null, null, null), 20 };
                         var descriptionCopyBack = new bool[2] { true, false };
-                        object descriptionResult = NewLateBinding.LateGet(descriptionSheet, null, descriptionMember, descriptionArgs, null, null, descriptionCopyBack);
+                        object descriptionResult = NewLateBinding.LateGet(ActiveExcelSheet, null, "Cells", descriptionArgs, null, null, descriptionCopyBack);
                         if (descriptionCopyBack[0])
                             NewLateBinding.LateSetComplex(item, null, "row", new object[1] { descriptionArgs[0] }, null, null, true, false);
                         descriptionCell = RuntimeHelpers.GetObjectValue(descriptionResult);
@@ -75,8 +69,6 @@ namespace DRAVOLIO
                             }
                             nary = Strings.Format(selectedvalue, FormatString);
                             NewLateBinding.LateSet(lengthCell, null, "Value", new object[1] { Strings.FormatNumber(selectedvalue, Conversions.ToInteger(TextBoxM.Text), TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) + " " + ComboBoxM.Items[ComboBoxM.SelectedIndex].ToString() }, null, null);
-                            object arg = descriptionCell;
-                            string name = "Value";
                             object[] args = new object[1];
                             object[] typeRowArgs = new object[2] { NewLateBinding.LateGet(lengthCell, null, "Row", new object[0], null, null, null), 4 };
                             var typeRowCopyBack = new bool[2] { true, false };
@@ -84,13 +76,13 @@ namespace DRAVOLIO
                             if (typeRowCopyBack[0])
                                 NewLateBinding.LateSetComplex(lengthCell, null, "Row", new object[1] { typeRowArgs[0] }, null, null, true, false);
                             object typeText = Operators.ConcatenateObject(NewLateBinding.LateGet(typeRowCell, null, "value", new object[0], null, null, null), " | L = ");
-                            object[] objArray = new object[2] { NewLateBinding.LateGet(lengthCell, null, "Row", new object[0], null, null, null), 13 };
-                            var flagArray = new bool[2] { true, false };
-                            object lengthRowCell = NewLateBinding.LateGet(TabellemitDaten, null, "Cells", objArray, null, null, flagArray);
-                            if (flagArray[0])
-                                NewLateBinding.LateSetComplex(lengthCell, null, "Row", new object[1] { objArray[0] }, null, null, true, false);
+                            object[] lengthRowArgs = new object[2] { NewLateBinding.LateGet(lengthCell, null, "Row", new object[0], null, null, null), 13 };
+                            var lengthRowCopyBack = new bool[2] { true, false };
+                            object lengthRowCell = NewLateBinding.LateGet(TabellemitDaten, null, "Cells", lengthRowArgs, null, null, lengthRowCopyBack);
+                            if (lengthRowCopyBack[0])
+                                NewLateBinding.LateSetComplex(lengthCell, null, "Row", new object[1] { lengthRowArgs[0] }, null, null, true, false);
                             args[0] = Operators.ConcatenateObject(typeText, NewLateBinding.LateGet(lengthRowCell, null, "value", new object[0], null, null, null));
-                            NewLateBinding.LateSet(arg, null, name, args, null, null);
+                            NewLateBinding.LateSet(descriptionCell, null, "Value", args, null, null);
                         }
                     }
                 }
@@ -201,27 +193,23 @@ namespace DRAVOLIO
         {
             object ActiveExcelSheet = target.Worksheet;
             int i;
-            string nothing;
-            object stifthersteller;
+            string FormatString;
             System.Collections.IEnumerator enumerator = target.Cells.GetEnumerator();
             try
             {
                 while (enumerator.MoveNext())
                 {
-                    object Success = RuntimeHelpers.GetObjectValue(enumerator.Current);
+                    object cell = RuntimeHelpers.GetObjectValue(enumerator.Current);
                     i = 1;
-                    nothing = "#,##0" + System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator;
-                    object nameSheet = ActiveExcelSheet;
-                    string cellsMember = "Cells";
-                    object[] nameArgs = new object[2] { NewLateBinding.LateGet(Success, null, "row", new object[0], null, null, null), 2 };
+                    FormatString = "#,##0" + System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator;
+                    object[] nameArgs = new object[2] { NewLateBinding.LateGet(cell, null, "row", new object[0], null, null, null), 2 };
                     var nameCopyBack = new bool[2] { true, false };
-                    object nameCell = NewLateBinding.LateGet(nameSheet, null, cellsMember, nameArgs, null, null, nameCopyBack);
+                    object nameCell = NewLateBinding.LateGet(ActiveExcelSheet, null, "Cells", nameArgs, null, null, nameCopyBack);
                     if (nameCopyBack[0])
-                        NewLateBinding.LateSetComplex(Success, null, "row", new object[1] { nameArgs[0] }, null, null, true, false);
+                        NewLateBinding.LateSetComplex(cell, null, "row", new object[1] { nameArgs[0] }, null, null, true, false);
                     if (Operators.ConditionalCompareObjectNotEqual(NewLateBinding.LateGet(nameCell, null, "value", new object[0], null, null, null), "", false))
                     {
-                        stifthersteller = RuntimeHelpers.GetObjectValue(Success);
-                        if (Conversions.ToBoolean(Operators.OrObject(Operators.OrObject(Operators.OrObject(Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Wände" + ResourceLanguage), false), Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Decken" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Bodenplatten" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_WeitereFlächen" + ResourceLanguage), false))))
+                        if (Conversions.ToBoolean(Operators.OrObject(Operators.OrObject(Operators.OrObject(Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Wände" + ResourceLanguage), false), Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Decken" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Bodenplatten" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_WeitereFlächen" + ResourceLanguage), false))))
                         {
                             if (decimal.Compare(ValuetoEdit, decimal.Zero) != 0 & Operators.CompareString(Conversions.ToString(ValuetoEdit), "-", false) != 0)
                             {
@@ -271,15 +259,15 @@ namespace DRAVOLIO
 
                                 while (i <= Conversions.ToInteger(TextBoxMD.Text))
                                 {
-                                    nothing += "0";
+                                    FormatString += "0";
                                     i = checked(i + 1);
                                 }
 
-                                NewLateBinding.LateSet(Success, null, "value", new object[1] { Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(NewLateBinding.LateGet(Success, null, "value", new object[0], null, null, null), " | D = "), Strings.FormatNumber(ValuetoEdit, Conversions.ToInteger(TextBoxMD.Text), TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)), " "), ComboBoxMD.Items[ComboBoxMD.SelectedIndex].ToString()), " | "), MaterialName) }, null, null);
+                                NewLateBinding.LateSet(cell, null, "value", new object[1] { Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(NewLateBinding.LateGet(cell, null, "value", new object[0], null, null, null), " | D = "), Strings.FormatNumber(ValuetoEdit, Conversions.ToInteger(TextBoxMD.Text), TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)), " "), ComboBoxMD.Items[ComboBoxMD.SelectedIndex].ToString()), " | "), MaterialName) }, null, null);
                             }
                         }
-                        else if (Conversions.ToBoolean(Operators.OrObject(Operators.OrObject(Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Riegel" + ResourceLanguage), false), Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Stützen" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(stifthersteller, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_WeitereLinien" + ResourceLanguage), false))))
-                            NewLateBinding.LateSet(Success, null, "value", new object[1] { Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(NewLateBinding.LateGet(Success, null, "value", new object[0], null, null, null), " | "), CRSE), " | "), MaterialName) }, null, null);
+                        else if (Conversions.ToBoolean(Operators.OrObject(Operators.OrObject(Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Riegel" + ResourceLanguage), false), Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_Stützen" + ResourceLanguage), false)), Operators.CompareObjectEqual(NewLateBinding.LateGet(cell, null, "Value", new object[0], null, null, null), My.Resources.Resources.ResourceManager.GetString("txt_WeitereLinien" + ResourceLanguage), false))))
+                            NewLateBinding.LateSet(cell, null, "value", new object[1] { Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(Operators.ConcatenateObject(NewLateBinding.LateGet(cell, null, "value", new object[0], null, null, null), " | "), CRSE), " | "), MaterialName) }, null, null);
                     }
                 }
             }

@@ -18,9 +18,9 @@ namespace DRAVOLIO
         {
             AxisVM.RSurfaceAttr DomainSurfaceAttr = default(AxisVM.RSurfaceAttr);
             int iMaterial = 0, iDim1 = 0, iDim2;
-            // ReturnCode is a progress marker, not a result. It is updated before risky steps so
+            // ErrorLine is a progress marker, not a result. It is updated before risky steps so
             // the catch block can report where the failure happened.
-            int ReturnCode = 10;
+            int ErrorLine = 10;
             ProjectData.ClearProjectError();
 
             try
@@ -28,18 +28,18 @@ namespace DRAVOLIO
                 long Err;
                 double TrussPreTension;
                 Array PartAssignment = null;
-                ReturnCode = 15;
-                Err = ((AxisVM.IAxisVMCustomParts)AxisParts).GetPart(PartID, ref PartAssignment);
-                ReturnCode = 16;
+                ErrorLine = 15;
+                Err = AxisParts.GetPart(PartID, ref PartAssignment);
+                ErrorLine = 16;
                 ProgressBarEx1.PerformStep();
-                ToolStripStatusLabel1.Text = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_GliederungnachDetails" + ResourceLanguage) + " - " + ((AxisVM.IAxisVMCustomParts)AxisParts).get_Name(PartID);
+                ToolStripStatusLabel1.Text = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_GliederungnachDetails" + ResourceLanguage) + " - " + AxisParts.get_Name(PartID);
                 int i = 1;
                 Numberofitems = 0;
 
-                ReturnCode = 12345;
+                ErrorLine = 12345;
                 while (i <= Information.UBound(PartAssignment, 1))
                 {
-                    ReturnCode = 23451;
+                    ErrorLine = 23451;
                     object PartItem = PartAssignment.GetValue(i);
                     object ItemType = NewLateBinding.LateGet(PartItem, null, "itemtype", new object[0], null, null, null);
                     int ItemId = Conversions.ToInteger(NewLateBinding.LateGet(PartItem, null, "id", new object[0], null, null, null));
@@ -51,23 +51,23 @@ namespace DRAVOLIO
                         // The shared attribute is reset for each domain. The values actually used
                         // are read into DomainSurfaceAttr.
                         SurfaceAttr = default(AxisVM.RSurfaceAttr);
-                        AxisVM.IAxisVMDomain Domain = (AxisVM.IAxisVMDomain)((AxisVM.IAxisVMDomains)AxisDomains)[ItemId];
+                        AxisVM.IAxisVMDomain Domain = AxisDomains[ItemId];
                         Err = Domain.GetSurfaceAttr(ref DomainSurfaceAttr);
-                        ReturnCode = 23452;
+                        ErrorLine = 23452;
                         // Wall, slab and other checks run one after another. If more than one flag
                         // is set, the last matching check decides the label in column 2.
                         if (Domain.IsWall != AxisVM.ELongBoolean.lbFalse)
                         {
-                            ReturnCode = 23453;
+                            ErrorLine = 23453;
                             TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_Wände" + ResourceLanguage);
 
-                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], ((AxisVM.IAxisVMMaterial)((AxisVM.IAxisVMMaterials)AxisMaterials)[DomainSurfaceAttr.MaterialId]).Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
+                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], AxisMaterials[DomainSurfaceAttr.MaterialId].Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
 
-                            ReturnCode = 23454;
-                            TabellenachDetails.Cells[rownumber, 4].Value = GetWallLength(((AxisVM.IAxisVMDomains)AxisDomains)[ItemId]);
+                            ErrorLine = 23454;
+                            TabellenachDetails.Cells[rownumber, 4].Value = GetWallLength(AxisDomains[ItemId]);
                         }
 
-                        ReturnCode = 23456;
+                        ErrorLine = 23456;
                         if (Domain.IsSlab != AxisVM.ELongBoolean.lbFalse)
                         {
                             // A slab with an elastic foundation is labelled as a ground slab, and
@@ -81,27 +81,27 @@ namespace DRAVOLIO
                                 TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_Bodenplatten" + ResourceLanguage);
                             }
 
-                            ReturnCode = 23457;
-                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], ((AxisVM.IAxisVMMaterial)((AxisVM.IAxisVMMaterials)AxisMaterials)[DomainSurfaceAttr.MaterialId]).Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
+                            ErrorLine = 23457;
+                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], AxisMaterials[DomainSurfaceAttr.MaterialId].Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
                             // Only walls get a length in column 4. Slabs and other surfaces get 0,
                             // so that summing in the merge pass works.
                             TabellenachDetails.Cells[rownumber, 4].Value = 0;
 
-                            ReturnCode = 23458;
+                            ErrorLine = 23458;
                         }
 
-                        ReturnCode = 23459;
+                        ErrorLine = 23459;
                         if (Domain.IsOtherType != AxisVM.ELongBoolean.lbFalse)
                         {
-                            ReturnCode = 34510;
+                            ErrorLine = 34510;
                             TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_WeitereFlächen" + ResourceLanguage);
 
-                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], ((AxisVM.IAxisVMMaterial)((AxisVM.IAxisVMMaterials)AxisMaterials)[DomainSurfaceAttr.MaterialId]).Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
+                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], AxisMaterials[DomainSurfaceAttr.MaterialId].Name, System.Convert.ToDecimal(DomainSurfaceAttr.Thickness), "");
                             TabellenachDetails.Cells[rownumber, 4].Value = 0;
                         }
 
                         TabellenachDetails.Cells[rownumber, 3].Value = 1;
-                        ReturnCode = 34511;
+                        ErrorLine = 34511;
                         TabellenachDetails.Cells[rownumber, 5].Value = Domain.Area;
                         int Index = 0;
 
@@ -128,7 +128,7 @@ namespace DRAVOLIO
                                 // column 7.
                                 if (Array.IndexOf(OuterArray, CurrArray.GetValue(j)) <= 0)
                                 {
-                                    TabellenachDetails.Cells[rownumber, 7].Value = Operators.AddObject(TabellenachDetails.Cells[rownumber, 7].Value, ((AxisVM.IAxisVMLine)((AxisVM.IAxisVMLines)AxisLines)[Conversions.ToInteger(CurrArray.GetValue(j))]).Length);
+                                    TabellenachDetails.Cells[rownumber, 7].Value = Operators.AddObject(TabellenachDetails.Cells[rownumber, 7].Value, AxisLines[Conversions.ToInteger(CurrArray.GetValue(j))].Length);
                                 }
 
                                 j += 1;
@@ -137,9 +137,9 @@ namespace DRAVOLIO
                             Index += 1;
                         }
 
-                        ReturnCode = 34512;
+                        ErrorLine = 34512;
                         TabellenachDetails.Cells[rownumber, 8].Value = Domain.Volume;
-                        ReturnCode = 34513;
+                        ErrorLine = 34513;
                         TabellenachDetails.Cells[rownumber, 9].Value = Domain.Weight;
                         // The row pointer and item count move on together. The merge and grouping
                         // logic depend on both staying in step.
@@ -151,73 +151,73 @@ namespace DRAVOLIO
                     }
                     else if (Operators.ConditionalCompareObjectEqual(ItemType, AxisVM.EPartItemType.pitLine, false))
                     {
-                        ReturnCode = 34514;
-                        AxisVM.IAxisVMLine PartLine = (AxisVM.IAxisVMLine)((AxisVM.IAxisVMLines)AxisLines)[ItemId];
+                        ErrorLine = 34514;
+                        AxisVM.IAxisVMLine PartLine = AxisLines[ItemId];
                         // Only beam, rib and truss lines are exported, and other line types are
                         // skipped without a row.
                         if (PartLine.LineType == AxisVM.ELineType.ltBeam | PartLine.LineType == AxisVM.ELineType.ltRib | PartLine.LineType == AxisVM.ELineType.ltTruss)
                         {
-                            ReturnCode = 34515;
+                            ErrorLine = 34515;
                             if (PartLine.IsBeam != AxisVM.ELongBoolean.lbFalse)
                             {
                                 TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_Riegel" + ResourceLanguage);
                             }
 
-                            ReturnCode = 34516;
+                            ErrorLine = 34516;
                             if (PartLine.IsColumn != AxisVM.ELongBoolean.lbFalse)
                             {
                                 TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_Stützen" + ResourceLanguage);
                             }
 
-                            ReturnCode = 34517;
+                            ErrorLine = 34517;
                             if (PartLine.IsOtherType != AxisVM.ELongBoolean.lbFalse)
                             {
                                 TabellenachDetails.Cells[rownumber, 2].Value = DRAVOLIO.My.Resources.Resources.ResourceManager.GetString("txt_WeitereLinien" + ResourceLanguage);
                             }
 
-                            ReturnCode = 34518;
+                            ErrorLine = 34518;
                             TabellenachDetails.Cells[rownumber, 4].Value = PartLine.Length;
 
-                            ReturnCode = 34519;
+                            ErrorLine = 34519;
                             // Material and section come from the member that owns the line, read
                             // with the call that matches its type.
-                            AxisVM.IAxisVMMember PartMember = (AxisVM.IAxisVMMember)((AxisVM.IAxisVMMembers)AxisMembers)[PartLine.MemberID];
+                            AxisVM.IAxisVMMember PartMember = AxisMembers[PartLine.MemberID];
                             // If the member is none of these three types, iMaterial and iDim1 keep
                             // the values from the previous item, or 0 for the first one.
                             if (PartMember.MemberType == AxisVM.ELineType.ltBeam)
                             {
-                                ReturnCode = 34521;
+                                ErrorLine = 34521;
                                 Err = PartMember.GetBeamData(out iMaterial, out iDim1, out iDim2, out Exc, out Exc);
-                                ReturnCode = 34522;
+                                ErrorLine = 34522;
                             }
                             else if (PartMember.MemberType == AxisVM.ELineType.ltTruss)
                             {
-                                ReturnCode = 34523;
+                                ErrorLine = 34523;
                                 Err = PartMember.GetTrussData(out iMaterial, out iDim1, out TrussType, out TrussPreTension);
-                                ReturnCode = 34524;
+                                ErrorLine = 34524;
                             }
                             else if (PartMember.MemberType == AxisVM.ELineType.ltRib)
                             {
-                                ReturnCode = 34525;
+                                ErrorLine = 34525;
                                 Err = PartMember.GetRibData(out iMaterial, out iDim1, out iDim2, out Exc, out Exc);
                             }
 
-                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], ((AxisVM.IAxisVMMaterial)((AxisVM.IAxisVMMaterials)AxisMaterials)[iMaterial]).Name, decimal.Zero, ((AxisVM.IAxisVMCrossSection)((AxisVM.IAxisVMCrossSections)AxisCrossSections)[iDim1]).Name);
+                            FormatCellValueLangundDickeinDetails((Excel.Range)TabellenachDetails.Cells[rownumber, 2], AxisMaterials[iMaterial].Name, decimal.Zero, AxisCrossSections[iDim1].Name);
                             TabellenachDetails.Cells[rownumber, 3].Value = 1;
 
-                            ReturnCode = 34527;
+                            ErrorLine = 34527;
                             // The surface area is the section's outer perimeter times the line
                             // length. For example, a perimeter of 1.2 and a length of 5 give 6.
-                            TabellenachDetails.Cells[rownumber, 5].Value = ((AxisVM.IAxisVMCrossSection)((AxisVM.IAxisVMCrossSections)AxisCrossSections)[iDim1]).OuterPerimeter * PartLine.Length;
+                            TabellenachDetails.Cells[rownumber, 5].Value = AxisCrossSections[iDim1].OuterPerimeter * PartLine.Length;
                             // Line items have no holes or hole edges. Zeros keep the columns
                             // numeric for merging.
                             TabellenachDetails.Cells[rownumber, 6].Value = 0;
                             TabellenachDetails.Cells[rownumber, 7].Value = 0;
 
-                            ReturnCode = 34528;
+                            ErrorLine = 34528;
                             TabellenachDetails.Cells[rownumber, 8].Value = PartLine.Volume;
 
-                            ReturnCode = 34529;
+                            ErrorLine = 34529;
                             TabellenachDetails.Cells[rownumber, 9].Value = PartLine.Weight;
                             rownumber = rownumber + 1;
                             Numberofitems = Numberofitems + 1;
@@ -238,60 +238,60 @@ namespace DRAVOLIO
                 }
 
                 PartAssignment = null;
-                ReturnCode = 9901;
+                ErrorLine = 9901;
                 // Rows rownumber - Numberofitems up to rownumber - 1 hold only this part's items.
                 // The row just above them is the part's header row.
                 int CompareRow = rownumber - Numberofitems;
-                ReturnCode = 9903;
+                ErrorLine = 9903;
                 int BaseRow = CompareRow;
-                ReturnCode = 9904;
+                ErrorLine = 9904;
                 // Merge pass: every pair of rows whose column 2 text matches (type, material,
                 // thickness or section) is folded into the first row. Count, length, areas, hole
                 // edges, volume and weight are summed there.
                 while (BaseRow < rownumber)
                 {
                     CompareRow = rownumber - Numberofitems;
-                    ReturnCode = 9905;
+                    ErrorLine = 9905;
                     while (CompareRow < rownumber)
                     {
                         // A row is never compared with itself.
                         if (CompareRow != BaseRow)
                         {
-                            ReturnCode = 9906;
+                            ErrorLine = 9906;
                             object ActualValue = TabellenachDetails.Cells[BaseRow, 2].Value;
                             object CompareValue = TabellenachDetails.Cells[CompareRow, 2].Value;
 
                             if (Operators.ConditionalCompareObjectEqual(ActualValue, CompareValue, false))
                             {
                                 TabellenachDetails.Cells[BaseRow, 3].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 3].Value, TabellenachDetails.Cells[CompareRow, 3].Value);
-                                ReturnCode = 9908;
+                                ErrorLine = 9908;
                                 TabellenachDetails.Cells[BaseRow, 4].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 4].Value, TabellenachDetails.Cells[CompareRow, 4].Value);
 
-                                ReturnCode = 9909;
+                                ErrorLine = 9909;
                                 TabellenachDetails.Cells[BaseRow, 5].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 5].Value, TabellenachDetails.Cells[CompareRow, 5].Value);
                                 TabellenachDetails.Cells[BaseRow, 6].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 6].Value, TabellenachDetails.Cells[CompareRow, 6].Value);
                                 TabellenachDetails.Cells[BaseRow, 7].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 7].Value, TabellenachDetails.Cells[CompareRow, 7].Value);
-                                ReturnCode = 9910;
+                                ErrorLine = 9910;
                                 TabellenachDetails.Cells[BaseRow, 8].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 8].Value, TabellenachDetails.Cells[CompareRow, 8].Value);
-                                ReturnCode = 9911;
+                                ErrorLine = 9911;
                                 TabellenachDetails.Cells[BaseRow, 9].Value = Operators.AddObject(TabellenachDetails.Cells[BaseRow, 9].Value, TabellenachDetails.Cells[CompareRow, 9].Value);
-                                ReturnCode = 9912;
+                                ErrorLine = 9912;
                                 // After the delete, the next row moves up into CompareRow, so
                                 // CompareRow is deliberately not advanced on this branch. The
                                 // range end and the item count shrink by one to match.
                                 TabellenachDetails.Rows[CompareRow].EntireRow.Delete();
 
-                                ReturnCode = 9913;
+                                ErrorLine = 9913;
                                 rownumber = rownumber - 1;
                                 Numberofitems = Numberofitems - 1;
 
-                                ReturnCode = 9914;
+                                ErrorLine = 9914;
                             }
                             else
                             {
                                 CompareRow = CompareRow + 1;
 
-                                ReturnCode = 9915;
+                                ErrorLine = 9915;
                             }
                         }
                         else
@@ -299,35 +299,35 @@ namespace DRAVOLIO
                             CompareRow = CompareRow + 1;
                         }
 
-                        ReturnCode = 9916;
+                        ErrorLine = 9916;
                     }
 
-                    ReturnCode = 9918;
+                    ErrorLine = 9918;
                     BaseRow = BaseRow + 1;
 
-                    ReturnCode = 9919;
+                    ErrorLine = 9919;
                 }
 
                 if (Numberofitems != 0)
                 {
-                    ReturnCode = 12357;
+                    ErrorLine = 12357;
                     // The end of the block is recomputed from the last filled cell in column B. If
                     // this differs from rownumber, Numberofitems is corrected by the difference so
                     // the header and the group still cover exactly the written rows.
                     int LastRow = Conversions.ToInteger(TabellenachDetails.Range["B" + TabellenachDetails.Rows.Count].End[Excel.XlDirection.xlUp].Row + 1);
-                    ReturnCode = 12358;
+                    ErrorLine = 12358;
                     Numberofitems = Numberofitems - (rownumber - LastRow);
-                    ReturnCode = 12359;
+                    ErrorLine = 12359;
                     rownumber = LastRow;
-                    ReturnCode = 12360;
+                    ErrorLine = 12360;
                     // The header row gets the total count of merged items. For example, rows with
                     // counts 3 and 2 give 5.
                     TabellenachDetails.Cells[rownumber - Numberofitems - 1, 3].Value = ApExcel.WorksheetFunction.Sum(TabellenachDetails.Range["C" + (rownumber - Numberofitems) + ":C" + (rownumber - 1)]);
-                    ReturnCode = 12361;
+                    ErrorLine = 12361;
                     // The summary row is set above the detail rows, which places the header row
                     // above its outline group.
                     TabellenachDetails.Outline.SummaryRow = Excel.XlSummaryRow.xlSummaryAbove;
-                    ReturnCode = 12362;
+                    ErrorLine = 12362;
                     TabellenachDetails.Rows[(rownumber - 1) + ":" + (rownumber - Numberofitems)].Group();
                 }
                 else
@@ -351,10 +351,10 @@ namespace DRAVOLIO
             catch (Exception ex)
             {
                 // The marker is passed as the error line, so Erl in the message box shows the last
-                // ReturnCode reached.
-                ProjectData.SetProjectError(ex, ReturnCode);
+                // ErrorLine reached.
+                ProjectData.SetProjectError(ex, ErrorLine);
 
-                ReturnCode = 10700;
+                ErrorLine = 10700;
 
                 Interaction.MsgBox("Error Number: " + Information.Err().Number + Constants.vbCrLf + "With The Description ->> " + Information.Err().Description + Constants.vbCrLf + "Line: " + Information.Err().Erl + Constants.vbCrLf + Information.Err().Source);
 
@@ -363,16 +363,16 @@ namespace DRAVOLIO
                 // behind.
                 ApExcel.Visible = true;
 
-                ReturnCode = 10710;
+                ErrorLine = 10710;
                 ApExcel.Quit();
 
-                ReturnCode = 10720;
+                ErrorLine = 10720;
                 ApExcel = null;
 
-                ReturnCode = 10730;
+                ErrorLine = 10730;
                 fAxApp = null;
 
-                ReturnCode = 10740;
+                ErrorLine = 10740;
                 Close();
                 ProjectData.ClearProjectError();
             }

@@ -490,8 +490,8 @@ namespace DRAVOLIO
 				// Erl is only non-zero for numbered VB lines, so here the reported line is
 				// normally 0.
 				Microsoft.VisualBasic.Interaction.MsgBox("Error Number: " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(Microsoft.VisualBasic.Information.Err().Number) + "\r\nWith The Description ->> " + Microsoft.VisualBasic.Information.Err().Description + "\r\nLine: " + Microsoft.VisualBasic.CompilerServices.Conversions.ToString(Microsoft.VisualBasic.Information.Err().Erl));
-				(ApExcel as dynamic).Visible = true;
-				(ApExcel as dynamic).Quit();
+				ApExcel.Visible = true;
+				ApExcel.Quit();
 				// References are dropped after Quit so that the Excel and AxisVM COM objects can
 				// be released. Later use of ApExcel or fAxApp will then find null.
 				ApExcel = null;

@@ -22,7 +22,7 @@ namespace DRAVOLIO
             GliederungCurrent = 0;
 
             if (Folder.get_SublevelCount() > 0 | Folder.get_PartItemsCount() > 0)
-                AddSubfoldersinAxisVM(Folder, (int)Folder.get_SublevelCount());
+                AddSubfoldersinAxisVM(Folder, Folder.get_SublevelCount());
         }
 
         #endregion
@@ -30,7 +30,7 @@ namespace DRAVOLIO
 
         public void AddSubfoldersinAxisVM(AxisVM.AxisVMCustomPartFolder Folder, int HowMany)
         {
-            if ((int)Folder.get_SublevelCount() > 0)
+            if (Folder.get_SublevelCount() > 0)
             {
                 GliederungCurrent = checked(GliederungCurrent + 1);
                 int I = 1;
@@ -43,18 +43,18 @@ namespace DRAVOLIO
                     TabellenachDetails.Cells[rownumber, 1].IndentLevel = (double)GliederungCurrent;
                     rownumber = checked(rownumber + 1);
 
-                    if ((int)Folder.get_SubFolder(I).get_SublevelCount() > 0 | (int)Folder.get_SubFolder(I).get_PartItemsCount() > 0)
-                        AddSubfoldersinAxisVM(Folder.get_SubFolder(I), (int)Folder.get_SubFolder(I).get_SublevelCount());
+                    if (Folder.get_SubFolder(I).get_SublevelCount() > 0 | Folder.get_SubFolder(I).get_PartItemsCount() > 0)
+                        AddSubfoldersinAxisVM(Folder.get_SubFolder(I), Folder.get_SubFolder(I).get_SublevelCount());
 
                     checked { ++I; }
                 }
                 GliederungCurrent = checked(GliederungCurrent - 1);
             }
 
-            if ((int)Folder.get_PartItemsCount() > 0)
-                AddPartInAxisVM(Folder, (int)Folder.get_PartItemsCount());
+            if (Folder.get_PartItemsCount() > 0)
+                AddPartInAxisVM(Folder, Folder.get_PartItemsCount());
 
-            AccumulatedIndex[GliederungCurrent] = checked(AccumulatedIndex[GliederungCurrent] + (int)Folder.get_PartItemsCount() + (int)Folder.get_SublevelCount());
+            AccumulatedIndex[GliederungCurrent] = checked(AccumulatedIndex[GliederungCurrent] + Folder.get_PartItemsCount() + Folder.get_SublevelCount());
 
             TabellenachDetails.Outline.SummaryRow = Excel.XlSummaryRow.xlSummaryAbove;
 
@@ -93,14 +93,14 @@ namespace DRAVOLIO
 
             while (J <= HowMany)
             {
-                TabellenachDetails.Cells[rownumber, 1].Value = Parts.get_Name((int)Folder.get_PartId(J));
+                TabellenachDetails.Cells[rownumber, 1].Value = Parts.get_Name(Folder.get_PartId(J));
 
                 Formatüberschrift2(TabellenachDetails.Range[TabellenachDetails.Cells[rownumber, 1], TabellenachDetails.Cells[rownumber, 9]]);
 
                 TabellenachDetails.Cells[rownumber, 1].IndentLevel = (double)checked(GliederungCurrent + 1);
                 rownumber = checked(rownumber + 1);
 
-                WriteItemsinExcel((int)Folder.get_PartId(J));
+                WriteItemsinExcel(Folder.get_PartId(J));
 
                 Numberofitemsaccumulated[GliederungCurrent] = checked(Numberofitemsaccumulated[GliederungCurrent] + Numberofitems);
 
@@ -124,7 +124,7 @@ namespace DRAVOLIO
                 ApExcel = null;
             }
 
-            if ((object)fAxApp != null)
+            if (fAxApp != null)
             {
                 fAxApp.Visible = AxisVM.ELongBoolean.lbTrue;
 
@@ -244,7 +244,7 @@ namespace DRAVOLIO
             NumberofParts = AxisParts.get_PartCount();
             NameofParts = new string[NumberofParts + 1];
             for (helper = 1; helper <= NumberofParts; ++helper)
-                NameofParts[helper] = AxisParts.get_Name((int)helper);
+                NameofParts[helper] = AxisParts.get_Name(helper);
             Array.Sort(NameofParts);
 
             AxisStoreys = AxisModel.Storeys;

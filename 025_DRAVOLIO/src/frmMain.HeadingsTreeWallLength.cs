@@ -10,55 +10,55 @@ namespace DRAVOLIO
 public partial class frmMain : Form
 {
 
-    public bool FormatüberschriftTabelle(object RowIndex)
+    public bool FormatüberschriftTabelle(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {14
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {14
         }, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             2}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
             Information.RGB(230, 37, 68)}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
              true}, null, null, false, true);
-        NewLateBinding.LateSet(RowIndex, null, "HorizontalAlignment", new object[] {
+        NewLateBinding.LateSet(RowRange, null, "HorizontalAlignment", new object[] {
             XlHAlign.xlHAlignCenter}, null, null);
         return true;
 
     }
 
-    public bool Formatüberschrift2Tabelle(object RowIndex)
+    public bool Formatüberschrift2Tabelle(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {12}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {12}, null, null, false, true);
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             2}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
             true}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             1}, null, null, false, true);
         return true;
 
     }
 
-    public bool Formatüberschrift1(object RowIndex)
+    public bool Formatüberschrift1(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
             Information.RGB(136, 142, 152)}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
             12}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             1}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
             true}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeTop}, null, null, null), null, "LineStyle", new object[] {
             XlLineStyle.xlContinuous}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeTop}, null, null, null), null, "Weight", new object[] {
             XlBorderWeight.xlMedium}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeTop}, null, null, null), null, "Color", new object[] {
             Information.RGB(230, 37, 68)}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Cells", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Cells", new object[] {
             1,
             1}, null, null, null), null, "IndentLevel", new object[] {
             1}, null, null, false, true);
@@ -66,20 +66,20 @@ public partial class frmMain : Form
 
     }
 
-    public bool Formatüberschrift2(object RowIndex)
+    public bool Formatüberschrift2(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
             Information.RGB(198, 200, 204)}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
             11}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             1}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Bold", new object[] {
             true}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeTop}, null, null, null), null, "LineStyle", new object[] {
             XlLineStyle.xlLineStyleNone}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Cells", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Cells", new object[] {
             1,
             1}, null, null, null), null, "IndentLevel", new object[] {
             2}, null, null, false, true);
@@ -87,31 +87,31 @@ public partial class frmMain : Form
 
     }
 
-    public bool Formatüberschrift3(object RowIndex)
+    public bool Formatüberschrift3(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             2}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
             10}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeBottom}, null, null, null), null, "LineStyle", new object[] {
             XlLineStyle.xlDash}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeBottom}, null, null, null), null, "Weight", new object[] {
             XlBorderWeight.xlThin}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeBottom}, null, null, null), null, "Color", new object[] {
             Information.RGB(200, 200, 200)}, null, null, false, true);
-        if (NewLateBinding.LateGet(RowIndex, null, "Worksheet", new object[] {}, null, null, null) == TabellenachQuerschnitt)
+        if (NewLateBinding.LateGet(RowRange, null, "Worksheet", new object[] {}, null, null, null) == TabellenachQuerschnitt)
         {
-            NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Cells", new object[] {
+            NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Cells", new object[] {
                 1,
                 1}, null, null, null), null, "IndentLevel", new object[] {
                 0}, null, null, false, true);
         }
         else
         {
-            NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Cells", new object[] {
+            NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Cells", new object[] {
             1,
             1}, null, null, null), null, "IndentLevel", new object[] {
             6}, null, null, false, true);
@@ -121,18 +121,18 @@ public partial class frmMain : Form
 
     }
 
-    public bool Formatüberschrift4(object RowIndex)
+    public bool Formatüberschrift4(object RowRange)
     {
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Interior", new object[] {}, null, null, null), null, "Color", new object[] {
             Information.RGB(230, 230, 230)}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "Size", new object[] {
             11}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Font", new object[] {}, null, null, null), null, "ColorIndex", new object[] {
             1}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Borders", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Borders", new object[] {
             XlBordersIndex.xlEdgeTop}, null, null, null), null, "LineStyle", new object[] {
             XlLineStyle.xlLineStyleNone}, null, null, false, true);
-        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowIndex, null, "Cells", new object[] {
+        NewLateBinding.LateSetComplex(NewLateBinding.LateGet(RowRange, null, "Cells", new object[] {
             1,
             1}, null, null, null), null, "IndentLevel", new object[] {
             4}, null, null, false, true);
@@ -144,70 +144,69 @@ public partial class frmMain : Form
     {
         AxisVMCustomPartFolder mainFolder = Parts.get_CustomPartFolders();
         Tree.Nodes.Add(key: "1", text: My.Resources.Resources.ResourceManager.GetString("txt_Details" + ResourceLanguage), imageIndex: 1);
-        TreeNode tree = Tree.Nodes[0];
+        TreeNode rootNode = Tree.Nodes[0];
         if (mainFolder.get_SublevelCount() > 0 | mainFolder.get_PartItemsCount() > 0)
         {
-            AddSubfolder(mainFolder, mainFolder.get_SublevelCount(), tree);
+            AddSubfolder(mainFolder, mainFolder.get_SublevelCount(), rootNode);
         }
 
         foreach (TreeNode n in Tree.Nodes)
-            PrintRecursive(n);
+            UpdateDepth(n);
 
         Tree.ExpandAll();
     }
 
-    private void PrintRecursive(TreeNode n)
+    private void UpdateDepth(TreeNode n)
     {
         foreach (TreeNode node in n.Nodes)
         {
             if (node.Level > depth)
                 depth = node.Level;
 
-            PrintRecursive(node);
+            UpdateDepth(node);
         }
     }
     //fügt Unterordner und Schalen zur Baumstruktur hinzu
-    public void AddSubfolder(AxisVMCustomPartFolder Folder, int HowMany, TreeNode Tree)
+    public void AddSubfolder(AxisVMCustomPartFolder Folder, int HowMany, TreeNode ParentNode)
     {
         if (Folder.get_SublevelCount() > 0)
         {
             for (int i = 1, loopTo = HowMany; i <= loopTo; i++)
             {
-                Tree.Nodes.Add(key: "1", text: Folder.get_SubFolder(i).get_Name(), imageIndex: 1);
+                ParentNode.Nodes.Add(key: "1", text: Folder.get_SubFolder(i).get_Name(), imageIndex: 1);
                 // Untergruppenordner vorhanden
                 if (Folder.get_SubFolder(i).get_SublevelCount() > 0 | Folder.get_SubFolder(i).get_PartItemsCount() > 0)
-                    AddSubfolder(Folder.get_SubFolder(i), Folder.get_SubFolder(i).get_SublevelCount(), Tree.Nodes[i - 1]);
+                    AddSubfolder(Folder.get_SubFolder(i), Folder.get_SubFolder(i).get_SublevelCount(), ParentNode.Nodes[i - 1]);
             }
         }
 
         // Teile in Folder vorhanden
         if (Folder.get_PartItemsCount() > 0)
-            AddPart(Folder, Folder.get_PartItemsCount(), Tree);
+            AddPart(Folder, Folder.get_PartItemsCount(), ParentNode);
 
     }
 
     //fügt Schalen zur Baumstruktur hinzu
-    public object AddPart(AxisVMCustomPartFolder Folder, int HowMany, TreeNode Tree)
+    public object AddPart(AxisVMCustomPartFolder Folder, int HowMany, TreeNode ParentNode)
     {
-        object AddPartRet = default;
         AxisVMCustomParts Parts = AxisModel.CustomParts;
 
         for (int i = 1, loopTo = HowMany; i <= loopTo; i++)
         {
-            Tree.Nodes.Add(key: "0", text: Parts.get_Name(Folder.get_PartId(i)), imageIndex: 0);
-            Tree.Nodes[Tree.Nodes.Count - 1].ToolTipText = Folder.get_PartId(i).ToString();
+            ParentNode.Nodes.Add(key: "0", text: Parts.get_Name(Folder.get_PartId(i)), imageIndex: 0);
+            ParentNode.Nodes[ParentNode.Nodes.Count - 1].ToolTipText = Folder.get_PartId(i).ToString();
         }
 
-        return AddPartRet;
+        return null;
     }
 
     //berechnet Wandlänge
-    public double GetWallLength(AxisVMDomain DomainID)
+    public double GetWallLength(AxisVMDomain Domain)
     {
-        double cnret = default;
+        double WallLength = default;
         LengthId = 500;
         LengthIdS = new[] {500};
-        Array contourLines = DomainID.ContourLines;
+        Array contourLines = Domain.ContourLines;
         StartNodeID = new int[contourLines.Length + 1]; EndNodeID = new int[contourLines.Length + 1];
         CoordNodesST = new RPoint3d[contourLines.Length + 1]; CoordNodesEN = new RPoint3d[contourLines.Length + 1];
 
@@ -333,20 +332,20 @@ public partial class frmMain : Form
                 // nach diesem Muster aufgebaute Form mehrere horizontale Linien beinhalten würde
                 if (CoordY2 - CoordY1 == 0m & CoordX2 - CoordX1 != 0m)
                 {
-                    cnret = System.Convert.ToDouble(CoordX2 - CoordX1);
+                    WallLength = System.Convert.ToDouble(CoordX2 - CoordX1);
                 }
                 else if (CoordX2 - CoordX1 == 0m & CoordY2 - CoordY1 != 0m)
                 {
-                    cnret = System.Convert.ToDouble(CoordY2 - CoordY1);
+                    WallLength = System.Convert.ToDouble(CoordY2 - CoordY1);
                 }
                 else if (CoordX2 - CoordX1 != 0m & CoordY2 - CoordY1 != 0m)
                 {
-                    cnret = System.Math.Sqrt(System.Math.Pow(System.Convert.ToDouble(CoordY2 - CoordY1), 2.0) + System.Math.Pow(System.Convert.ToDouble(CoordX2 - CoordX1), 2.0));
+                    WallLength = System.Math.Sqrt(System.Math.Pow(System.Convert.ToDouble(CoordY2 - CoordY1), 2.0) + System.Math.Pow(System.Convert.ToDouble(CoordX2 - CoordX1), 2.0));
                 }
             }
         }
 
-        return cnret;
+        return WallLength;
     }
 
 }
