@@ -425,25 +425,25 @@ Module ReinforcementGridFunctions
         AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).DomainsfromAxisVM(0).GetReinforcementParameters(params, refparams)
 
         ' The angles come from the design-code parameter struct, which is decoded from the raw
-        ' refparams bytes. ReinforcementType 0, and every other code, means orthogonal bars at 0
+        ' refparams bytes. ReinforcementType rtyp_Ortho, and every other code, means orthogonal bars at 0
         ' and 90 degrees.
-        If AxisVMVariables.AxSettings.NationalDesignCode = 7 Then
+        If AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcSwiss_SIA26x Then
             Dim params_SIA As RReinforcementParameters_SIA
             Dim byte_arr As Byte() = AxisVMVariables.ConvertToBytes(refparams)
             params_SIA = CType(AxisVMVariables.ByteArrayToStruct(byte_arr, GetType(RReinforcementParameters_SIA)), RReinforcementParameters_SIA)
-            If params_SIA.ReinforcementType = 0 Then
+            If params_SIA.ReinforcementType = EReinforcementType.rtyp_Ortho Then
                 AlphaAngle = 0
                 BetaAngle = 90
             Else
                 AlphaAngle = params_SIA.AlphaAngle
                 BetaAngle = params_SIA.BetaAngle
             End If
-        ElseIf AxisVMVariables.AxSettings.NationalDesignCode = 2 Or AxisVMVariables.AxSettings.NationalDesignCode = 25 Or AxisVMVariables.AxSettings.NationalDesignCode = 8 Or AxisVMVariables.AxSettings.NationalDesignCode = 10 Or AxisVMVariables.AxSettings.NationalDesignCode = 11 Or AxisVMVariables.AxSettings.NationalDesignCode = 12 Or AxisVMVariables.AxSettings.NationalDesignCode = 13 Or AxisVMVariables.AxSettings.NationalDesignCode = 15 Or AxisVMVariables.AxSettings.NationalDesignCode = 14 Or AxisVMVariables.AxSettings.NationalDesignCode = 16 Or AxisVMVariables.AxSettings.NationalDesignCode = 17 Or AxisVMVariables.AxSettings.NationalDesignCode = 18 Or AxisVMVariables.AxSettings.NationalDesignCode = 19 Or AxisVMVariables.AxSettings.NationalDesignCode = 20 Then
+        ElseIf AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_SK Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_GER Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_Austrian Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_UK Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_NL Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_FIN Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_RO Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_HU Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_CZ Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_B Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_PL Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_DK Or AxisVMVariables.AxSettings.NationalDesignCode = ENationalDesignCode.ndcEuroCode_S Then
             'for this ones the IR angles are read from the eurocodes options
             Dim params_EC As RReinforcementParameters_EC
             Dim byte_arr As Byte() = AxisVMVariables.ConvertToBytes(refparams)
             params_EC = CType(AxisVMVariables.ByteArrayToStruct(byte_arr, GetType(RReinforcementParameters_EC)), RReinforcementParameters_EC)
-            If params_EC.ReinforcementType = 0 Then
+            If params_EC.ReinforcementType = EReinforcementType.rtyp_Ortho Then
                 AlphaAngle = 0
                 BetaAngle = 90
             Else
@@ -1339,7 +1339,7 @@ ErrorHandler:
         Dim cntXTop As Integer = 0 'this var will count number of horizontal changes
         Dim cntIt As Integer = 0 'this var will count number of cycles
 
-        If i = 0 Or i = 1 Then 'if we are checking for the First X Side or the second X Side
+        If i = ReinfPosition.erfXTop Or i = ReinfPosition.erfXBottom Then 'if we are checking for the First X Side or the second X Side
 
             cntIt = 0
             ' Rounds repeat until one round changes nothing in either direction, or until MaxIt +
@@ -1419,13 +1419,13 @@ ErrorHandler:
         Dim ZoneListofZones As List(Of ZoneInfo)
         Dim sidetochange = ESideToChange.rNone
 
-        If i = 0 Then
+        If i = ReinfPosition.erfXTop Then
             ZoneListofZones = SharedVariables.ZonesXTop
-        ElseIf i = 1 Then
+        ElseIf i = ReinfPosition.erfXBottom Then
             ZoneListofZones = SharedVariables.ZonesXBottom
-        ElseIf i = 2 Then
+        ElseIf i = ReinfPosition.erfYTop Then
             ZoneListofZones = SharedVariables.ZonesYTop
-        ElseIf i = 3 Then
+        ElseIf i = ReinfPosition.erfYBottom Then
             ZoneListofZones = SharedVariables.ZonesYBottom
         End If
 
@@ -1449,16 +1449,16 @@ ErrorHandler:
                     If SharedVariables.GridInfo(Row)(col).ReinfID(i) = zon And SharedVariables.GridInfo(Row)(col).HasNodes Then
 
                         'then find out if i can extend up
-                        If i = 0 Then
+                        If i = ReinfPosition.erfXTop Then
                             ' Across the bars, the minimum comes from a bar count: (MinRebars - 1)
                             ' spacings of this zone. With MinRebars 4 and spacing 0.15 that gives
                             ' 0.45. Along the bars, MinLenght is used directly.
                             minlength = (SharedVariables.XReinfConstraintsTop.MinRebars - 1) * ZoneListofZones(zon).ActualReinf.spacing
-                        ElseIf i = 1 Then
+                        ElseIf i = ReinfPosition.erfXBottom Then
                             minlength = (SharedVariables.XReinfConstraintsBottom.MinRebars - 1) * ZoneListofZones(zon).ActualReinf.spacing
-                        ElseIf i = 2 Then
+                        ElseIf i = ReinfPosition.erfYTop Then
                             minlength = SharedVariables.YReinfConstraintsTop.MinLenght
-                        ElseIf i = 3 Then
+                        ElseIf i = ReinfPosition.erfYBottom Then
                             minlength = SharedVariables.YReinfConstraintsBottom.MinLenght
                         End If
 
@@ -1675,13 +1675,13 @@ ErrorHandler:
 
         Dim sidetochange = ESideToChange.rNone
 
-        If i = 0 Then
+        If i = ReinfPosition.erfXTop Then
             ZoneListofZones = SharedVariables.ZonesXTop
-        ElseIf i = 1 Then
+        ElseIf i = ReinfPosition.erfXBottom Then
             ZoneListofZones = SharedVariables.ZonesXBottom
-        ElseIf i = 2 Then
+        ElseIf i = ReinfPosition.erfYTop Then
             ZoneListofZones = SharedVariables.ZonesYTop
-        ElseIf i = 3 Then
+        ElseIf i = ReinfPosition.erfYBottom Then
             ZoneListofZones = SharedVariables.ZonesYBottom
         End If
 
@@ -1699,17 +1699,17 @@ ErrorHandler:
                     ' nodes can also start an extension.
                     If SharedVariables.GridInfo(Row)(col).ReinfID(i) = zon Then
                         'then find out if i can extend to the sides
-                        If i = 0 Then
+                        If i = ReinfPosition.erfXTop Then
                             ' For X layers the horizontal direction runs along the bars and uses
                             ' MinLenght. For Y layers it runs across the bars and uses (MinRebars
                             ' - 1) spacings, for example 3 x 0.2 = 0.6.
                             minlength = SharedVariables.XReinfConstraintsTop.MinLenght
-                        ElseIf i = 1 Then
+                        ElseIf i = ReinfPosition.erfXBottom Then
                             minlength = SharedVariables.XReinfConstraintsBottom.MinLenght
-                        ElseIf i = 2 Then
+                        ElseIf i = ReinfPosition.erfYTop Then
                             minlength = (SharedVariables.YReinfConstraintsTop.MinRebars - 1) * ZoneListofZones(zon).ActualReinf.spacing
 
-                        ElseIf i = 3 Then
+                        ElseIf i = ReinfPosition.erfYBottom Then
                             minlength = (SharedVariables.YReinfConstraintsBottom.MinRebars - 1) * ZoneListofZones(zon).ActualReinf.spacing
                         End If
 

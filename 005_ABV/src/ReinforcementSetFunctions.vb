@@ -763,11 +763,11 @@ Abbruchfehler:
         Dim rect_ReinforcementParams As AxisVM.RReinforcementParameters
         Dim ReinfParams_arrayIN As System.Array
 9:      AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).DomainsfromAxisVM(0).GetReinforcementParameters(rect_ReinforcementParams, ReinfParams_arrayIN)
-        ' The parameter array is read as the structure for the active design code: code 7 uses the
-        ' SIA layout and the codes listed below use the EC layout. For any other code the covers,
+        ' The parameter array is read as the structure for the active design code: ndcSwiss_SIA26x uses
+        ' the SIA layout and the codes listed below use the EC layout. For any other code the covers,
         ' directions and d values keep their defaults, and a Nothing from ByteArrayToStruct also
         ' gives a default structure.
-        If AxisVMVariables.AxSettings.NationalDesignCode = CType(7, AxisVM.ENationalDesignCode) Then
+        If AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcSwiss_SIA26x Then
 
 10:         Dim objValue As Object = ByteArrayToStruct(ConvertToBytes(ReinfParams_arrayIN), GetType(AxisVM.RReinforcementParameters_SIA))
             Dim structtempror_SIA As AxisVM.RReinforcementParameters_SIA
@@ -782,34 +782,34 @@ Abbruchfehler:
             dxb = structtempror_SIA.dxb
             dyt = structtempror_SIA.dyt
             dyb = structtempror_SIA.dyb
-        ElseIf (AxisVMVariables.AxSettings.NationalDesignCode = CType(2, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(25, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(8, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(10, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(11, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(12, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(13, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(15, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(14, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(16, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(17, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(18, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(19, AxisVM.ENationalDesignCode) Or
-                        AxisVMVariables.AxSettings.NationalDesignCode = CType(20, AxisVM.ENationalDesignCode)) Then
+        ElseIf (AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_SK Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_GER Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_Austrian Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_UK Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_NL Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_FIN Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_RO Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_HU Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_CZ Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_B Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_PL Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_DK Or
+                        AxisVMVariables.AxSettings.NationalDesignCode = AxisVM.ENationalDesignCode.ndcEuroCode_S) Then
 
 11:         Dim objValue As Object = ByteArrayToStruct(ConvertToBytes(ReinfParams_arrayIN), GetType(AxisVM.RReinforcementParameters_EC))
-            Dim structtempror_SIA As AxisVM.RReinforcementParameters_EC
-            structtempror_SIA = If((objValue Is Nothing), New AxisVM.RReinforcementParameters_EC(), CType(objValue, AxisVM.RReinforcementParameters_EC))
+            Dim structtempror_EC As AxisVM.RReinforcementParameters_EC
+            structtempror_EC = If((objValue Is Nothing), New AxisVM.RReinforcementParameters_EC(), CType(objValue, AxisVM.RReinforcementParameters_EC))
 
-            bottomcovertop = structtempror_SIA.ct
-            bottomcoverbottom = structtempror_SIA.cb
-            DirectionTop = structtempror_SIA.MainDirectionTop
-            DirectionBottom = structtempror_SIA.MainDirectionBottom
+            bottomcovertop = structtempror_EC.ct
+            bottomcoverbottom = structtempror_EC.cb
+            DirectionTop = structtempror_EC.MainDirectionTop
+            DirectionBottom = structtempror_EC.MainDirectionBottom
 
-            dxt = structtempror_SIA.dxt
-            dxb = structtempror_SIA.dxb
-            dyt = structtempror_SIA.dyt
-            dyb = structtempror_SIA.dyb
+            dxt = structtempror_EC.dxt
+            dxb = structtempror_EC.dxb
+            dyt = structtempror_EC.dyt
+            dyb = structtempror_EC.dyb
         End If
 
         If DirectionTop = AxisVM.EReinforcementDirection.rdX Then
@@ -876,7 +876,7 @@ Abbruchfehler:
         ' zone is drawn on the problem layer instead. Any other zone's ActualReinf, with the cover
         ' computed above, goes into the one argument slot belonging to this layer. The other three
         ' slots get the empty array, and the filled position differs per layer.
-        If layer = 0 Then
+        If layer = ReinfPosition.erfXTop Then
 16:         If ZoneID = ZonesXTop.Count - 1 Then 'This is the last zone with remaining area, it must go in Problems layer
 17:             MarkZoneNotEnoughReinf(Pol, LayerofProblemXt)
             Else
@@ -889,7 +889,7 @@ Abbruchfehler:
 20:             If DrawDimensions Then CreateDimensions(Pol, LayerDimensionsXt)
             End If
 
-        ElseIf layer = 1 Then
+        ElseIf layer = ReinfPosition.erfXBottom Then
 21:         If ZoneID = ZonesXBottom.Count - 1 Then 'This is the last zone with remaining area, it must go in Problems layer
                 MarkZoneNotEnoughReinf(Pol, LayerofProblemXb)
             Else
@@ -902,7 +902,7 @@ Abbruchfehler:
                 If DrawDimensions Then CreateDimensions(Pol, LayerDimensionsXb)
             End If
 
-        ElseIf layer = 2 Then
+        ElseIf layer = ReinfPosition.erfYTop Then
 22:         If ZoneID = ZonesYTop.Count - 1 Then 'This is the last zone with remaining area, it must go in Problems layer
                 MarkZoneNotEnoughReinf(Pol, LayerofProblemYt)
             Else
@@ -914,7 +914,7 @@ Abbruchfehler:
                 If DrawDimensions Then CreateDimensions(Pol, LayerDimensionsYt)
             End If
 
-        ElseIf layer = 3 Then
+        ElseIf layer = ReinfPosition.erfYBottom Then
 23:         If ZoneID = ZonesYBottom.Count - 1 Then 'This is the last zone with remaining area, it must go in Problems layer
                 MarkZoneNotEnoughReinf(Pol, LayerofProblemYb)
             Else
@@ -1180,7 +1180,7 @@ Abbruchfehler:
         RShapeAttr.LayerIndex = LayerID
         RShapeAttr.PenStyle = AxLayers.get_PenStyle(LayerID)
         RShapeAttr.PenWidth = AxLayers.get_PenWidth(LayerID)
-        AxLayers.AddShape(CType(2, AxisVM.ELayerShapeType), Pol, RShapeAttr)
+        AxLayers.AddShape(AxisVM.ELayerShapeType.lst3DPolygonFilled, Pol, RShapeAttr)
         LayersforProblemsHasDrawings = True
         Return Nothing
     End Function

@@ -27,7 +27,6 @@ Partial Public Class frmMain
             .ColumnsCoord = New List(Of AxisVMVariables.ColInfo)
         End With
 
-        Dim coordlist As New List(Of AxisVM.RPoint3d)
         '
         '* Check if any Columns or Corners are available
         '
@@ -231,7 +230,6 @@ EndSub:
         Dim pline() As Integer
 
         ' Check if any Columns or Corners are available
-        Dim coordlist As New List(Of AxisVM.RPoint3d)
         Dim linesa As Array
         For ial = 0 To AxisVMVariables.DomainstoDesign(i).DomainsfromAxisVM.Count - 1
             Application.DoEvents()

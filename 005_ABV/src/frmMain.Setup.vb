@@ -296,11 +296,9 @@ Partial Public Class frmMain
     ''' </summary>
     Public Function fillAdmissibleReinfParams() As List(Of AxisVMVariables.MyAdmissibleReinforcement)
 
-        Dim f As Integer = 0
         Dim AdReinfForUser As New List(Of AxisVMVariables.MyAdmissibleReinforcement)
 
         For Each row As DataGridViewRow In GridReinfParams.Rows
-            Dim rowIndex As Integer = row.Index
             If row.IsNewRow Then Continue For
             Dim AdReinf As New AxisVMVariables.MyAdmissibleReinforcement()
             ' Grid values are in display units and are multiplied back to base units. For example,
@@ -317,8 +315,6 @@ Partial Public Class frmMain
             AdReinf.Xtop = XTop
             AdReinf.Ytop = YTop
             AdReinfForUser.Add(AdReinf)
-
-            f += 1
         Next
 
         Return AdReinfForUser

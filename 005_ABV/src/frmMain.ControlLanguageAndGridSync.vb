@@ -190,7 +190,7 @@ Partial Public Class frmMain
         SharedVariables.BolAbbrechen = False
         ' AxisVM stays hidden while domains and results are read, and is shown again only after
         ' the form is fully set up.
-        AxisVMVariables.AxApp.Visible = 0
+        AxisVMVariables.AxApp.Visible = AxisVM.ELongBoolean.lbFalse
         WindowState = FormWindowState.Normal
         TopMost = True
 
@@ -229,7 +229,7 @@ Partial Public Class frmMain
         GridReinfParams.Enabled = True
         GridReinfParams.PerformLayout()
 
-        AxisVMVariables.AxApp.Visible = 1
+        AxisVMVariables.AxApp.Visible = AxisVM.ELongBoolean.lbTrue
         WindowState = FormWindowState.Normal
         BringToFront()
         ' Setting TopMost on and then off brings the form to the front above AxisVM without

@@ -67,25 +67,25 @@ Partial Public Class frmMain
                     kontroll.Text = Math.Round(grBreite(ColumnIndex - 2) / Units.RebarDistanceMultiplier, Units.RebarDistanceDec)
                 End If
                 If RowIndex >= 4 And RowIndex <= 14 And ColumnIndex >= 2 And ColumnIndex <= 11 Then
-                    Dim cb As Double
-                    Dim ct As Double
-                    Dim ds As Double
+                    Dim barDiameter As Double
+                    Dim barSpacing As Double
+                    Dim barArea As Double
 
                     ' This reads back the rounded header texts, so the area uses the displayed
                     ' values. Column 0 of this row and row 2 of this column must already hold
                     ' numeric text when this cell is reached, or the string-to-Double conversion
                     ' throws.
-                    cb = NewForm.TableLayoutPanel1.GetControlFromPosition(0, RowIndex).Text * Units.RebarDiaMultiplier
-                    ct = NewForm.TableLayoutPanel1.GetControlFromPosition(ColumnIndex, 2).Text * Units.RebarDistanceMultiplier
+                    barDiameter = NewForm.TableLayoutPanel1.GetControlFromPosition(0, RowIndex).Text * Units.RebarDiaMultiplier
+                    barSpacing = NewForm.TableLayoutPanel1.GetControlFromPosition(ColumnIndex, 2).Text * Units.RebarDistanceMultiplier
 
                     ' Area per unit width is π·(d/2)²/s in base units. For example, d = 0.01 and s
                     ' = 0.1 give 7.854E-5 / 0.1 = 7.854E-4.
-                    ds = (cb / 2) ^ 2 * Math.PI / ct
-                    kontroll.Text = Math.Round(ds / Units.ReinfAreaMultiplier, Units.ReinfAreaDec)
+                    barArea = (barDiameter / 2) ^ 2 * Math.PI / barSpacing
+                    kontroll.Text = Math.Round(barArea / Units.ReinfAreaMultiplier, Units.ReinfAreaDec)
 
                     ToolTip1.SetToolTip(kontroll, _
-                                        "Ø = " & Math.Round(cb / Units.RebarDiaMultiplier, Units.RebarDiaDec) & " " & Units.RebarDiaUnit & _
-                                        " | s = " & Math.Round(ct / Units.RebarDistanceMultiplier, Units.RebarDistanceDec) & " " & Units.RebarDistanceUnit)
+                                        "Ø = " & Math.Round(barDiameter / Units.RebarDiaMultiplier, Units.RebarDiaDec) & " " & Units.RebarDiaUnit & _
+                                        " | s = " & Math.Round(barSpacing / Units.RebarDistanceMultiplier, Units.RebarDistanceDec) & " " & Units.RebarDistanceUnit)
                 End If
             End If
         Next
@@ -278,7 +278,7 @@ Partial Public Class frmMain
     ''' An empty text is accepted. Non-numeric text cancels without a message, and values below 0.5
     ''' show the message and cancel.
     ''' </summary>
-    Private Sub TextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbGrid.Validating
+    Private Sub tbGrid_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbGrid.Validating
         If tbGrid.Text <> "" Then
             If IsNumeric(tbGrid.Text) Then
                 If CDbl(tbGrid.Text) < 0.5 Then

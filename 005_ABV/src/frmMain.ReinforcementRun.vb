@@ -268,42 +268,39 @@ Partial Public Class frmMain
                         Dim MyRBArrayBottomx As Array = Array.CreateInstance(GetType(RActualReinforcement), {1}, {1})
                         Dim MyRBArrayBottomy As Array = Array.CreateInstance(GetType(RActualReinforcement), {1}, {1})
 
-                        ' The names do not match the layers they hold: ddsTop is x top, iSxTop is
-                        ' y top, iSyTop is x bottom and ddsBottom is y bottom, as the spinners
-                        ' read below show.
-                        Dim ddsTop, ddsBottom, iSxTop, iSyTop As RActualReinforcement
+                        Dim xTopReinf, yBottomReinf, yTopReinf, xBottomReinf As RActualReinforcement
 
                         If CbxRebarType.SelectedIndex = 0 Then
-                            ddsTop.RebarType = ERebarType.rtRibbed
-                            ddsBottom.RebarType = ERebarType.rtRibbed
-                            iSxTop.RebarType = ERebarType.rtRibbed
-                            iSyTop.RebarType = ERebarType.rtRibbed
+                            xTopReinf.RebarType = ERebarType.rtRibbed
+                            yBottomReinf.RebarType = ERebarType.rtRibbed
+                            yTopReinf.RebarType = ERebarType.rtRibbed
+                            xBottomReinf.RebarType = ERebarType.rtRibbed
                         ElseIf CbxRebarType.SelectedIndex = 1 Then
-                            ddsTop.RebarType = ERebarType.rtWelded
-                            ddsBottom.RebarType = ERebarType.rtWelded
-                            iSxTop.RebarType = ERebarType.rtWelded
-                            iSyTop.RebarType = ERebarType.rtWelded
+                            xTopReinf.RebarType = ERebarType.rtWelded
+                            yBottomReinf.RebarType = ERebarType.rtWelded
+                            yTopReinf.RebarType = ERebarType.rtWelded
+                            xBottomReinf.RebarType = ERebarType.rtWelded
                         ElseIf CbxRebarType.SelectedIndex = 2 Then
-                            ddsTop.RebarType = ERebarType.rtSmooth
-                            ddsBottom.RebarType = ERebarType.rtSmooth
-                            iSxTop.RebarType = ERebarType.rtSmooth
-                            iSyTop.RebarType = ERebarType.rtSmooth
+                            xTopReinf.RebarType = ERebarType.rtSmooth
+                            yBottomReinf.RebarType = ERebarType.rtSmooth
+                            yTopReinf.RebarType = ERebarType.rtSmooth
+                            xBottomReinf.RebarType = ERebarType.rtSmooth
                         Else
                             MsgBox(My.Resources.Resources.ResourceManager.GetString("strMsgRebarType_" & Resourcelang))
-                            ddsTop.RebarType = ERebarType.rtRibbed
-                            ddsBottom.RebarType = ERebarType.rtRibbed
-                            iSxTop.RebarType = ERebarType.rtRibbed
-                            iSyTop.RebarType = ERebarType.rtRibbed
+                            xTopReinf.RebarType = ERebarType.rtRibbed
+                            yBottomReinf.RebarType = ERebarType.rtRibbed
+                            yTopReinf.RebarType = ERebarType.rtRibbed
+                            xBottomReinf.RebarType = ERebarType.rtRibbed
                         End If
-                        ddsTop.ds = Convert.ToDouble(nudDxTop.Value) * Units.RebarDiaMultiplier
-                        ddsTop.spacing = Convert.ToDouble(nudSxTop.Value) * Units.RebarDistanceMultiplier
-                        iSxTop.ds = Convert.ToDouble(nudDyTop.Value) * Units.RebarDiaMultiplier
-                        iSxTop.spacing = Convert.ToDouble(nudSyTop.Value) * Units.RebarDistanceMultiplier
+                        xTopReinf.ds = Convert.ToDouble(nudDxTop.Value) * Units.RebarDiaMultiplier
+                        xTopReinf.spacing = Convert.ToDouble(nudSxTop.Value) * Units.RebarDistanceMultiplier
+                        yTopReinf.ds = Convert.ToDouble(nudDyTop.Value) * Units.RebarDiaMultiplier
+                        yTopReinf.spacing = Convert.ToDouble(nudSyTop.Value) * Units.RebarDistanceMultiplier
 
-                        iSyTop.ds = Convert.ToDouble(nudDxBottom.Value) * Units.RebarDiaMultiplier
-                        iSyTop.spacing = Convert.ToDouble(nudSxBottom.Value) * Units.RebarDistanceMultiplier
-                        ddsBottom.ds = Convert.ToDouble(nudDyBottom.Value) * Units.RebarDiaMultiplier
-                        ddsBottom.spacing = Convert.ToDouble(nudSyBottom.Value) * Units.RebarDistanceMultiplier
+                        xBottomReinf.ds = Convert.ToDouble(nudDxBottom.Value) * Units.RebarDiaMultiplier
+                        xBottomReinf.spacing = Convert.ToDouble(nudSxBottom.Value) * Units.RebarDistanceMultiplier
+                        yBottomReinf.ds = Convert.ToDouble(nudDyBottom.Value) * Units.RebarDiaMultiplier
+                        yBottomReinf.spacing = Convert.ToDouble(nudSyBottom.Value) * Units.RebarDistanceMultiplier
                         If BolAbbrechen = True Then
                             GoTo EndOfforLoop
                         End If
@@ -346,28 +343,28 @@ Partial Public Class frmMain
                             ' crossing layer is offset by half the main bar's diameter. For
                             ' example, ct 0.030 and dxt 0.016 give 0.038.
                             If MainDirectionTop = EReinforcementDirection.rdX Then
-                                ddsTop.Cover = ct
-                                iSxTop.Cover = ct + diaxt / 2.0
+                                xTopReinf.Cover = ct
+                                yTopReinf.Cover = ct + diaxt / 2.0
                             Else
-                                iSxTop.Cover = ct
-                                ddsTop.Cover = ct + diayt / 2.0
+                                yTopReinf.Cover = ct
+                                xTopReinf.Cover = ct + diayt / 2.0
                             End If
-                            ' Same rule for the bottom. With main direction X, iSyTop (x bottom)
-                            ' gets cb and ddsBottom (y bottom) gets cb plus half of dxb.
+                            ' Same rule for the bottom. With main direction X, xBottomReinf gets cb
+                            ' and yBottomReinf gets cb plus half of dxb.
                             If MainDirectionBottom = EReinforcementDirection.rdX Then
-                                iSyTop.Cover = cb
-                                ddsBottom.Cover = cb + diaxb / 2.0
+                                xBottomReinf.Cover = cb
+                                yBottomReinf.Cover = cb + diaxb / 2.0
                             Else
-                                ddsBottom.Cover = cb
-                                iSyTop.Cover = cb + diayb / 2.0
+                                yBottomReinf.Cover = cb
+                                xBottomReinf.Cover = cb + diayb / 2.0
                             End If
                         Else
                             ' Without slab parameters, one cover value from NudCover is used for
                             ' all four layers.
-                            ddsTop.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
-                            iSyTop.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
-                            iSxTop.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
-                            ddsBottom.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
+                            xTopReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
+                            xBottomReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
+                            yTopReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
+                            yBottomReinf.Cover = Convert.ToDouble(NudCover.Value) * Units.PropThicknessMultiplier
                         End If
 
 
@@ -376,43 +373,43 @@ Partial Public Class frmMain
                             ' Unticked directions still get an empty RActualReinforcement, so all
                             ' four arrays are always passed.
                             MyRBArray(1) = New RActualReinforcement() With {
-                            .Alpha = ddsTop.Alpha,
-                            .Cover = ddsTop.Cover,
-                            .ds = ddsTop.ds,
-                            .RebarType = ddsTop.RebarType,
-                            .spacing = ddsTop.spacing}
+                            .Alpha = xTopReinf.Alpha,
+                            .Cover = xTopReinf.Cover,
+                            .ds = xTopReinf.ds,
+                            .RebarType = xTopReinf.RebarType,
+                            .spacing = xTopReinf.spacing}
                         Else
                             MyRBArray(1) = New RActualReinforcement
                         End If
                         If cbxb.Checked = True Then
                             MyRBArrayBottomx(1) = New RActualReinforcement() With {
-                            .Alpha = iSyTop.Alpha,
-                            .Cover = iSyTop.Cover,
-                            .ds = iSyTop.ds,
-                            .RebarType = iSyTop.RebarType,
-                            .spacing = iSyTop.spacing}
+                            .Alpha = xBottomReinf.Alpha,
+                            .Cover = xBottomReinf.Cover,
+                            .ds = xBottomReinf.ds,
+                            .RebarType = xBottomReinf.RebarType,
+                            .spacing = xBottomReinf.spacing}
                         Else
                             MyRBArrayBottomx(1) = New RActualReinforcement
                         End If
 
                         If cbyt.Checked = True Then
                             MyRBArrayTopy(1) = New RActualReinforcement() With {
-                            .Alpha = iSxTop.Alpha,
-                            .Cover = iSxTop.Cover,
-                            .ds = iSxTop.ds,
-                            .RebarType = iSxTop.RebarType,
-                            .spacing = iSxTop.spacing}
+                            .Alpha = yTopReinf.Alpha,
+                            .Cover = yTopReinf.Cover,
+                            .ds = yTopReinf.ds,
+                            .RebarType = yTopReinf.RebarType,
+                            .spacing = yTopReinf.spacing}
                         Else
                             MyRBArrayTopy(1) = New RActualReinforcement
                         End If
 
                         If cbyb.Checked = True Then
                             MyRBArrayBottomy(1) = New RActualReinforcement() With {
-                            .Alpha = ddsBottom.Alpha,
-                            .Cover = ddsBottom.Cover,
-                            .ds = ddsBottom.ds,
-                            .RebarType = ddsBottom.RebarType,
-                            .spacing = ddsBottom.spacing}
+                            .Alpha = yBottomReinf.Alpha,
+                            .Cover = yBottomReinf.Cover,
+                            .ds = yBottomReinf.ds,
+                            .RebarType = yBottomReinf.RebarType,
+                            .spacing = yBottomReinf.spacing}
                         Else
                             MyRBArrayBottomy(1) = New RActualReinforcement
                         End If
@@ -444,8 +441,8 @@ Partial Public Class frmMain
                 ElseIf (TrMatrix.e12 = 1 Or TrMatrix.e12 = -1) Then
                     DomainstoDesign(DomainListIndex).XDirectionAngle = 90
                 Else
-                    Dim bla As Double = Math.Atan(TrMatrix.e12 / TrMatrix.e11)
-                    DomainstoDesign(DomainListIndex).XDirectionAngle = bla * 180 / PI
+                    Dim xDirectionRad As Double = Math.Atan(TrMatrix.e12 / TrMatrix.e11)
+                    DomainstoDesign(DomainListIndex).XDirectionAngle = xDirectionRad * 180 / PI
                 End If
 
                 ' The grid spacing is the factor typed in tbGrid times the mesh size, the same in
@@ -462,16 +459,16 @@ Partial Public Class frmMain
                 ' Layer codes passed to the grid, set and weight functions: 0 x top, 1 x bottom, 2
                 ' y top, 3 y bottom.
                 If cbxt.Checked = True Then
-                    ListofRebartypes.Add(0)
+                    ListofRebartypes.Add(ReinfPosition.erfXTop)
                 End If
                 If cbxb.Checked = True Then
-                    ListofRebartypes.Add(1)
+                    ListofRebartypes.Add(ReinfPosition.erfXBottom)
                 End If
                 If cbyt.Checked = True Then
-                    ListofRebartypes.Add(2)
+                    ListofRebartypes.Add(ReinfPosition.erfYTop)
                 End If
                 If cbyb.Checked = True Then
-                    ListofRebartypes.Add(3)
+                    ListofRebartypes.Add(ReinfPosition.erfYBottom)
                 End If
                 ' The AxisVM window is kept minimized while the grid design runs.
                 AxApp.MainFormWindowState = EWindowState.wsMinimized

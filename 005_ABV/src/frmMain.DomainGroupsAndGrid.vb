@@ -38,7 +38,7 @@ Partial Public Class frmMain
                     Dim lenghttop As Double
                     Dim basereinfdiam As Double
                     Dim basereinfspacing As Double
-                    If LayerstoDo(k) = 0 Then
+                    If LayerstoDo(k) = ReinfPosition.erfXTop Then
                         zones = ZonesXTop
                         coveredlength = GridInfo(i)(j).LengthX
                         ' Bars in an X layer run along X, so LengthX is the bar length and Lengthy
@@ -46,19 +46,19 @@ Partial Public Class frmMain
                         lenghttop = GridInfo(i)(j).Lengthy
                         If HasBaseReinforcement Then basereinfdiam = BaseReinfXtop.ds
                         If HasBaseReinforcement Then basereinfspacing = BaseReinfXtop.spacing
-                    ElseIf LayerstoDo(k) = 1 Then
+                    ElseIf LayerstoDo(k) = ReinfPosition.erfXBottom Then
                         zones = ZonesXBottom
                         coveredlength = GridInfo(i)(j).LengthX
                         lenghttop = GridInfo(i)(j).Lengthy
                         If HasBaseReinforcement Then basereinfdiam = BaseReinfXbottom.ds
                         If HasBaseReinforcement Then basereinfspacing = BaseReinfXbottom.spacing
-                    ElseIf LayerstoDo(k) = 2 Then
+                    ElseIf LayerstoDo(k) = ReinfPosition.erfYTop Then
                         zones = ZonesYTop
                         coveredlength = GridInfo(i)(j).Lengthy
                         lenghttop = GridInfo(i)(j).LengthX
                         If HasBaseReinforcement Then basereinfdiam = BaseReinfYtop.ds
                         If HasBaseReinforcement Then basereinfspacing = BaseReinfYtop.spacing
-                    ElseIf LayerstoDo(k) = 3 Then
+                    ElseIf LayerstoDo(k) = ReinfPosition.erfYBottom Then
                         zones = ZonesYBottom
                         coveredlength = GridInfo(i)(j).Lengthy
                         lenghttop = GridInfo(i)(j).LengthX
