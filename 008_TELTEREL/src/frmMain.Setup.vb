@@ -166,7 +166,7 @@ FehlerBehandlung:
 
 
         ' The major version is parsed from the version string the same way as in testLizenz.
-        Dim CPU = CInt(AxApp.Version.Substring(0, 2))
+        Dim AxisVMMajorVersion = CInt(AxApp.Version.Substring(0, 2))
         Dim IngwModul As New ModulInfo With {
             .ModulName = Modul,
             .InstallierteVersion = New VersionInfo(Version, SubVersion, Release)
@@ -176,7 +176,7 @@ FehlerBehandlung:
         If WelravikUpdater.CheckOnStart(pfad & "\Plugins\") = True Then
             ' The regex strips every non-letter from ResourceEnding, so "_DE" becomes "DE" for the
             ' updater.
-            Dim result As EUpdaterResult = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo) From {IngwModul}, CPU, Lizenznehmer, Dongle, pfad & "\Plugins\", True, Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
+            Dim result As EUpdaterResult = WelravikUpdater.RunUpdateCheck(New List(Of ModulInfo) From {IngwModul}, AxisVMMajorVersion, Lizenznehmer, Dongle, pfad & "\Plugins\", True, Regex.Replace(ResourceEnding, "[^a-zA-Z ]", ""))
 
             If result = EUpdaterResult.urUpdate Then Me.Close()
         End If

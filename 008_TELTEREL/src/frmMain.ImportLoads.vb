@@ -359,7 +359,6 @@ ErrorHandler:
     End Sub
 
     Public Sub SetPointLoads(ByVal PLoads As List(Of NodeLoadParameterXML))
-        Dim Loadvalue As Double = 0.01
         Try
 3:          Dim ZImpDisplacement As Double = nudImpZ.Value
             Dim PT As RPoint3d

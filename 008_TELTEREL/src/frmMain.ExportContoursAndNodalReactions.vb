@@ -71,7 +71,7 @@ Partial Public Class frmMain
 12:             ActLine = AxLines(LineIds(i))
                 ' Every line, whatever its GeomType, is written as a straight segment between its
                 ' start and end node.
-                If ActLine.GeomType = 0 Then 'Linienart Gerade
+                If ActLine.GeomType = AxisVM.ELineGeomType.lgtStraightLine Then 'Linienart Gerade
                     tmpLine.LineType = MyELine3dType.StraightLine
                 Else
                     tmpLine.LineType = MyELine3dType.StraightLine
@@ -137,7 +137,6 @@ ErrorHandler:
         End If
 
         Levels = Levels.Distinct().ToList()
-        Dim teststtInt As Integer = Levels.Count
 1:      For i As Integer = 0 To Levels.Count - 1
             Dim Ebene = Levels(i)
 
@@ -150,54 +149,52 @@ ErrorHandler:
 
             ' A level with no matching points still adds a panel, but its LinesInfo stays unset.
             If pointsOnLevel.Count > 0 Then
-                ' Go by the values, not the names: ObenRechts is the largest x, UntenLinks the
-                ' smallest x, ObenLinks the largest y and UntenRechts the smallest y. Example:
-                ' points (0,0), (4,1) and (2,3) give x from 0 to 4 and y from 0 to 3.
-                Dim ObenRechts As Double = pointsOnLevel.Max(Function(x) x.x)
-                Dim UntenLinks As Double = pointsOnLevel.Min(Function(x) x.x)
-                Dim ObenLinks As Double = pointsOnLevel.Max(Function(x) x.y)
-                Dim UntenRechts As Double = pointsOnLevel.Min(Function(x) x.y)
+                ' Example: points (0,0), (4,1) and (2,3) give x from 0 to 4 and y from 0 to 3.
+                Dim MaxX As Double = pointsOnLevel.Max(Function(x) x.x)
+                Dim MinX As Double = pointsOnLevel.Min(Function(x) x.x)
+                Dim MaxY As Double = pointsOnLevel.Max(Function(x) x.y)
+                Dim MinY As Double = pointsOnLevel.Min(Function(x) x.y)
 
                 'Convert the points into convexhullLines
                 newLoadPanel.LinesInfo = New List(Of MyLine3D)
                 Dim tmpLine1 As New MyLine3D With {.P1 = New MyRPoint3d, .P2 = New MyRPoint3d}
 12:             tmpLine1.LineType = MyELine3dType.StraightLine
-                tmpLine1.P1.x = UntenLinks
-214:            tmpLine1.P1.y = UntenRechts
+                tmpLine1.P1.x = MinX
+214:            tmpLine1.P1.y = MinY
                 tmpLine1.P1.z = Ebene
 
-215:            tmpLine1.P2.x = ObenRechts
-216:            tmpLine1.P2.y = UntenRechts
+215:            tmpLine1.P2.x = MaxX
+216:            tmpLine1.P2.y = MinY
 217:            tmpLine1.P2.z = Ebene
 
                 Dim tmpLine2 As New MyLine3D With {.P1 = New MyRPoint3d, .P2 = New MyRPoint3d}
                 tmpLine2.LineType = MyELine3dType.StraightLine
-                tmpLine2.P1.x = ObenRechts
-                tmpLine2.P1.y = UntenRechts
+                tmpLine2.P1.x = MaxX
+                tmpLine2.P1.y = MinY
                 tmpLine2.P1.z = Ebene
 
-                tmpLine2.P2.x = ObenRechts
-                tmpLine2.P2.y = ObenLinks
+                tmpLine2.P2.x = MaxX
+                tmpLine2.P2.y = MaxY
                 tmpLine2.P2.z = Ebene
 
                 Dim tmpLine3 As New MyLine3D With {.P1 = New MyRPoint3d, .P2 = New MyRPoint3d}
                 tmpLine3.LineType = MyELine3dType.StraightLine
-                tmpLine3.P1.x = ObenRechts
-                tmpLine3.P1.y = ObenLinks
+                tmpLine3.P1.x = MaxX
+                tmpLine3.P1.y = MaxY
                 tmpLine3.P1.z = Ebene
 
-                tmpLine3.P2.x = UntenLinks
-                tmpLine3.P2.y = ObenLinks
+                tmpLine3.P2.x = MinX
+                tmpLine3.P2.y = MaxY
                 tmpLine3.P2.z = Ebene
 
                 Dim tmpLine4 As New MyLine3D With {.P1 = New MyRPoint3d, .P2 = New MyRPoint3d}
                 tmpLine4.LineType = MyELine3dType.StraightLine
-                tmpLine4.P1.x = UntenLinks
-                tmpLine4.P1.y = ObenLinks
+                tmpLine4.P1.x = MinX
+                tmpLine4.P1.y = MaxY
                 tmpLine4.P1.z = Ebene
 
-                tmpLine4.P2.x = UntenLinks
-                tmpLine4.P2.y = UntenRechts
+                tmpLine4.P2.x = MinX
+                tmpLine4.P2.y = MinY
                 tmpLine4.P2.z = Ebene
 
                 ' The sides run (minX,minY), (maxX,minY), (maxX,maxY), (minX,maxY) and back to the

@@ -85,8 +85,6 @@ Partial Public Class frmMain
         brush.Dispose()
     End Sub
     Private Sub dgLoads_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgLoads.CellEnter
-        Dim IndicesChecked As Boolean
-        IndicesChecked = Not e.RowIndex = -1 And Not e.ColumnIndex = -1
         ' Opens the drop-down as soon as an editable case or group cell is entered, so one click
         ' is enough to choose. It is skipped for read-only cells and for changes made by code.
         If (dgLoads.Columns(e.ColumnIndex) Is dgLoads.Columns("clLoadCase") Or dgLoads.Columns(e.ColumnIndex) Is dgLoads.Columns("clLoadgroup")) And Not dgLoads.CurrentCell.ReadOnly And Not ChangeFromCode Then
@@ -256,9 +254,9 @@ Partial Public Class frmMain
             Dim result As Integer
             result = AxModel.ExportToDXF(SaveFileDialog1.FileName, dxfR12, lu_m, 1)
 
-            ' -100013 is the result this code reports as the DXF module not being available. Any
-            ' other negative result is reported as a general export error.
-            If result = -100013 Then
+            ' meDXFmoduleNotAvailable (-100013) is the result this code reports as the DXF module not
+            ' being available. Any other negative result is reported as a general export error.
+            If result = EModelError.meDXFmoduleNotAvailable Then
                 MsgBox(My.Resources.ResourceManager.GetString("str_dxfmodulenotavailable" & ResourceEnding))
             ElseIf result < 0 Then
                 MsgBox(My.Resources.ResourceManager.GetString("str_errorexportingdxf" & ResourceEnding))
@@ -305,7 +303,7 @@ Partial Public Class frmMain
 20:         If OpenFileDialog1.FileName <> "" Then
 21:             Dim result As Integer = AxModel.ImportDXF(OpenFileDialog1.FileName, params)
 
-22:             If result = -100013 Then
+22:             If result = EModelError.meDXFmoduleNotAvailable Then
 23:                 MsgBox(My.Resources.ResourceManager.GetString("str_dxfmodulenotavailable" & ResourceEnding))
 24:                 Exit Sub
                 ElseIf result < 0 Then
@@ -445,7 +443,7 @@ Err_Handler:
         Next
 
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnKeine.Click
+    Private Sub btnKeine_Click(sender As Object, e As EventArgs) Handles btnKeine.Click
         For Each tn As TreeNode In tvLoadCases.Nodes
             tn.Checked = False
         Next
@@ -498,7 +496,7 @@ Err_Handler:
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles cbRt.CheckedChanged
+    Private Sub cbRt_CheckedChanged(sender As Object, e As EventArgs) Handles cbRt.CheckedChanged
     End Sub
 
     Private Sub btnSupport_Click(sender As Object, e As EventArgs) Handles btnSupport.Click

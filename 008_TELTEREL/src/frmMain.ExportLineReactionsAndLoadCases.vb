@@ -170,9 +170,9 @@ Partial Public Class frmMain
 
                             End If
 
-134:                        Dim Rohrflaeche As Double = 0
+134:                        Dim AdditionalLoad As Double = 0
 135:                        If (cbZusatzLine.Checked And (LL_LoadCase.LoadCaseName = cbbZusatzLine.Items.Item(cbbZusatzLine.SelectedIndex))) Then
-136:                            Rohrflaeche = -CDbl(Me.tbZusatzLine.Text)
+136:                            AdditionalLoad = -CDbl(Me.tbZusatzLine.Text)
 137:
                             End If
 
@@ -204,7 +204,7 @@ Partial Public Class frmMain
                                         ' Rz = -20, wall 0.2 thick, Rho 2500, height 3, G 9.81
                                         ' gives self-weight -14.715. An extra-load text of "5"
                                         ' gives -5, so Fz = -39.715.
-                                        LL_LoadCase.Load.Fz = sectionRxvalues(lc).Rz + selfweightlinelinesupport + Rohrflaeche
+                                        LL_LoadCase.Load.Fz = sectionRxvalues(lc).Rz + selfweightlinelinesupport + AdditionalLoad
                                     End If
 
 
@@ -234,7 +234,7 @@ Partial Public Class frmMain
                                     End If
 
 141:                                If cbRz.Checked = True Then
-                                        LL_LoadCase.Load2.Fz = sectionRxvalues(lc).Rz + selfweightlinelinesupport + Rohrflaeche
+                                        LL_LoadCase.Load2.Fz = sectionRxvalues(lc).Rz + selfweightlinelinesupport + AdditionalLoad
 
                                     End If
 
@@ -393,11 +393,11 @@ Partial Public Class frmMain
 10019:          Z_LoadCase.LoadGroupName = ""
 
 
-10304:          Dim Rohrflaeche As Double = 0
+10304:          Dim AdditionalLoad As Double = 0
 
-10306:          Rohrflaeche = -CDbl(Me.tbZusatzLine.Text)
+10306:          AdditionalLoad = -CDbl(Me.tbZusatzLine.Text)
 
-10003:          Z_LoadCase.Load.Fz = Rohrflaeche
+10003:          Z_LoadCase.Load.Fz = AdditionalLoad
 
 
 1000070:        Z_LoadCase.LineGeo.P1.x = pt1.x - ExpXDisplacement
@@ -405,7 +405,7 @@ Partial Public Class frmMain
                 Z_LoadCase.LineGeo.P1.z = pt1.z - ExpZDisplacement
 
 
-1000040:        Z_LoadCase.Load2.Fz = Rohrflaeche
+1000040:        Z_LoadCase.Load2.Fz = AdditionalLoad
 
                 Z_LoadCase.LineGeo.P2.x = pt2.x - ExpXDisplacement
 10400:          Z_LoadCase.LineGeo.P2.y = pt2.y - ExpYDisplacement
@@ -445,14 +445,14 @@ err_:
 
 2:
 3:
-        Dim AVMCrossSectionCircleTube As AxisVM.AxisVMCrossSection
-        AVMCrossSectionCircleTube = AxCrossSections.Item(CrossSectionID)
+        Dim AxCrossSection As AxisVM.AxisVMCrossSection
+        AxCrossSection = AxCrossSections.Item(CrossSectionID)
 
-4:      ReadSelfWeightP = -(AVMCrossSectionCircleTube.aX * AxMaterial.Rho * CHeight * G / 1000)
+4:      ReadSelfWeightP = -(AxCrossSection.aX * AxMaterial.Rho * CHeight * G / 1000)
 
 5:
 6:      AxMaterial = Nothing
-7:      AVMCrossSectionCircleTube = Nothing
+7:      AxCrossSection = Nothing
         Exit Function
 
 err_:
