@@ -143,7 +143,7 @@ Public Class GeneralFunctions
                 zmax = xmax : zmin = xmin
             End If
 
-            If Abs(N.y) < eps Then
+            If Abs(N.y) < eps And Abs(N.x - 1) >= eps And Abs(N.z - 1) >= eps Then
                 xi = NodePoint.z
                 NodePoint.x = Sqrt(NodePoint.x ^ 2 + NodePoint.z ^ 2)
                 NodePoint.z = NodePoint.y
@@ -157,7 +157,7 @@ Public Class GeneralFunctions
                 zmax = ymax : zmin = ymin
             End If
 
-            If Abs(N.x) < eps Then
+            If Abs(N.x) < eps And Abs(N.y - 1) >= eps And Abs(N.z - 1) >= eps Then
                 xi = NodePoint.z
                 NodePoint.y = Sqrt(NodePoint.y ^ 2 + NodePoint.z ^ 2)
                 NodePoint.z = NodePoint.x
