@@ -340,6 +340,7 @@ ErrorHandler:
     ''' value.
     ''' </summary>
     Private Sub RDB_overwriteVB_CheckedChanged(sender As Object, e As EventArgs) Handles RDB_overwriteVB.CheckedChanged, RDB_duplicateVB.CheckedChanged
+        If Not Visible Then Return
         ' Setting radio button's (0 or 1) value for overwriting or duplicating Virtual Beams
         If RDB_overwriteVB.Checked = True Then
             My.Settings.RDB_overwriteorduplicate = 0
@@ -353,6 +354,7 @@ ErrorHandler:
         My.Settings.Save()
     End Sub
     Private Sub CheckBoxInnerDomains_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxInnerDomains.CheckedChanged
+        If Not Visible Then Return
         My.Settings.CheckBoxInnerDomains = CheckBoxInnerDomains.Checked
         My.Settings.Save()
     End Sub
@@ -405,6 +407,7 @@ ErrorHandler:
         My.Settings.Save()
     End Sub
     Private Sub tbxPosition_TextChanged(sender As Object, e As EventArgs) Handles tbxPosition.TextChanged
+        If Not Visible Then Return
         'validate value (number, strictly positive)
         If Not IsNumeric(tbxPosition.Text) Then
             MsgBox("Entered value is not numeric. Please enter a numeric value.")
@@ -422,10 +425,13 @@ ErrorHandler:
         End If
     End Sub
     Private Sub tbxPrefix_TextChanged(sender As Object, e As EventArgs) Handles tbxPrefix.TextChanged
+        ' Saves only while the form is shown: the defaults that the designer and SetLanguage write would replace the saved option.
+        If Not Visible Then Return
         My.Settings.tbxPrefix = tbxPrefix.Text
         My.Settings.Save()
     End Sub
     Private Sub tbRasterAbstand_TextChanged(sender As Object, e As EventArgs) Handles tbRasterAbstand.TextChanged
+        If Not Visible Then Return
         'validate value (positive, integer)
         Dim parsedValue As Integer
 

@@ -162,9 +162,10 @@ Partial Public Class VirtualBeamsSectionSegments
                 End If
             End If
 
-            ' SetLanguage writes the localized default prefix into tbxPrefix, so the prefix
-            ' restored from settings above does not survive this call.
+            ' SetLanguage writes the localized default prefix into tbxPrefix, so a saved prefix
+            ' is restored again after this call.
             Call SetLanguage()
+            If My.Settings.tbxPrefix <> "" Then tbxPrefix.Text = My.Settings.tbxPrefix
 
             Call test()
 
