@@ -88,6 +88,7 @@ Public Class AxisVMPluginFunctions
                 EKF.UserResult = eUserResult.eurAfterSelection
             End If
         Loop
+        EKF.Dispose()
     End Sub
 
     Public Sub InitPlugin(ByVal iAxisVMApp As AxisVM.AxisVMApplicationClass) Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.InitPlugin
@@ -273,7 +274,12 @@ Public Class ErsatzkraftAddOn
             ' including its headers.
             AddOnThumbnailBitmap.Save(AddOnImageInMemoryStream, System.Drawing.Imaging.ImageFormat.Bmp)
             ' write stream to byte () array
-            Return AddOnImageInMemoryStream.ToArray()
+            Dim AddOnBytes As Byte() = AddOnImageInMemoryStream.ToArray()
+            AddOnImageInMemoryStream.Dispose()
+            AddOnThumbnailBitmap.Dispose()
+            AddOnThumbnail.Dispose()
+            aTempBitmap.Dispose()
+            Return AddOnBytes
 
 
         End Get
@@ -472,6 +478,8 @@ Public Class ErsatzkraftAddOn
             Else
                 Welravik.Apps.Core.AppUseLogger.LogAppCrash("0000", EKF.Modul, CStr(EKF.Version))
             End If
+        Finally
+            EKF.Dispose()
         End Try
 
     End Sub
