@@ -131,9 +131,9 @@ ErrorHandler:
 On Error GoTo ErrorHandler
 
         If Not tbAdd.Text = "" Then
-            ' tbAdd.Text is converted implicitly here. Non-numeric text raises an error, which
+            ' tbAdd.Text is converted here. Non-numeric text raises an error, which
             ' goes to the handler and closes the form.
-            If CheckAddNode(tbAdd.Text) = False Then Exit Sub
+            If CheckAddNode(CDbl(tbAdd.Text) + Convert.ToDouble(tbEinspannH.Value)) = False Then Exit Sub
             lbGeschosse.Items.Insert(0, My.Resources.Resources.ResourceManager.GetString("Geschoss" & ResourceEnding) & " " & (lbGeschosse.Items.Count + 1).ToString("00"))
             CheckPlusMinus = tbAdd.Text
             If Not CheckPlusMinus = "" Then
