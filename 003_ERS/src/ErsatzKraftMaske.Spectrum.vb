@@ -377,6 +377,7 @@ ErrHandler:
                     VibrationAnalysis()
                     cbSchwin.Checked = True
                 End If
+                SchwingungsMaske.Dispose()
                 SchwingungsMaske = Nothing
             Else
                 TabControl2.SelectedTab = TabPageBen
