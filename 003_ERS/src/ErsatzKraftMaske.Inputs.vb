@@ -35,6 +35,7 @@ Partial Public Class ErsatzKraftMaske
                 Next
                 cbMx.SelectedIndex = max
                 XCoeff = 0
+                max = 0
                 For i As Integer = 0 To UBound(SeismicEquivalentsY)
                     If SeismicEquivalentsY(i) > XCoeff Then
                         XCoeff = SeismicEquivalentsY(i)
@@ -61,8 +62,9 @@ Err_Handler:
     ''' Empty text leaves Beta unchanged, but the chart is still redrawn.
     ''' </summary>
     Private Sub tbBeta_TextChanged(sender As Object, e As System.EventArgs) Handles tbBeta.TextChanged
-        If tbBeta.Text <> "" Then
-            Beta = CDbl(tbBeta.Text)
+        Dim BetaWert As Double
+        If tbBeta.Text <> "" AndAlso Double.TryParse(tbBeta.Text, BetaWert) Then
+            Beta = BetaWert
         End If
         ChartUpdate()
     End Sub
@@ -299,6 +301,9 @@ Err_Handler:
             Loop
             cbMy.SelectedIndex = 0
             cbMx.SelectedIndex = 0
+            If cbSchwin.Checked = True Then
+                cbSchwin_CheckedChanged(cbSchwin, System.EventArgs.Empty)
+            End If
         End If
         Exit Sub
 Err_Handler:
