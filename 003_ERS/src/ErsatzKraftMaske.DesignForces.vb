@@ -295,12 +295,14 @@ Errorhandler:
         ParameterFürKontroll += My.Resources.ResourceManager.GetString("Bauwerksklasse" & ResourceEnding) & "/γf/" & My.Resources.ResourceManager.GetString("Baugrundklasse" & ResourceEnding) & "/"
         DatenFürKontroll += FormatNumber(Tbsel, 2) & "/" & FormatNumber(Tcsel, 2) & "/" & FormatNumber(Tdsel, 2) & "/" & FormatNumber(Ssel, 2) & "/" & FormatNumber(q, 2) & "/" & FormatNumber(Agd, 2) & "/"
         ParameterFürKontroll += "Tb/Tc/Td/S/q/Ag/"
+        SdX = Double.NaN
+        SdY = Double.NaN
         If Norm = "SIA" Then
 36:
             ' The branch boundaries overlap, so at an exact boundary the first branch wins. Both
             ' formulas give the same value there; e.g. at Tx = Tbsel the first branch equals the
             ' plateau 2.5 * γ * ag * S / q. A negative period matches no branch and leaves SdX
-            ' from the previous run.
+            ' as NaN, so no loads are applied.
             If 0 <= Tx And Tx <= Tbsel Then
 37:
                 ' Agd / 10 is used in every branch of both standards; change it everywhere
