@@ -328,8 +328,7 @@ Fehler1:
 
 12020:  Else
             ' Here no coordinate is constant. The three projected areas XZ (SumA), XY (SumB) and
-            ' YZ (SumC) are combined as sqrt of the sum of squares, and only when one of them
-            ' rounds to zero. If none does, the result stays 0.
+            ' YZ (SumC) are combined as sqrt of the sum of squares.
             i = 1
             Do Until i = UBound(Xx)
                 SumA = SumA + ((Xx(i) * (Zz(i + 1))) - (Zz(i) * (Xx(i + 1))))
@@ -352,6 +351,8 @@ Fehler1:
                 GetLoadArea = Math.Sqrt(SumA ^ 2 + SumB ^ 2)
             ElseIf FormatNumber(SumA, 3) = 0 Then
                 GetLoadArea = Math.Sqrt(SumB ^ 2 + SumC ^ 2)
+            Else
+                GetLoadArea = Math.Sqrt(SumA ^ 2 + SumB ^ 2 + SumC ^ 2)
             End If
 12021:  End If
 12022:  Return GetLoadArea
