@@ -181,6 +181,6 @@ Partial Public Class ErsatzKraftMaske 'Lokale Globale Variablen werden deklarier
     ''' Blocks the calling thread for the given number of milliseconds; when called on the UI
     ''' thread, the form does not repaint or raise Timer1 ticks until it returns.
     ''' </summary>
-    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
 End Class
