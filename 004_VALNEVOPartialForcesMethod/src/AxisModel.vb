@@ -97,7 +97,9 @@ Public Class AxisModel
         Get
             ' Index is 1-based like the host's Members collection, so member 1 is list item 0. An
             ' index above LoadedMembers throws.
-            Return Me.lstAxisMembers.Item(CInt(index - 1))
+            SyncLock Me.lstAxisMembers
+                Return Me.lstAxisMembers.Item(CInt(index - 1))
+            End SyncLock
         End Get
     End Property
     Public ReadOnly Property lines As AxisVMLines
@@ -182,7 +184,9 @@ Public Class AxisModel
         Loop
     End Sub
     Public Function LoadedMembers() As Long
-        Return Me.lstAxisMembers.Count
+        SyncLock Me.lstAxisMembers
+            Return Me.lstAxisMembers.Count
+        End SyncLock
     End Function
 
     Private bwLoadMembers As System.ComponentModel.BackgroundWorker
@@ -198,7 +202,10 @@ Public Class AxisModel
             ' Members are added in index order. This keeps list position i - 1 equal to member i,
             ' which the indexer relies on.
             For i As Long = 1 To Me._AxisMembers.Count
-                Me.lstAxisMembers.Add(Me._AxisMembers(CInt(i)))
+                Dim lMember As AxisVMMember = Me._AxisMembers(CInt(i))
+                SyncLock Me.lstAxisMembers
+                    Me.lstAxisMembers.Add(lMember)
+                End SyncLock
             Next
         End If
 
