@@ -171,6 +171,7 @@ Public Class DataHandler
                            New PointF((_TSV.chrExploit.Width / 4), (_TSV.chrExploit.Height / 2)))
                     ' Any error here is ignored so the message is still shown.
                     Try : _TSV.picCrossSection.Image.Dispose() : Catch : End Try
+                    Try : _TSV.picHandler.Image.Dispose() : Catch : End Try
                     _TSV.picCrossSection.Image = Nothing
 
                 End Using
@@ -395,11 +396,13 @@ Public Class DataHandler
                 _TSV.tbxPosX.Refresh()
             End If
         End Using
+        Dim imgOldHandler As Image = _TSV.picHandler.Image
         If _TSV.InvokeRequired Then
             _TSV.Invoke(Sub() _TSV.picHandler.Image = bmp)
         Else
             _TSV.picHandler.Image = bmp
         End If
+        If imgOldHandler IsNot Nothing Then imgOldHandler.Dispose()
 
         intCurrentPos = intXPixel
         If _TSV.InvokeRequired Then
@@ -424,9 +427,10 @@ Public Class DataHandler
         ' form at 606 pixels, the bottom is at y = 351.
         Dim ptTop As Point = New Point(intXpos, CInt(_TSV.chrExploit.Height * 0.05))
         Dim ptBottom As Point = New Point(intXpos, CInt(_TSV.Height * 0.58))
-        Dim penHandler As Pen = New Pen(Color.Aquamarine)
-        penHandler.Width = 2
-        ghandler.DrawLine(penHandler, ptTop, ptBottom)
+        Using penHandler As Pen = New Pen(Color.Aquamarine)
+            penHandler.Width = 2
+            ghandler.DrawLine(penHandler, ptTop, ptBottom)
+        End Using
     End Sub
 
     Public _axialForces() As Double
@@ -521,7 +525,7 @@ Public Class DataHandler
                     ' with pointX 1.5 on the second line give 4.5.
                     dblPosInMember = memberLength + pointX
                     _momentY(lngPositionsInMember) = tblLineForces.lfvMy
-                    _momentYDerivative(lngPositionsInMember) = 0
+                    _momentYDerivative(lngPositionsInMember) = tblLineForces.lfvMyD
                     _momentZ(lngPositionsInMember) = tblLineForces.lfvMz
                     _axialForces(lngPositionsInMember) = tblLineForces.lfvNx
                     _torsionMoment(lngPositionsInMember) = tblLineForces.lfvTx
