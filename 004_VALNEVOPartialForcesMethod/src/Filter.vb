@@ -109,7 +109,9 @@ Public Class Filter
 
         For Each i3 As Long In sFilter.lstMaterial
             Try
-                trvMaterial.Nodes(CInt(i3 - 1)).Checked = True
+                For Each matNode As TreeNode In trvMaterial.Nodes
+                    If matNode.ToolTipText = i3.ToString Then matNode.Checked = True
+                Next
             Catch ex As Exception
 
             End Try
@@ -119,7 +121,9 @@ Public Class Filter
         For Each i2 In sFilter.lstStorey
         Try
 
-                    trvStoreys.Nodes(CInt(i2 - 1)).Checked = True
+                    For Each storeyNode As TreeNode In trvStoreys.Nodes
+                        If storeyNode.ToolTipText = i2.ToString Then storeyNode.Checked = True
+                    Next
         Catch ex As Exception
 
         End Try
@@ -200,7 +204,8 @@ Public Class Filter
         ' selectAll is always reset to False when the form closes.
         sFilter.selectAll = False
 
-        sFilter.elastic = tbxThresholdElastic.Text
+        Dim dblElastic As Double
+        If Double.TryParse(tbxThresholdElastic.Text, dblElastic) Then sFilter.elastic = dblElastic
         sFilter.elasticCB = cbxElastic.Checked
         ' Each list is rebuilt from the checked nodes. The stored values are the 1-based AxisVM
         ' indices taken from ToolTipText, not tree positions.
@@ -304,13 +309,16 @@ Public Class Filter
         Dim lstArrPolygons As Point()()
         ' The worker appends outlines in node order, so lstArrPolygon(n) belongs to node n. Until
         ' it has reached the hovered node, a loading text is shown instead.
-        If lstArrPolygon.Count > cs.Index Then
-            lstArrPolygons = Sections(cs.Index)
+        lstArrPolygons = Sections(cs.Index)
+        If lstArrPolygons IsNot Nothing Then
             AxisCrossSection = lstCrossSections(cs.Index)
         Else
             Using g As Graphics = Graphics.FromImage(_displayBitmap)
-                g.DrawString(My.Resources.ResourceManager.GetString("LoadingText" & ResourceEnding), New Font("Arial", 12), Brushes.Black, New Point(20, 20))
+                Using fntLoading As New Font("Arial", 12)
+                    g.DrawString(My.Resources.ResourceManager.GetString("LoadingText" & ResourceEnding), fntLoading, Brushes.Black, New Point(20, 20))
+                End Using
             End Using
+            If pcbCrossSection.Image IsNot Nothing Then pcbCrossSection.Image.Dispose()
             pcbCrossSection.Image = _displayBitmap
             Exit Sub
         End If
@@ -334,9 +342,9 @@ Public Class Filter
                     Dim tArch As Double = 0
                     ' This is the wall thickness from the area. With R = Hz/2, aX = pi(R² - r²)
                     ' gives r = sqrt(R² - aX/pi) and t = R - r. For example, Hz = 100 and aX =
-                    ' 2827.4 give r = 40 and t = 10, which scales to 10/100*192 = 19.2 px.
+                    ' 2827.4 give r = 40 and t = 10, which scales to 10/100*182 = 18.2 px.
                     tArch = AxisCrossSection.Hz / 2 - Math.Sqrt(AxisCrossSection.Hz * AxisCrossSection.Hz / 4 - AxisCrossSection.aX / System.Math.PI)
-                    tArch = tArch / AxisCrossSection.Hz * pcbCrossSection.Width
+                    tArch = tArch / AxisCrossSection.Hz * (pcbCrossSection.Width - 2 * intPictureMargin)
 
                     g.DrawEllipse(Pens.Black, CSng(intPictureMargin + tArch), CSng(intPictureMargin + tArch), CSng(pcbCrossSection.Width - 2 * intPictureMargin - 2 * tArch), CSng(pcbCrossSection.Height - 2 * intPictureMargin - 2 * tArch))
 
@@ -443,8 +451,8 @@ Public Class Filter
     End Sub
 
     Private Sub tbxThresholdElastic_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbxThresholdElastic.KeyPress
-        Dim allowedChars As String = "0123456789."
-        ' Only digits and '.' can be typed. Any other key is swallowed by setting Handled.
+        Dim allowedChars As String = "0123456789." & ControlChars.Back
+        ' Only digits, '.' and Backspace are accepted. Any other key is swallowed by setting Handled.
         If allowedChars.IndexOf(e.KeyChar) = -1 Then
             ' Invalid Character 
             e.Handled = True
@@ -454,7 +462,8 @@ Public Class Filter
     End Sub
 
     Private Sub tbxThresholdElastic_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxThresholdElastic.TextChanged
-        sFilter.elastic = tbxThresholdElastic.Text
+        Dim dblElastic As Double
+        If Double.TryParse(tbxThresholdElastic.Text, dblElastic) Then sFilter.elastic = dblElastic
     End Sub
 
     Private Sub cbxElastic_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxElastic.CheckedChanged
@@ -465,9 +474,11 @@ Public Class Filter
     ''' This returns Nothing for sections the worker has not loaded yet.
     ''' </summary>
     Private Function Sections(ByVal i As Integer) As Point()()
-        If lstArrPolygon.Count > i Then
-            Return lstArrPolygon.Item(i)
-        End If
+        SyncLock lstArrPolygon
+            If lstArrPolygon.Count > i Then
+                Return lstArrPolygon.Item(i)
+            End If
+        End SyncLock
         Return Nothing
     End Function
     ''' <summary>
@@ -483,7 +494,6 @@ Public Class Filter
         Dim i As Long
         i = lngNode
 
-        AxisCrossSection = lstCrossSections(i - 1)
         avmPolygonList = lstPolygonList(i - 1)
         Dim lPointFrom As New AxisVM.RPoint2d
 
@@ -539,7 +549,10 @@ Public Class Filter
             ' Outlines are appended in node order, which keeps lstArrPolygon index-aligned with
             ' the tree.
             For Each lnode In trvCrossSection.Nodes
-                lstArrPolygon.Add(LoadSection(lnode.ToolTipText))
+                Dim lSection As Point()() = LoadSection(lnode.ToolTipText)
+                SyncLock lstArrPolygon
+                    lstArrPolygon.Add(lSection)
+                End SyncLock
             Next
 
         End If
