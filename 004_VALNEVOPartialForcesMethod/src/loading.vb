@@ -14,6 +14,7 @@ Public Class loading
         ' This call is required by the designer.
         InitializeComponent()
         language = _language
+        Me.KeyPreview = True
         Me.lblText.Text = ""
         Me.btnCancel.Text = My.Resources.ResourceManager.GetString("Cancel" + language)
         ' Add any initialization after the InitializeComponent() call.
