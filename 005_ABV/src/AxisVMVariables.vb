@@ -120,7 +120,7 @@ Public Module AxisVMVariables
         AxMembers = Nothing
         AxLines = Nothing
         AxNodes = Nothing
-        AxLines = Nothing
+        AxLayers = Nothing
         AxEnvelopes = Nothing
         AxLoadCases = Nothing
         AxLoadGroups = Nothing
