@@ -30,8 +30,8 @@ Friend Class UnitInformation
         RebarDistanceUnit = "mm"
         GeoDistanceUnit = "mm"
         PropThicknessUnit = "mm"
-        PropVolumeUnit = "kg"
-        PropMassUnit = "m3"
+        PropVolumeUnit = "m3"
+        PropMassUnit = "kg"
         ReinfAreaDec = 0
         RebarDiaDec = 0
         RebarDistanceDec = 0
