@@ -272,6 +272,7 @@ Partial Public Class frmHelp
         ' when grouped by X and Y is clicked, the subgroup Xtop, Xbottom amd Ytop, Ybottom become checked
         ' and vice versa depending if horizontal or vertical reinf
         If GridReinfParams.IsHandleCreated And e.RowIndex <> -1 Then
+            GridReinfParams.CommitEdit(DataGridViewDataErrorContexts.Commit)
             If e.ColumnIndex = GridReinfParams.Columns("ColumnOptionX").Index Then
                 GridReinfParams.Rows(e.RowIndex).Cells("ColumnOptionXTop").Value = GridReinfParams.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
                 GridReinfParams.Rows(e.RowIndex).Cells("ColumnOptionXBottom").Value = GridReinfParams.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
