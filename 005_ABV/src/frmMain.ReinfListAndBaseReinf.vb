@@ -96,10 +96,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub GridReinfParams_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles GridReinfParams.SortCompare
-        ' Only the first three columns get a result. CInt rounds, so 7.9 and 8.2 both become 8 and
-        ' compare as equal, and a cell without a value throws on ToString.
+        ' Only the first three columns get a result. Values compare as Double, and a cell without a
+        ' value throws on ToString.
         If e.Column.Index = 0 Or e.Column.Index = 1 Or e.Column.Index = 2 Then
-            e.SortResult = CInt(e.CellValue1.ToString).CompareTo(CInt(e.CellValue2.ToString))
+            e.SortResult = CDbl(e.CellValue1.ToString).CompareTo(CDbl(e.CellValue2.ToString))
         End If
         ' Handled is set for every column, so columns past index 2 keep SortResult at 0 and all
         ' their rows compare as equal.
@@ -238,7 +238,13 @@ Partial Public Class frmMain
 
         bewliste = New BewListXML
 
-        bewliste = xmlSer.Deserialize(txtWriter)
+        Try
+            bewliste = xmlSer.Deserialize(txtWriter)
+        Catch ex As Exception
+            txtWriter.Dispose()
+            MsgBox("error opening xml")
+            Exit Sub
+        End Try
         Debug.Print("deserialize worked")
         For Each ReinfItemCurrent As ReinfItemXML In bewliste.Reinfs
             Debug.Print("reading elements in FOR EACH")
