@@ -99,7 +99,7 @@ Partial Public Class frmMain
         nudDxBottom.ValueChanged, nudSxBottom.ValueChanged, nudDyBottom.ValueChanged, nudSyBottom.ValueChanged, nudDxDirection.ValueChanged, _
         nudSxDirection.ValueChanged, nudDyDirection.ValueChanged, nudSyDirection.ValueChanged, nudDxTop.ValueChanged, nudSxTop.ValueChanged, _
         nudDyTop.ValueChanged, nudSyTop.ValueChanged, nudDBottomReinf.ValueChanged, nudDTopReinf.ValueChanged, nudSBottomReinf.ValueChanged, _
-        nudSTopReinf.ValueChanged, tcBaseReinf.TabIndexChanged
+        nudSTopReinf.ValueChanged, tcBaseReinf.SelectedIndexChanged
 
         If Not ChangeFromCode Then BaseReinfOnOff()
 
