@@ -831,7 +831,7 @@ Partial Class frmMain
         Me.nudDAll.DecimalPlaces = 2
         resources.ApplyResources(Me.nudDAll, "nudDAll")
         Me.nudDAll.Increment = New Decimal(New Integer() {2, 0, 0, 131072})
-        Me.nudDAll.Maximum = New Decimal(New Integer() {6, 0, 0, 131072})
+        Me.nudDAll.Maximum = New Decimal(New Integer() {5, 0, 0, 65536})
         Me.nudDAll.Minimum = New Decimal(New Integer() {6, 0, 0, 131072})
         Me.nudDAll.Name = "nudDAll"
         Me.nudDAll.Value = New Decimal(New Integer() {6, 0, 0, 131072})
@@ -931,7 +931,7 @@ Partial Class frmMain
         Me.nudDxDirection.DecimalPlaces = 2
         resources.ApplyResources(Me.nudDxDirection, "nudDxDirection")
         Me.nudDxDirection.Increment = New Decimal(New Integer() {2, 0, 0, 131072})
-        Me.nudDxDirection.Maximum = New Decimal(New Integer() {60, 0, 0, 196608})
+        Me.nudDxDirection.Maximum = New Decimal(New Integer() {5, 0, 0, 65536})
         Me.nudDxDirection.Minimum = New Decimal(New Integer() {60, 0, 0, 196608})
         Me.nudDxDirection.Name = "nudDxDirection"
         Me.nudDxDirection.Value = New Decimal(New Integer() {60, 0, 0, 196608})
