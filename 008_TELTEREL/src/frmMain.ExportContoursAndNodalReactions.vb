@@ -141,13 +141,12 @@ ErrorHandler:
             Dim Ebene = Levels(i)
 
             Dim pointsOnLevel As New List(Of MyRPoint3d)
-            ' A point is matched by exact equality between its own z and the rounded level value.
+            ' A point is matched when its z, rounded to two decimals, equals the level value.
             pointsOnLevel.AddRange(From pt In listOfPt1
-                                   Where pt.z = Ebene)
+                                   Where Math.Round(pt.z, 2) = Ebene)
 
             Dim newLoadPanel As New LoadPanelParameterXML
 
-            ' A level with no matching points still adds a panel, but its LinesInfo stays unset.
             If pointsOnLevel.Count > 0 Then
                 ' Example: points (0,0), (4,1) and (2,3) give x from 0 to 4 and y from 0 to 3.
                 Dim MaxX As Double = pointsOnLevel.Max(Function(x) x.x)
