@@ -120,10 +120,11 @@ Partial Public Class frmMain
                                 End If
                             End If
 
-                            ' A negative result only shows a message. The entry for this support
-                            ' is still built and added.
+                            ' A negative result shows a message, and no entry is built for this
+                            ' support.
                             If res < 0 Then
                                 MsgBox(res & vbCrLf & "Error reading line forces")
+                                Continue For
                             End If
 
 117:
