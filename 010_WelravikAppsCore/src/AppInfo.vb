@@ -25,6 +25,7 @@ Public Class AppInfo
             AppInfo.Size = New Size(620, 350)
             AppInfo.StartPosition = FormStartPosition.CenterScreen
             AppInfo.ShowDialog()
+            AppInfo.Dispose()
         Else
             Dim newbg As frmBackground = New frmBackground
             newbg.Dock = DockStyle.Fill
