@@ -46,29 +46,31 @@ Public Class AppUseLogger
 		logModel.Source = HashDongle(logModel.Source)
 
 		Dim url As String = My.Settings.AppUseLogsUrl
-		Dim httpClient As New HttpClient()
-		httpClient.BaseAddress = New Uri(url)
+		Using httpClient As New HttpClient()
+			httpClient.BaseAddress = New Uri(url)
 
-		Dim json As String = JsonConvert.SerializeObject(logModel)
-		Dim content As HttpContent = New StringContent(json, Encoding.UTF8, "application/json")
-		Dim result As String = ""
-		Dim caughtException As Exception
-		Try
+			Dim json As String = JsonConvert.SerializeObject(logModel)
+			Dim content As HttpContent = New StringContent(json, Encoding.UTF8, "application/json")
+			Dim result As String = ""
+			Dim caughtException As Exception
+			Try
 
 
-			Dim response As HttpResponseMessage = Await httpClient.PostAsync(url, content)
+				Using response As HttpResponseMessage = Await httpClient.PostAsync(url, content)
 
-			If response.IsSuccessStatusCode Then
+					If response.IsSuccessStatusCode Then
 
-				result = Await response.Content.ReadAsStringAsync()
+						result = Await response.Content.ReadAsStringAsync()
 
-			Else
+					Else
 
-				Console.WriteLine($"Error: {response.StatusCode}")
-			End If
-		Catch ex As Exception
-			caughtException = ex
-		End Try
+						Console.WriteLine($"Error: {response.StatusCode}")
+					End If
+				End Using
+			Catch ex As Exception
+				caughtException = ex
+			End Try
+		End Using
 
 	End Sub
 End Class
