@@ -21,7 +21,7 @@ Public Module UIHelper
     ''' </summary>
     Private Sub ApplyButtonTheme(button As Button)
         ' Check if the button should have the "Primary" or "Secondary" style
-        Dim isPrimaryButton = button.Text.ToLower().Contains("export") OrElse button.Text.ToLower().Contains("ok") OrElse button.Text.ToLower().Contains("import") OrElse button.Text.ToLower().Contains("info") OrElse button.Text.ToLower().Contains("support")
+        Dim isPrimaryButton = IsPrimaryStyle(button)
 
         ' Select colors based on the button type
         Dim primaryColor As Color = If(isPrimaryButton, ColorConstants.PrimaryButton, ColorConstants.SecondaryButton)
@@ -160,28 +160,32 @@ Public Module UIHelper
         label.ForeColor = ColorConstants.Accent
     End Sub
 
+    Private Function IsPrimaryStyle(button As Button) As Boolean
+        Return button.Text.ToLower().Contains("export") OrElse button.Text.ToLower().Contains("ok") OrElse button.Text.ToLower().Contains("import") OrElse button.Text.ToLower().Contains("info") OrElse button.Text.ToLower().Contains("support")
+    End Function
+
     ' Button hover, press, and disable effects
     Private Sub Button_MouseEnter(sender As Object, e As EventArgs)
         ' Each handler requires the sender to be a Button, or CType throws.
         Dim btn = CType(sender, Button)
-        btn.BackColor = ColorConstants.PrimaryButtonHover
+        btn.BackColor = If(IsPrimaryStyle(btn), ColorConstants.PrimaryButtonHover, ColorConstants.SecondaryButtonHover)
     End Sub
 
     ''' <summary>
-    ''' Leaving and releasing the mouse both restore the base primary colour.
+    ''' Leaving and releasing the mouse both restore the base colour of the button's style.
     ''' </summary>
     Private Sub Button_MouseLeave(sender As Object, e As EventArgs)
         Dim btn = CType(sender, Button)
-        btn.BackColor = ColorConstants.PrimaryButton
+        btn.BackColor = If(IsPrimaryStyle(btn), ColorConstants.PrimaryButton, ColorConstants.SecondaryButton)
     End Sub
 
     Private Sub Button_MouseDown(sender As Object, e As MouseEventArgs)
         Dim btn = CType(sender, Button)
-        btn.BackColor = ColorConstants.PrimaryButtonSelected
+        btn.BackColor = If(IsPrimaryStyle(btn), ColorConstants.PrimaryButtonSelected, ColorConstants.SecondaryButtonSelected)
     End Sub
 
     Private Sub Button_MouseUp(sender As Object, e As MouseEventArgs)
         Dim btn = CType(sender, Button)
-        btn.BackColor = ColorConstants.PrimaryButton
+        btn.BackColor = If(IsPrimaryStyle(btn), ColorConstants.PrimaryButton, ColorConstants.SecondaryButton)
     End Sub
 End Module
