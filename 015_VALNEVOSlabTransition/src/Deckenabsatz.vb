@@ -286,7 +286,7 @@ error_handler:
                     dblNodeE = AxisLine.EndNode
                     AxisNodes.GetNode(dblNodeS, stNode1)
                     AxisNodes.GetNode(dblNodeE, stNode2)
-                    If stNode1.z - stNode2.z < dblTol Then lstDomainLines.Add(Linee)
+                    If Math.Abs(stNode1.z - stNode2.z) < dblTol Then lstDomainLines.Add(Linee)
                 Next
                 Dim iCounter As Integer = 0
                 For Each item As Long In lstDomainLines
@@ -493,6 +493,7 @@ error_handler:
     ''' </summary>
     Public Function FindLines(ByVal arrDomains As Array) As List(Of Long)
         tbxInformation.AppendText("Searching domains for suitable lines." & vbCrLf)
+        lstOriginalNodes.Clear()
         Dim lstReturn As New List(Of Long)
         Dim stNode1, stNode2 As AxisVM.RNode
         Dim lstLineObject As New List(Of Line)
