@@ -164,6 +164,8 @@ Public Class AxisVMPluginFunctions : Implements AxisVMDotNetPluginInterface_v2_3
         ' ClassAxisVMVariables.
         ClassAxisVMVariables.AxisApp = iAxisVMApp
 
+        Dim iResult As Integer = 0
+
         Try
             Dim sPictogramm As String
             Dim dummy As Integer
@@ -232,6 +234,8 @@ Public Class AxisVMPluginFunctions : Implements AxisVMDotNetPluginInterface_v2_3
 
         Catch ex As Exception
 
+            iResult = -1
+
             ' With no dongle text the crash is logged under "0000". Exceptions are only logged;
             ' they are not rethrown.
             If ClassAxisVMVariables.Dongle.ToString <> "" Then
@@ -254,8 +258,8 @@ Public Class AxisVMPluginFunctions : Implements AxisVMDotNetPluginInterface_v2_3
         ' control returns to AxisVM.
         System.GC.WaitForPendingFinalizers()
 
-        ' Always 0 (OK), even when an exception was caught and logged above.
-        Return 0
+        ' 0 (OK), or -1 when an exception was caught and logged above.
+        Return iResult
 
     End Function
 
