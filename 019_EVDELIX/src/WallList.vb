@@ -391,10 +391,13 @@ errhandler:
 
 141:    Dim cloneRectangle As New Rectangle(dg.RowHeadersWidth + 2, 2, dg.Width - dg.RowHeadersWidth - 2, dg.Height - 2)
 15:     Dim ImagePart As Bitmap = originalImage.Clone(cloneRectangle, originalImage.PixelFormat)
+        originalImage.Dispose()
         ' The crop removes the row headers and a 2 px strip at the left and top. Example: a
         ' 400×200 grid with 41 px row headers is cut at (43, 2) to 357×198, and the border then
         ' makes it 359×200.
-        ImagePart = AddBorder(ImagePart)
+        Dim croppedImage As Bitmap = ImagePart
+        ImagePart = AddBorder(croppedImage)
+        croppedImage.Dispose()
 16:
         ConvertDG2BMP = ImagePart
 17:     dg.Dock = DockStyle.Bottom
@@ -773,9 +776,9 @@ errhandler:
                                     ' content is lost.
                                     Dim img As Bitmap = ConvertDG2BMP(dg, i1)
 53:                                 Clipboard.SetImage(img)
-
+                                    _RichTextBox1.Paste()
+                                    img.Dispose()
                                 End If
-                                _RichTextBox1.Paste()
                                 i1 = i1 + 1
                             Loop
 54:
@@ -805,6 +808,8 @@ errhandler:
                                 _RichTextBox1.Select(pointDiagramm, searchDiagramm.Length)
                                 Clipboard.SetImage(fr.reportvaluestosendDIAGRAMMVD)
                                 _RichTextBox1.Paste()
+                            ElseIf (pointDiagramm > -1) Then
+                                SearchAndReplace(_RichTextBox1, searchDiagramm, " ")
                             End If
 
                             'Paste geometry ND
@@ -814,6 +819,8 @@ errhandler:
                                 _RichTextBox1.Select(pointDiagramm, searchDiagramm.Length)
                                 Clipboard.SetImage(fr.reportvaluestosendDIAGRAMMND)
 58:                             _RichTextBox1.Paste()
+                            ElseIf (pointDiagramm > -1) Then
+                                SearchAndReplace(_RichTextBox1, searchDiagramm, " ")
                             End If
 
                             'Paste geometry MD
@@ -823,6 +830,8 @@ errhandler:
                                 _RichTextBox1.Select(pointDiagramm, searchDiagramm.Length)
                                 Clipboard.SetImage(fr.reportvaluestosendDIAGRAMMMD)
                                 _RichTextBox1.Paste()
+                            ElseIf (pointDiagramm > -1) Then
+                                SearchAndReplace(_RichTextBox1, searchDiagramm, " ")
                             End If
 
                         End If
