@@ -299,7 +299,7 @@ Partial Public Class frmBemessung
                     ' it. Keys are sorted ascending and the test is strict, so on a tie the
                     ' smaller area wins. The loop reuses i from the contour loop; the For resets
                     ' it to 0.
-                    For i = 0 To asdict.Keys.Count
+                    For i = 0 To asdict.Keys.Count - 1
                         If Math.Abs(Asrequired - asdict.Keys(i)) < currentval Then
 
 40:                         currentval = Math.Abs(Asrequired - asdict.Keys(i))
