@@ -253,26 +253,25 @@ Partial Public Class frmBemessung
 
             If lblDomainIDF.Text <> "x" Then
 
-                ' N is a Long, so CLng rounds the normal force to a whole number before it is
-                ' shown. For example, -12.6 becomes -13 and shows as "-13.00", and 2.5 becomes 2
-                ' because CLng rounds halves to even.
-                Dim N As Long
+                ' N is a Double, so the normal force keeps its fractional part and is shown with
+                ' two decimals. For example, -12.6 shows as "-12.60".
+                Dim N As Double
 
                 If SelectedLoad > ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 6 Then
 
                     If SelectedLoad = ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 7 Then
 
-                        N = CLng(DomainLoadsAllLoadCases(lblDomainIDF.Text)(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 1).N)
+                        N = DomainLoadsAllLoadCases(lblDomainIDF.Text)(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 1).N
 
                     ElseIf SelectedLoad = ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 8 Then
 
-                        N = CLng(DomainLoadsAllLoadCases(lblDomainIDF.Text)(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 2).N)
+                        N = DomainLoadsAllLoadCases(lblDomainIDF.Text)(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 2).N
 
                     End If
 
                 Else
 
-                    N = CLng(DomainLoadsAllLoadCases(lblDomainIDF.Text)(SelectedLoad).N)
+                    N = DomainLoadsAllLoadCases(lblDomainIDF.Text)(SelectedLoad).N
 
                 End If
 
