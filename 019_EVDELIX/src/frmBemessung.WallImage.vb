@@ -45,6 +45,7 @@ Partial Public Class frmBemessung
                 reportvaluestosendBILD = New Bitmap(objBMPc)
                 objBMPc.Dispose()
             End If
+            System.IO.File.Delete(BitMapFileName)
             DomainIDs = Nothing
         Else
             ' ResourceEnding comes from SetLanguage.
