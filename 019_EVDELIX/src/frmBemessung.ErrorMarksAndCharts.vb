@@ -92,6 +92,7 @@ Partial Public Class frmBemessung
             If AnzahlGeschosse >= 1 Then
 121:
                 Chart1.Series("Md").Points.Clear()
+                Chart1.ChartAreas(0).AxisY.CustomLabels.Clear()
                 Chart1.ChartAreas(0).AxisY.Maximum = hw + ClassAxisVMVariables.Einspannhorizont
                 Chart1.ChartAreas(0).AxisY.Minimum = ClassAxisVMVariables.Einspannhorizont
                 Chart1.ChartAreas(0).AxisY.Crossing = ClassAxisVMVariables.Einspannhorizont
@@ -216,6 +217,7 @@ Partial Public Class frmBemessung
                 Chart1.ChartAreas(0).AxisX.Minimum = Double.NaN
                 Chart1.ChartAreas(0).RecalculateAxesScale()
 18:
+                If reportvaluestosendDIAGRAMM IsNot Nothing Then reportvaluestosendDIAGRAMM.Dispose()
                 reportvaluestosendDIAGRAMM = New Bitmap(Chart1.Width, Chart1.Height)
 19:
                 Chart1.DrawToBitmap(reportvaluestosendDIAGRAMM, Chart1.DisplayRectangle)
@@ -225,6 +227,7 @@ Partial Public Class frmBemessung
         Else
             ' With one storey or fewer, a blank image of the chart's size is still stored, so the
             ' report field is not Nothing.
+            If reportvaluestosendDIAGRAMM IsNot Nothing Then reportvaluestosendDIAGRAMM.Dispose()
             reportvaluestosendDIAGRAMM = New Bitmap(Chart1.Width, Chart1.Height)
         End If
         Exit Sub
@@ -323,6 +326,7 @@ Error_Handler:
             End If
 
 8:
+            If reportvaluestosendDIAGRAMMMD IsNot Nothing Then reportvaluestosendDIAGRAMMMD.Dispose()
             reportvaluestosendDIAGRAMMMD = New Bitmap(ChartMd.Width, ChartMd.Height)
 19:
             ChartMd.DrawToBitmap(reportvaluestosendDIAGRAMMMD, ChartMd.DisplayRectangle)
@@ -369,6 +373,7 @@ Error_Handler:
 
             ChartVd.ChartAreas(0).AxisY.Maximum = Double.NaN
 80:
+            If reportvaluestosendDIAGRAMMVD IsNot Nothing Then reportvaluestosendDIAGRAMMVD.Dispose()
             reportvaluestosendDIAGRAMMVD = New Bitmap(ChartVd.Width, ChartVd.Height)
 190:
             ChartVd.DrawToBitmap(reportvaluestosendDIAGRAMMVD, ChartVd.DisplayRectangle)
@@ -408,14 +413,18 @@ Error_Handler:
 361:
             ChartNd.ChartAreas(0).AxisY.Maximum = Double.NaN
 801:
+            If reportvaluestosendDIAGRAMMND IsNot Nothing Then reportvaluestosendDIAGRAMMND.Dispose()
             reportvaluestosendDIAGRAMMND = New Bitmap(ChartNd.Width, ChartNd.Height)
 1901:
             ChartNd.DrawToBitmap(reportvaluestosendDIAGRAMMND, ChartNd.DisplayRectangle)
         Else
             ' Blank images are stored so all three report fields are set even when no storey
             ' exists.
+            If reportvaluestosendDIAGRAMMMD IsNot Nothing Then reportvaluestosendDIAGRAMMMD.Dispose()
             reportvaluestosendDIAGRAMMMD = New Bitmap(ChartMd.Width, ChartMd.Height)
+            If reportvaluestosendDIAGRAMMVD IsNot Nothing Then reportvaluestosendDIAGRAMMVD.Dispose()
             reportvaluestosendDIAGRAMMVD = New Bitmap(ChartVd.Width, ChartVd.Height)
+            If reportvaluestosendDIAGRAMMND IsNot Nothing Then reportvaluestosendDIAGRAMMND.Dispose()
             reportvaluestosendDIAGRAMMND = New Bitmap(ChartNd.Width, ChartNd.Height)
         End If
         Exit Sub
