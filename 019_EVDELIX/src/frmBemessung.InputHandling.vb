@@ -86,6 +86,7 @@ ErrorHandler:
         Dim err As Long
 8:      For i As Integer = 1 To ClassAxisVMVariables.AxisLoadCases.Count
 66:         err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCaseId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.atLinearStatic, SegmentIntegratedResultantLC1)
+            If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
 86:         resultDiction.Add(i, SegmentIntegratedResultantLC1)
 87:
         Next
@@ -101,6 +102,7 @@ ErrorHandler:
 165:        err = ClassAxisVMVariables.AxisSections.GetSegmentChainIntegratedResultantByLoadCombinationId(DomainSectionID1, 1, i, 1, AxisVM.EAnalysisType.atLinearStatic, SegmentIntegratedResultantLC1)
             ' Offset by the load case count so combination keys come after the load case keys.
             ' Dictionary.Add throws on a duplicate key.
+            If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
             resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + i, SegmentIntegratedResultantLC1)
 176:
         Next
@@ -111,17 +113,23 @@ ErrorHandler:
 178:    err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_N, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
         ' The six envelope keys in order: +1 membrane min, +2 membrane max, +3 bending min, +4
         ' bending max, +5 shear min, +6 shear max. Callers depend on this order.
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 1, SegmentIntegratedResultantLC1)
         err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_N, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 2, SegmentIntegratedResultantLC1)
         err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_M, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 3, SegmentIntegratedResultantLC1)
         err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_M, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 4, SegmentIntegratedResultantLC1)
 
         err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMin, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_Q, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 5, SegmentIntegratedResultantLC1)
         err = ClassAxisVMVariables.AxisSections.GetCriticalSegmentChainIntegratedResultant(DomainSectionID1, 1, AxisVM.ECombinationType.ctSLS1, AxisVM.EMinMaxType.mtMax, AxisVM.EAnalysisType.atLinearStatic, AxisVM.ESectionSegmentChainIntegratedResultant.sscir_Q, SegmentIntegratedResultantLC1, ComType, ppSectionExtrema, ppSectionFailures)
+        If err < 0 Then SegmentIntegratedResultantLC1 = Nothing
         resultDiction.Add(ClassAxisVMVariables.AxisLoadCases.Count + ClassAxisVMVariables.AxisLoadCombinations.Count + 6, SegmentIntegratedResultantLC1)
 
         GetDomainLoadsforLoadCasesandCombinations = resultDiction
