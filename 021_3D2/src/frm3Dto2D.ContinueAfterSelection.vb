@@ -32,6 +32,7 @@ Partial Public Class frm3Dto2D
 
 
         Dim SW As New Stopwatch
+        Dim bolInUpdate As Boolean
         Dim OriginalModelName As String = System.IO.Path.GetFileNameWithoutExtension(AxModel.FileName)
         'started the timer
         SW.Reset()
@@ -90,6 +91,7 @@ Partial Public Class frm3Dto2D
 11:
         ' BeginUpdate and EndUpdate must stay paired around the wall reads.
         AxModel.BeginUpdate()
+        bolInUpdate = True
 12:
         For Each S As MyDomain In DomainsToExport
             Application.DoEvents()
@@ -103,6 +105,7 @@ Partial Public Class frm3Dto2D
 
         Next
         AxModel.EndUpdate()
+        bolInUpdate = False
 
         ' read information for domains to convert in loads
 
@@ -187,7 +190,7 @@ Partial Public Class frm3Dto2D
             UpdateProgessBarAndLabel(My.Resources.ResourceManager.GetString("str_Creating_model_domains" & ResourceEnding) & " " & constructedString)
             ' For level 3 and UIDs 5 and 7, the name ends in " - Z = 3.00", then the domains
             ' label, then " 5 7". FormatNumber follows the current culture.
-            SavedModelName = tbDirectory.Text & " " & OriginalModelName & " - Z = " & FormatNumber(thisDomainGroup.Level, 2) & (My.Resources.ResourceManager.GetString("str_Domains" & ResourceEnding)) & constructedString
+            SavedModelName = System.IO.Path.Combine(tbDirectory.Text, " " & OriginalModelName & " - Z = " & FormatNumber(thisDomainGroup.Level, 2) & (My.Resources.ResourceManager.GetString("str_Domains" & ResourceEnding)) & constructedString)
 
             Dim BolSaved As Boolean = False
 
@@ -288,6 +291,7 @@ Partial Public Class frm3Dto2D
 26:
             AxModel.Refresh()
 
+            AxModel.BeginUpdate()
             Dim i As Integer = 1
 
 27:
@@ -357,6 +361,7 @@ Partial Public Class frm3Dto2D
 
 
 ErrorHandler:
+        If bolInUpdate Then AxModel.EndUpdate()
         If BolCancelClicked Then
             MsgBox(My.Resources.ResourceManager.GetString("str_Der_Prozedur_wurde_abgebrochen" & ResourceEnding))
         Else
