@@ -163,8 +163,8 @@ Partial Public Class frm3Dto2D
                         ' whether it is below, above or crosses the slab.
                         Dim pdir As EDirection = ReadNodesBelowAbove(inodes, ds.LevelZ)
 42:
-                        ' Because the load branch is an ElseIf, a column reported as dBoth is
-                        ' handled here only as a support.
+                        ' A column reported as dBoth is handled here as a support and in the
+                        ' following block as a load.
                         If (pdir = EDirection.dBelow Or pdir = EDirection.dBoth) Then
 
                             If (mc.CheckedColumnsBelow.Contains(pn.ConMembersUIDS(i)) = False) Then
@@ -297,7 +297,9 @@ Partial Public Class frm3Dto2D
 
                             End If
 
-                        ElseIf (pdir = EDirection.dAbove Or pdir = EDirection.dBoth) And cbExportLoads.Checked = True Then
+                        End If
+
+                        If (pdir = EDirection.dAbove Or pdir = EDirection.dBoth) And cbExportLoads.Checked = True Then
 
                             If (mc.CheckedColumnsAbove.Contains(pn.ConMembersUIDS(i)) = False) Then
 
