@@ -200,8 +200,9 @@ Partial Public Class frm3Dto2D
     End Sub
 
     Private Sub bwReadInfo_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwReadInfo.RunWorkerCompleted
-        ' Set even when the worker was cancelled or failed, because the result is not checked.
-        ReadNodes = True
+        ' Set only when the worker finished without being cancelled or failing.
+        ReadNodes = (e.Error Is Nothing AndAlso Not e.Cancelled)
+        If e.Error IsNot Nothing Then MsgBox(e.Error.ToString)
         ProgressBar1.Style = pbStyle
         SW.Stop()
         Dim ts As TimeSpan = SW.Elapsed
