@@ -21,11 +21,12 @@ Public Class AxisVMPluginFunctions
     End Function
 
     Public Sub StartManager(ByVal axApp As Object)
-        Dim axm = New WelravikAppsManagerForm
-        axm.axapp = CType(axApp, AxisVM.AxisVMApplication)
-        ' ShowDialog blocks until the form closes, so the caller's garbage collection runs only
-        ' after the dialog has finished with the application object.
-        axm.ShowDialog()
+        Using axm As New WelravikAppsManagerForm
+            axm.axapp = CType(axApp, AxisVM.AxisVMApplication)
+            ' ShowDialog blocks until the form closes, so the caller's garbage collection runs only
+            ' after the dialog has finished with the application object.
+            axm.ShowDialog()
+        End Using
     End Sub
 
     Public Sub DeinitPlugin(ByVal iAxisVMApp As AxisVM.AxisVMApplicationClass) Implements AxisVMDotNetPluginInterface_v2_3.IAxisVMDotNetPluginInterface_v2_3.DeinitPlugin
