@@ -168,6 +168,43 @@ Public Class TSVTests
     End Sub
 
     <Fact>
+    Public Sub TablesTheDesignMomentOfEachSample()
+        ' tests/nonlinear.json with a design moment MyD of 180 kNm at x = 1.5 m.
+        Dim model As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "designmoment.json")
+        File.WriteAllText(model, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "nonlinear.json")).Replace("{""x"": 1.5, ""My"": 150}", "{""x"": 1.5, ""My"": 150, ""MyD"": 180}"))
+        host.Open(model)
+        Dim tabled As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f) Post(f, "tsTable"))
+        OnForm("DataTable", Sub(f)
+                                tabled = Cells(f, "DesignMoment")
+                                f.Close()
+                            End Sub)
+        OnTSV(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"0", "180", "0", "0", "0", "0"}, tabled)
+    End Sub
+
+    <Fact>
+    Public Sub LetsTheUserClearAndRetypeTheThreshold()
+        Dim filtered As String() = Nothing
+        OnTSV(Sub(f) Post(f, "tsFilter"))
+        OnForm("Filter", Sub(f) C(Of TextBox)(f, "tbxThresholdElastic").Text = "")
+        OnForm("Filter", Sub(f)
+                             C(Of TextBox)(f, "tbxThresholdElastic").Text = "1.5"
+                             C(Of Button)(f, "btnOK").PerformClick()
+                         End Sub)
+        OnTSV(Sub(f)
+                  filtered = Elements(f)
+                  f.Close()
+              End Sub)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"B1 - Beams  (UID: 1)", "B3 - Beams  (UID: 4)", "B4 - Beams  (UID: 5)"}, filtered)
+    End Sub
+
+    <Fact>
     Public Sub SplitsACustomSectionOfThreePlatesIntoFlangesAndWeb()
         Assert.Equal({"0.2457", "0.834", "1.112"}, TabledExploit(Sub(f) CType(Tool(f, "tsElements"), ToolStripComboBox).SelectedIndex = 2))
     End Sub
