@@ -77,6 +77,33 @@ Public Class ExportTests
         End Using
     End Sub
 
+    ' The storey at z = 2.975 (a level off the centimetre), and Q without reactions of the wall: the wall's other case is
+    ' still written after the message, and the outline of the supports is drawn at their rounded level.
+    <Fact>
+    Public Sub ExportsTheReadableWallReactionsAndTheOutlineOfSupportsOffTheCentimetre()
+        Dim file = Temp("source.telterel"), user As New User
+        Using host = OpenHost("source.json", Sub(d)
+                                                 d.Nodes.ForEach(Sub(n) n.Z = 2.975)
+                                                 CType(d.Results("LinearStatic")(1), Newtonsoft.Json.Linq.JObject).Remove("LineSupportForces")
+                                             End Sub)
+            user.On("frmMain", Sub(f)
+                                   Ctl(Of Button)(f, "btnAlle").PerformClick()
+                                   Ctl(Of Button)(f, "btnExport").PerformClick()
+                               End Sub)
+            user.Choose(file)
+            user.Answer()
+            user.Answer()
+            user.Run(Sub() AxisVMPluginFunctions.Execute(Prepared(host)))
+            Assert.EndsWith("Error reading line forces", user.Shown(0))
+            Assert.Equal("Done.", user.Shown(1))
+            Dim x = JsonConvert.DeserializeObject(Of LastübergabeXML)(IO.File.ReadAllText(file))
+            Assert.Equal({"G/Permanent (0 0 2.975)-20 (4 0 2.975)-30"}, Lines(x))
+            Dim z = Math.Round(2.975, 2)
+            Assert.Equal({P(0, 0, z) & "-" & P(4, 0, z), P(4, 0, z) & "-" & P(4, 3, z), P(4, 3, z) & "-" & P(0, 3, z), P(0, 3, z) & "-" & P(0, 0, z)},
+                         x.LoadPanel.Single().LinesInfo.Select(Function(l) P(l.P1.x, l.P1.y, l.P1.z) & "-" & P(l.P2.x, l.P2.y, l.P2.z)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SaysSoAndWritesNothingWithoutResults()
         Dim user As New User
