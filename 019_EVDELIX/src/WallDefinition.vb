@@ -808,11 +808,13 @@ errorTag:
                     If System.IO.File.Exists(Path) Then
                         ' The bitmap for group n goes to slot n + 1, because slot 0 is kept for
                         ' the overview image taken after the loop. For example, three groups fill
-                        ' slots 1 to 3. Bitmap.FromFile keeps the file open for as long as the
-                        ' image exists.
-                        ClassAxisVMVariables.WallImages(knoten.Index + 1) = Bitmap.FromFile(Path)
+                        ' slots 1 to 3. A copy is kept, so the file is not locked and can be deleted.
+                        Dim objBMPc As New Bitmap(Path)
+                        ClassAxisVMVariables.WallImages(knoten.Index + 1) = New Bitmap(objBMPc)
+                        objBMPc.Dispose()
                     End If
                 End If
+                System.IO.File.Delete(Path)
 
             End If
             pbLoadWalls.Refresh()
@@ -832,8 +834,11 @@ errorTag:
         Dim Path1 As String = System.IO.Path.GetTempFileName()
         ClassAxisVMVariables.AxisWindows.SaveWindowToBitmap(1, AxisVM.EWindowColourMode.wcmColour, Path1)
         If System.IO.File.Exists(Path1) Then
-            ClassAxisVMVariables.WallImages(0) = Bitmap.FromFile(Path1)
+            Dim objBMPc As New Bitmap(Path1)
+            ClassAxisVMVariables.WallImages(0) = New Bitmap(objBMPc)
+            objBMPc.Dispose()
         End If
+        System.IO.File.Delete(Path1)
         pbLoadWalls.Refresh()
         ClassAxisVMVariables.AxisDomains.SelectAllWalls(0)
     End Sub
