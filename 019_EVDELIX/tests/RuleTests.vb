@@ -118,4 +118,50 @@ Public Class RuleTests
         End Using
         Assert.Equal({"Dimensionnement de refends parasismiques", "Dimensionamento de paredes sísmicas / Carregar paredes do modelo"}, seen)
     End Sub
+
+    ''' <summary>A model without SLS combination: the design goes on with its load combination, and the SLS envelope,
+    ''' which has no combination, shows no forces (not those of the combination read before it).</summary>
+    <Fact>
+    Public Sub NoSlsCombination_TheDesignGoesOn_AndItsEnvelopeHasNoForces()
+        Dim seen As New List(Of String)
+        Using host = OpenHost(Sub(d) d.LoadCombinations.RemoveAt(0)), user As New User()
+            Design(host, user, True, Sub(b)
+                                         Dim type = Ctl(Of ComboBox)(b, "cb_LastTypeToRead"), item = Ctl(Of ComboBox)(b, "cb_Lastitem")
+                                         For Each t In {1, 2}
+                                             type.SelectedIndex = t
+                                             item.SelectedIndex = If(t = 1, 0, 3)
+                                             seen.Add(item.Text & ": " & Ctl(Of TextBox)(b, "tb_Nd").Text & " " & Ctl(Of TextBox)(b, "tb_Md").Text & " " & Ctl(Of TextBox)(b, "tb_Vd").Text)
+                                         Next
+                                     End Sub)
+            Assert.DoesNotContain(user.Messages, Function(m) m.StartsWith("Error"))
+        End Using
+        Assert.Equal({"Erdbeben: -1,500.00 3,000.00 400.00", "max M: 0.00 0.00 0.00"}, seen)
+    End Sub
+
+    ''' <summary>The foundation wall under a wall with a small moment (Md 50 kNm, As = 35 mm²) gets the smallest bars, 2 ø10
+    ''' (one per end), and its normal force of another load keeps its decimals; the storey labels of the moment chart
+    ''' stay one per storey when the wall is designed again.</summary>
+    <Fact>
+    Public Sub FoundationWall_SmallMoment_AndDesignedTwice()
+        Dim seen As New List(Of String)
+        Using host = OpenHost(Sub(d)
+                                  Dim forces = d.Results("SectionForces").Cast(Of JObject)()
+                                  forces.Single(Function(x) CInt(x("Domain")) = 1 AndAlso CInt(x("LoadCase")) = 2)("M") = 50
+                                  forces.Single(Function(x) CInt(x("Domain")) = 6 AndAlso CInt(x("LoadCase")) = 1)("N") = -1800.4
+                              End Sub), user As New User()
+            user.On("SelectionDialog", Sub(d) Tick(DirectCast(d, SelectionDialog), 5))
+            Design(host, user, True, Sub(b)
+                                         Seismic(b)
+                                         Ctl(Of RadioButton)(b, "rb_vonAxis").PerformClick()
+                                         seen.Add(Ctl(Of TextBox)(b, "tb_nrF").Text & " " & Ctl(Of TextBox)(b, "tb_drF").Text)
+                                         Ctl(Of Button)(b, "btnGo").PerformClick()
+                                         Ctl(Of ComboBox)(b, "cb_Lastitem").SelectedIndex = 0
+                                         seen.Add(Ctl(Of TextBox)(b, "tb_NdUG").Text)
+                                         Ctl(Of Button)(b, "btnGo").PerformClick()
+                                         seen.Add(String.Join(",", Ctl(Of DataVisualization.Charting.Chart)(b, "Chart1").ChartAreas(0).AxisY.CustomLabels.Select(Function(l) l.Text.Trim())))
+                                     End Sub)
+            Assert.DoesNotContain(user.Messages, Function(m) m.StartsWith("Error"))
+        End Using
+        Assert.Equal({"1 10", "-1,800.40", "2.OG,1.OG,EG"}, seen)
+    End Sub
 End Class
