@@ -63,6 +63,27 @@ Public Class JobTests
         Assert.StartsWith("Demoversion", notices.Single())
     End Sub
 
+    ''' <summary>With a fixity height of 1 m a typed height counts above it, like the listed ones: 5 is listed already, 3 is new.</summary>
+    <Fact>
+    Public Sub J1_TypedHeightsCountAboveTheFixity()
+        Dim seen As New List(Of String)
+        Using host = OpenHost(), user As New User()
+            user.On("ErsatzKraftMaske", Sub(f)
+                                            Ctl(Of NumericUpDown)(f, "tbEinspannH").Value = 1
+                                            For Each z In {"5", "3"}
+                                                Ctl(Of TextBox)(f, "tbAdd").Text = z
+                                                Ctl(Of Button)(f, "btnAddieren").PerformClick()
+                                                seen.Add(String.Join(" ", Ctl(Of ListBox)(f, "lbZ").Items.Cast(Of Object)))
+                                            Next
+                                            Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
+                                        End Sub)
+            user.On("fakemsgbox", Sub(f) f.Close())
+            host.Run(MenuEntry(host))
+            user.Done()
+        End Using
+        Assert.Equal({"5 2", "5 3 2"}, seen)
+    End Sub
+
     <Fact>
     Public Sub J2_SpectrumOfTheChosenCodeAndClasses()
         Dim seen As New List(Of Object)
@@ -147,6 +168,27 @@ Public Class JobTests
             Assert.Equal({True, 9}, {CObj(run.Value(Of Boolean)("Computed")), run.Value(Of Integer)("ModeShapes")})
         End Using
         Assert.Equal({"cbFall: G / G", "cbMx: M1 (0.120), M2 (0.550), M3 (0.300) / M2 (0.550)", "cbMy: M1 (0.600), M2 (0.050), M3 (0.200) / M1 (0.600)", "0.333 0.400"}, seen)
+    End Sub
+
+    ''' <summary>With the dominant modes chosen automatically, another vibration case picks its own: X mode 3; no Y
+    ''' coefficient lies above 0, so Y keeps mode 1.</summary>
+    <Fact>
+    Public Sub J4_DominantModesFollowTheVibrationCase()
+        Dim seen = ""
+        Using host = OpenHost(Sub(d)
+                                  d.LoadCases.Add(New LoadCaseData With {.Name = "Q"})
+                                  d.Results("Vibration")(0)("Computed") = True
+                                  CType(d.Results("Vibration"), JArray).Add(JObject.FromObject(New With {.LoadCase = 2, .Frequencies = {2.0, 4.0, 5.0}, .EpsX = {0.1, 0.2, 0.7}, .EpsY = {0.0, 0.0, 0.0}}))
+                              End Sub), user As New User()
+            user.On("ErsatzKraftMaske", Sub(f)
+                                            Ctl(Of ComboBox)(f, "cbFall").SelectedIndex = 1
+                                            seen = Ctl(Of ComboBox)(f, "cbMx").Text & " / " & Ctl(Of ComboBox)(f, "cbMy").Text
+                                            Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
+                                        End Sub)
+            host.Run(MenuEntry(host))
+            user.Done()
+        End Using
+        Assert.Equal("M3 (0.700) / M1 (0.000)", seen)
     End Sub
 
     ''' <summary>Worked example: SIA 261, ground class A, importance class I, agd 1.0, q 2, T 0.3 s: Sd = 0.125,

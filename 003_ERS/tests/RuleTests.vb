@@ -21,6 +21,29 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>EC type 1 past Td takes the floor β ag: β typed as ".3" (through ".") gives Sd = 0.3 · 0.08, Fd = 7.2 kN.</summary>
+    <Fact>
+    Public Sub Spectrum_BetaTypedByHand()
+        Using host = OpenHost(), user As New User()
+            Dim table = Compute(host, user, "5", Sub(f)
+                                                     Ctl(Of ComboBox)(f, "cbNorm").SelectedIndex = 1
+                                                     Ctl(Of TextBox)(f, "tbBeta").Text = "."
+                                                     Ctl(Of TextBox)(f, "tbBeta").Text = ".3"
+                                                 End Sub)
+            Assert.Equal({"Fd(2)|3.60 kN|3.60 kN", "Fd(1)|3.60 kN|3.60 kN"}, table)
+        End Using
+    End Sub
+
+    ''' <summary>A negative period lies in no branch of the spectrum: no loads are applied, and the user is told.</summary>
+    <Fact>
+    Public Sub Spectrum_NegativePeriodAppliesNoLoads()
+        Using host = OpenHost(), user As New User()
+            Assert.Empty(Compute(host, user, "-0.3"))
+            Assert.Equal({"Die Lasten konnten nicht berechnet werden. Bitte Geschosse und Lasten prüfen."}, user.Messages)
+            Assert.Equal({"G"}, host.App.Model.Data.LoadCases.Select(Function(c) c.Name))
+        End Using
+    End Sub
+
     ''' <summary>A node load above the lower storey counts for the top one, a load at the base and loads of an
     ''' unchecked load case for none: W = 130 + 200 kN, Fd = 41.25 kN shared as 6·130 : 3·200.</summary>
     <Fact>
