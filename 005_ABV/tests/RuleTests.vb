@@ -64,6 +64,32 @@ Public Class RuleTests
         Assert.Equal("True True False", enabled)
     End Sub
 
+    ''' <summary>Loading a file that is no mesh list (debug builds) gives its message and leaves the list as it was.</summary>
+    <Fact>
+    Public Sub LoadingAFileThatIsNoMeshList_IsRefused()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "abv-list-" & Guid.NewGuid().ToString("N") & ".xml")
+        IO.File.WriteAllText(file, "Ø10/200")
+        Dim rows = ""
+        Using host = OpenHost(), user As New User()
+            user.On("frmMain", Sub(m)
+                                   ShowMeshes(m, "rbDifferentEach")
+                                   AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                   Ctl(Of Button)(m, "btnLoadBew").PerformClick()
+                                   rows = String.Join(" ", Ctl(Of DataGridView)(m, "GridReinfParams").Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & "/" & r.Cells(1).Value))
+                                   m.Close()
+                               End Sub)
+            user.On("DialogForm", Sub(d)
+                                      d.Controls.OfType(Of ComboBox)().Single(Function(c) c.Text = "" AndAlso c.GetType() Is GetType(ComboBox)).Text = file
+                                      d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                                  End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Equal({"error opening xml"}, user.Messages)
+        End Using
+        IO.File.Delete(file)
+        Assert.Equal("10/200", rows)
+    End Sub
+
     ''' <summary>
     ''' Base reinforcement Ø10/200 (3.93 cm2/m) for all layers goes on the domain; zones only where it is not enough: x top in
     ''' the middle (5 - 3.93 = 1.07 cm2/m: Ø10/200), 2 m stretched to 3 m along x; no zone elsewhere. Steel: 4 · 3.93e-4 · 16
