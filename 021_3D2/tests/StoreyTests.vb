@@ -321,4 +321,45 @@ Public Class StoreyTests
         Assert.Equal({"EN|Folder for exported models", "Dossier des modèles exportés|Exporter"}, texts)
         Assert.Equal("3D2", info)
     End Sub
+
+    <Fact>
+    Public Sub ExportsIntoAFolderTypedWithoutSeparatorAndAColumnThroughTheSlabAsSupportAndLoad()
+        ' The two columns as one member from z = 0 to z = 6, crossing the slab at N5.
+        Dim d = ModelData.Load(model)
+        d.Members(3).Lines = {8, 12}
+        d.Members.RemoveAt(4)
+        d.Save(model, True)
+        Dim folder = Directory.CreateDirectory(Path.Combine(dir, "out")).FullName
+        Dim f = StartBehindTheCheck()
+        Export(Sub(x) C(Of TextBox)(x, "tbDirectory").Text = folder, {0}, 2)
+        Run(Sub() ShowUntilDone(f))
+
+        Dim name = " storeys - Z = " & FormatNumber(3, 2) & " - Bereiche 11.axs"
+        Assert.Equal({name}, Directory.GetFiles(folder, "*.axs").Select(AddressOf Path.GetFileName))
+        Dim e = ModelData.Load(Path.Combine(folder, name))
+        Assert.Equal("N5", e.Nodes(e.NodalSupports.Single().Node - 1).Name)
+        Assert.Equal({"3D2_Dead", "3D2_Live", "3D2_Seismic X"}, e.Loads.Where(Function(l) l.Type = "DomainConcentrated" AndAlso l.Values.Skip(6).SequenceEqual({6.0, 4.0, 3.0})).Select(Function(l) e.LoadCases(l.LoadCase - 1).Name))
+    End Sub
+
+    <Fact>
+    Public Sub CancellingWhileTheWallsAreReadLeavesAxisVMShowingTheModelsItOpens()
+        Dim f = StartBehindTheCheck()
+        Dim cancelled As Boolean
+        AddHandler C(Of StatusStrip)(f, "StatusStrip1").Items("lblProgress").TextChanged, Sub(l, a)
+                                                                                             If cancelled OrElse Not CType(l, ToolStripItem).Text.StartsWith("Wände am Bereich") Then Exit Sub
+                                                                                             cancelled = True
+                                                                                             C(Of Button)(f, "btnExport").PerformClick()
+                                                                                         End Sub
+        Export(Sub(x) Return, {0, 3}, 0)
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.OK)
+        Run(Sub() ShowUntilDone(f))
+
+        Assert.Equal({"Sind Sie sicher, dass Sie den Vorgang abbrechen möchten?", "Der Vorgang wurde abgebrochen."}, shown)
+        Assert.Empty(Directory.GetFiles(dir, "*.axs"))
+        Dim other = Path.Combine(dir, "other.json")
+        File.Copy(model, other)
+        host.Open(other)
+        Assert.Equal("AxisVM stand-in host - other.json", host.Text)
+    End Sub
 End Class
