@@ -109,4 +109,28 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>Options the user typed or set are shown again when Setup prepares the next start, not the defaults
+    ''' that the designer and SetLanguage write.</summary>
+    <Fact>
+    Public Sub J1_TypedOptionsAreRestoredAtTheNextStart()
+        Using host = OpenHost(), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageSectionSegments")
+                                 Ctl(Of TextBox)(f, "tbxPrefix").Text = "S-"
+                                 Ctl(Of TextBox)(f, "tbxPosition").Text = "22"
+                                 Ctl(Of TextBox)(f, "tbRasterAbstand").Text = "7"
+                                 Ctl(Of CheckBox)(f, "CheckBoxInnerDomains").Checked = False
+                                 Check(f, "RDB_duplicateVB")
+                             End Sub)
+            Using f As New VirtualBeamsSectionSegments
+                f.Setup(host.App)
+                ' The licence check has closed the form; its controls are read as the form holds them.
+                Dim c = Function(n As String) CType(GetType(VirtualBeamsSectionSegments).GetProperty(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Control)
+                Assert.Equal({"S-", "22", "7"}, {c("tbxPrefix").Text, c("tbxPosition").Text, c("tbRasterAbstand").Text})
+                Assert.False(CType(c("CheckBoxInnerDomains"), CheckBox).Checked)
+                Assert.True(CType(c("RDB_duplicateVB"), RadioButton).Checked)
+            End Using
+        End Using
+    End Sub
+
 End Class
