@@ -144,4 +144,27 @@ Public Class SlabTransitionTests
         Assert.Equal({"Deckenabsatz", "Breite", "Material", "Erstellen", "Bereiche wählen"}, texts)
         Assert.Equal({"C25/30(EC, 2) 7", "C30/37(EC, 2) 3"}, materials)
     End Sub
+
+    ' Slab C moved under the far edge of B (x 10-15, z 0): first A and C (same height, refused), then A and B in the same
+    ' dialog. Only the nodes of A and B count as contour nodes; C's nodes below B's far edge are left alone.
+    <Fact>
+    Public Sub ASecondSelectionInTheSameDialogLeavesTheSlabsOfTheFirstAlone()
+        For Each n In host.App.Model.Data.Nodes.Skip(8)
+            n.X -= 10
+        Next
+        OnForm(Sub(f) C(Of Button)(f, "btnStartSelection").PerformClick())
+        Pick(0, 2)
+        OnForm(Sub(f) Go(f, "25", 1))
+        Answer()
+        OnForm(Sub(f) C(Of Button)(f, "btnStartSelection").PerformClick())
+        Pick(0, 1)
+        OnForm(Sub(f) Go(f))
+        Answer()
+        OnForm(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"[Select elements]", "The two slabs lie at the same height.", "[Select elements]", "The slab step has been created."}, shown)
+        Assert.Equal({"2-13", "3-14", "13-14", "13-5", "14-8"}, Lines(13))
+        Assert.Equal({"15: 13, 14 to 2", "15: 16, 17 to 8"}, Links())
+    End Sub
 End Class
