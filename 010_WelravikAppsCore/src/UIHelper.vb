@@ -25,8 +25,6 @@ Public Module UIHelper
 
         ' Select colors based on the button type
         Dim primaryColor As Color = If(isPrimaryButton, ColorConstants.PrimaryButton, ColorConstants.SecondaryButton)
-        Dim primaryHoverColor As Color = If(isPrimaryButton, ColorConstants.PrimaryButtonHover, ColorConstants.SecondaryButtonHover)
-        Dim primarySelectedColor As Color = If(isPrimaryButton, ColorConstants.PrimaryButtonSelected, ColorConstants.SecondaryButtonSelected)
 
         ' Set the base properties
         button.BackColor = primaryColor
