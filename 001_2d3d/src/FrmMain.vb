@@ -200,8 +200,9 @@ ErrorHandler:
         If Not AxApp Is Nothing Then
             AxApp.BringToFront()
             ' With CloseOnLastReleased off and no prompts, dropping the reference leaves AxisVM
-            ' open with the generated model.
-            AxApp.CloseOnLastReleased = ELongBoolean.lbFalse
+            ' open with the generated model. A still hidden AxisVM (no model generated) keeps
+            ' CloseOnLastReleased on, so it closes when the reference is dropped.
+            If AxApp.Visible = ELongBoolean.lbTrue Then AxApp.CloseOnLastReleased = ELongBoolean.lbFalse
             AxApp.AskCloseOnLastReleased = ELongBoolean.lbFalse
             AxApp.AskSaveOnLastReleased = ELongBoolean.lbFalse
             AxApp.ApplicationClose = EApplicationClose.acEnableNoWarning

@@ -259,6 +259,18 @@ Public Class TwoDThreeDTests
     End Sub
 
     <Fact>
+    Public Sub AHiddenAxisVMClosesWithTheProgramUnlessAModelWasGenerated()
+        Start()
+        form.Close()
+        Assert.Equal({ELongBoolean.lbFalse, ELongBoolean.lbTrue}, {host.App.Visible, host.App.CloseOnLastReleased})
+
+        Start()
+        AddStorey("storey0.axs")
+        Generate()
+        Assert.Equal({ELongBoolean.lbTrue, ELongBoolean.lbFalse}, {host.App.Visible, host.App.CloseOnLastReleased})
+    End Sub
+
+    <Fact>
     Public Sub TheLanguageFollowsTheHostAndTheChoice()
         host.App.Model.Data.ProgramLanguage = ELanguage.lngGerman
         Start()
