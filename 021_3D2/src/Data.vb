@@ -205,6 +205,23 @@ Public Class MyDomain
 
     Public DomainUID As Integer
     Public LevelZ As Double
+    ''' <summary>
+    ''' Equal when UID, level and the four lists match item by item, each item by its own Equals.
+    ''' The lists must be assigned, as PrepareDomain does.
+    ''' </summary>
+    Public Overrides Function Equals(obj As Object) As Boolean
+        If obj Is Nothing OrElse Not Me.GetType() Is obj.GetType() Then
+            Return False
+        Else
+            Dim d As MyDomain = DirectCast(obj, MyDomain)
+            Return DomainUID = d.DomainUID _
+                And Math.Abs(LevelZ - d.LevelZ) < 0.001 _
+                And WallsAsLoad.SequenceEqual(d.WallsAsLoad) _
+                And WallsAsSupport.SequenceEqual(d.WallsAsSupport) _
+                And ColumnsAsLoad.SequenceEqual(d.ColumnsAsLoad) _
+                And ColumnsAsSupport.SequenceEqual(d.ColumnsAsSupport)
+        End If
+    End Function
 End Class
 
 Public Class MyChecks

@@ -53,7 +53,7 @@ Partial Public Class frm3Dto2D
             AxNodes.GetNodeCoord(lNodeList(j), SNodeCoords)
 
             Dim i As Integer = 1
-            Do Until i = UBound(Lines, 1)
+            Do Until i > UBound(Lines, 1)
                 aLine = AxLines(Lines(i))
                 sNodeID = aLine.StartNode
                 eNodeID = aLine.EndNode

@@ -325,10 +325,19 @@ Partial Public Class frm3Dto2D
 
                 settings.Formatting = Formatting.Indented
 
-                Dim obj1 As Object = JsonConvert.DeserializeObject(jsonString1, settings)
-                Dim obj2 As Object = JsonConvert.DeserializeObject(jsonString2, settings)
+                ' A saved file holds the domains one after another ("{...}{...}"), so each is read in
+                ' turn as a MyDomain.
+                Dim obj1 As New List(Of MyDomain)
+                Dim obj2 As New List(Of MyDomain)
+                For Each pair In {Tuple.Create(jsonString1, obj1), Tuple.Create(jsonString2, obj2)}
+                    Using reader As New JsonTextReader(New StringReader(pair.Item1)) With {.SupportMultipleContent = True}
+                        While reader.Read()
+                            pair.Item2.Add(JsonSerializer.Create(settings).Deserialize(Of MyDomain)(reader))
+                        End While
+                    End Using
+                Next
 
-                Dim areEqual As Boolean = CompareMyDomainLists(CType(obj1, List(Of MyDomain)), CType(obj2, List(Of MyDomain)))
+                Dim areEqual As Boolean = CompareMyDomainLists(obj1, obj2)
 
                 'Print the comparison result
                 If areEqual Then

@@ -109,6 +109,16 @@ Public Class StoreyTests
                                                         End Sub)
     End Sub
 
+    ' Mono's open file dialog: the names are typed (each in quotes for more than one) and the dialog confirmed.
+    Sub Choose(names As String)
+        Enqueue(Function(f) f.GetType().Name = "DialogForm", Sub(f)
+                                                              Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                                                              Dim dialog = f.GetType().GetField("owner", flags).GetValue(f)
+                                                              CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = names
+                                                              CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                                                          End Sub)
+    End Sub
+
     ' Export with the options set: the slabs at these positions are picked, the messages answered with OK.
     Sub Export(options As Action(Of Form), slabs As Integer(), boxes As Integer)
         OnForm(Sub(f)
@@ -361,5 +371,48 @@ Public Class StoreyTests
         File.Copy(model, other)
         host.Open(other)
         Assert.Equal("AxisVM stand-in host - other.json", host.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FindsTheNodesAlongTheLastConnectedLineOfANode()
+        host.Open(model)
+        Using f As New _3D2.frm3Dto2D With {.AxApp = host.App}
+            f.connectAxisVMVariables()
+            ' N7 has the column's line L8 as its only line; N11 has L13, then L14 to N12.
+            Assert.Equal({7, 5}, f.FindNodesBetween(7, 5))
+            Assert.Equal({11, 12}, f.FindNodesBetween(11, 12))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComparesTheSavedDomainsOfAnExportWithACopyAndWithAnotherLevel()
+        Dim f = StartBehindTheCheck()
+        Export(Sub(x) Return, {0, 3}, 2)
+        Run(Sub() ShowUntilDone(f))
+
+        ' The hidden Save and Compare buttons on the form shown again after the export.
+        Dim saved = Path.Combine(dir, " storeys - Z = " & FormatNumber(3, 2) & " - Bereiche 11 14_new_export.json")
+        OnForm(Sub(x)
+                   C(Of Button)(x, "btnSaveData").Visible = True
+                   C(Of Button)(x, "btnSaveData").PerformClick()
+               End Sub)
+        Answer(DialogResult.OK)
+        ' Mono's dialog drops the leading space of the saved file's name, so copies of it are chosen.
+        OnForm(Sub(x)
+                   File.Copy(saved, Path.Combine(dir, "copy 1.json"))
+                   File.Copy(saved, Path.Combine(dir, "copy 2.json"))
+                   File.WriteAllText(Path.Combine(dir, "other.json"), File.ReadAllText(saved).Replace("""LevelZ"": 3.0", """LevelZ"": 3.5"))
+                   C(Of Button)(x, "btnCompare").Visible = True
+                   C(Of Button)(x, "btnCompare").PerformClick()
+               End Sub)
+        Choose("""copy 1.json"" ""copy 2.json""")
+        Answer(DialogResult.OK)
+        OnForm(Sub(x) C(Of Button)(x, "btnCompare").PerformClick())
+        Choose("""copy 1.json"" ""other.json""")
+        Answer(DialogResult.OK)
+        OnForm(Sub(x) x.Close())
+        Run(Sub() f.ShowDialog())
+
+        Assert.Equal({"copy 1.json & copy 2.json are equal !", "copy 1.json & other.json are NOT equal !"}, shown.Skip(3))
     End Sub
 End Class
