@@ -265,10 +265,10 @@ Module ReinforcementGridFunctions
 
                     'read the results for each reinforcement direction
 
-                    Dim nret As Integer = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsbx, neworigincoord, lnodpropvalsBx, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAstx, neworigincoord, lnodpropvalsTx, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsby, neworigincoord, lnodpropvalsBy, dmmString)
-                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, anatype, EReinforcement.rAsty, neworigincoord, lnodpropvalsTy, dmmString)
+                    Dim nret As Integer = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, anatype, EReinforcement.rAsbx, neworigincoord, lnodpropvalsBx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, anatype, EReinforcement.rAstx, neworigincoord, lnodpropvalsTx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, anatype, EReinforcement.rAsby, neworigincoord, lnodpropvalsBy, dmmString)
+                    nret = AxisVMVariables.AxSections.GetEnvelopeSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, anatype, EReinforcement.rAsty, neworigincoord, lnodpropvalsTy, dmmString)
                     Dim maxTx As RNodeReinforcementValues
                     Dim maxTy As RNodeReinforcementValues
                     Dim maxBx As RNodeReinforcementValues
@@ -344,14 +344,14 @@ Module ReinforcementGridFunctions
 
                 If ListSectionresults.Count = SharedVariables.SelectedNodeInfoList Then
 
-                    Dim nret As Integer = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsty, neworigincoord, nodestTy, dmmString)
+                    Dim nret As Integer = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsty, neworigincoord, nodestTy, dmmString)
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAstx, neworigincoord, nodestTx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAstx, neworigincoord, nodestTx, dmmString)
 
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsbx, neworigincoord, nodestBx, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsbx, neworigincoord, nodestBx, dmmString)
 
-                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMin, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsby, neworigincoord, nodestBy, dmmString)
+                    nret = AxisVMVariables.AxSections.GetCriticalSegmentChainCalculatedReinforcements(SectionID, 1, EMinMaxType.mtMax, ResType, EAnalysisType.atLinearStatic, EReinforcement.rAsby, neworigincoord, nodestBy, dmmString)
 
                     Dim maxTx As RNodeReinforcementValues
                     Dim maxTy As RNodeReinforcementValues

@@ -820,7 +820,7 @@ Abbruchfehler:
             zoneList.RemoveAt(zoneList.Count - 1)
             If Not bolCoverfromSlab Then
 
-                CoverXTop = ZonesXBottom(0).ActualReinf.Cover
+                CoverXTop = ZonesXTop(0).ActualReinf.Cover
                 CoverYTop = CoverXTop + zoneList.Max(Function(x) x.ActualReinf.ds)
             Else
                 CoverXTop = bottomcovertop
@@ -843,6 +843,7 @@ Abbruchfehler:
                 CoverXTop = bottomcovertop + dyt / 2
             End If
         End If
+        zoneList.Clear()
         If DirectionBottom = AxisVM.EReinforcementDirection.rdX Then
 14:         zoneList.AddRange(ZonesXBottom)
             zoneList.RemoveAt(zoneList.Count - 1)

@@ -153,6 +153,35 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>Covers from the value (30 mm): each face's main (x) layer at the cover, its crossing layer one bar of that face
+    ''' deeper: top Ø16/150 only (30, 46), bottom Ø10/200 only (30, 40).</summary>
+    <Fact>
+    Public Sub CoverValue_EachFaceOffsetByItsOwnBars()
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Dim g = Ctl(Of DataGridView)(m, "GridReinfParams")
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     ShowMeshes(m, "rbDifferentEach")
+                                     AddMesh(DirectCast(m, ABV.frmMain), 16, 150)
+                                     g.Rows(g.RowCount - 1).Cells("ColumnOptionXBottom").Value = False
+                                     g.Rows(g.RowCount - 1).Cells("ColumnOptionYBottom").Value = False
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     g.Rows(g.RowCount - 1).Cells("ColumnOptionXTop").Value = False
+                                     g.Rows(g.RowCount - 1).Cells("ColumnOptionYTop").Value = False
+                                     Ctl(Of RadioButton)(m, "rbCoverValue").Checked = True
+                                     Ctl(Of NumericUpDown)(m, "NudCover").Value = 30
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Dim r = host.App.Model.Data.ActualReinforcement
+            Assert.Equal({"Ø16/150 cover 30: 16", "Ø16/150 cover 46: 16", "Ø10/200 cover 30: 16", "Ø10/200 cover 40: 16"},
+                         {Layer(r, Function(x) x.XTop), Layer(r, Function(x) x.YTop), Layer(r, Function(x) x.XBottom), Layer(r, Function(x) x.YBottom)})
+        End Using
+    End Sub
+
     ''' <summary>A second run replaces the first one's reinforcement, draws its problem layers anew (the first run's outlines
     ''' go, also on the last of them) and reports problems only when it has some.</summary>
     <Fact>
