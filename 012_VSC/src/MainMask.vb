@@ -276,6 +276,10 @@ Public Class MainMask
             End If
         End If
 
+        ' A new check collects its surfaces and materials afresh.
+        Surfaces.Clear()
+        MaterialCorrespondences.Clear()
+
         ' *** Delete non-hollow cores from the domain selection ***
         For i = 1 To NumberOfSelectedDomains
             Dim Domain0 As AxisVMDomain

@@ -104,4 +104,13 @@ Public Class RuleTests
             Assert.Equal("S1:1/1 S2:1/1 S3:3/0 S4:1/1 S5:3/0 S6:3/0 S7:2/2", Surfaces(host))
         End Using
     End Sub
+
+    ''' <summary>A second check in the same window works on this check's surfaces only: each zone is drawn once.</summary>
+    <Fact>
+    Public Sub ASecondCheckInTheSameWindowDrawsEachZoneOnce()
+        Dim messages As String() = Nothing
+        Using host = Check(Nothing, messages, Sub(m) CheckSlab(m, False), False)
+            Assert.Equal(3, host.App.Model.Data.Layers.Single().Shapes.Count)
+        End Using
+    End Sub
 End Class

@@ -28,8 +28,7 @@ namespace AxisVMDotNetPluginServer_v2
         /// </summary>
         private const string STR_DomainPluginLoader = "PluginLoader";
         /// <summary>
-        /// Loaded by relative path, so it is resolved against the new domain's base directory
-        /// rather than asmPath.
+        /// Loaded from the server's own folder, whatever the working directory.
         /// </summary>
         private const string STR_PluginFinderdll = "AddonPluginFinder.FW4.dll";
         private const string STR_AxisVMDotNetPluginInterface_v2dll = "AxisVMDotNetPluginInterface_v2.dll";
@@ -156,7 +155,7 @@ namespace AxisVMDotNetPluginServer_v2
                         // to load or has no matching type is unloaded again.
                         AppDomain dom =  AppDomain.CreateDomain(STR_DomainPluginLoader);
 
-                        AddonPluginFinderClass pluginFinder = (AddonPluginFinderClass)dom.CreateInstanceFromAndUnwrap(STR_PluginFinderdll, typeof(AddonPluginFinderClass).ToString());
+                        AddonPluginFinderClass pluginFinder = (AddonPluginFinderClass)dom.CreateInstanceFromAndUnwrap(Path.Combine(Path.GetDirectoryName(new Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath), STR_PluginFinderdll), typeof(AddonPluginFinderClass).ToString());
 
                         if (bFirst)
                         {

@@ -65,6 +65,13 @@ namespace AxisVMDotNetPluginServer_v2.Tests
         }
 
         [Fact]
+        public void FindsThePluginsWhenTheWorkingDirectoryIsNotTheServersFolder()
+        {
+            Directory.SetCurrentDirectory(root);
+            Assert.Equal(2, server.FindPlugins(root, "*.dll"));
+        }
+
+        [Fact]
         public void PluginVersionIsThePluginsOrMinusOneForAnUnknownFileOrMinusTwoBeforeASearch()
         {
             Assert.Equal(-2, server.GetPluginVersion(a));
