@@ -1435,9 +1435,9 @@ Partial Public Class frmBemessung
             bewD = dgElastisch(clDBBew.Index, AnzahlGeschosse - k - minZeile).Value
 
 12571:
-            ' The smallest of 300, 15·dRand and the wall thickness in mm; e.g. dRand = 16 and bw =
-            ' 0.25 give Min(300, 240, 250) = 240.
-            Smin = Min(Min(300, 15 * dRand), bw * 1000)
+            ' The smallest of 30, 1.5·dRand and the wall thickness in cm, as bewO; e.g. dRand = 16
+            ' and bw = 0.25 give Min(30, 24, 25) = 24, shown as 240 mm.
+            Smin = Min(Min(30, 1.5 * dRand), bw * 100)
 12572:
             ' The stirrup diameter must be at least a third of the edge bar diameter; e.g. 18 mm
             ' needs 6 mm.

@@ -170,6 +170,13 @@ Partial Public Class frmBemessung
                 Dim dict As New SortedDictionary(Of Double, AsInfo)
                 Dim uNr() As Integer = {10, 12, 14, 16, 18, 20, 22, 26, 28, 30}
                 Dim uNr_F() As Integer = {2, 4, 6, 8, 10, 12, 14}
+                ' Every diameter with every bar count, keyed by its area π·d²/4·n (d = 12, n = 4 gives
+                ' ≈ 452.4). An area that comes again keeps the first layout.
+                For Each dNr As Integer In uNr
+                    For Each nNr As Integer In uNr_F
+                        If Not dict.ContainsKey(PI * dNr ^ 2 / 4 * nNr) Then dict.Add(PI * dNr ^ 2 / 4 * nNr, New AsInfo(PI * dNr ^ 2 / 4 * nNr, nNr, dNr, False))
+                    Next
+                Next
                 intC = 24
                 ' tb_hw starts at 0 and adds the z extent of every domain, giving the total wall
                 ' height. Domains 3.00 and 2.80 high give 5.80.
@@ -343,7 +350,7 @@ Partial Public Class frmBemessung
                             Dim diff As Double = Double.MaxValue
                             Dim diff_ = l_w0
 
-                            For i = 0 To dict.Keys.Count
+                            For i = 0 To dict.Keys.Count - 1
                                 If Abs(diff_ - dict.Keys(i)) < diff Then
                                     diff = Abs(diff_ - dict.Keys(i))
                                     diam = dict.Keys(i)
@@ -357,8 +364,8 @@ Partial Public Class frmBemessung
                             Dim s1 = (Max(0.3, tb_lw.Text / 10) - 0.05) * (1000 / (diamInfo.n / 2 - 0.5))
                             Dim s2 = (Min((0.2 * tb_lw.Text), (4 * tb_bw.Text)) - 0.05) * (1000 / (diamInfo.n / 2 - 0.5))
 
-                            S_R(Wl.StoreyID) = Math.Min(250, Fix(Max(s_min, s_max)))
-                            S_Inn(Wl.StoreyID) = Math.Min(250, Fix(Max(s_min, s_max)))
+                            S_R(Wl.StoreyID) = Math.Min(250, Fix(Max(s1, s2)))
+                            S_Inn(Wl.StoreyID) = Math.Min(250, Fix(Max(s1, s2)))
                         Else
 
                             ' These storeys take the reinforcement currently shown in tb_nr to
@@ -437,7 +444,7 @@ Partial Public Class frmBemessung
                                 Dim diff As Double = Double.MaxValue
                                 Dim diff_ = l_w0
 
-                                For i = 0 To dict.Keys.Count
+                                For i = 0 To dict.Keys.Count - 1
                                     If Abs(diff_ - dict.Keys(i)) < diff Then
                                         diff = Abs(diff_ - dict.Keys(i))
                                         diam = dict.Keys(i)
@@ -451,8 +458,8 @@ Partial Public Class frmBemessung
                                 Dim s1 = (Max(0.3, tb_lw.Text / 10) - 0.05) * (1000 / (diamInfo.n / 2 - 0.5))
                                 Dim s2 = (Min((0.2 * tb_lw.Text), (4 * tb_bw.Text)) - 0.05) * (1000 / (diamInfo.n / 2 - 0.5))
 
-                                S_R(Wl.StoreyID) = Math.Min(250, Fix(Max(s_min, s_max)))
-                                S_Inn(Wl.StoreyID) = Math.Min(250, Fix(Max(s_min, s_max)))
+                                S_R(Wl.StoreyID) = Math.Min(250, Fix(Max(s1, s2)))
+                                S_Inn(Wl.StoreyID) = Math.Min(250, Fix(Max(s1, s2)))
                             Else
 
                                 n_r(Wl.StoreyID) = tb_nr.Text

@@ -164,4 +164,24 @@ Public Class RuleTests
         End Using
         Assert.Equal({"1 10", "-1,800.40", "2.OG,1.OG,EG"}, seen)
     End Sub
+
+    ''' <summary>Elastic design: the edge zones' stirrup spacing, in mm like its column, above its limit Min(300, 15·ø, bw)
+    ''' = 180 mm for ø12 edge bars fails its storey.</summary>
+    <Fact>
+    Public Sub ElasticDesign_StirrupSpacingAboveItsLimitFails()
+        Dim seen As New List(Of String)
+        Using host = OpenHost(), user As New User()
+            Design(host, user, False, Sub(b)
+                                          Dim g = Ctl(Of DataGridView)(b, "dgElastisch")
+                                          Ctl(Of ComboBox)(b, "cb_LastTypeToRead").SelectedIndex = 1
+                                          Ctl(Of ComboBox)(b, "cb_Lastitem").SelectedIndex = 1
+                                          Ctl(Of RadioButton)(b, "rb_Ausschalten").PerformClick()
+                                          g.Rows(0).Cells("clSBBew").Value = 200
+                                          Ctl(Of Button)(b, "btnGo").PerformClick()
+                                          seen.Add(Row(g, 0, "clGeschoss", "clDRand", "clSBBew") & ": " & g.Rows(0).Cells("clSBBew").ToolTipText)
+                                          seen.Add(Cells(b))
+                                      End Sub)
+        End Using
+        Assert.Equal({"2.OG 12 200: Bügelabstand > 180 mm", "grey not_check grey"}, seen)
+    End Sub
 End Class
