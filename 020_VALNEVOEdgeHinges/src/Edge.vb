@@ -654,11 +654,15 @@ Public Class Edge
 
             Exit Sub
         End If
-' This is the cancel and abort path. It clears the cancel flag so the next run starts fresh.
+' This is the cancel and abort path. It clears the cancel flag so the next run starts fresh and,
+' as the end of a run does, deselects the walls that "All" selected.
 L0:
         bolCancelActivated = False
         btnSet.Enabled = True
         fAxApp.Visible = ELongBoolean.lbTrue
+        If bAll = True Then
+            AxisModel.Domains.SelectAllWalls(ELongBoolean.lbFalse)
+        End If
         prbLoading.Value = 0
         prbLoading.Visible = False
 

@@ -208,4 +208,26 @@ Public Class EdgeHingesTests
         Assert.Equal({"2/1", "3/2", "5/3", "8/3"}, Links())
         Assert.True(host.Visible)
     End Sub
+
+    ' Cancel during a run of "All" (here right after the question of the preserve run): the walls it selected are deselected again.
+    <Fact>
+    Public Sub CancelDuringARunOfAllDeselectsTheWalls()
+        OnEdge(Sub(f)
+                   C(Of CheckBox)(f, "cbxPreserve").Checked = True
+                   SetHinges(f)
+               End Sub)
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.GetType().Name = "MessageBoxForm"),
+            Sub(f)
+                Dim edge As Form = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "Edge")
+                edge.BeginInvoke(Sub() C(Of Button)(edge, "btnCancel").PerformClick())
+                f.DialogResult = DialogResult.Yes
+            End Sub))
+        Answer(DialogResult.OK)
+        OnEdge(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"2/1", "3/2", "5/3", "8/3", "1/1", "3/1"}, Links())
+        Assert.Equal({False, False, False}, host.App.Model.Data.Domains.Select(Function(d) d.Selected))
+        Assert.True(host.Visible)
+    End Sub
 End Class
