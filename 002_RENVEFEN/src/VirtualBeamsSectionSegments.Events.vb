@@ -488,7 +488,7 @@ ErrorHandler:
                 vnumberofvisibleSections = AxisWindows.GetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs)
                 For i = 1 To vnumberofvisibleSections
 
-                    AxisSections.GetItem(i, section)
+                    AxisSections.GetItem(visiblesectionIDs(LBound(visiblesectionIDs) + i - 1), section)
 
                     ' A section is kept when its point lies within eps of the slab level. With a
                     ' slab at 3.00, a section at 3.005 is kept and one at 3.02 is dropped.
@@ -498,10 +498,10 @@ ErrorHandler:
                         ' once per slab.
                         If vvisiblesectionIDs Is Nothing Then
                             ReDim vvisiblesectionIDs(0)
-                            vvisiblesectionIDs(0) = i
+                            vvisiblesectionIDs(0) = visiblesectionIDs(LBound(visiblesectionIDs) + i - 1)
                         Else
                             ReDim Preserve vvisiblesectionIDs(vvisiblesectionIDs.Length)
-                            vvisiblesectionIDs(vvisiblesectionIDs.Length - 1) = i
+                            vvisiblesectionIDs(vvisiblesectionIDs.Length - 1) = visiblesectionIDs(LBound(visiblesectionIDs) + i - 1)
                         End If
 
                     End If

@@ -535,6 +535,12 @@ errhand:
     ''' the controls and shows the host. The cancel message appears only when abbrechen is set.
     ''' </summary>
     Public Sub DoInErrorHandler()
+        ' Error handlers of the wall section segments run in the background worker: the controls are
+        ' reset on the form's own thread.
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf DoInErrorHandler))
+            Return
+        End If
 
         If abbrechen Then
             msg = My.Resources.ResourceManager.GetString("Abgebrochen" & ResourceEnding)

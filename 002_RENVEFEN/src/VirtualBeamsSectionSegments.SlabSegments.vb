@@ -110,9 +110,9 @@ Partial Public Class VirtualBeamsSectionSegments
                 ' the member IDs in collection order.
                 Dim arrPolygon As Array = SortPolygonLines(polygon)
                 For k = LBound(polygon) To UBound(polygon)
-                    ' From here on, a failing call inside the edge loop does not stop it.
-                    ' Execution carries on with the next statement.
-                    On Error Resume Next
+                    ' From here on, a failing call inside the edge loop stops the run at
+                    ' Err_IDsecholen, which reports it and names the slab.
+                    On Error GoTo Err_IDsecholen
                     Dim myID As String = ""
                     ' The name is built from the prefix, the slab index and an edge counter that
                     ' starts at 1, so names stay unique within a slab.

@@ -906,6 +906,8 @@ Partial Public Class VirtualBeamsSectionSegments
 329:        Dim error_occured As Boolean = False
 292:        For indexGroup = 0 To groups.Count - 1
             error_information = "Error in setting virtual beams for grouped walls."
+            ' An invalid domain in an earlier group must not keep this group from being configured.
+            error_occured = False
             Application.DoEvents()
             If abbrechen Then GoTo Error_exit
 293:            pbProgress.Value = (indexGroup + 1) / groups.Count * pbProgress.Maximum

@@ -180,21 +180,22 @@ ErrorHandler:
         Dim i As Long
         For i = LBound(Walldomains) To UBound(Walldomains)
             ' Progress runs from 1 to 100 over the walls; for 4 walls it shows 25, 50, 75, 100.
-            ' The label below uses i before the step, so the first wall shows 0%.
-            pbProgress.Value = (i + 1) / (UBound(Walldomains) + 1) * 100
+            ' The label below uses i before the step, so the first wall shows 0%. Bar and label are
+            ' set through ReportProgress (bw_ProgressChanged), which runs on the form's thread.
+            Dim percent As Integer = (i + 1) / (UBound(Walldomains) + 1) * 100
 
             Dim elapsedSpan As TimeSpan = Now - timeStart
 
             If elapsedSpan.Minutes > 0 Then
                 If elapsedSpan.Hours > 0 Then
 
-                    lblTime.Text = Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Hours & "h " & elapsedSpan.Minutes & "min " & elapsedSpan.Seconds & " sec"
+                    bw.ReportProgress(percent, Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Hours & "h " & elapsedSpan.Minutes & "min " & elapsedSpan.Seconds & " sec")
                 Else
-                    lblTime.Text = Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Minutes & "min " & elapsedSpan.Seconds & " sec"
+                    bw.ReportProgress(percent, Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Minutes & "min " & elapsedSpan.Seconds & " sec")
 
                 End If
             Else
-                lblTime.Text = Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Seconds & " sec"
+                bw.ReportProgress(percent, Math.Ceiling((i) / lngCount * 100) & "%, " & elapsedSpan.Seconds & " sec")
 
             End If
 
@@ -485,7 +486,8 @@ ErrorHandler:
            )
         fAxApp.Visible = ELongBoolean.lbTrue
         ClosedbyCode = False
-        Me.Close()
+        ' This runs in the background worker: the form is closed on its own thread.
+        Me.Invoke(New MethodInvoker(AddressOf Me.Close))
 
     End Sub
     Public Sub setSectionSegments()
@@ -493,7 +495,8 @@ ErrorHandler:
 
         error_information = "Error in function : SetSectionSegments()"
 
-        ' Turning the check off lets the worker thread write to pbProgress and lblTime directly.
+        ' Turning the check off lets the worker thread read the option controls directly; it
+        ' shows progress through ReportProgress.
         Control.CheckForIllegalCrossThreadCalls = False
 
         'begrenzungsabgabe überprüfen numeric

@@ -129,6 +129,14 @@ Friend Module Helpers
         Return host.App.Model.Data.Sections.Select(Function(s) s.Name & ": " & Pt(s.Section.P) & " / " & Pt(s.Section.SegmentEndP)).ToList()
     End Function
 
+    ''' <summary>A stand-in of the derived class T on the same model as the host's one given (to play a host call that fails).</summary>
+    Public Function Derived(Of T As Class)(original As Object) As T
+        Dim o = StandIns.StandIn.[New](Of T)()
+        Dim model = original.GetType().GetField("Model", BindingFlags.NonPublic Or BindingFlags.Instance)
+        model.SetValue(o, model.GetValue(original))
+        Return o
+    End Function
+
     ''' <summary>The virtual beams of the model: name and domains.</summary>
     Public Function Beams(host As MainForm) As List(Of String)
         Return host.App.Model.Data.VirtualBeams.Select(Function(v) v.Name & ": " & String.Join(" ", v.Domains)).ToList()

@@ -133,4 +133,101 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>The host refuses the first group (W1 W2) with an invalid-domain code: that is reported, and the later
+    ''' groups still get their beams, a taken name tried with the next number.</summary>
+    <Fact>
+    Public Sub J2_AGroupRefusedByTheHost_LaterGroupsStillGetTheirBeams()
+        Using host = OpenHost(), user As New User()
+            user.Answer = Function(t) If(t.EndsWith("Save the model now?"), "No", Nothing)
+            Work(host, user, Sub(f)
+                                 AxisVMVariables.AxisVirtualBeams = Derived(Of RefusingBeams)(AxisVMVariables.AxisVirtualBeams)
+                                 SelectTab(f, "TabPageWalls", "TabPageVirtualBeams")
+                                 Check(f, "RDB_VB_setVBgroupes")
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Contains(user.Messages, Function(m) m.StartsWith("Domain index is invalid."))
+            Assert.Equal({"RENVEFEN_01: 3", "RENVEFEN_02: 4"}, Beams(host))
+        End Using
+    End Sub
+
+    ''' <summary>Only the sections at the level of the selected slab (S1, z = 3) stay shown, taken from those the active
+    ''' window shows, by their IDs.</summary>
+    <Fact>
+    Public Sub J4_ShowOnlyVisible_KeepsTheShownSectionsAtTheSlabLevel()
+        Using host = OpenHost(Sub(d)
+                                  d.Domains(4).Selected = True
+                                  For Each z In {0.0, 3.0, 0.0, 3.0}
+                                      d.Sections.Add(New SectionData With {.Name = "Z" & z, .Section = New AxisVM.RSection With {.P = New AxisVM.RPoint3d With {.z = z}}})
+                                  Next
+                                  d.Windows.Add(New WindowData With {.VisibleSections = {2, 3, 4}})
+                              End Sub), user As New User()
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageSlabs")
+                                 ' The designer keeps the button hidden; its click is what runs the job.
+                                 Ctl(Of Button)(f, "BtnShowOnlyVisible").Visible = True
+                                 Ctl(Of Button)(f, "BtnShowOnlyVisible").PerformClick()
+                             End Sub)
+            Assert.Equal({2, 4}, host.App.Model.Data.Windows(0).VisibleSections)
+        End Using
+    End Sub
+
+    ''' <summary>A host call for one slab edge fails: the run stops with the error and the slab named, and is undone,
+    ''' instead of placing that edge's segment from the previous edge's values.</summary>
+    <Fact>
+    Public Sub J3_AHostCallFailsForAnEdge_TheErrorIsShownAndTheRunUndone()
+        Using host = OpenHost(), user As New User()
+            Work(host, user, Sub(f)
+                                 AxisVMVariables.AxisMembers = Derived(Of FailingMembers)(AxisVMVariables.AxisMembers)
+                                 SelectTab(f, "TabPageSlabs")
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Contains(user.Messages, Function(m) m.StartsWith("Error: ") AndAlso m.Contains("The call failed.") AndAlso m.Contains("ProblemDomain_ID5"))
+            Assert.Empty(Sections(host))
+        End Using
+    End Sub
+
+    ''' <summary>Section segments of walls run in a background worker: its progress, and on an error (a wall without a
+    ''' horizontal edge, D6) the reset of the controls and the closing of the form, happen on the form's thread.</summary>
+    <Fact>
+    Public Sub J1_WallWithoutHorizontalEdge_ProgressAndErrorReachTheFormOnItsThread()
+        Dim threads As New HashSet(Of Integer), ui = 0
+        Using host = OpenHost(Sub(d)
+                                  d.Nodes.AddRange({New NodeData With {.Y = 5, .Z = 1}, New NodeData With {.X = 2, .Y = 5}, New NodeData With {.X = 4, .Y = 5, .Z = 1}, New NodeData With {.X = 2, .Y = 5, .Z = 3}})
+                                  d.Lines.AddRange({New LineData With {.Node1 = 13, .Node2 = 14}, New LineData With {.Node1 = 14, .Node2 = 15}, New LineData With {.Node1 = 15, .Node2 = 16}, New LineData With {.Node1 = 16, .Node2 = 13}})
+                                  d.Domains.Add(New DomainData With {.Name = "D6", .Lines = {17, 18, 19, 20}})
+                              End Sub), user As New User()
+            Work(host, user, Sub(f)
+                                 ui = Threading.Thread.CurrentThread.ManagedThreadId
+                                 Dim seen = Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                                 AddHandler Ctl(Of Label)(f, "lblTime").TextChanged, Sub() seen()
+                                 AddHandler Ctl(Of Button)(f, "BtnSet").VisibleChanged, Sub() seen()
+                                 AddHandler f.FormClosing, Sub() seen()
+                                 SelectTab(f, "TabPageWalls", "TabPageSectionSegments")
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Contains(user.Messages, Function(m) m.StartsWith("Error: ") AndAlso m.Contains("SetSectionSegmentsWalls"))
+            Assert.Equal({ui}, threads)
+        End Using
+    End Sub
+
+End Class
+
+''' <summary>The host's virtual beams, refusing every beam over W1 as an invalid domain.</summary>
+Friend Class RefusingBeams
+    Inherits StandIns.VirtualBeams
+    Public Overrides Function AddNewVirtualBeam(ByRef DomainIds As Array, DuplicateMode As AxisVM.EVBDomainsDuplicateMode, ByRef VirtualBeamParams As AxisVM.RVirtualBeamParams) As Integer
+        If DomainIds.Cast(Of Object)().Any(Function(x) CInt(x) = 1) Then Return AxisVM.EVirtualBeamError.vbeDomainIndexIsInvalid
+        Return MyBase.AddNewVirtualBeam(DomainIds, DuplicateMode, VirtualBeamParams)
+    End Function
+End Class
+
+''' <summary>The host's members, whose call for member 2 fails while the slab segments are placed edge by edge.</summary>
+Friend Class FailingMembers
+    Inherits StandIns.Members
+    Default Public Overrides ReadOnly Property Item(Index As Integer) As AxisVM.AxisVMMember
+        Get
+            If Index = 2 AndAlso New StackFrame(1).GetMethod().Name = "setSectionSegmentsSlabs" Then Throw New Runtime.InteropServices.COMException("The call failed.")
+            Return MyBase.Item(Index)
+        End Get
+    End Property
 End Class

@@ -3,6 +3,7 @@
 // per line that is in none yet) with their end nodes, the member of a line, and the normal of a domain's plane.
 // Model data used (beside HOST.md's, P003_ERS.cs's and P019_EVDELIX.cs's): "References" [RReference], "VirtualBeams"
 // [{Name, Domains, Params}].
+// Also the IDs of the sections a window shows: a window's "VisibleSections" [int] (none given: all).
 using System;
 using System.Collections.Generic;
 using System.Linq;
@@ -14,6 +15,12 @@ namespace AxisVMHost
     {
         public List<RReference> References = new List<RReference>();
         public List<VirtualBeamData> VirtualBeams = new List<VirtualBeamData>();
+    }
+
+    public partial class WindowData
+    {
+        /// <summary>The IDs of the sections shown in the window; null: all.</summary>
+        public int[] VisibleSections;
     }
 
     public partial class VirtualBeamData : ItemData
@@ -70,6 +77,28 @@ namespace AxisVMHost
                 V[Index - 1].Params = VirtualBeamParams;
                 V[Index - 1].Name = VirtualBeamParams.Name;
                 return Index;
+            }
+        }
+
+        public partial class Windows
+        {
+            /// <summary>The IDs of the sections window Index shows (1-based array); returns their number.</summary>
+            public override int GetVisibleSectionIDs(int Index, out Array SectionIds)
+            {
+                SectionIds = null;
+                if (Index < 1 || Index > Count) return 0;
+                var ids = List[Index - 1].VisibleSections ?? Enumerable.Range(1, Model.Data.Sections.Count).ToArray();
+                SectionIds = StandIn.Array1(ids);
+                return ids.Length;
+            }
+            /// <summary>Window Index shows these sections only (none for an empty or missing array).</summary>
+            public override int SetVisibleSectionIDs(int Index, ref Array SectionIds)
+            {
+                if (Index < 1 || Index > Count) return 0;
+                var ids = new List<int>();
+                foreach (var x in SectionIds ?? new int[0]) ids.Add(Convert.ToInt32(x));
+                List[Index - 1].VisibleSections = ids.ToArray();
+                return ids.Count;
             }
         }
 
