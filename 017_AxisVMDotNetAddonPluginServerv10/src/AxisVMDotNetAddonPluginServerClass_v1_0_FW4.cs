@@ -191,7 +191,7 @@ namespace AxisVMDotNetAddonPluginServer_v1_0_FW4
                    // does not load it into this domain; only the types it reports are instantiated
                    // here.
                    AddonPluginFinder.AddonPluginFinderClass refAddonPluginLoader =
-                       (AddonPluginFinder.AddonPluginFinderClass)aDomain.CreateInstanceFromAndUnwrap(STR_AddonPluginFinderdll, typeof(AddonPluginFinder.AddonPluginFinderClass).ToString() );
+                       (AddonPluginFinder.AddonPluginFinderClass)aDomain.CreateInstanceFromAndUnwrap(Path.Combine(Path.GetDirectoryName(new Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath), STR_AddonPluginFinderdll), typeof(AddonPluginFinder.AddonPluginFinderClass).ToString() );
 
 
                    // The finder's log is deleted once per scan, on the first file that reaches

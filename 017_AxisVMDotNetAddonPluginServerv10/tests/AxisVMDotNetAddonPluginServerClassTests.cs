@@ -83,6 +83,13 @@ namespace AxisVMDotNetAddonPluginServerv10.Tests
         }
 
         [Fact]
+        public void FindsTheAddonsWhenTheWorkingDirectoryIsNotTheServersFolder()
+        {
+            Directory.SetCurrentDirectory(root);
+            Assert.Equal(2, server.FindAddonPlugins(root, "*.dll", 1));
+        }
+
+        [Fact]
         public void VersionsAndHandlesGoThroughToTheAddons()
         {
             server.FindAddonPlugins(root, "*.dll", 1);

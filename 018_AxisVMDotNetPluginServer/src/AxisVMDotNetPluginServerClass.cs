@@ -140,7 +140,7 @@ namespace AxisVMDotNetPluginServer
 						AppDomain appDomain = AppDomain.CreateDomain(STR_DomainPluginLoader);
 						//the try loading method is defined in the AddonPluginFinder.FW4.dll, the interface type is specified in the call.
 						AddonPluginFinder.AddonPluginFinderClass pluginFinder = (AddonPluginFinder.AddonPluginFinderClass)appDomain.CreateInstanceFromAndUnwrap(
-							STR_PluginFinderdll, typeof(AddonPluginFinder.AddonPluginFinderClass).ToString());
+							Path.Combine(Path.GetDirectoryName(new Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath), STR_PluginFinderdll), typeof(AddonPluginFinder.AddonPluginFinderClass).ToString());
 						// Only the returned types reach this domain; instances are created below,
 						// after the loader domain is gone.
 						List<Type> plugintypes = pluginFinder.TryLoadingAddonPlugin(pluginFile, typeof(AxisVMDotNetPluginInterface.IAxisVMDotNetPluginInterface));

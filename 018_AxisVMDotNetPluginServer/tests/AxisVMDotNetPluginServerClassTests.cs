@@ -53,6 +53,13 @@ namespace AxisVMDotNetPluginServer.Tests
         }
 
         [Fact]
+        public void FindsThePluginsWhenTheWorkingDirectoryIsNotTheServersFolder()
+        {
+            Directory.SetCurrentDirectory(root);
+            Assert.Equal(2, server.FindPlugins(root, "*.dll"));
+        }
+
+        [Fact]
         public void PluginVersionIsThePluginsOrMinusOneForAnUnknownFileOrMinusTwoBeforeASearch()
         {
             Assert.Equal(-2, server.GetPluginVersion(a));
