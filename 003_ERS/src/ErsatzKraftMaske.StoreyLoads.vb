@@ -287,11 +287,11 @@ Partial Public Class ErsatzKraftMaske
 1010:
                     ElseIf LoadType = ELoadType.ltBeamDistributed Then
 1020:
-                        ' Resultant of a linearly varying load over Position1 - Position2. The
+                        ' Resultant of a linearly varying load over Position2 - Position1. The
                         ' equal and one-zero branches give the same value as the trapezoid rule in
-                        ' the last branch. Example: qz1 = -2, qz2 = -4, Position1 = 5, Position2 =
-                        ' 2 gives (-6) * 3 / 2 = -9, so the storey sum rises by 9. If Position1 is
-                        ' smaller than Position2, the product changes sign.
+                        ' the last branch. Example: qz1 = -2, qz2 = -4, Position1 = 2, Position2 =
+                        ' 5 gives (-6) * 3 / 2 = -9, so the storey sum rises by 9. If Position1 is
+                        ' greater than Position2, the product changes sign.
                         Dim LoadRibDistributed As RLoadBeamDistributed = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadBeamDistributed))
 1030:                   LineElementId = LoadRibDistributed.LineId
 1040:                   AxisLine = AxisLines(LineElementId)
@@ -301,12 +301,12 @@ Partial Public Class ErsatzKraftMaske
 1080:                       If LoadRibDistributed.qz1 = LoadRibDistributed.qz2 Then
                                 ' Constant load: qz1 times the loaded length.
                                 If rbLastfaelle.Checked = True Then
-1090:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2)
+1090:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1)
 1110:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2))
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1))
                                         End If
                                     Next
                                 End If
@@ -314,12 +314,12 @@ Partial Public Class ErsatzKraftMaske
                             ElseIf LoadRibDistributed.qz1 = 0 Then
                                 ' Triangle with zero at the start: half of qz2 times the length.
                                 If rbLastfaelle.Checked = True Then
-1150:                               Fall(I1) -= LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+1150:                               Fall(I1) -= LoadRibDistributed.qz2 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 1170:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
@@ -327,12 +327,12 @@ Partial Public Class ErsatzKraftMaske
                             ElseIf LoadRibDistributed.qz2 = 0 Then
                                 ' Triangle with zero at the end: half of qz1 times the length.
                                 If rbLastfaelle.Checked = True Then
-1210:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+1210:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 1230:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
@@ -340,12 +340,12 @@ Partial Public Class ErsatzKraftMaske
                             Else
                                 ' General trapezoid: the mean of qz1 and qz2 times the length.
                                 If rbLastfaelle.Checked = True Then
-1270:                               Fall(I1) -= (LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+1270:                               Fall(I1) -= (LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 1290:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
@@ -406,48 +406,48 @@ Partial Public Class ErsatzKraftMaske
 1530:                   If I1 < AnzahlGeschosseErdbeben Then
 1540:                       If LoadBeamMemberDistributed.qz1 = LoadBeamMemberDistributed.qz2 Then
                                 If rbLastfaelle.Checked = True Then
-1550:                               Fall(I1) -= LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2)
+1550:                               Fall(I1) -= LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1)
 1570:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2))
+                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1))
                                         End If
                                     Next
                                 End If
 1600:
                             ElseIf LoadBeamMemberDistributed.qz1 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-1610:                               Fall(I1) -= LoadBeamMemberDistributed.qz2 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2
+1610:                               Fall(I1) -= LoadBeamMemberDistributed.qz2 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2
 1630:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz2 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz2 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 1660:
                             ElseIf LoadBeamMemberDistributed.qz2 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-1670:                               Fall(I1) -= LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2
+1670:                               Fall(I1) -= LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2
 1690:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadBeamMemberDistributed.qz1 * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 1720:
                             Else
                                 If rbLastfaelle.Checked = True Then
-1730:                               Fall(I1) -= (LoadBeamMemberDistributed.qz1 + LoadBeamMemberDistributed.qz2) * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2
+1730:                               Fall(I1) -= (LoadBeamMemberDistributed.qz1 + LoadBeamMemberDistributed.qz2) * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2
 1750:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * ((LoadBeamMemberDistributed.qz1 + LoadBeamMemberDistributed.qz2) * (LoadBeamMemberDistributed.Position1 - LoadBeamMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * ((LoadBeamMemberDistributed.qz1 + LoadBeamMemberDistributed.qz2) * (LoadBeamMemberDistributed.Position2 - LoadBeamMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
@@ -903,48 +903,48 @@ Partial Public Class ErsatzKraftMaske
 4190:                   If I1 < AnzahlGeschosseErdbeben Then
                             If LoadRibDistributed.qz1 = LoadRibDistributed.qz2 Then
 4200:                           If rbLastfaelle.Checked = True Then
-4210:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2)
+4210:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1)
 4230:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2))
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1))
                                         End If
                                     Next
                                 End If
 4260:
                             ElseIf LoadRibDistributed.qz1 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-4270:                               Fall(I1) -= LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+4270:                               Fall(I1) -= LoadRibDistributed.qz2 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 4290:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz2 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 4320:
                             ElseIf LoadRibDistributed.qz2 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-4330:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+4330:                               Fall(I1) -= LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 4350:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibDistributed.qz1 * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 4380:
                             Else
                                 If rbLastfaelle.Checked = True Then
-4390:                               Fall(I1) -= (LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2
+4390:                               Fall(I1) -= (LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2
 4410:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position1 - LoadRibDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * ((LoadRibDistributed.qz1 + LoadRibDistributed.qz2) * (LoadRibDistributed.Position2 - LoadRibDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
@@ -998,48 +998,48 @@ Partial Public Class ErsatzKraftMaske
 4650:                   If I1 < AnzahlGeschosseErdbeben Then
                             If LoadRibMemberDistributed.qz1 = LoadRibMemberDistributed.qz2 Then
 4660:                           If rbLastfaelle.Checked = True Then
-4670:                               Fall(I1) -= LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2)
+4670:                               Fall(I1) -= LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1)
 4690:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2))
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1))
                                         End If
                                     Next
                                 End If
 4720:
                             ElseIf LoadRibMemberDistributed.qz1 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-4730:                               Fall(I1) -= LoadRibMemberDistributed.qz2 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2
+4730:                               Fall(I1) -= LoadRibMemberDistributed.qz2 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2
 4750:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz2 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz2 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 4780:
                             ElseIf LoadRibMemberDistributed.qz2 = 0 Then
                                 If rbLastfaelle.Checked = True Then
-4790:                               Fall(I1) -= LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2
+4790:                               Fall(I1) -= LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2
 4810:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * (LoadRibMemberDistributed.qz1 * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If
 4840:
                             Else
                                 If rbLastfaelle.Checked = True Then
-4850:                               Fall(I1) -= (LoadRibMemberDistributed.qz1 + LoadRibMemberDistributed.qz2) * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2
+4850:                               Fall(I1) -= (LoadRibMemberDistributed.qz1 + LoadRibMemberDistributed.qz2) * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2
 4870:
                                 Else
                                     For i = 1 To UBound(CheckedLoadsfromCombinations)
                                         If CheckedLoadsfromCombinations(i) = AxisLoads.get_LoadCaseId(j) Then
-                                            Komb(I1) -= LoadFactors(i) * ((LoadRibMemberDistributed.qz1 + LoadRibMemberDistributed.qz2) * (LoadRibMemberDistributed.Position1 - LoadRibMemberDistributed.Position2) / 2)
+                                            Komb(I1) -= LoadFactors(i) * ((LoadRibMemberDistributed.qz1 + LoadRibMemberDistributed.qz2) * (LoadRibMemberDistributed.Position2 - LoadRibMemberDistributed.Position1) / 2)
                                         End If
                                     Next
                                 End If

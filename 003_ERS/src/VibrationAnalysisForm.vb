@@ -51,9 +51,10 @@ Public Class VibrationAnalysisForm
     Private Sub TextBox_ScientificNotation(sender As Object, e As EventArgs) Handles tbEWK.Validating, tbEVK.Validating
         Dim myTextBox As TextBox = sender
         If IsNumeric(myTextBox.Text) Then
-            ' The text is rewritten in invariant scientific form. For example, "0.00001" becomes
-            ' "1E-5" and "0.0002" becomes "2E-4".
-            Dim formattedString As String = CDbl(myTextBox.Text).ToString("0.###E+0", CultureInfo.InvariantCulture)
+            ' The text is rewritten in scientific form in the current culture, which CDbl and the
+            ' assignments in btnOK_Click read back. For example, "0.00001" becomes "1E-5" and
+            ' "0.0002" becomes "2E-4".
+            Dim formattedString As String = CDbl(myTextBox.Text).ToString("0.###E+0", CultureInfo.CurrentCulture)
             myTextBox.Text = formattedString
         Else
             MsgBox(My.Resources.ResourceManager.GetString("msgNum" & ResEnd))

@@ -170,6 +170,37 @@ Public Class JobTests
         Assert.Equal({"cbFall: G / G", "cbMx: M1 (0.120), M2 (0.550), M3 (0.300) / M2 (0.550)", "cbMy: M1 (0.600), M2 (0.050), M3 (0.200) / M1 (0.600)", "0.333 0.400"}, seen)
     End Sub
 
+    ''' <summary>A German user types the eigenvector tolerance with a decimal comma: the analysis gets 1.5E-5.</summary>
+    <Fact>
+    Public Sub J4_VibrationToleranceTypedInTheUsersCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using host = OpenHost(), user As New User()
+                user.On("ErsatzKraftMaske", Sub(f)
+                                                If Not Ctl(Of TabControl)(f, "TabControl2").SelectedTab.Name = "TabPageSchwin" Then
+                                                    Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Ctl(Of TabPage)(f, "TabPage2")
+                                                    Ctl(Of TabControl)(f, "TabControl2").SelectedTab = Ctl(Of TabPage)(f, "TabPageSchwin")
+                                                    Return
+                                                End If
+                                                Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
+                                            End Sub)
+                user.On("VibrationAnalysisForm", Sub(f)
+                                                     Dim tree = Ctl(Of TreeView)(f, "twLoad")
+                                                     Click(tree, tree.Nodes(0).Nodes(0))
+                                                     Ctl(Of TextBox)(f, "tbEVK").Text = "0,000015"
+                                                     f.ValidateChildren()
+                                                     Ctl(Of Button)(f, "btnOK").PerformClick()
+                                                 End Sub)
+                host.Run(MenuEntry(host))
+                user.Done()
+                Assert.Equal(0.000015, host.App.Model.Data.Results("Vibration")(0).Value(Of Double)("EigenVectorConvergence"), 12)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>With the dominant modes chosen automatically, another vibration case picks its own: X mode 3; no Y
     ''' coefficient lies above 0, so Y keeps mode 1.</summary>
     <Fact>

@@ -58,4 +58,21 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>A distributed line or member load from 0 to 4 m on the top storey's edge (qz -5 to -15 kN/m) adds its
+    ''' 40 kN there: W = 140 + 200 kN, Fd = 42.5 kN shared as 6·140 : 3·200.</summary>
+    <Theory>
+    <InlineData("BeamDistributed")>
+    <InlineData("RibDistributed")>
+    <InlineData("BeamMemberDistributed")>
+    <InlineData("RibMemberDistributed")>
+    Public Sub Storeys_DistributedLoadsAddTheirResultant(type As String)
+        Using host = OpenHost(Sub(d)
+                                  d.Members.Add(New MemberData With {.Lines = {5}})
+                                  d.Loads.Add(New LoadData With {.LoadCase = 1, .Type = type, .Id = If(type.Contains("Member"), 1, 5),
+                                                                 .Values = {0, 0, -5, 0, 0, 0, 0, 0, -15, 0, 0, 0, 0, 4}})
+                              End Sub), user As New User()
+            Assert.Equal({"Fd(2)|24.79 kN|24.79 kN", "Fd(1)|17.71 kN|17.71 kN"}, Compute(host, user))
+        End Using
+    End Sub
+
 End Class

@@ -508,6 +508,8 @@ namespace AxisVMHost
                 if (r == null) return ELongBoolean.lbFalse;
                 r["Computed"] = true;
                 r["ModeShapes"] = p.ModeShapes;
+                r["EigenValueConvergence"] = p.EigenValueConvergence;
+                r["EigenVectorConvergence"] = p.EigenVectorConvergence;
                 Model.Changed();
                 return ELongBoolean.lbTrue;
             }
