@@ -487,8 +487,9 @@ ErrorHandler:
 
                 vnumberofvisibleSections = AxisWindows.GetVisibleSectionIDs(activeWindowIndex, visiblesectionIDs)
                 For i = 1 To vnumberofvisibleSections
+                    Dim sectionID As Integer = visiblesectionIDs(LBound(visiblesectionIDs) + i - 1)
 
-                    AxisSections.GetItem(visiblesectionIDs(LBound(visiblesectionIDs) + i - 1), section)
+                    AxisSections.GetItem(sectionID, section)
 
                     ' A section is kept when its point lies within eps of the slab level. With a
                     ' slab at 3.00, a section at 3.005 is kept and one at 3.02 is dropped.
@@ -498,10 +499,10 @@ ErrorHandler:
                         ' once per slab.
                         If vvisiblesectionIDs Is Nothing Then
                             ReDim vvisiblesectionIDs(0)
-                            vvisiblesectionIDs(0) = visiblesectionIDs(LBound(visiblesectionIDs) + i - 1)
+                            vvisiblesectionIDs(0) = sectionID
                         Else
                             ReDim Preserve vvisiblesectionIDs(vvisiblesectionIDs.Length)
-                            vvisiblesectionIDs(vvisiblesectionIDs.Length - 1) = visiblesectionIDs(LBound(visiblesectionIDs) + i - 1)
+                            vvisiblesectionIDs(vvisiblesectionIDs.Length - 1) = sectionID
                         End If
 
                     End If

@@ -164,8 +164,6 @@ Partial Public Class frmBemessung
                 Dim j As Integer = 1
                 Dim Sec As RSection
                 Dim I_ As Integer = 0
-                Dim s_min As Double
-                Dim s_max As Double
                 Dim D_x As Double
                 Dim dict As New SortedDictionary(Of Double, AsInfo)
                 Dim uNr() As Integer = {10, 12, 14, 16, 18, 20, 22, 26, 28, 30}
@@ -174,7 +172,8 @@ Partial Public Class frmBemessung
                 ' ≈ 452.4). An area that comes again keeps the first layout.
                 For Each dNr As Integer In uNr
                     For Each nNr As Integer In uNr_F
-                        If Not dict.ContainsKey(PI * dNr ^ 2 / 4 * nNr) Then dict.Add(PI * dNr ^ 2 / 4 * nNr, New AsInfo(PI * dNr ^ 2 / 4 * nNr, nNr, dNr, False))
+                        Dim area As Double = PI * dNr ^ 2 / 4 * nNr
+                        If Not dict.ContainsKey(area) Then dict.Add(area, New AsInfo(area, nNr, dNr, False))
                     Next
                 Next
                 intC = 24

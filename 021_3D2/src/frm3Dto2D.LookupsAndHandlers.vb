@@ -329,10 +329,11 @@ Partial Public Class frm3Dto2D
                 ' turn as a MyDomain.
                 Dim obj1 As New List(Of MyDomain)
                 Dim obj2 As New List(Of MyDomain)
+                Dim serializer As JsonSerializer = JsonSerializer.Create(settings)
                 For Each pair In {Tuple.Create(jsonString1, obj1), Tuple.Create(jsonString2, obj2)}
                     Using reader As New JsonTextReader(New StringReader(pair.Item1)) With {.SupportMultipleContent = True}
                         While reader.Read()
-                            pair.Item2.Add(JsonSerializer.Create(settings).Deserialize(Of MyDomain)(reader))
+                            pair.Item2.Add(serializer.Deserialize(Of MyDomain)(reader))
                         End While
                     End Using
                 Next
