@@ -33,6 +33,18 @@ Friend Module Helpers
         tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = text).Checked = True
     End Sub
 
+    ''' <summary>The part's form is turned to its vibration tab (which asks for the analysis); seen again, then does the rest.</summary>
+    Public Sub OnVibrationTab(user As User, rest As Action(Of Form))
+        user.On("ErsatzKraftMaske", Sub(f)
+                                        If Not Ctl(Of TabControl)(f, "TabControl2").SelectedTab.Name = "TabPageSchwin" Then
+                                            Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Ctl(Of TabPage)(f, "TabPage2")
+                                            Ctl(Of TabControl)(f, "TabControl2").SelectedTab = Ctl(Of TabPage)(f, "TabPageSchwin")
+                                            Return
+                                        End If
+                                        rest(f)
+                                    End Sub)
+    End Sub
+
     Public Sub Click(tree As TreeView, node As TreeNode)
         GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
     End Sub

@@ -141,19 +141,14 @@ Public Class JobTests
     Public Sub J4_VibrationAnalysis_FillsTheModesAndPicksTheDominantOnes()
         Dim seen As New List(Of String)
         Using host = OpenHost(), user As New User()
-            user.On("ErsatzKraftMaske", Sub(f)
-                                            If Not Ctl(Of TabControl)(f, "TabControl2").SelectedTab.Name = "TabPageSchwin" Then
-                                                Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Ctl(Of TabPage)(f, "TabPage2")
-                                                Ctl(Of TabControl)(f, "TabControl2").SelectedTab = Ctl(Of TabPage)(f, "TabPageSchwin")
-                                                Return
-                                            End If
-                                            For Each name In {"cbFall", "cbMx", "cbMy"}
-                                                Dim cb = Ctl(Of ComboBox)(f, name)
-                                                seen.Add(name & ": " & String.Join(", ", cb.Items.Cast(Of Object)) & " / " & cb.Text)
-                                            Next
-                                            seen.Add(Ctl(Of Label)(f, "lbTx4").Text & " " & Ctl(Of Label)(f, "lbTy4").Text)
-                                            Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
-                                        End Sub)
+            OnVibrationTab(user, Sub(f)
+                                     For Each name In {"cbFall", "cbMx", "cbMy"}
+                                         Dim cb = Ctl(Of ComboBox)(f, name)
+                                         seen.Add(name & ": " & String.Join(", ", cb.Items.Cast(Of Object)) & " / " & cb.Text)
+                                     Next
+                                     seen.Add(Ctl(Of Label)(f, "lbTx4").Text & " " & Ctl(Of Label)(f, "lbTy4").Text)
+                                     Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
+                                 End Sub)
             user.On("VibrationAnalysisForm", Sub(f)
                                                  Dim tree = Ctl(Of TreeView)(f, "twLoad")
                                                  Click(tree, tree.Nodes(0).Nodes(0))
@@ -177,14 +172,7 @@ Public Class JobTests
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
             Using host = OpenHost(), user As New User()
-                user.On("ErsatzKraftMaske", Sub(f)
-                                                If Not Ctl(Of TabControl)(f, "TabControl2").SelectedTab.Name = "TabPageSchwin" Then
-                                                    Ctl(Of TabControl)(f, "TabControl1").SelectedTab = Ctl(Of TabPage)(f, "TabPage2")
-                                                    Ctl(Of TabControl)(f, "TabControl2").SelectedTab = Ctl(Of TabPage)(f, "TabPageSchwin")
-                                                    Return
-                                                End If
-                                                Ctl(Of Button)(f, "btnAbbrechen").PerformClick()
-                                            End Sub)
+                OnVibrationTab(user, Sub(f) Ctl(Of Button)(f, "btnAbbrechen").PerformClick())
                 user.On("VibrationAnalysisForm", Sub(f)
                                                      Dim tree = Ctl(Of TreeView)(f, "twLoad")
                                                      Click(tree, tree.Nodes(0).Nodes(0))
