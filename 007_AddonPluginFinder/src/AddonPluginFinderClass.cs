@@ -106,7 +106,7 @@ namespace AddonPluginFinder
             {
                 FileInfo fi    = new FileInfo(FileName);
                 data           = new byte[fi.Length];
-                using (FileStream fs = new FileStream(FileName, FileMode.Open))
+                using (FileStream fs = new FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.Read))
                 {
                     fs.Read(data, 0, data.Length);
                     fs.Close();

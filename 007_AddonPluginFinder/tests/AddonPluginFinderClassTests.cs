@@ -27,6 +27,17 @@ namespace AddonPluginFinder.Tests
             Assert.DoesNotContain(typeof(AddonPluginFinderClassTests).FullName, names);
         }
 
+        // A plug-in file the finder may only read (read-only, or held open by a reader that shares reading only) still gives its types.
+        [Fact]
+        public void FindsTheTypesOfAFileThatMayOnlyBeRead()
+        {
+            string file = Path.Combine(NewFolder(), "Plugin.dll");
+            File.Copy(typeof(DirectPlugin).Assembly.Location, file);
+
+            using (new FileStream(file, FileMode.Open, FileAccess.Read, FileShare.Read))
+                Assert.Contains(typeof(DirectPlugin).FullName, new AddonPluginFinderClass().TryLoadingAddonPlugin(file, typeof(IDisposable)).Select(t => t.FullName));
+        }
+
         [Fact]
         public void BrokenOrMissingFileGivesEmptyListAndTheBrokenOneALogEntry()
         {

@@ -472,6 +472,7 @@ ErrorHandler:
 
             Next
         Catch ex As Exception
+            MsgBox(ex.StackTrace & vbCrLf & "Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf)
         End Try
     End Sub
 

@@ -8,8 +8,8 @@ Imports Xunit
 ' and a reaction with a moment Mz (it goes on a new node).
 Public Class ImportTests
 
-    ''' <summary>Picks node 1 (10, 0, 0) as insertion point, opens the transfer file, lets act choose the distribution, imports.</summary>
-    Shared Function Import(host As MainForm, act As Action(Of Form), Optional file As String = Nothing) As String()
+    ''' <summary>Picks node 1 (10, 0, 0) as insertion point, opens the transfer file, lets act choose the distribution, imports, answering as many message boxes as messages says (the last is "Done.").</summary>
+    Shared Function Import(host As MainForm, act As Action(Of Form), Optional file As String = Nothing, Optional messages As Integer = 1) As String()
         Dim user As New User, rows As String() = Nothing
         user.On("frmMain", Sub(f)
                                Ctl(Of TabControl)(f, "tcMain").SelectedIndex = 1
@@ -26,7 +26,9 @@ Public Class ImportTests
                                act(f)
                                Ctl(Of Button)(f, "btnOK").PerformClick()
                            End Sub, Function(f) Ctl(Of Panel)(f, "Panel1").Visible)
-        user.Answer()
+        For i = 1 To messages
+            user.Answer()
+        Next
         user.Run(Sub() AxisVMPluginFunctions.Execute(Prepared(host)))
         Assert.Equal("Done.", user.Shown.Last())
         Return rows
@@ -75,6 +77,17 @@ Public Class ImportTests
                          End Sub, file)
             Dim d = host.App.Model.Data
             Assert.Equal(lines.Split("|"c), d.Loads.Where(Function(l) l.Type = "LoadPanelPolyLine").Select(Function(l) d.LoadCases(l.LoadCase - 1).Name & " " & String.Join(" ", {l.Values(4), l.Values(5), l.Values(0), l.Values(1)}.Select(AddressOf N))))
+        End Using
+    End Sub
+
+    ' A column reaction without its transformation matrix stops the point loads: that is reported before "Done.".
+    <Fact>
+    Public Sub ReportsAPointLoadThatCannotBeApplied()
+        Dim file = Temp("nomatrix.telterel")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(IO.Path.Combine(Bin, "Data", "transfer.telterel")).Replace("""TrMatrix"": { ""a12"": 1, ""a21"": -1, ""a33"": 1 }", """TrMatrix"": null"))
+        Using host = OpenHost("target.json")
+            Import(host, Sub(f)
+                         End Sub, file, 2)
         End Using
     End Sub
 

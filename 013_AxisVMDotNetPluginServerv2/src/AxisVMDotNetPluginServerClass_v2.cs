@@ -75,7 +75,7 @@ namespace AxisVMDotNetPluginServer_v2
                 // expected not to change in between.
                 byte[] res = new byte[fi.Length];
 
-                using (FileStream stream = new FileStream(FileName, FileMode.Open))
+                using (FileStream stream = new FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.Read))
                 {
                     stream.Read(res, 0, res.Length);
                     stream.Close();

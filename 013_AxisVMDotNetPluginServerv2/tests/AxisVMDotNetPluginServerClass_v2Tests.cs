@@ -2,6 +2,7 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using System.Runtime.Serialization;
 using AxisVM;
 using AxisVMDotNetPluginInterface_v2_3;
@@ -106,6 +107,14 @@ namespace AxisVMDotNetPluginServer_v2.Tests
             try { Assert.Equal(-1, server.MenuItemClick_v2(b, app)); }
             finally { AppDomain.CurrentDomain.SetData("throw", null); }
             Assert.Equal(1, server.GC_Collect());
+        }
+
+        // A dependency the server may only read (read-only, or held open by a reader that shares reading only) is still read.
+        [Fact]
+        public void ReadsADependencyThatMayOnlyBeRead()
+        {
+            using (new FileStream(a, FileMode.Open, FileAccess.Read, FileShare.Read))
+                Assert.Equal(File.ReadAllBytes(a), (byte[])typeof(AxisVMDotNetPluginServerClass_v2).GetMethod("GetAssemblyAsBytes", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(server, new object[] { a }));
         }
     }
 }

@@ -76,7 +76,7 @@ namespace AxisVMDotNetAddonPluginServer_v1_0_FW4
             // zero-length result like a failure.
             byte[] contents = new byte[fi.Length];
 
-            using (FileStream fs = new FileStream(FileName, FileMode.Open))
+            using (FileStream fs = new FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.Read))
             {
                fs.Read(contents, 0, contents.Length);
                fs.Close();

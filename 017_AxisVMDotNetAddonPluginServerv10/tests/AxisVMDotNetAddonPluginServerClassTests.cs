@@ -2,6 +2,7 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using AxisVMDotNetAddonPluginInterface_v1_0;
 using AxisVMDotNetAddonPluginServer_v1_0_FW4;
 using Xunit;
@@ -87,6 +88,14 @@ namespace AxisVMDotNetAddonPluginServerv10.Tests
         {
             Directory.SetCurrentDirectory(root);
             Assert.Equal(2, server.FindAddonPlugins(root, "*.dll", 1));
+        }
+
+        // A dependency the server may only read (read-only, or held open by a reader that shares reading only) is still read.
+        [Fact]
+        public void ReadsADependencyThatMayOnlyBeRead()
+        {
+            using (new FileStream(a, FileMode.Open, FileAccess.Read, FileShare.Read))
+                Assert.Equal(File.ReadAllBytes(a), (byte[])typeof(AxisVMDotNetAddonPluginServerClass_v1_0_FW4).GetMethod("GetAssemblyAsBytes", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(server, new object[] { a }));
         }
 
         [Fact]
