@@ -495,7 +495,7 @@ Partial Public Class ErsatzKraftMaske
                     ' was already written above, so keep that write before this reset.
                     VerticStrClmSw = ""
 12367:              Array.Clear(DickeFiltered, 0, DickeFiltered.Length)
-12368:              DickeFiltered = Nothing
+12368:              DickeFiltered = {}
                     Dim e As Integer = 0
                     Dim e1 As Integer = 0
                     Dim BreiteCrossBeamBottomMin As Double = 0

@@ -184,6 +184,10 @@ Public Class VibrationAnalysisForm
         If rbAlleMassen.Checked = True Then
             objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.mtiaAll
         ElseIf rbUberZ.Checked = True Then
+            If Not IsNumeric(tbZ.Text) Then
+                MsgBox(My.Resources.ResourceManager.GetString("msgNum" & ResEnd))
+                Exit Sub
+            End If
             objvib.MassesTakenIntoAccount = EMassesTakenIntoAccount.mtiaAboveHeightZ
             objvib.HeightZ = tbZ.Text
         Else
@@ -221,8 +225,10 @@ Public Class VibrationAnalysisForm
 
         Dim node As TreeNode = DirectCast(e.Node, TreeNode)
 
-        ' A click always leaves exactly the clicked node checked. Clicking a checked node clears
-        ' it and then checks it again, so it cannot be deselected.
+        ' A click on a load case always leaves exactly that node checked. Clicking a checked node
+        ' clears it and then checks it again, so it cannot be deselected. A group node is no load
+        ' case, and a click on it chooses none.
+        If node.Parent Is Nothing Then Exit Sub
         If node.Checked Then
             node.Checked = False
         End If

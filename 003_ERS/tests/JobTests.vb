@@ -210,6 +210,48 @@ Public Class JobTests
         Assert.Equal("M3 (0.700) / M1 (0.000)", seen)
     End Sub
 
+    ''' <summary>Masses above a height with the height box left empty: the part asks for a number and the dialog stays
+    ''' open; with 2 typed the analysis runs.</summary>
+    <Fact>
+    Public Sub J4_VibrationHeightLeftEmptyIsAskedFor()
+        Dim open = False
+        Using host = OpenHost(), user As New User()
+            OnVibrationTab(user, Sub(f) Ctl(Of Button)(f, "btnAbbrechen").PerformClick())
+            user.On("VibrationAnalysisForm", Sub(f)
+                                                 Dim tree = Ctl(Of TreeView)(f, "twLoad")
+                                                 Click(tree, tree.Nodes(0).Nodes(0))
+                                                 Ctl(Of RadioButton)(f, "rbUberZ").Checked = True
+                                                 Ctl(Of TextBox)(f, "tbZ").Text = ""
+                                                 Ctl(Of Button)(f, "btnOK").PerformClick()
+                                                 open = f.Visible
+                                                 Ctl(Of TextBox)(f, "tbZ").Text = "2"
+                                                 Ctl(Of Button)(f, "btnOK").PerformClick()
+                                             End Sub)
+            host.Run(MenuEntry(host))
+            user.Done()
+            Assert.Equal("Bitte eine Zahl eingeben.", user.Messages(1))
+            Assert.True(open)
+            Assert.True(host.App.Model.Data.Results("Vibration")(0).Value(Of Boolean)("Computed"))
+        End Using
+    End Sub
+
+    ''' <summary>A group of the load case tree clicked after the case (as when the group is opened) chooses no case: G is analysed.</summary>
+    <Fact>
+    Public Sub J4_GroupClickedAfterTheCaseKeepsTheCase()
+        Using host = OpenHost(), user As New User()
+            OnVibrationTab(user, Sub(f) Ctl(Of Button)(f, "btnAbbrechen").PerformClick())
+            user.On("VibrationAnalysisForm", Sub(f)
+                                                 Dim tree = Ctl(Of TreeView)(f, "twLoad")
+                                                 Click(tree, tree.Nodes(0).Nodes(0))
+                                                 Click(tree, tree.Nodes(1))
+                                                 Ctl(Of Button)(f, "btnOK").PerformClick()
+                                             End Sub)
+            host.Run(MenuEntry(host))
+            user.Done()
+            Assert.True(host.App.Model.Data.Results("Vibration")(0).Value(Of Boolean)("Computed"))
+        End Using
+    End Sub
+
     ''' <summary>Worked example: SIA 261, ground class A, importance class I, agd 1.0, q 2, T 0.3 s: Sd = 0.125,
     ''' W = 100 + 200 kN, Fd = 37.5 kN, 18.75 kN per storey, qx = qy = 0.9375 kN/m² on each slab.</summary>
     <Fact>
@@ -290,6 +332,16 @@ Public Class JobTests
         Next
         Assert.Contains("Spektrum: [picture " & Path.GetTempPath(), text)
         Assert.True(File.Exists(spectrum))
+    End Sub
+
+    ''' <summary>Slabs of a material of type Other: the report is written all the same.</summary>
+    <Fact>
+    Public Sub J7_WordReportForSlabsOfAnOtherMaterial()
+        Using host = OpenHost(Sub(d) d.Materials(0).Extra("Type") = "mtOther"), user As New User()
+            Assert.Empty(Compute(host, user, prepare:=Sub(f) Ctl(Of RadioButton)(f, "rbBericht").Checked = True))
+            Assert.Equal({"Die Ersatzkräfte wurden berechnet und als Flächenlasten auf die Decken aufgebracht." & vbCrLf & vbCrLf &
+                          "Lastfälle: ERSX, ERSY. Kombinationen: ERSX+, ERSX-, ERSY+, ERSY-."}, user.Messages)
+        End Using
     End Sub
 
     <Fact>
