@@ -388,6 +388,7 @@ Partial Public Class VirtualBeamsSectionSegments
                         If Not wallList(index).Line1 Is Nothing Then
 158:                            While s_loop_index1 < wallList(index).Line1.Count
                                 If Not wallList(index).Line2 Is Nothing Then
+                                    s_loop_index2 = 0
 160:                                    While s_loop_index2 < wallList(index).Line2.Count
 161:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
                                             ' Only walls whose normal points the same way as the
@@ -453,6 +454,7 @@ Partial Public Class VirtualBeamsSectionSegments
 176:                        If Not wallList(index).Line1 Is Nothing Then
 177:                            While s_loop_index1 < wallList(index).Line1.Count
 178:                                If Not wallList(index).Line2 Is Nothing Then
+                                    s_loop_index2 = 0
                                     While s_loop_index2 < wallList(index).Line2.Count
 179:                                        If vectorsParallel(wallGroup.NormalVectorGroup, wallList(index).NormalVector) Then
                                             For LinesA = 0 To wallGroup.LineA.Count - 1

@@ -93,6 +93,30 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>A wall with one vertical edge (the triangle 6) and the wall 7 whose edge at x = 0 has two segments,
+    ''' the upper one shared with 6: one beam.</summary>
+    <Fact>
+    Public Sub J2_WallSharingALaterSegmentOfItsEdge_IsGrouped()
+        Using host = OpenHost(Sub(d)
+                                  d.Nodes.AddRange({New NodeData With {.Y = 5}, New NodeData With {.X = 4, .Y = 5}, New NodeData With {.X = 4, .Y = 5, .Z = 3},
+                                                    New NodeData With {.Y = 5, .Z = 3}, New NodeData With {.Y = 5, .Z = 1.5}, New NodeData With {.X = -1, .Y = 5, .Z = 3}})
+                                  Dim chain = {17, 13, 14, 15, 16, 17, 18, 16}     ' lines 17 to 23 from node to node
+                                  For i = 0 To 6
+                                      d.Lines.Add(New LineData With {.Node1 = chain(i), .Node2 = chain(i + 1)})
+                                  Next
+                                  d.Domains.Add(New DomainData With {.Name = "T", .Lines = {21, 22, 23}})
+                                  d.Domains.Add(New DomainData With {.Name = "W", .Lines = {17, 18, 19, 20, 21}})
+                              End Sub), user As New User()
+            user.Answer = Function(t) If(t.EndsWith("Save the model now?"), "No", Nothing)
+            Work(host, user, Sub(f)
+                                 SelectTab(f, "TabPageWalls", "TabPageVirtualBeams")
+                                 Check(f, "RDB_VB_setVBgroupes")
+                                 SetAndWait(f)
+                             End Sub)
+            Assert.Equal("RENVEFEN_04: 6 7", Beams(host).Last())
+        End Using
+    End Sub
+
     ''' <summary>Each option is saved on change and restored at the next start: the wall selection does not overwrite the
     ''' grouping.</summary>
     <Fact>
