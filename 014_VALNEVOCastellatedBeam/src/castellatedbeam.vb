@@ -2235,8 +2235,8 @@ ErrorHandler:
 
     ''' <summary>
     ''' Main conversion. It filters the selected lines, records them, fills the SZS table when
-    ''' needed and runs ChangeBeam on each line. It then offers to save, to undo after a cancel,
-    ''' and to reset the display. SZS_names is set first because checkSelectedElements and
+    ''' needed and runs ChangeBeam on each line. It then offers to save and to reset the display,
+    ''' or after a cancel only to undo. SZS_names is set first because checkSelectedElements and
     ''' ChangeBeam call GetSectionIndex.
     ''' </summary>
     Sub COntinueAfterSelectionLinetoWAB()
@@ -2375,8 +2375,7 @@ ErrorHandler:
                 Application.DoEvents()
 
                 If Cancel_Clicked Then
-                    ToDoBeforeExit()
-                    Exit Sub
+                    Exit While
                 End If
             End While
         End If
@@ -2386,7 +2385,12 @@ ErrorHandler:
         msg = My.Resources.ResourceManager.GetString("Finished_please_save" & ResourceEnding)
         MsbTitle = My.Resources.ResourceManager.GetString("title" & ResourceEnding)
         MsbStyle = vbYesNo + vbCritical + vbQuestion + vbSystemModal
-        answer = MsgBox(msg, MsbStyle, MsbTitle)
+        If Cancel_Clicked Then
+            ' A stopped run is not offered for saving; the undo offer below follows.
+            answer = vbNo
+        Else
+            answer = MsgBox(msg, MsbStyle, MsbTitle)
+        End If
 
         If answer = vbYes Then
             Dim file_name As String
@@ -2611,8 +2615,11 @@ ErrorHandler:
         On Error GoTo ErrorHandler
 
 
-        ' While a selection state is pending, the COM references are kept.
-        If UserResult = EUserResult.eurOK Or UserResult = EUserResult.eurNothing Then
+        ' While a selection state is pending, the COM references are kept. A close during a run
+        ' stops it as btnSTOP does, and the references stay for the run to end.
+        If btnSTOP.Visible Then
+            Cancel_Clicked = True
+        ElseIf UserResult = EUserResult.eurOK Or UserResult = EUserResult.eurNothing Then
 
 
             fAxApp.Visible = ELongBoolean.lbTrue

@@ -83,11 +83,16 @@ Public Class CastellatedBeamTests
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
     End Function
 
-    ' A message box: its first line is kept, the answer closes it.
-    Sub Answer(result As DialogResult)
+    ' A message box: its first line is kept, the answer closes it. The user's act on the plug-in's form, if given, follows once
+    ' the box has closed.
+    Sub Answer(result As DialogResult, Optional andThen As Action(Of Form) = Nothing)
         steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Find(Function(f) f.GetType().Name = "MessageBoxForm"),
             Sub(f)
                 shown.Add(Text(f).Split({vbCrLf}, StringSplitOptions.None)(0))
+                If andThen IsNot Nothing Then
+                    Dim beam = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "castellatedbeam")
+                    beam.BeginInvoke(Sub() andThen(beam))
+                End If
                 f.DialogResult = result
             End Sub))
     End Sub
@@ -271,5 +276,40 @@ Public Class CastellatedBeamTests
         ' The usage log of the start carries the hashed dongle number that the catalogue gives (Str: " 1000").
         Assert.True(Threading.SpinWait.SpinUntil(Function() server.Logs.Length > before, 10000))
         Assert.Contains(String.Concat(Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(" " & StandIns.Catalog.Dongle)).Select(Function(b) b.ToString("x2"))), CStr(server.Logs(before)))
+    End Sub
+
+    ' STOP pressed as the run goes on with the lines that can be converted: the undo offer undoes the deleted mesh too.
+    <Fact>
+    Public Sub StopDuringAConversionOffersTheUndo()
+        Open("beams.json")
+        D().Lines(0).Selected = True
+        D().Lines(1).Selected = True
+        OnBeam(Sub(f) C(Of Button)(f, "btnCastellatedBeam").PerformClick())
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.Yes, Sub(f) C(Of Button)(f, "btnSTOP").PerformClick())
+        Answer(DialogResult.Yes)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({"All meshes of the model will be deleted. Continue?", "Some of the selected lines cannot be converted. Possible reasons:",
+                      "Stopped. Undo the changes?"}, shown)
+        Assert.True(D().Members(0).Extra.ContainsKey("Mesh"))
+        Assert.Equal(2, D().CrossSections.Count)
+    End Sub
+
+    ' The form closed as the run goes on: the run stops as with STOP, and the host is shown again.
+    <Fact>
+    Public Sub ClosingDuringAConversionStopsIt()
+        Open("beams.json")
+        D().Lines(0).Selected = True
+        D().Lines(1).Selected = True
+        OnBeam(Sub(f) C(Of Button)(f, "btnCastellatedBeam").PerformClick())
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.Yes, Sub(f) f.Close())
+        Answer(DialogResult.Yes)
+
+        Assert.Equal(0, Click())
+        Assert.Equal("Stopped. Undo the changes?", shown.Last())
+        Assert.True(D().Members(0).Extra.ContainsKey("Mesh"))
+        Assert.True(host.Visible)
     End Sub
 End Class

@@ -152,7 +152,7 @@ Public Class Edge
     ''' <summary>
     ''' Every runtime error jumps to L1, shows the error and closes the form. The AxisVM window
     ''' stays hidden while the routine runs and is shown again on success, on the validation
-    ''' exits and on the cancel path.
+    ''' exits, on the cancel path and on an error.
     ''' </summary>
     Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click
         On Error GoTo L1
@@ -671,6 +671,8 @@ L0:
         Exit Sub
 L1:
         MsgBox("Error: " & Err.Number & vbCrLf & "Description: " & Err.Description & vbCrLf & "Error Line: " & Err.Erl & vbCrLf & Err.Source & vbCrLf & vbCrLf & System.Reflection.MethodBase.GetCurrentMethod().Name)
+        btnSet.Enabled = True
+        fAxApp.Visible = ELongBoolean.lbTrue
         Me.Close()
     End Sub
 
@@ -789,11 +791,14 @@ L1:
 
     ''' <summary>
     ''' References are released only for eurOk. With eurSelect, set by btnSelect, they stay assigned
-    ''' when the form closes.
+    ''' when the form closes. A close during a run cancels the run as btnCancel does, and the
+    ''' references stay for its cancel path.
     ''' </summary>
     Private Sub Edge_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
-        If UserResult = EUserResult.eurOk Then
+        If btnSet.Enabled = False Then
+            bolCancelActivated = True
+        ElseIf UserResult = EUserResult.eurOk Then
             AxisModel = Nothing
             AxisNodes = Nothing
             AxisLines = Nothing

@@ -31,6 +31,16 @@ Public Class EdgeHingesTests
             End Sub))
     End Sub
 
+    ' A message box answered while the user acts on the Edge form; the act runs once the box has closed.
+    Sub AnswerWhile(result As DialogResult, act As Action(Of Form))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.GetType().Name = "MessageBoxForm"),
+            Sub(f)
+                Dim edge As Form = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "Edge")
+                edge.BeginInvoke(Sub() act(edge))
+                f.DialogResult = result
+            End Sub))
+    End Sub
+
     ' The host's modal selection: its prompt is kept, the elements at these list positions are ticked.
     Sub Pick(ParamArray items As Integer())
         steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) TypeOf f Is SelectionDialog),
@@ -216,17 +226,28 @@ Public Class EdgeHingesTests
                    C(Of CheckBox)(f, "cbxPreserve").Checked = True
                    SetHinges(f)
                End Sub)
-        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.GetType().Name = "MessageBoxForm"),
-            Sub(f)
-                Dim edge As Form = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "Edge")
-                edge.BeginInvoke(Sub() C(Of Button)(edge, "btnCancel").PerformClick())
-                f.DialogResult = DialogResult.Yes
-            End Sub))
+        AnswerWhile(DialogResult.Yes, Sub(edge) C(Of Button)(edge, "btnCancel").PerformClick())
         Answer(DialogResult.OK)
         OnEdge(Sub(f) f.Close())
 
         Assert.Equal(0, Click())
         Assert.Equal({"2/1", "3/2", "5/3", "8/3", "1/1", "3/1"}, Links())
+        Assert.Equal({False, False, False}, host.App.Model.Data.Domains.Select(Function(d) d.Selected))
+        Assert.True(host.Visible)
+    End Sub
+
+    ' The form closed during a run (here right after the question of the preserve run): the run is cancelled, the host shown.
+    <Fact>
+    Public Sub ClosingDuringARunCancelsItAndShowsTheHostAgain()
+        OnEdge(Sub(f)
+                   C(Of CheckBox)(f, "cbxPreserve").Checked = True
+                   SetHinges(f)
+               End Sub)
+        AnswerWhile(DialogResult.Yes, Sub(edge) edge.Close())
+        Answer(DialogResult.OK)
+
+        Assert.Equal(0, Click())
+        Assert.Equal({""}, shown)
         Assert.Equal({False, False, False}, host.App.Model.Data.Domains.Select(Function(d) d.Selected))
         Assert.True(host.Visible)
     End Sub

@@ -176,16 +176,20 @@ Public Class WelravikAppsManagerForm
             Dim ans As MsgBoxResult = MsgBox(String.Format(My.Resources.ResourceManager.GetString("btnDelete_" & AppLanguage), AppName), vbYesNo)
             If ans = vbYes Then
                 ' The flag is set before deleting, so the restart notice still appears if a delete
-                ' throws partway.
+                ' fails partway. Such a failure is shown and the app's row stays.
                 AxisVMNeedsRestart = True
                 Dim PluginPath = Path.GetDirectoryName(axapp.FullExePath) & "\Plugins\"
                 Dim files As IEnumerable(Of String) = Directory.GetFiles(PluginPath, "*", SearchOption.AllDirectories).Where(Function(fl) Path.GetFileName(fl).Contains(AppName)).Select(Function(fl) fl)
 
-                For Each fl As String In files
+                Try
+                    For Each fl As String In files
 
-                    File.Delete(fl)
-                Next
-                dgvApps.Rows.RemoveAt(e.RowIndex)
+                        File.Delete(fl)
+                    Next
+                    dgvApps.Rows.RemoveAt(e.RowIndex)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End If
 
