@@ -683,6 +683,11 @@ Module ReinforcementGridFunctions
         Next
 
 
+        ' Every node starts unclaimed, also after a run that stopped before the reset at the end.
+        For Each nodeitem As MeshNodeInfo In AxisVMVariables.DomainstoDesign(AxisVMVariables.DomainListIndex).NodesInfo
+            nodeitem.Checked = False
+        Next
+
         'use these coordinates to fill the grids with distance and check if within domain
         For RowtoCheck As Integer = 0 To listy.Count - 2
             'create a list of items for the current row

@@ -1310,7 +1310,7 @@ Abbruchfehler:
                                         If CutLineStart.StartNodeid > CutLine.StartNodeid And CutLineStart.EndNodeid > CutLine.EndNodeid Then
                                             Dim Pol As AxisVM.RLine3d
                                             Pol.P1 = CutPoint
-                                            Pol.P2 = CutLine.EndNode
+                                            Pol.P2 = CType(CounterClockwisePolygon(CutLine.EndNodeid), AxisVM.RPoint3d)
                                             NewPolygon.Add(Pol)
                                             CutPoint = CType(CounterClockwisePolygon(CutLine.EndNodeid), AxisVM.RPoint3d)
                                             CutLine.StartNodeid = CutLine.EndNodeid
@@ -1322,7 +1322,7 @@ Abbruchfehler:
                                         Else
                                             Dim Pol As AxisVM.RLine3d
                                             Pol.P1 = CutPoint
-                                            Pol.P2 = CutLine.StartNode
+                                            Pol.P2 = CType(CounterClockwisePolygon(CutLine.StartNodeid), AxisVM.RPoint3d)
                                             NewPolygon.Add(Pol)
                                             CutPoint = CType(CounterClockwisePolygon(CutLine.StartNodeid), AxisVM.RPoint3d)
                                             CutLine.EndNodeid = CutLine.StartNodeid

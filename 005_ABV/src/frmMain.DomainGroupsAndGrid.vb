@@ -297,12 +297,15 @@ Abbrechen:
     End Function
 
     Private Sub btnSAVE_Click(sender As Object, e As EventArgs)
-        ' Any error ends the sub without a message, and the save result is not checked.
+        ' An error or a failed save is shown to the user.
         On Error GoTo Abbrechen
         Dim filename = AxModel.FileName
         ' Overwrites the model's current file.
         Dim result = AxModel.SaveToFile(filename, ELongBoolean.lbTrue)
+        If result <> ELongBoolean.lbTrue Then MsgBox("The model could not be saved to " & filename & ".")
+        Exit Sub
 Abbrechen:
+        MsgBox(Err.Source & vbNewLine & Err.Description)
     End Sub
 
     Private Sub BtnAddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddRow.Click

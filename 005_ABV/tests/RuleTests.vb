@@ -212,6 +212,78 @@ Public Class RuleTests
         Assert.Equal({"x top:1 x bottom:1 y top:1 y bottom:1", "x top:0 x bottom:0 y top:0 y bottom:0"}, shapes)
     End Sub
 
+    ''' <summary>A run cancelled while its grid is made, then run again: the second run still takes the demand of a node that
+    ''' the first had claimed for its cell (LC1's 5 cm2/m x top only at (0.5, 0.5), inside the first cell), so x top gets
+    ''' Ø12/150 there.</summary>
+    <Fact>
+    Public Sub RunAfterACancel_TakesEveryNode()
+        Dim hot = JObject.Parse("{""X"": [0.4, 0.6], ""Y"": [0.4, 0.6], ""Astx"": 5e-4}")
+        Using host = OpenHost(Sub(d) d.Results("LinearStatic")(0)("As")("Zones")(0) = hot), user As New User()
+            user.Answer = Function(t) If(t.StartsWith("Delete all"), "No", Nothing)
+            AfterSelection(user, Sub(m)
+                                     Ctl(Of RadioButton)(m, "rbCase").Checked = True
+                                     AddMesh(DirectCast(m, ABV.frmMain), 10, 200)
+                                     AddMesh(DirectCast(m, ABV.frmMain), 12, 150)
+                                     Shared_("GridInfo") = Nothing
+                                     Dim lines = StandIns.StandIn.[New](Of CancelInTheGridsSecondRow)()
+                                     lines.GetType().BaseType.GetField("Model", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(lines, host.App.Model)
+                                     ABV.AxisVMVariables.AxLines = lines
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     Ctl(Of Button)(m, "BtnSet").PerformClick()
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+            Assert.Contains("The procedure was cancelled.", user.Messages)
+            Assert.Contains("Ø12/150", Layer(host.App.Model.Data.ActualReinforcement, Function(x) x.XTop))
+        End Using
+    End Sub
+
+    ''' <summary>A zone outline rechecked against the slab: a 2 x 2 m square over the slab's corner (4, 4) leaves it over the
+    ''' right edge at (4, 3) and comes back over the top edge: the gap is closed along the contour to the corner, not to the
+    ''' origin.</summary>
+    <Fact>
+    Public Sub RecheckPolygon_FollowsTheContourBetweenTwoEdges()
+        Dim kept As New List(Of String)
+        Using host = OpenHost(), user As New User()
+            AfterSelection(user, Sub(m)
+                                     Dim outline = ABV.AxisVMVariables.AxObjectCreator.NewLines3d()
+                                     Dim p = Function(x As Double, y As Double) New RPoint3d With {.x = x, .y = y}
+                                     Dim corners = {p(3, 3), p(5, 3), p(5, 5), p(3, 5)}
+                                     For i = 0 To 3
+                                         outline.Add(New RLine3d With {.P1 = corners(i), .P2 = corners((i + 1) Mod 4)})
+                                     Next
+                                     ABV.AxisVMVariables.DomainListIndex = 0
+                                     Dim r = CType(GetType(ABV.frmMain).Assembly.GetType("ABV.ReinforcementSetFunctions").GetMethod("RecheckPolygon").Invoke(Nothing, {outline}), AxisVMLines3d)
+                                     For i = 1 To r.Count
+                                         Dim l As RLine3d
+                                         r.GetItem(i, l)
+                                         kept.Add(l.P1.x & " " & l.P1.y & " " & l.P2.x & " " & l.P2.y)
+                                     Next
+                                     m.Close()
+                                 End Sub)
+            RunDialog(Prepared(host, user))
+            user.Done()
+        End Using
+        Assert.Contains("4 3 4 4", kept)
+    End Sub
+
+    ''' <summary>Saving the model when its file cannot be written (a folder now stands at its path): the user is told.</summary>
+    <Fact>
+    Public Sub SaveModel_AFailureIsShown()
+        Using host = OpenHost(), user As New User()
+            Dim file = host.App.Model.FileName
+            IO.File.Delete(file)
+            IO.Directory.CreateDirectory(file)
+            Using f = Prepared(host, user)
+                Run(f, "btnSAVE_Click", Nothing, EventArgs.Empty)
+            End Using
+            user.Done()
+            IO.Directory.Delete(file)
+            Assert.Contains("The model could not be saved to " & file & ".", user.Messages)
+        End Using
+    End Sub
+
     ''' <summary>A second slab (x 4 to 6) beside the first, on its edge line: with "adjacent slabs together" both make one
     ''' grid and one x bottom zone of 6 x 4 m; each slab separately, two zones.</summary>
     <Theory>
@@ -263,4 +335,20 @@ Public Class RuleTests
             Next
         Next
     End Sub
+End Class
+
+''' <summary>The host's lines, which the run reads for every grid cell: the user cancels (once) when the grid's second row
+''' is begun.</summary>
+Friend Class CancelInTheGridsSecondRow
+    Inherits StandIns.Lines
+    Private cancelled As Boolean
+    Default Public Overrides ReadOnly Property Item(Index As Integer) As AxisVMLine
+        Get
+            If Not cancelled AndAlso If(CType(Shared_("GridInfo"), IList)?.Count, 0) > 1 Then
+                cancelled = True
+                Shared_("BolAbbrechen") = True
+            End If
+            Return MyBase.Item(Index)
+        End Get
+    End Property
 End Class
