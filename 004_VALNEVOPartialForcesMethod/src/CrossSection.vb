@@ -23,7 +23,7 @@ Public Class CrossSection
     Public dblCenterX As Double
     Public dblCenterY As Double
 
-    Private dblCurrentFactor As Double
+    Private dblCurrentFactor As Double = 1
     Private g As Graphics
     Private _displayBitmap As Bitmap 'off-screen bitmap
     Dim CrossSectionRound As Boolean
@@ -660,7 +660,7 @@ PROC_ERR:
 
         ElseIf avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCircle Then
             NotHVH = False
-            dblDgRound = 2 * avmCrossSection.Hz
+            dblDgRound = avmCrossSection.Hz
             CrossSectionRound = True
             If avmCrossSection.CrossSectionShape = ECrossSectionShape.cssCircle Then
                 ' This local has the same name as the field and hides it, hence Me. on the next
@@ -833,9 +833,9 @@ SkipNotHVH:
             DrawCrossSection(ptsCenterIn, g)
             DrawCrossSection(ptsTopIn, g)
         End Using
-        ' Frees the previous bitmap before replacing it. Image must already be set, which happens
-        ' only at the end of crosssection_Load.
-        picCrossSectionDialog.Image.Dispose()
+        ' Frees the previous bitmap before replacing it. Image is set only at the end of
+        ' crosssection_Load, which a section of zeros leaves before.
+        If picCrossSectionDialog.Image IsNot Nothing Then picCrossSectionDialog.Image.Dispose()
         picCrossSectionDialog.Image = _displayBitmap
     End Sub
 
@@ -845,35 +845,35 @@ SkipNotHVH:
         If String.IsNullOrEmpty(tbxBo.Text) Or String.IsNullOrWhiteSpace(tbxBo.Text) Or Not IsNumeric(tbxBo.Text) Then
             tbxBo.Text = 0
         End If
-        TopFlangeWidth = CDbl(tbxBo.Text)
+        TopFlangeWidth = CDbl(tbxBo.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxBu_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxBu.LostFocus
         If String.IsNullOrEmpty(tbxBu.Text) Or String.IsNullOrWhiteSpace(tbxBu.Text) Or Not IsNumeric(tbxBu.Text) Then
             tbxBu.Text = 0
         End If
-        BottomFlangeWidth = CDbl(tbxBu.Text)
+        BottomFlangeWidth = CDbl(tbxBu.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxHss_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxHss.LostFocus
         If String.IsNullOrEmpty(tbxHss.Text) Or String.IsNullOrWhiteSpace(tbxHss.Text) Or Not IsNumeric(tbxHss.Text) Then
             tbxHss.Text = 0
         End If
-        WebHeight = CDbl(tbxHss.Text)
+        WebHeight = CDbl(tbxHss.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxTgo_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxTgo.LostFocus
         If String.IsNullOrEmpty(tbxTgo.Text) Or String.IsNullOrWhiteSpace(tbxTgo.Text) Or Not IsNumeric(tbxTgo.Text) Then
             tbxTgo.Text = 0
         End If
-        TopFlangeThickness = CDbl(tbxTgo.Text)
+        TopFlangeThickness = CDbl(tbxTgo.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxTgu_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxTgu.LostFocus
         If String.IsNullOrEmpty(tbxTgu.Text) Or String.IsNullOrWhiteSpace(tbxTgu.Text) Or Not IsNumeric(tbxTgu.Text) Then
             tbxTgu.Text = 0
         End If
-        BottomFlangeThickness = CDbl(tbxTgu.Text)
+        BottomFlangeThickness = CDbl(tbxTgu.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
 
@@ -881,21 +881,21 @@ SkipNotHVH:
         If String.IsNullOrEmpty(tbxTss.Text) Or String.IsNullOrWhiteSpace(tbxTss.Text) Or Not IsNumeric(tbxTss.Text) Then
             tbxTss.Text = 0
         End If
-        WebThickness = CDbl(tbxTss.Text)
+        WebThickness = CDbl(tbxTss.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxYqo_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxYqo.LostFocus
         If String.IsNullOrEmpty(tbxYqo.Text) Or String.IsNullOrWhiteSpace(tbxYqo.Text) Or Not IsNumeric(tbxYqo.Text) Then
             tbxYqo.Text = 0
         End If
-        TopCentroidOffset = CDbl(tbxYqo.Text)
+        TopCentroidOffset = CDbl(tbxYqo.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
     Private Sub tbxYqu_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles tbxYqu.LostFocus
         If String.IsNullOrEmpty(tbxYqu.Text) Or String.IsNullOrWhiteSpace(tbxYqu.Text) Or Not IsNumeric(tbxYqu.Text) Then
             tbxYqu.Text = 0
         End If
-        BottomCentroidOffset = CDbl(tbxYqu.Text)
+        BottomCentroidOffset = CDbl(tbxYqu.Text) / dblCurrentFactor
         RefreshProcedure()
     End Sub
 
@@ -982,15 +982,16 @@ SkipNotHVH:
         Else
             dblFactor = 1
         End If
+        dblCurrentFactor = dblFactor
 
-        tbxBo.Text = Math.Round(TopFlangeWidth / dblFactor, 4)
-        tbxBu.Text = Math.Round(BottomFlangeWidth / dblFactor, 4)
-        tbxHss.Text = Math.Round(WebHeight / dblFactor, 4)
-        tbxTgo.Text = Math.Round(TopFlangeThickness / dblFactor, 4)
-        tbxTgu.Text = Math.Round(BottomFlangeThickness / dblFactor, 4)
-        tbxTss.Text = Math.Round(WebThickness / dblFactor, 4)
-        tbxYqo.Text = Math.Round(TopCentroidOffset / dblFactor, 4)
-        tbxYqu.Text = Math.Round(BottomCentroidOffset / dblFactor, 4)
+        tbxBo.Text = Math.Round(TopFlangeWidth * dblFactor, 4)
+        tbxBu.Text = Math.Round(BottomFlangeWidth * dblFactor, 4)
+        tbxHss.Text = Math.Round(WebHeight * dblFactor, 4)
+        tbxTgo.Text = Math.Round(TopFlangeThickness * dblFactor, 4)
+        tbxTgu.Text = Math.Round(BottomFlangeThickness * dblFactor, 4)
+        tbxTss.Text = Math.Round(WebThickness * dblFactor, 4)
+        tbxYqo.Text = Math.Round(TopCentroidOffset * dblFactor, 4)
+        tbxYqu.Text = Math.Round(BottomCentroidOffset * dblFactor, 4)
 
     End Sub
 End Class

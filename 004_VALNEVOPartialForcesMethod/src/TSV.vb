@@ -138,7 +138,7 @@ hError:
         Dim SerialWriter As New IO.StreamWriter(PathPlugins + "TSVFilter.xml")
         If DemoVersion = True Then Exit Sub
 
-        Dim sFilter As New SctFilter
+        Dim sFilter As New SctFilter With {.lstCrossSection = New Generic.List(Of Long), .lstMaterial = New Generic.List(Of Long), .lstStorey = New Generic.List(Of Long)}
         sFilter.Beams = _filter.cbxBeams.Checked
         sFilter.Truss = _filter.cbxTruss.Checked
         sFilter.Ribs = _filter.cbxRib.Checked
@@ -435,6 +435,7 @@ hError:
                 ' Any exception here, such as Image still Nothing, is ignored and skips the rest
                 ' of the Try block.
                 picCrossSection.Image.Dispose()
+                picCrossSection.Image = Nothing
                 chrForces.Series.Clear()
                 dgvTSV.DataSource = Nothing
             Catch

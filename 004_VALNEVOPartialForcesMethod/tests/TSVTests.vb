@@ -243,6 +243,88 @@ Public Class TSVTests
         Assert.Equal({"B1 - Beams  (UID: 1)", "B3 - Beams  (UID: 4)"}, critical)
     End Sub
 
+    ' The cross-section dialog for the TSV form's model with a top flange width (m) and nothing else, shown beside it.
+    Shared Sub ShowSection(f As Form, width As Double)
+        Dim dialog As Object = Activator.CreateInstance(f.GetType().Assembly.GetType("VALNEVO.PartialForcesMethod.CrossSection"),
+                                                        f.GetType().GetField("_AxisModel", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+        dialog.TopFlangeWidth = width
+        dialog.Show()
+    End Sub
+
+    ' The user leaves the box.
+    Shared Sub Leave(box As TextBox)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ShowsAndKeepsTheSectionInMillimetres()
+        Dim shownWidth As String = Nothing, width As Double
+        OnTSV(Sub(f) ShowSection(f, 0.2))
+        OnForm("CrossSection", Sub(d)
+                                   C(Of RadioButton)(d, "rbtMeasureMM").Checked = True
+                                   shownWidth = C(Of TextBox)(d, "tbxBo").Text
+                                   Leave(C(Of TextBox)(d, "tbxBo"))
+                                   width = CObj(d).TopFlangeWidth
+                                   d.Close()
+                               End Sub)
+        OnTSV(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal("200", shownWidth)
+        Assert.Equal(0.2, width)
+    End Sub
+
+    <Fact>
+    Public Sub LetsTheUserLeaveABoxOfASectionOfZeros()
+        OnTSV(Sub(f) ShowSection(f, 0))
+        OnForm("CrossSection", Sub(d) Leave(C(Of TextBox)(d, "tbxBo")))
+        OnForm("CrossSection", Sub(d) d.Close())
+        OnTSV(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+    End Sub
+
+    <Fact>
+    Public Sub SavesTheCheckedCrossSectionsAtClosing()
+        OnTSV(Sub(f) Post(f, "tsFilter"))
+        OnForm("Filter", Sub(f)
+                             C(Of TreeView)(f, "trvCrossSection").Nodes(1).Checked = True
+                             C(Of Button)(f, "btnOK").PerformClick()
+                         End Sub)
+        OnTSV(Sub(f) f.Close())
+
+        Assert.Equal(0, Click())
+        Assert.Equal("2", CStr(XElement.Load(Path.GetDirectoryName(Program.ExePath) + "\Plugins\TSVFilter.xml").Element("lstCrossSection")))
+    End Sub
+
+    ' tests/tsv.json with B3 of a solid circle 0.1 m across, chosen after B1; look sees the TSV form then.
+    Sub ChooseACircle(look As Action(Of Form))
+        Dim model As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "circle.json")
+        File.WriteAllText(model, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tsv.json")).Replace("""Name"": ""Welded I"", ""Shape"": ""cssCustom""", """Name"": ""Round"", ""Shape"": ""cssCircle"", ""Hz"": 0.1, ""aX"": 0.00785"))
+        host.Open(model)
+        OnTSV(Sub(f) Post(f, "tsAll"))
+        OnTSV(Sub(f) CType(Tool(f, "tsElements"), ToolStripComboBox).SelectedIndex = 2)
+        OnTSV(Sub(f)
+                  look(f)
+                  f.Close()
+              End Sub)
+        Assert.Equal(0, Click())
+    End Sub
+
+    <Fact>
+    Public Sub TakesTheHeightOfASolidCircleAsItsDiameter()
+        Dim diameter As Double
+        ChooseACircle(Sub(f) diameter = f.GetType().GetField("_DataHandler", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)._CrossSection.dblDgRound)
+        Assert.Equal(0.1, diameter)
+    End Sub
+
+    <Fact>
+    Public Sub ShowsASolidCircleChosenAfterAnotherElement()
+        Dim section As Image = New Bitmap(1, 1)
+        ChooseACircle(Sub(f) section = C(Of PictureBox)(f, "picCrossSection").Image)
+        Assert.Null(section)
+    End Sub
+
     <Fact>
     Public Sub SwitchesTheLanguage()
         Dim texts As String() = Nothing
