@@ -84,14 +84,21 @@ Public Class CastellatedBeamTests
     End Function
 
     ' A message box: its first line is kept, the answer closes it. The user's act on the plug-in's form, if given, follows once
-    ' the box has closed.
+    ' the box has closed and the run shows its STOP button.
     Sub Answer(result As DialogResult, Optional andThen As Action(Of Form) = Nothing)
         steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Find(Function(f) f.GetType().Name = "MessageBoxForm"),
             Sub(f)
                 shown.Add(Text(f).Split({vbCrLf}, StringSplitOptions.None)(0))
                 If andThen IsNot Nothing Then
                     Dim beam = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "castellatedbeam")
-                    beam.BeginInvoke(Sub() andThen(beam))
+                    Dim stopButton = C(Of Button)(beam, "btnSTOP")
+                    Dim go As EventHandler = Nothing
+                    go = Sub()
+                             If Not stopButton.Visible Then Exit Sub
+                             RemoveHandler stopButton.VisibleChanged, go
+                             beam.BeginInvoke(Sub() andThen(beam))
+                         End Sub
+                    AddHandler stopButton.VisibleChanged, go
                 End If
                 f.DialogResult = result
             End Sub))

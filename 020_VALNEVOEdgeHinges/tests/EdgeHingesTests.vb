@@ -31,12 +31,19 @@ Public Class EdgeHingesTests
             End Sub))
     End Sub
 
-    ' A message box answered while the user acts on the Edge form; the act runs once the box has closed.
+    ' A message box answered while the user acts on the Edge form; the act runs once the box has closed. Mono may run a posted
+    ' call inside the box's modal loop, so it is posted once the box has enabled the form again.
     Sub AnswerWhile(result As DialogResult, act As Action(Of Form))
         steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.GetType().Name = "MessageBoxForm"),
             Sub(f)
                 Dim edge As Form = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "Edge")
-                edge.BeginInvoke(Sub() act(edge))
+                Dim go As EventHandler = Nothing
+                go = Sub()
+                         If Not edge.Enabled Then Exit Sub
+                         RemoveHandler edge.EnabledChanged, go
+                         edge.BeginInvoke(Sub() act(edge))
+                     End Sub
+                AddHandler edge.EnabledChanged, go
                 f.DialogResult = result
             End Sub))
     End Sub
