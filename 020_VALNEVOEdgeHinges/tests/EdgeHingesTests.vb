@@ -18,8 +18,9 @@ Public Class EdgeHingesTests
         host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "walls.json"))
     End Sub
 
+    ' An act on the Edge form once no run is going (a run's message box leaves the form usable while the run goes on).
     Sub OnEdge(act As Action(Of Form))
-        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "Edge"), act))
+        steps.Enqueue(Tuple.Create(Of Func(Of Form), Action(Of Form))(Function() Open(Function(f) f.Name = "Edge" AndAlso C(Of Button)(f, "btnSet").Enabled), act))
     End Sub
 
     ' A message box (Mono's MessageBoxForm): its text is kept, the answer closes it.
