@@ -18,8 +18,11 @@ Public Class CastellatedBeamTests
     Dim failed As Exception, idle As Integer
     WithEvents user As New Timer With {.Interval = 50}
 
+    ' The model is opened from a copy of its own: a run that saves it leaves the file in bin/Debug as it is.
     Sub Open(model As String)
-        host.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, model))
+        Dim copy = Path.Combine(Path.GetTempPath(), "014-" & Guid.NewGuid().ToString("N") & "-" & model)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, model), copy)
+        host.Open(copy)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -85,7 +85,8 @@ namespace WelravikAppsTWKManager.Tests
                         X("xdotool", "mousemove --window " + windows[click] + " 5 5 click 1");
                         break;
                     }
-                    if (!p.WaitForExit(30000)) p.Kill();
+                    // Mono may take some 45 s to end a program whose usage-log post is still under way (actions 2 and 3).
+                    if (!p.WaitForExit(60000)) p.Kill();
                     // Under a heavy load the display now and then refuses the program's connection: it is started again.
                     if (attempt < 3 && p.HasExited && errors.Result.Contains("Could not open display")) continue;
                     Assert.True(p.HasExited && (click == null || shown.Contains(click)), "no " + click + " or no end");
