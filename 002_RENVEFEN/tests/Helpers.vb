@@ -100,7 +100,7 @@ Friend Module Helpers
         Dim setButton = Ctl(Of Button)(f, "BtnSet")
         setButton.PerformClick()
         Dim clock = Stopwatch.StartNew()
-        Do Until setButton.Visible AndAlso Not AxisVMVariables.booRunningSection OrElse clock.Elapsed.TotalSeconds > 30
+        Do Until (setButton.Visible OrElse Not f.Visible) AndAlso Not AxisVMVariables.booRunningSection OrElse clock.Elapsed.TotalSeconds > 30
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
