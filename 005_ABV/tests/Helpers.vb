@@ -144,11 +144,10 @@ Friend Module Helpers
     End Sub
 End Module
 
-''' <summary>The part's defaults for the user (tests/User.vb): 30 s; the part's form is handed over once its Shown
+''' <summary>The part's defaults for the user (tests/User.vb): the part's form is handed over once its Shown
 ''' handler is through (UserResult back at eurOK), and disposed at the end.</summary>
 Partial Friend NotInheritable Class User
     Private Sub Init()
-        Limit = 30
         Ready = Function(f) Not TypeOf f Is ABV.frmMain OrElse CType(Shared_("UserResult"), ABV.EUserResult) = ABV.EUserResult.eurOK
     End Sub
 
