@@ -1,16 +1,19 @@
 Imports System.Reflection
 
 ''' <summary>Plays the user in the VB parts' tests (linked into each test project): a timer on the test thread (it ticks
-''' inside every modal loop) hands each form that becomes visible (and usable, with no modal dialog above it) to the
-''' handler for its class name; message boxes are recorded and answered with the button that Answer gives for their
-''' text (Nothing: OK or Yes). Forms still open after the time limit are closed and listed. A part's own piece of this
-''' class sets its defaults in Init and closes its forms in CleanUp.</summary>
+''' inside every modal loop) hands each form that becomes visible (and usable, with no modal dialog above it, and not
+''' closed already: Mono shows a dialog closed in its Load again until its loop ends) to the handler for its class
+''' name; message boxes are recorded and answered with the button that Answer gives for their text (Nothing: OK or Yes).
+''' Forms still open after the time limit are closed and listed. A part's own piece of this class sets its defaults in
+''' Init and closes its forms in CleanUp.</summary>
 Partial Friend NotInheritable Class User
     Implements IDisposable
     Private ReadOnly tm As New System.Windows.Forms.Timer With {.Interval = 50}
     Private ReadOnly handlers As New Dictionary(Of String, Action(Of Form))
     Private ReadOnly handled As New HashSet(Of Form)
     Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
+    ''' <summary>Mono's flag of a form whose FormClosed has run.</summary>
+    Private Shared ReadOnly closing As FieldInfo = GetType(Form).GetField("closing", BindingFlags.NonPublic Or BindingFlags.Instance)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Errors As New List(Of Exception)
     ''' <summary>The forms closed at the time limit, with the messages and errors seen until then.</summary>
@@ -58,7 +61,7 @@ Partial Friend NotInheritable Class User
         Dim open = Application.OpenForms.Cast(Of Form)().ToList()
         If Seen IsNot Nothing Then open.ForEach(Seen)
         handled.RemoveWhere(Function(x) Not open.Contains(x) OrElse Not x.Visible)
-        For Each f In open.Where(Function(x) x.Visible AndAlso x.Enabled AndAlso Not Skip(x))
+        For Each f In open.Where(Function(x) x.Visible AndAlso x.Enabled AndAlso Not CBool(closing.GetValue(x)) AndAlso Not Skip(x))
             If clock.Elapsed.TotalSeconds > Limit Then
                 Stuck.Add(f.GetType().Name & " '" & f.Text & "' " & String.Join(" / ", Messages) & " " & String.Join(" / ", Errors.Select(Function(x) x.Message)))
                 f.Close()

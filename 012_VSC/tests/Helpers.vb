@@ -77,12 +77,10 @@ Friend Module Helpers
 End Module
 
 ''' <summary>The part's defaults for the user (tests/User.vb): the host's window is left alone; a form whose handler
-''' failed is closed; a closed form is not handed over (Mono shows a dialog closed in its Load again until its loop ends;
-''' its private flag closing is set once FormClosed has run).</summary>
+''' failed is closed.</summary>
 Partial Friend NotInheritable Class User
     Private Sub Init()
         Skip = Function(f) TypeOf f Is MainForm
         CloseOnError = True
-        Ready = Function(f) Not CBool(GetType(Form).GetField("closing", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
     End Sub
 End Class
