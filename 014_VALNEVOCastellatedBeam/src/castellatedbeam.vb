@@ -1304,10 +1304,9 @@ ErrorHandler:
         Dim NumberOfFirstSquareFirstDivision As Integer
         ' The number of whole cycles is the usable length, less one e, divided by the pitch of
         ' one cycle, 2·e·(1 + 1/tan(phih)). With e = 0.1 and phih = 60° the pitch is
-        ' 0.2·1.5774 = 0.3155. A 3.0 line gives 2.9/0.3155 = 9.19, stored as 9. Assigning the
-        ' Double to an Integer rounds to the nearest whole number, with halves going to the
-        ' even value; it does not cut off the fraction.
-        NumberOfFirstSquareFirstDivision = (linelength - ee) / (2 * ee * (1 + 1 / (Math.Tan(phih))))
+        ' 0.2·1.5774 = 0.3155. A 3.0 line gives 2.9/0.3155 = 9.19, stored as 9. Math.Floor cuts
+        ' off the fraction, so 9.6 is stored as 9 too and the offset below is never negative.
+        NumberOfFirstSquareFirstDivision = Math.Floor((linelength - ee) / (2 * ee * (1 + 1 / (Math.Tan(phih)))))
 
         Dim NumberOfSquaresperDivision As Integer = (NumberOfFirstSquareFirstDivision * 4) + 1
 

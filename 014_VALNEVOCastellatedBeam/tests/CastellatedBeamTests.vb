@@ -240,6 +240,27 @@ Public Class CastellatedBeamTests
         Assert.Equal(0.25, Polygons(Section(3))(0).Max(Function(q) q(1)), 9)
     End Sub
 
+    ' (5 - e)/(2 e (1 + 1/tan 55°)) = 5.59 with e = 0.25: five whole cycles, and both solid end pieces are e + 0.2497 long.
+    <Fact>
+    Public Sub KeepsTheSolidEndPiecesAtLeastEWhenTheCycleCountEndsInAHalfOrMore()
+        Open("beams.json")
+        D().Lines(0).Selected = True
+        OnBeam(Sub(f)
+                   C(Of RadioButton)(f, "radioButtonCustom").Checked = True
+                   C(Of NumericUpDown)(f, "tbxPhiValue").Value = 55
+                   C(Of TextBox)(f, "tbxeValue").Text = "0.25"
+                   C(Of Button)(f, "btnCastellatedBeam").PerformClick()
+               End Sub)
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.No)
+        Answer(DialogResult.No)
+
+        Assert.Equal(0, Click())
+        Dim p = Pieces(0)
+        Assert.Equal(21, p.Length)
+        Assert.Equal({"0.4997 ltBeam IPE 300 CB (a) - IPE 300 CB (a)", "0.4997 ltBeam IPE 300 CB (a) - IPE 300 CB (a)"}, {p.First(), p.Last()})
+    End Sub
+
     <Fact>
     Public Sub SetsTheSelectedCastellatedBeamsBackToRolledSections()
         Open("setback.json")
