@@ -171,6 +171,7 @@ Err_Handler:
             If aError <= 0 Then
                 'Section is not within resultblock...
                 MsgBox("Error Read Section " & aError)
+                Continue For
 
             End If
 
@@ -233,6 +234,7 @@ Err_Handler:
             If errValue <= 0 Then
                 'Section is not within resultblock...
                 MsgBox("Error Read Section " & errValue)
+                Continue For
             End If
 
             ' Consecutive points j and j+1 form one segment. Stopping at UBound - 1 keeps j + 1 in
@@ -364,14 +366,14 @@ Err_Handler:
     ''' <summary>
     ''' Z values are rounded to 2 decimals only for the side test. The stored values are unrounded.
     ''' A level of 3.004 and a node at 2.996 both round to 3.00, so that node counts for either
-    ''' direction. Nodes on the other side keep 0 in temp and still take part in Max and Min. An
-    ''' empty NodesIDs makes temp empty, and Max throws.
+    ''' direction. Nodes on the other side are left out of temp, so they take no part in Max and
+    ''' Min. An empty temp makes Max throw.
     ''' </summary>
     Public Function CalculateHeight(NodesIDs As List(Of Integer), direction As EDirection, levelZDomain As Double) As Double
         '"Height" of Wall
         levelZDomain = Math.Round(levelZDomain, 2)
         Dim Height As Double
-        Dim temp(NodesIDs.Count - 1) As Double
+        Dim temp As New List(Of Double)
 
         For i = 0 To NodesIDs.Count - 1
             Dim NodeId As Integer
@@ -386,9 +388,9 @@ Err_Handler:
 
             Dim TempZCoord As Double = Math.Round(aNode.NodeZ, 2)
             If direction = EDirection.dAbove Then
-                If TempZCoord >= levelZDomain Then temp(i) = aNode.NodeZ
+                If TempZCoord >= levelZDomain Then temp.Add(aNode.NodeZ)
             ElseIf direction = EDirection.dBelow Then
-                If TempZCoord <= levelZDomain Then temp(i) = aNode.NodeZ
+                If TempZCoord <= levelZDomain Then temp.Add(aNode.NodeZ)
             End If
 
         Next

@@ -374,6 +374,21 @@ Public Class StoreyTests
     End Sub
 
     <Fact>
+    Public Sub TheHeightBelowTheSlabOfAWallThroughItLeavesOutItsNodesAbove()
+        ' N1 raised to z = 1: of N1, N3 (on the slab at z = 3) and N8 (z = 6) the part below is 2 m high.
+        Dim d = ModelData.Load(model)
+        d.Nodes(0).Z = 1
+        d.Save(model, True)
+        Using f = StartBehindTheCheck()
+            Dim worker = CType(GetType(_3D2.frm3Dto2D).GetProperty("bwReadInfo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BackgroundWorker)
+            Do While worker.IsBusy
+                Application.DoEvents()
+            Loop
+            Assert.Equal(2.0, f.CalculateHeight(New List(Of Integer) From {1, 3, 8}, _3D2.EDirection.dBelow, 3))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FindsTheNodesAlongTheLastConnectedLineOfANode()
         host.Open(model)
         Using f As New _3D2.frm3Dto2D With {.AxApp = host.App}
