@@ -334,8 +334,15 @@ Public Class MainMask
         Next
 
         ' Needs MaterialCorrespondences filled. It sets HollowCoreMaterialUID, which
-        ' ChangeMaterial relies on.
-        CreateNewMaterials()
+        ' ChangeMaterial relies on. Without the material the check stops on the user's model; the
+        ' material and layer steps are skipped, as they would need the material again.
+        Try
+            CreateNewMaterials()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
+            FinalizeApp(True)
+            GoTo EndSub
+        End Try
 
         ' *** Iterative surface change ***
         Dim count As Integer = 0
@@ -417,8 +424,8 @@ EndSub:
     Sub FinalizeApp(Optional fromReset As Boolean = False)
 
         ' Reloading drops every edit made to the working copy. Only what follows is applied to the
-        ' user's model.
-        AxModel.LoadFromFile(ModelName)        ' Close hollowcore model
+        ' user's model. A Reset before any check has no working copy and ModelName is not set.
+        If ModelName <> "" Then AxModel.LoadFromFile(ModelName)        ' Close hollowcore model
 
         ' *** Delete potential existing adftional layers ***
         For Each c As MaterialCorrespondence In MaterialCorrespondences
@@ -520,9 +527,9 @@ EndSub:
     End Sub
 
     Private Sub ResetSlab(slabid As Integer)
-        ' slabid is a domain index and is matched by its UID. A slab with no saved data is left
-        ' unchanged and not recalculated.
-        Dim slabInfo = savedDataVSC.SavedSlabs.Find(Function(x) x.SlabUID = AxDomains.get_UID(slabid))
+        ' slabid is a domain index and is matched by its UID. A slab with no saved data (none at all
+        ' before a check on a model without it) is left unchanged and not recalculated.
+        Dim slabInfo = savedDataVSC?.SavedSlabs.Find(Function(x) x.SlabUID = AxDomains.get_UID(slabid))
 
         If slabInfo IsNot Nothing Then
 
@@ -971,7 +978,8 @@ EndSub:
             ResetSlab(SelectedSlabsIds(i))
         Next
 
-        ' Skips the material and layer steps but still reloads ModelName and stores savedDataVSC.
+        ' Skips the material and layer steps but still reloads ModelName (once a check set it) and
+        ' stores savedDataVSC.
         FinalizeApp(True)
     End Sub
 

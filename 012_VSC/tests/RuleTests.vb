@@ -113,4 +113,27 @@ Public Class RuleTests
             Assert.Equal(3, host.App.Model.Data.Layers.Single().Shapes.Count)
         End Using
     End Sub
+
+    ''' <summary>Reset before any check, on a model without saved data, leaves the slab as it is.</summary>
+    <Fact>
+    Public Sub ResetWithoutSavedData_LeavesTheSlab()
+        Using host = OpenHost(), user As New User()
+            Dim before = Surfaces(host)
+            Dialog(host, user, Sub(m) Ctl(Of Button)(m, "btnReset").PerformClick())
+            Assert.Equal({"Done."}, user.Messages)
+            Assert.Equal(before, Surfaces(host))
+        End Using
+    End Sub
+
+    ''' <summary>When the catalogue of the slab's design code has no base for the hollow-core material, the check stops
+    ''' with its message on the user's model, as it was.</summary>
+    <Fact>
+    Public Sub WithoutACatalogueMaterialTheCheckStops()
+        Dim messages As String() = Nothing
+        Using host = Check(Sub(d) d.Materials(0).Extra("NationalDesignCode") = "ndcUS", messages)
+            Assert.Equal({"The material of the hollow-core slab could not be added.", "Done."}, messages)
+            Assert.DoesNotContain("vcs", host.App.Model.FileName)
+            Assert.Equal(2, host.App.Model.Data.Materials.Count)
+        End Using
+    End Sub
 End Class

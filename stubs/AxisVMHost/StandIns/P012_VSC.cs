@@ -164,6 +164,8 @@ namespace AxisVMHost
             {
                 var grade = Regex.Match(MaterialName ?? "", @"^C(\d+)/\d+$");
                 if (!grade.Success) return (int)EMaterialError.meInvalid_MaterialType;
+                // The stand-in's US (ACI) catalogue has no Eurocode concrete grades.
+                if (NationalDesignCode == ENationalDesignCode.ndcUS) return (int)EMaterialError.meInvalid_MaterialType;
                 M.Add(new ItemData { Name = MaterialName, Extra = new Dictionary<string, JToken> {
                     ["Type"] = nameof(EMaterialType.mtConcrete), ["Fck"] = double.Parse(grade.Groups[1].Value), ["NationalDesignCode"] = NationalDesignCode.ToString() } });
                 Model.Changed();
