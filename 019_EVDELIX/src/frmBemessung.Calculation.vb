@@ -1135,7 +1135,7 @@ Partial Public Class frmBemessung
             End If
             '4.3.9.4.3 Check Bugelabstand, Längsbewehrungabstand in den Randzone
 393:
-            If SRand <= 250 And SRand <= 25 * dw Then
+            If SRand <= 250 And SRand <= 25 * dInnen Then
 9393:
             Else
                 blElVerified = False
@@ -1145,7 +1145,7 @@ Partial Public Class frmBemessung
                 reportvaluestosendSCHRITT7MELDUNGEN &= vbNewLine & My.Resources.ResourceManager.GetString("hinwTeilRand" & ResourceEnding) & " > 250mm und 25*ø"
 
             End If
-            If SInnen <= 250 And SInnen <= 25 * dw Then
+            If SInnen <= 250 And SInnen <= 25 * dInnen Then
             Else
                 verified = False
                 blElVerified = False

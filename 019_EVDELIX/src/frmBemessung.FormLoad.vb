@@ -121,7 +121,7 @@ Partial Public Class frmBemessung
                     ReDim epsy(AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1))
                     Dim k As Integer = 1
                     intC = 18
-                    Do Until k = AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1)
+                    Do Until k > AxisResults.get_ModeShapeCount(EAnalysisType.atLinearVibration, 1)
                         AxisResults.GetSeismicEqCoeff(EAnalysisType.atLinearVibration, 1, k, SeismicEq)
                         epsx(k) = SeismicEq.seEpsX
                         epsy(k) = SeismicEq.seEpsY

@@ -184,4 +184,33 @@ Public Class RuleTests
         End Using
         Assert.Equal({"2.OG 12 200: Bügelabstand > 180 mm", "grey not_check grey"}, seen)
     End Sub
+
+    ''' <summary>A model with one vibration mode (2.5 Hz): T1 is that mode's period.</summary>
+    <Fact>
+    Public Sub OneVibrationMode_GivesItsPeriod()
+        Dim t1 = ""
+        Using host = OpenHost(Sub(d) d.Results("Vibration")(0)("ModeShapes") = 1), user As New User()
+            Design(host, user, True, Sub(b) t1 = Ctl(Of TextBox)(b, "tb_T1").Text)
+        End Using
+        Assert.Equal("0.40", t1)
+    End Sub
+
+    ''' <summary>Elastic design: a storey's web bar spacing of 250 mm is checked against 25·ø of its own web bars (ø12,
+    ''' proposed for the storey), not of the plastic zone's web bars (here ø8).</summary>
+    <Fact>
+    Public Sub ElasticDesign_StoreySpacingLimitWithItsOwnBars()
+        Dim seen = ""
+        Using host = OpenHost(), user As New User()
+            Design(host, user, False, Sub(b)
+                                          Ctl(Of ComboBox)(b, "cb_LastTypeToRead").SelectedIndex = 1
+                                          Ctl(Of ComboBox)(b, "cb_Lastitem").SelectedIndex = 1
+                                          Ctl(Of RadioButton)(b, "rb_Ausschalten").PerformClick()
+                                          Ctl(Of TextBox)(b, "tb_dw").Text = "8"
+                                          Ctl(Of DataGridView)(b, "dgElastisch").Rows(0).Cells("clSInnen").Value = 250
+                                          Ctl(Of Button)(b, "btnGo").PerformClick()
+                                          seen = Cells(b)
+                                      End Sub)
+        End Using
+        Assert.Equal("grey check grey", seen)
+    End Sub
 End Class
