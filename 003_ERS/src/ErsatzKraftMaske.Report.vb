@@ -118,8 +118,8 @@ Partial Public Class ErsatzKraftMaske
                 Dim AnzahlUnterGeschosseGesamt As Integer
                 Dim SlectionFound As Boolean = False
 1033:           If cc.Count <> 0 Then
-1034:               i = 0
 1035:               For Each ctrl In cc
+1034:                   i = 0
 1036:                   Do Until i = AnzahlGeschosse
 1037:                       If Convert.ToDouble(tbEinspannH.Value) = AxisGeschosse.get_LevelZ(AnzahlGeschosse - i) Then
 1038:                           AnzahlUnterGeschosseGesamt = i

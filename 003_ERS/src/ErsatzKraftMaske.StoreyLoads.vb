@@ -757,6 +757,7 @@ Partial Public Class ErsatzKraftMaske
                         ' The storey comes from the lines GetLines returns for this load. With a
                         ' single line, only that line is used.
                         Dim LoadPolyAssoc As RLoadDomainPolyAssoc = ByteArrayToStruct(ConvertToBytes(Idloads), GetType(RLoadDomainPolyAssoc))
+                        LineElementId = AxisLoads.get_ElementId(j)
 3400:                   P = AxisLoads.GetLines(j, AxisLinesInvolved)
 3430:                   If P > 1 Then
                             I1 = CheckElementStorey(ConvertToInt64(AxisLinesInvolved))

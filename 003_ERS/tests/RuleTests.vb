@@ -1,4 +1,5 @@
 Imports AxisVMHost
+Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>The rules the computation rests on: the branches of the design spectrum and which storey a load
@@ -70,6 +71,19 @@ Public Class RuleTests
                                   d.Members.Add(New MemberData With {.Lines = {5}})
                                   d.Loads.Add(New LoadData With {.LoadCase = 1, .Type = type, .Id = If(type.Contains("Member"), 1, 5),
                                                                  .Values = {0, 0, -5, 0, 0, 0, 0, 0, -15, 0, 0, 0, 0, 4}})
+                              End Sub), user As New User()
+            Assert.Equal({"Fd(2)|24.79 kN|24.79 kN", "Fd(1)|17.71 kN|17.71 kN"}, Compute(host, user))
+        End Using
+    End Sub
+
+    ''' <summary>A line load of qz -10 kN/m along member 2 (the top storey's 4 m edge), after the slab loads: its 40 kN
+    ''' come from member 2's length, as in the test above.</summary>
+    <Fact>
+    Public Sub Storeys_LineLoadAlongAMemberTakesThatMembersLength()
+        Using host = OpenHost(Sub(d)
+                                  d.Members.AddRange({New MemberData With {.Lines = {2}}, New MemberData With {.Lines = {5}}})
+                                  d.Loads.Add(New LoadData With {.LoadCase = 1, .Type = "DomainPolyAssoc", .Id = 2, .Values = {0, 0, 0, 0, -10, -10},
+                                                                 .Extra = New Dictionary(Of String, JToken) From {{"Lines", New JArray(5)}}})
                               End Sub), user As New User()
             Assert.Equal({"Fd(2)|24.79 kN|24.79 kN", "Fd(1)|17.71 kN|17.71 kN"}, Compute(host, user))
         End Using
