@@ -111,7 +111,8 @@ Module ReinforcementSetFunctions
         If LayersforProblemsHasDrawings Then
             MsgBox(My.Resources.Resources.ResourceManager.GetString("str_ProblemLayers_" & Resourcelang))
         End If
-        Dim LayerList As Array
+        ' The active window shows the problem layers, and the dimension layers when they are drawn.
+        Dim LayerList As Array = If(DrawDimensions, {LayerofProblemXt, LayerofProblemXb, LayerofProblemYt, LayerofProblemYb, LayerDimensionsXt, LayerDimensionsXb, LayerDimensionsYt, LayerDimensionsYb}, {LayerofProblemXt, LayerofProblemXb, LayerofProblemYt, LayerofProblemYb})
         AxWindows.SetVisibleLayerIDs(AxWindows.ActiveWindowIndex, LayerList)
         Return CreatedReinfID
 
@@ -661,8 +662,8 @@ Abbruchfehler:
         For j As Integer = 0 To SortedLineList.Count - 1
             NewReinfLines3D.Add(SortedLineList(j))
         Next
-        ' Nothing tells SetActualReinforcement to skip the zone.
-        If Not ListHasDoubleNodes Then
+        ' Nothing tells SetActualReinforcement to skip the zone, as do lines left unchained.
+        If Not ListHasDoubleNodes And LineList.Count = 0 Then
             Return NewReinfLines3D
         Else
             Return Nothing
@@ -672,7 +673,8 @@ Abbruchfehler:
     ''' <summary>
     ''' Chains the lines head to tail, turning a line round where needed so each P1 equals the
     ''' previous P2. The passed list is emptied. After each match the scan restarts at index 0,
-    ''' because -1 plus the increment gives 0.
+    ''' because -1 plus the increment gives 0. When no line left continues the chain (a second
+    ''' loop), the chain ends there and those lines stay in the passed list.
     ''' </summary>
     Public Function SortPolygon3dLines(ListLine As List(Of AxisVM.RLine3d)) As List(Of AxisVM.RLine3d)
         Dim ListLine1 As New List(Of AxisVM.RLine3d)
@@ -705,6 +707,8 @@ Abbruchfehler:
                     ListLine.RemoveAt(index)
                     index = -1
                 End If
+            Else
+                Exit While
             End If
             index += 1
         End While
@@ -1337,7 +1341,9 @@ Abbruchfehler:
                                 End If
                             End If
                             If Not PoI.IntersectionIsOnExistingPoint Then
-                                If bolP1Inside = InsideOutsideResult.iorInside Then
+                                ' An edge that comes in keeps its part from the crossing on, after
+                                ' the gap from CutPoint; an edge that goes out keeps its part up to it.
+                                If bolP1Inside = InsideOutsideResult.iorOutside Then
                                     If bolLastPointOutside Then
                                         Dim Pol As AxisVM.RLine3d
                                         Pol.P1 = CutPoint
@@ -1363,8 +1369,9 @@ Abbruchfehler:
                                     NewPolygon.Add(Pol1)
                                 End If
                                 ' After a mid-edge crossing, the outline counts as outside from
-                                ' this crossing on, and the search for this edge ends.
-                                bolLastPointOutside = True
+                                ' this crossing on when the edge goes out, and the search for this
+                                ' edge ends.
+                                bolLastPointOutside = (bolP1Inside <> InsideOutsideResult.iorOutside)
                                 CutLine.StartNodeid = vertex1
                                 CutLine.EndNodeid = vertex2
                                 CutLine.LineStatus = ELineCutStatus.lctStartCut

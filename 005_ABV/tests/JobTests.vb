@@ -103,6 +103,8 @@ Public Class JobTests
             Assert.Equal({"x top: 0", "x bottom: 0", "y top: 0", "y bottom: 0", "Dimensions x top: 60", "Dimensions x bottom: 20", "Dimensions y top: 20", "Dimensions y bottom: 20"},
                          host.App.Model.Data.Layers.Select(Function(l) l.Name & ": " & l.Shapes.Count))
             Assert.Equal("1 m 4 m 1 m 4 m 2 m 4 m 2 m 4 m 1 m 4 m 1 m 4 m", String.Join(" ", host.App.Model.Data.Layers(4).Texts.Select(Function(t) t.Text)))
+            ' The active window shows these layers.
+            Assert.Equal({1, 2, 3, 4, 5, 6, 7, 8}, host.App.Model.Data.Windows(0).VisibleLayers)
         End Using
     End Sub
     ''' <summary>Base reinforcement Ø10/200 for all layers: its As (3.93 cm2/m) beside the required one, and what is still

@@ -239,33 +239,52 @@ Public Class RuleTests
         End Using
     End Sub
 
-    ''' <summary>A zone outline rechecked against the slab: a 2 x 2 m square over the slab's corner (4, 4) leaves it over the
-    ''' right edge at (4, 3) and comes back over the top edge: the gap is closed along the contour to the corner, not to the
-    ''' origin.</summary>
+    ''' <summary>Zone outlines rechecked against the slab (0 to 4 m): each keeps its parts inside and closes each gap along
+    ''' the contour. A 2 x 2 m square over the corner (4, 4) goes out over the right edge at (4, 3) and comes back over the
+    ''' top edge: the gap goes round the corner. An outline that comes back in over the right edge and goes out at once
+    ''' over the top edge: each gap on its own edge.</summary>
     <Fact>
-    Public Sub RecheckPolygon_FollowsTheContourBetweenTwoEdges()
+    Public Sub RecheckPolygon_KeepsTheInsideAndFollowsTheContour()
         Dim kept As New List(Of String)
         Using host = OpenHost(), user As New User()
             AfterSelection(user, Sub(m)
-                                     Dim outline = ABV.AxisVMVariables.AxObjectCreator.NewLines3d()
                                      Dim p = Function(x As Double, y As Double) New RPoint3d With {.x = x, .y = y}
-                                     Dim corners = {p(3, 3), p(5, 3), p(5, 5), p(3, 5)}
-                                     For i = 0 To 3
-                                         outline.Add(New RLine3d With {.P1 = corners(i), .P2 = corners((i + 1) Mod 4)})
-                                     Next
-                                     ABV.AxisVMVariables.DomainListIndex = 0
-                                     Dim r = CType(GetType(ABV.frmMain).Assembly.GetType("ABV.ReinforcementSetFunctions").GetMethod("RecheckPolygon").Invoke(Nothing, {outline}), AxisVMLines3d)
-                                     For i = 1 To r.Count
+                                     For Each corners In {New RPoint3d() {p(3, 3), p(5, 3), p(5, 5), p(3, 5)}, New RPoint3d() {p(3, 3), p(5, 3), p(3, 3.5), p(3, 5), p(2, 5), p(2, 3)}}
+                                         Dim outline = ABV.AxisVMVariables.AxObjectCreator.NewLines3d()
+                                         For i = 0 To corners.Length - 1
+                                             outline.Add(New RLine3d With {.P1 = corners(i), .P2 = corners((i + 1) Mod corners.Length)})
+                                         Next
+                                         ABV.AxisVMVariables.DomainListIndex = 0
+                                         Dim r = CType(GetType(ABV.frmMain).Assembly.GetType("ABV.ReinforcementSetFunctions").GetMethod("RecheckPolygon").Invoke(Nothing, {outline}), AxisVMLines3d)
                                          Dim l As RLine3d
-                                         r.GetItem(i, l)
-                                         kept.Add(l.P1.x & " " & l.P1.y & " " & l.P2.x & " " & l.P2.y)
+                                         kept.Add(String.Join(" | ", Enumerable.Range(1, r.Count).Select(Function(i)
+                                                                                                              r.GetItem(i, l)
+                                                                                                              Return l.P1.x & " " & l.P1.y & " " & l.P2.x & " " & l.P2.y
+                                                                                                          End Function)))
                                      Next
                                      m.Close()
                                  End Sub)
             RunDialog(Prepared(host, user))
             user.Done()
         End Using
-        Assert.Contains("4 3 4 4", kept)
+        Assert.Equal({"3 3 4 3 | 4 3 4 4 | 4 4 3 4 | 3 4 3 3", "3 3 4 3 | 4 3 4 3.25 | 4 3.25 3 3.5 | 3 3.5 3 4 | 3 4 2 4 | 2 4 2 3 | 2 3 3 3"}, kept)
+    End Sub
+
+    ''' <summary>A zone round a cell of another zone (a ring of eight 1 m cells) has an outline of two loops: making it ends
+    ''' and gives no outline (SetActualReinforcement then skips the zone with its message).</summary>
+    <Fact>
+    Public Sub ZoneAroundAnotherZone_GivesNoOutline()
+        Dim c = Function(x As Integer, y As Integer) New RPoint3d With {.x = x, .y = y}
+        Dim ring = (From x In {0, 1, 2} From y In {0, 1, 2} Where x <> 1 OrElse y <> 1
+                    Select New ABV.GridItemInfo With {.BLCorner = c(x, y), .BRCorner = c(x + 1, y), .TRCorner = c(x + 1, y + 1), .TLCorner = c(x, y + 1)}).ToList()
+        Dim outline As Object = "none"
+        Using host = OpenHost(), user As New User(), f = Prepared(host, user)
+            Dim make As New Threading.Thread(Sub() outline = GetType(ABV.frmMain).Assembly.GetType("ABV.ReinforcementSetFunctions").GetMethod("getReinfPolygonsAroundZones", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {ring})) With {.IsBackground = True}
+            make.Start()
+            Assert.True(make.Join(10000))
+            user.Done()
+        End Using
+        Assert.Null(outline)
     End Sub
 
     ''' <summary>Saving the model when its file cannot be written (a folder now stands at its path): the user is told.</summary>
