@@ -614,7 +614,8 @@ hError:
 
     'Print: Start printing process
     Private Sub PrintDocument_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument.BeginPrint
-
+        currentPrintPage = 0
+        currentPrintPageCounter = 0
     End Sub
 
     'Print: End printing process
@@ -782,7 +783,7 @@ hError:
         Dim todayDate As String = Date.Today.Day & "." & Date.Today.Month & "." & Date.Today.Year & vbTab & My.Resources.ResourceManager.GetString("Page" + ResourceEnding) & " " &
         (currentPrintPageCounter + 1).ToString
 
-        ' The counter runs across all pages of one job and is reset by PrintSingle and PrintAll.
+        ' The counter runs across all pages of one job and is reset when a job begins.
         currentPrintPageCounter += 1
         graphics.DrawString(todayDate,
             fntCap, Brushes.Black, New PointF(marginleft + intAvailabelPageWidth - gh.MeasureString(todayDate, fntCap).Width - intInnerDistance, intCurrentYPos))
@@ -827,6 +828,8 @@ hError:
 
             PrintPreviewDialog.Document = PrintDocument
             Dim results As DialogResult = PrintPreviewDialog.ShowDialog()
+            ' The pages loaded each element in turn: the chosen element is shown again.
+            _DataHandler.LoadElement(tsElements.SelectedIndex, True, True, True)
 
             fntText = New Drawing.Font("Verdana", 14)
 
@@ -834,6 +837,7 @@ hError:
             intTopMargin = PrintDocument.DefaultPageSettings.Margins.Top
 
         End If
+        booPrintAll = False
         tsPrint.Enabled = True
         tsPrintAll.Enabled = True
     End Sub

@@ -227,10 +227,14 @@ Public Class TSVTests
         Assert.NotNull(message)
     End Sub
 
-    <Fact>
-    Public Sub KeepsOnlyTheCriticalElements()
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub KeepsOnlyTheCriticalElements(afterPrintAll As Boolean)
         Dim critical As String() = Nothing
         OnTSV(Sub(f) Post(f, "tsAll"))
+        If afterPrintAll Then
+            OnTSV(Sub(f) Post(f, "tsPrintAll"))
+            OnForm("DialogForm", Sub(d) d.DialogResult = DialogResult.Cancel) ' the print dialog
+        End If
         OnTSV(Sub(f) Post(f, "tsCritical"))
         Answer(DialogResult.Yes)
         OnTSV(Sub(f)
